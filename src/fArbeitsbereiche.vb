@@ -1,0 +1,16 @@
+Public Class fArbeitsbereiche
+
+    Private Sub TblArbeitsbereicheBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblArbeitsbereicheBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit commit the grid's open edit into the DataSet; otherwise UpdateAll
+        ' would skip it.
+        Me.Validate()
+        Me.TblArbeitsbereicheBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
+
+    End Sub
+
+    Private Sub fArbeitsbereiche_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.TblArbeitsbereicheTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblArbeitsbereiche)
+
+    End Sub
+End Class

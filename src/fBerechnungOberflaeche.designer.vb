@@ -1,0 +1,47 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class fBerechnungOberflaeche
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Uc_Hautoberflaeche1 = New dradedor.Uc_Hautoberflaeche
+        Me.SuspendLayout()
+        '
+        'Uc_Hautoberflaeche1
+        '
+        Me.Uc_Hautoberflaeche1.Location = New System.Drawing.Point(2, 2)
+        Me.Uc_Hautoberflaeche1.Name = "Uc_Hautoberflaeche1"
+        Me.Uc_Hautoberflaeche1.Size = New System.Drawing.Size(427, 238)
+        Me.Uc_Hautoberflaeche1.TabIndex = 0
+        '
+        'fBerechnungOberflaeche
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(428, 238)
+        Me.Controls.Add(Me.Uc_Hautoberflaeche1)
+        Me.Name = "fBerechnungOberflaeche"
+        Me.Text = "fBerechnungOberflaeche"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Uc_Hautoberflaeche1 As dradedor.Uc_Hautoberflaeche
+End Class

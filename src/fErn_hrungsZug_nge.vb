@@ -1,0 +1,20 @@
+Public Class fErnährungsZugänge
+
+    Private Sub TblErnährungsZugängeBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblErnährungsZugängeBindingNavigatorSaveItem.Click
+        ' Commits the cell and row still in edit, so UpdateAll also writes the last typed change.
+        Me.Validate()
+        Me.TblErnährungsZugängeBindingSource.EndEdit()
+        ' Only this table's adapter is set on the manager, so only this table is written.
+        Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
+
+    End Sub
+
+    Private Sub fErnährungsZugänge_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TblErnährungsZugängeTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblErnährungsZugänge)
+
+    End Sub
+
+    Private Sub TblErnährungsZugängeDataGridView_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblErnährungsZugängeDataGridView.CurrentCellDirtyStateChanged
+
+    End Sub
+End Class

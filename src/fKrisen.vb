@@ -1,0 +1,19 @@
+Public Class fKrisen
+
+    Private Sub TblKrisenBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblKrisenBindingNavigatorSaveItem.Click
+        ' These commits push the cell still being edited into the dataset; otherwise UpdateAll
+        ' misses it.
+        Me.Validate()
+        Me.TblKrisenDataGridView.EndEdit()
+        Me.TblKrisenBindingSource.EndEdit()
+        ' Only the tblKrisen adapter is assigned here.
+        Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
+
+    End Sub
+
+    Private Sub fKrisen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TblKrisenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblKrisen)
+
+    End Sub
+
+End Class

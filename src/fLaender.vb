@@ -1,0 +1,20 @@
+Public Class fLaender
+
+    Private Sub TbllaenderBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbllaenderBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit must run first so the grid's pending cell edit reaches the dataset;
+        ' otherwise UpdateAll would not save it.
+        Me.Validate()
+        Me.TbllaenderBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
+
+    End Sub
+
+    Private Sub fLaender_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TbllaenderTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tbllaender)
+
+    End Sub
+
+    Private Sub TbllaenderDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TbllaenderDataGridView.DataError
+
+    End Sub
+End Class

@@ -1,0 +1,262 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class fZugangsArten
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fZugangsArten))
+        Me._SAPV_QUATALINDataSet = New dradedor._SAPV_QUATALINDataSet()
+        Me.TblZugangsartenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblZugangsartenTableAdapter = New dradedor._SAPV_QUATALINDataSetTableAdapters.tblZugangsartenTableAdapter()
+        Me.TableAdapterManager = New dradedor._SAPV_QUATALINDataSetTableAdapters.TableAdapterManager()
+        Me.TblZugangsartenBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
+        Me.TblZugangsartenBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
+        Me.TblZugangsartenDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        CType(Me._SAPV_QUATALINDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TblZugangsartenBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TblZugangsartenBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TblZugangsartenBindingNavigator.SuspendLayout()
+        CType(Me.TblZugangsartenDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        '_SAPV_QUATALINDataSet
+        '
+        Me._SAPV_QUATALINDataSet.DataSetName = "_SAPV_QUATALINDataSet"
+        Me._SAPV_QUATALINDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'TblZugangsartenBindingSource
+        '
+        Me.TblZugangsartenBindingSource.DataMember = "tblZugangsarten"
+        Me.TblZugangsartenBindingSource.DataSource = Me._SAPV_QUATALINDataSet
+        '
+        'TblZugangsartenTableAdapter
+        '
+        Me.TblZugangsartenTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.icd10_2010TableAdapter = Nothing
+        Me.TableAdapterManager.tblAngehoerigenBeziehungTableAdapter = Nothing
+        Me.TableAdapterManager.tblApplikationenTableAdapter = Nothing
+        Me.TableAdapterManager.tblArbeitsbereicheTableAdapter = Nothing
+        Me.TableAdapterManager.tblBetreuungsnetzTableAdapter = Nothing
+        Me.TableAdapterManager.tblDauermedikationVerlaufTableAdapter = Nothing
+        Me.TableAdapterManager.tblicddiagnosenTableAdapter = Nothing
+        Me.TableAdapterManager.tblIndikationenTableAdapter = Nothing
+        Me.TableAdapterManager.tblKassenStatusTableAdapter = Nothing
+        Me.TableAdapterManager.tblkommunikationTableAdapter = Nothing
+        Me.TableAdapterManager.tblKrankenkassenTableAdapter = Nothing
+        Me.TableAdapterManager.tblKrisenTableAdapter = Nothing
+        Me.TableAdapterManager.tbllaenderTableAdapter = Nothing
+        Me.TableAdapterManager.tblleistungenTableAdapter = Nothing
+        Me.TableAdapterManager.tblParameterTableAdapter = Nothing
+        Me.TableAdapterManager.tblReligionenTableAdapter = Nothing
+        Me.TableAdapterManager.tblRoteListeLightTableAdapter = Nothing
+        Me.TableAdapterManager.tblStatistikTableAdapter = Nothing
+        Me.TableAdapterManager.tblSterbeortTableAdapter = Nothing
+        Me.TableAdapterManager.tblVerordnendeInstantenTableAdapter = Nothing
+        Me.TableAdapterManager.tblWohnsituationenTableAdapter = Nothing
+        Me.TableAdapterManager.tblZugangsartenTableAdapter = Me.TblZugangsartenTableAdapter
+        Me.TableAdapterManager.UpdateOrder = dradedor._SAPV_QUATALINDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'TblZugangsartenBindingNavigator
+        '
+        Me.TblZugangsartenBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.TblZugangsartenBindingNavigator.BindingSource = Me.TblZugangsartenBindingSource
+        Me.TblZugangsartenBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblZugangsartenBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.TblZugangsartenBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.TblZugangsartenBindingNavigatorSaveItem})
+        Me.TblZugangsartenBindingNavigator.Location = New System.Drawing.Point(0, 0)
+        Me.TblZugangsartenBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.TblZugangsartenBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.TblZugangsartenBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.TblZugangsartenBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.TblZugangsartenBindingNavigator.Name = "TblZugangsartenBindingNavigator"
+        Me.TblZugangsartenBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.TblZugangsartenBindingNavigator.Size = New System.Drawing.Size(405, 25)
+        Me.TblZugangsartenBindingNavigator.TabIndex = 0
+        Me.TblZugangsartenBindingNavigator.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorMoveFirstItem
+        '
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveFirstItem.Text = "Erste verschieben"
+        '
+        'BindingNavigatorMovePreviousItem
+        '
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMovePreviousItem.Text = "Vorherige verschieben"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Aktuelle Position"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(44, 15)
+        Me.BindingNavigatorCountItem.Text = "von {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Die Gesamtanzahl der Elemente."
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 6)
+        '
+        'BindingNavigatorMoveNextItem
+        '
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(23, 20)
+        Me.BindingNavigatorMoveNextItem.Text = "Nächste verschieben"
+        '
+        'BindingNavigatorMoveLastItem
+        '
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(23, 20)
+        Me.BindingNavigatorMoveLastItem.Text = "Letzte verschieben"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 6)
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorAddNewItem.Image = CType(resources.GetObject("BindingNavigatorAddNewItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Neu hinzufügen"
+        '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(23, 20)
+        Me.BindingNavigatorDeleteItem.Text = "Löschen"
+        '
+        'TblZugangsartenBindingNavigatorSaveItem
+        '
+        Me.TblZugangsartenBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.TblZugangsartenBindingNavigatorSaveItem.Image = CType(resources.GetObject("TblZugangsartenBindingNavigatorSaveItem.Image"), System.Drawing.Image)
+        Me.TblZugangsartenBindingNavigatorSaveItem.Name = "TblZugangsartenBindingNavigatorSaveItem"
+        Me.TblZugangsartenBindingNavigatorSaveItem.Size = New System.Drawing.Size(23, 23)
+        Me.TblZugangsartenBindingNavigatorSaveItem.Text = "Daten speichern"
+        '
+        'TblZugangsartenDataGridView
+        '
+        Me.TblZugangsartenDataGridView.AutoGenerateColumns = False
+        Me.TblZugangsartenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.TblZugangsartenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2})
+        Me.TblZugangsartenDataGridView.DataSource = Me.TblZugangsartenBindingSource
+        Me.TblZugangsartenDataGridView.Location = New System.Drawing.Point(12, 37)
+        Me.TblZugangsartenDataGridView.Name = "TblZugangsartenDataGridView"
+        Me.TblZugangsartenDataGridView.Size = New System.Drawing.Size(368, 296)
+        Me.TblZugangsartenDataGridView.TabIndex = 1
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "zuaBezeichnung"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Bezeichnung"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.Width = 300
+        '
+        'fZugangsArten
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(405, 353)
+        Me.Controls.Add(Me.TblZugangsartenDataGridView)
+        Me.Controls.Add(Me.TblZugangsartenBindingNavigator)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "fZugangsArten"
+        Me.Text = "Zugangsarten"
+        CType(Me._SAPV_QUATALINDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TblZugangsartenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TblZugangsartenBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblZugangsartenBindingNavigator.ResumeLayout(False)
+        Me.TblZugangsartenBindingNavigator.PerformLayout()
+        CType(Me.TblZugangsartenDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents _SAPV_QUATALINDataSet As dradedor._SAPV_QUATALINDataSet
+    Friend WithEvents TblZugangsartenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblZugangsartenTableAdapter As dradedor._SAPV_QUATALINDataSetTableAdapters.tblZugangsartenTableAdapter
+    Friend WithEvents TableAdapterManager As dradedor._SAPV_QUATALINDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents TblZugangsartenBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TblZugangsartenBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TblZugangsartenDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

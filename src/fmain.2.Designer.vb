@@ -1,0 +1,51 @@
+Partial Class fmain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerwaltungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdressverwaltungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScannerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MitarbeiterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FachdiensteÄrzteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SystemeinstellungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OptionenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WohnsituationenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KrankenkassenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KassenimportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KassenstatusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BetreuungsnetzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArbeitsbereicheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LeistungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TblPatientenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents binfoPanel As System.Windows.Forms.Panel
+    Friend WithEvents PatientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmainRight As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbPatientNeu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsMainLeft As System.Windows.Forms.ToolStrip
+    Friend WithEvents tssbNeu As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tssbNeuerPatient As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tssbTermin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ICDDiagnosenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MeinKennwortÄndernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents imgMain As System.Windows.Forms.ImageList
+    Friend WithEvents ContextMenubpbarMain As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctm_bpbarMainAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ucinfo As dradedor.uc_info
+    Friend WithEvents TSButtonSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngehoerigenBeziehnung As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Indikationen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Applikationen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Sterbeorte As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripComboBoxAktive As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripTextBoxFilter As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripButtonSearch As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabelAnzeigen As System.Windows.Forms.ToolStripLabel
+End Class

@@ -1,0 +1,17 @@
+Public Class fwohnsituation
+
+    Private Sub TblWohnsituationenBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblWohnsituationenBindingNavigatorSaveItem.Click
+        Me.Validate()
+        ' Validate and EndEdit commit the open cell and row first; otherwise UpdateAll skips the
+        ' last edit.
+        Me.TblWohnsituationenBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
+
+    End Sub
+
+    Private Sub fwohnsituation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' ClearBeforeFill is set, so each fill replaces the rows already loaded.
+        Me.TblWohnsituationenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblWohnsituationen)
+
+    End Sub
+End Class

@@ -1,0 +1,66 @@
+Partial Class uc_Dauermedikation
+    Inherits dradedor.uc_detail
+
+    Friend WithEvents TblDauerMedikationenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblDauerMedikationenZeitplanBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblDauerMedikationenZeitplanDosisBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblIndikationenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblApplikationenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblMedikamentengruppeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblRoteListeLightBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents _SAPV_QUATALINDataSet As dradedor._SAPV_QUATALINDataSet
+    Friend WithEvents TblRoteListeLightTableAdapter As dradedor._SAPV_QUATALINDataSetTableAdapters.tblRoteListeLightTableAdapter
+    Friend WithEvents dgvmddGenehmigtDatum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvmdduserGenehmigt As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvmdduserChangeDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvmdduser As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvmddGeneric As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvmddName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgvmzdDosisOld As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvmzdDosis As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvmzd_mzpid As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents bTabDauerMedikation As Binarymission.WinFormControls.TabControls.BinaryPowerTabStrip
+    Friend WithEvents tabAktuell As Binarymission.WinFormControls.TabControls.BinaryPowerTabPage
+    Friend WithEvents tabVerlaufMedikament As Binarymission.WinFormControls.TabControls.BinaryPowerTabPage
+    Friend WithEvents TabDauermedVerlaufOptionen As Binarymission.WinFormControls.TabControls.BinaryPowerTabPage
+    Friend WithEvents gbHinweis As System.Windows.Forms.GroupBox
+    Friend WithEvents BinaryExtendedText11 As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents BinaryExtendedText10 As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents gbAnlassAenderung As System.Windows.Forms.GroupBox
+    Friend WithEvents BinaryExtendedText12 As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents gbZeitenDosis As System.Windows.Forms.GroupBox
+    Friend WithEvents dgvZeitDosis As System.Windows.Forms.DataGridView
+    Friend WithEvents gbAllgemein As System.Windows.Forms.GroupBox
+    Friend WithEvents cbAuswahlMedikament As Binarymission.WinFormControls.ComboBoxControls.BinaryTextComboBox
+    Friend WithEvents btnRoteListe As System.Windows.Forms.Button
+    Friend WithEvents btnApplikation As System.Windows.Forms.Button
+    Friend WithEvents btnIndikation As System.Windows.Forms.Button
+    Friend WithEvents mddAnzahlDarreichungTextbox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents lblAnzahlDarreichung As System.Windows.Forms.Label
+    Friend WithEvents lblDarreichung As System.Windows.Forms.Label
+    Friend WithEvents mddDarreichungsformTextbox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents lblRoteListe As System.Windows.Forms.Label
+    Friend WithEvents mddGenehmigtDatumTextBox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents lblGenehmigAm As System.Windows.Forms.Label
+    Friend WithEvents lbluserChangeDate As System.Windows.Forms.Label
+    Friend WithEvents lblUserGenehmigt As System.Windows.Forms.Label
+    Friend WithEvents mddUserGenehmigtTextBox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents lblmddUser As System.Windows.Forms.Label
+    Friend WithEvents mdduserTextBox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents lblmdd_mgrid As System.Windows.Forms.Label
+    Friend WithEvents mdd_mgridComboBox As Binarymission.WinFormControls.ComboBoxControls.BinaryTextComboBox
+    Friend WithEvents lblmdd_appID As System.Windows.Forms.Label
+    Friend WithEvents mdd_appidComboBox As Binarymission.WinFormControls.ComboBoxControls.BinaryTextComboBox
+    Friend WithEvents lblmddDosis As System.Windows.Forms.Label
+    Friend WithEvents mddDosisTextBox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents lblmddGeneric As System.Windows.Forms.Label
+    Friend WithEvents mddGenericTextBox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents lblmdd_indID As System.Windows.Forms.Label
+    Friend WithEvents lblmddMedikament As System.Windows.Forms.Label
+    Friend WithEvents mddNameTextBox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
+    Friend WithEvents mdd_indidComboBox As Binarymission.WinFormControls.ComboBoxControls.BinaryTextComboBox
+
+End Class

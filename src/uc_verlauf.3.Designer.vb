@@ -1,0 +1,4 @@
+Partial Class uc_verlauf
+    Inherits dradedor.uc_detail
+
+End Class
