@@ -1,4 +1,0 @@
-Partial Class uc_verlauf
-    Inherits dradedor.uc_detail
-
-End Class
