@@ -1373,6 +1373,8 @@ INSERT INTO [dbo].[tblpersonen] ([perName1], [perName2], [per_lndid], [per_adaid
 
 -- The first user's staff row (its SQL login admin, password admin, is created at the end).
 INSERT INTO [dbo].[tblMitarbeiter] ([mit_perid], [mitgeburtstag], [mitkommentar], [mitistweiblich], [mitaktivab], [mitdbuser], [mitIsAdmin], [mitKZExtern]) VALUES (2, '1970-01-01', 'erster Benutzer', 0, '2000-01-01', 'admin', 1, 0);
+-- Both working areas (SYSTEM/ARZT_PFLEGEID), so the first user reaches every part of the program.
+INSERT INTO [dbo].[tblMitarbeiterArbeitsbereiche] ([mtt_mitID], [mtt_berid]) VALUES (1, 1), (1, 2);
 
 -- Parameters that InitDefaults reads before anything could create them.
 INSERT INTO [dbo].[tblParameter] ([parBeschreibung], [parBereich], [parName], [parStringValue1], [parStringValue2], [parint1], [parint2], [parfloat1], [parfloat2], [parbool1], [parbool2], [parDefault], [parVisible]) VALUES
