@@ -122,6 +122,64 @@ Public Class FLogin
     End Property
 
 
+    ''' <summary>
+    ''' Checks the SQL login by opening a connection to the pallicare database, stores the
+    ''' connection strings for the program and reads the staff member behind the login. Returns
+    ''' the display name, or "" after a message when the login fails.
+    ''' </summary>
+    Public Function CheckLogin(ByVal Server As String, ByVal User As String, ByVal Passwort As String) As String
+        Dim csb As New SqlClient.SqlConnectionStringBuilder
+        csb.DataSource = Server
+        csb.InitialCatalog = "pallicare"
+        csb.UserID = User
+        csb.Password = Passwort
+        ' conn and AdminConnection copy the string after opening, so it keeps the password.
+        csb.PersistSecurityInfo = True
+        _Anmeldung = User
+        _PwdString = Passwort
+
+        Using cn As New SqlClient.SqlConnection(csb.ConnectionString)
+            Try
+                cn.Open()
+            Catch ex As Exception
+                msg(DialogArt.Systeminformation, "Anmeldung fehlgeschlagen: " & ex.Message)
+                Return ""
+            End Try
+            My.Settings.pallicareConnectionString = csb.ConnectionString
+            My.Settings.quatanexConnectionString = csb.ConnectionString
+            My.Settings.ConnectionString = csb.ConnectionString
+
+            ' The administrator account of the AU parameter needs no staff member.
+            If IsAdminUser(User) Then
+                AdminUser.LoggedIn = True
+                _istAdmin = True
+                Return User
+            End If
+
+            Dim cmd As New SqlClient.SqlCommand("Select mitid, mitIsAdmin, pername1, pername2, titname from tblmitarbeiter inner join tblpersonen on mit_perid = perid left join tbltitel on per_titid = titid where mitdbuser = @user", cn)
+            cmd.Parameters.AddWithValue("@user", User)
+            Dim dt As New DataTable
+            Dim da As New SqlClient.SqlDataAdapter(cmd)
+            da.Fill(dt)
+            If dt.Rows.Count = 0 Then
+                msg(DialogArt.Systeminformation, "Der Benutzer " & User & " ist keinem Mitarbeiter zugeordnet.")
+                Return ""
+            End If
+            Dim dr As DataRow = dt.Rows(0)
+            _mitid = dr("mitid")
+            _istAdmin = Not IsDBNull(dr("mitIsAdmin")) AndAlso CBool(dr("mitIsAdmin"))
+
+            ' A doctor works in the area that parameter ARZT_PFLEGEID names in Wert 1.
+            cmd = New SqlClient.SqlCommand("Select count(*) from tblMitarbeiterArbeitsbereiche inner join tblparameter on mtt_berid = parint1 where parbereich = 'SYSTEM' and parname = 'ARZT_PFLEGEID' and mtt_mitid = @mitid", cn)
+            cmd.Parameters.AddWithValue("@mitid", _mitid)
+            _istArzt = CInt(cmd.ExecuteScalar()) > 0
+
+            Dim Name As String = ("" & dr("pername2") & " " & dr("pername1")).Trim
+            If Not IsDBNull(dr("titname")) Then Name = dr("titname") & " " & Name
+            Return Name
+        End Using
+    End Function
+
     Private Sub btnServer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnServer.Click
         Me.GetSQLServers()
     End Sub

@@ -7,11 +7,11 @@ Public Class fAdminAccount
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         If CheckKennwort() Then
-            If zalranexTools.msg(zalranexTools.DialogArt.Nachfrage_Ja_Nein, "Die Daten des Administrators werden nun geändert. Sie müssen diese Änderungen anschließend in der Datenbank bestätigen!" & vbNewLine & "Möchten Sie das?") = MsgBoxResult.Yes Then
+            If ahoTools.msg(ahoTools.DialogArt.Nachfrage_Ja_Nein, "Die Daten des Administrators werden nun geändert. Sie müssen diese Änderungen anschließend in der Datenbank bestätigen!" & vbNewLine & "Möchten Sie das?") = MsgBoxResult.Yes Then
                 ' User name and password share the one SYSTEM/AU parameter, each encrypted
                 ' separately; an edited user name is saved too.
                 database.SetDefaultParameters(New tblParameter With {.parBereich = "SYSTEM", .parName = "AU", .parStringValue1 = Encrytp_Rijndael(Me.tbUser.Text), .parStringValue2 = Encrytp_Rijndael(Me.tbpwd.Text)})
-                zalranexTools.msg(zalranexTools.DialogArt.Systeminformation, "Die Admindaten wurden gändert")
+                ahoTools.msg(ahoTools.DialogArt.Systeminformation, "Die Admindaten wurden gändert")
             End If
             ' After a match the dialog closes whether the prompt was answered Yes or No; only a
             ' mismatch keeps it open.
@@ -23,7 +23,7 @@ Public Class fAdminAccount
     Private Function CheckKennwort() As Boolean
         ' Two empty fields count as matching.
         If Me.tbpwd.Text <> Me.tbpwd1.Text Then
-            zalranexTools.msg(zalranexTools.DialogArt.Benutzerinformation, Defaults.KommentarUpps & "die beiden Kennwörter stimmen nicht überein...")
+            ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, Defaults.KommentarUpps & "die beiden Kennwörter stimmen nicht überein...")
             Return False
         Else
             Return True

@@ -37,7 +37,7 @@ Partial Class fTeamAssistent1
         Me.PatientenComboBox = New System.Windows.Forms.ComboBox
         Me.TblPatientenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.gbTeilnehmer = New System.Windows.Forms.GroupBox
-        Me.UcRTFTextBoxBeschreibung = New wclSelvolioControls.ucRTFTextBox
+        Me.UcRTFTextBoxBeschreibung = New ucRTFTextBox
         Me.gbInternerText = New System.Windows.Forms.GroupBox
         Me.vlfKommentarTextBox = New System.Windows.Forms.TextBox
         Me.gbLeistung = New System.Windows.Forms.GroupBox
@@ -562,7 +562,7 @@ Partial Class fTeamAssistent1
     Friend WithEvents gbPatient As System.Windows.Forms.GroupBox
     Friend WithEvents gbTeilnehmer As System.Windows.Forms.GroupBox
     Friend WithEvents gbInternerText As System.Windows.Forms.GroupBox
-    Friend WithEvents UcRTFTextBoxBeschreibung As wclSelvolioControls.ucRTFTextBox
+    Friend WithEvents UcRTFTextBoxBeschreibung As ucRTFTextBox
     Friend WithEvents gbLeistung As System.Windows.Forms.GroupBox
     Friend WithEvents PatientenComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents DatumVon As System.Windows.Forms.DateTimePicker

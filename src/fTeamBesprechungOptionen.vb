@@ -35,7 +35,7 @@ Public Class fTeamBesprechungOptionen
         ' An empty selection gives Nothing, which also compares equal to 0 here, so it is rejected
         ' too.
         If Me.LsttextComboBox.SelectedValue = 0 Then
-            ahof.net.tools.msg(, "Bitte eine Leistungsart auswählen.")
+            ahoTools.msg(, "Bitte eine Leistungsart auswählen.")
             Exit Sub
         End If
 

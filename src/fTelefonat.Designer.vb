@@ -63,7 +63,7 @@ Partial Class fTelefonat
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Label6 = New System.Windows.Forms.Label
-        Me.UcRTFTextBoxBeschreibung = New wclAhofControls.ucRTFTextBox
+        Me.UcRTFTextBoxBeschreibung = New ucRTFTextBox
         Vlf_patidLabel = New System.Windows.Forms.Label
         VlfDatumVonLabel = New System.Windows.Forms.Label
         VlfDatumBisLabel = New System.Windows.Forms.Label
@@ -544,6 +544,6 @@ Partial Class fTelefonat
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents UcRTFTextBoxBeschreibung As wclAhofControls.ucRTFTextBox
+    Friend WithEvents UcRTFTextBoxBeschreibung As ucRTFTextBox
 
 End Class

@@ -53,7 +53,7 @@ Public Class fbackup
         '--------------------------------------------------------------------------------------
 
         ' Calculate the date
-        _SicherungsDatum = get_AktuellesSicherungsDatum(False)
+        _SicherungsDatum = AktuellesSicherungsDatum(False)
         ' Set the initial value
         BinaryNumericUpDown1.Value = Defaults.SicherungsWarnPeriode
         Showdays()

@@ -28,7 +28,7 @@ Partial Public Class fmain
                                                                      "Oooch schade! Sie möchten pallicare.net wirklich jetzt schon verlassen?")
         If msg(DialogArt.Nachfrage_Ja_Nein, info) = MsgBoxResult.Yes Then
             If Defaults.IstSicherungAktiv Then
-                Dim sicherung = get_AktuellesSicherungsDatum(True)
+                Dim sicherung = AktuellesSicherungsDatum(True)
             End If
         Else
             If Defaults.KommentarUpps.Length > 0 Then
@@ -106,7 +106,7 @@ Partial Public Class fmain
             TimerMedikation.Enabled = False
         End If
         If Defaults.IstSicherungAktiv Then
-            Dim sicherung = get_AktuellesSicherungsDatum(True)
+            Dim sicherung = AktuellesSicherungsDatum(True)
             If Not sicherung.HasValue Then
                 StatusLabelLeft.ForeColor = Color.Red
                 StatusLabelLeft.Text = "Noch keine Datensicherung gemacht!"

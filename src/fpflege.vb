@@ -175,7 +175,7 @@ Public Class fpflege
     Private Sub tvmain_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvmain.BeforeSelect
         Dim msgreturn As MsgBoxResult
 
-        If ucdetail.changes(CheckInserts) Then
+        If ucdetail.IsDirty(CheckInserts) Then
             msgreturn = msg(DialogArt.Aenderungsanfrage, "")
         End If
 
@@ -244,7 +244,7 @@ Public Class fpflege
     Private Sub SucheJetzt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SucheJetzt.Click
         Dim res As MsgBoxResult
 
-        If ucdetail.changes(True) Then
+        If ucdetail.IsDirty(True) Then
             res = msg(DialogArt.Aenderungsanfrage, "")
         End If
 
@@ -357,7 +357,7 @@ Public Class fpflege
             ' Captured before the new node is selected, because selecting it runs ChangeNode,
             ' which sets ucdetail.id from the node's empty Tag to 0.
             KopieId = ucdetail.id
-            If ucdetail.changes(False) Then
+            If ucdetail.IsDirty(False) Then
                 msgreturn = msg(DialogArt.Aenderungsanfrage, "")
             End If
 

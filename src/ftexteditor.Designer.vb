@@ -23,7 +23,7 @@ Partial Class ftexteditor
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ftexteditor))
-        Me.UcRTFTextBox1 = New wclAhofControls.ucRTFTextBox
+        Me.UcRTFTextBox1 = New ucRTFTextBox
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.TakIt = New System.Windows.Forms.ToolStripButton
         Me.Abbruch = New System.Windows.Forms.ToolStripButton
@@ -91,7 +91,7 @@ Partial Class ftexteditor
         Me.ResumeLayout(False)
 
     End Sub
-    Public WithEvents UcRTFTextBox1 As wclAhofControls.ucRTFTextBox
+    Public WithEvents UcRTFTextBox1 As ucRTFTextBox
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents TakIt As System.Windows.Forms.ToolStripButton
     Friend WithEvents Abbruch As System.Windows.Forms.ToolStripButton

@@ -11,12 +11,12 @@ Public Class Uc_Hautoberflaeche
             Geschlecht = CInt(IIf(rbmaennlich.Checked, 1, 0))
         End If
         If Not IsNumeric(Groesse.Text) Then
-            zalranexTools.msg(zalranexTools.DialogArt.Systeminformation, "Bitte gültige Größe eingeben")
+            ahoTools.msg(ahoTools.DialogArt.Systeminformation, "Bitte gültige Größe eingeben")
             Groesse.Focus()
             Exit Sub
         End If
         If Not IsNumeric(Gewicht.Text) Then
-            zalranexTools.msg(zalranexTools.DialogArt.Systeminformation, "Bitte gültiges Gewicht eingeben")
+            ahoTools.msg(ahoTools.DialogArt.Systeminformation, "Bitte gültiges Gewicht eingeben")
             Gewicht.Focus()
             Exit Sub
         End If

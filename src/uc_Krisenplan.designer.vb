@@ -47,7 +47,7 @@ Partial Class uc_Krisenplan
         Me.krpGenehmigtDatum = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.gbDgvKrisenplan = New System.Windows.Forms.GroupBox
         Me.gbAllgemein = New System.Windows.Forms.GroupBox
-        Me.UcRTFTextBoxMassnahme = New wclAhofControls.ucRTFTextBox
+        Me.UcRTFTextBoxMassnahme = New ucRTFTextBox
         Me.gbBemerkungen = New System.Windows.Forms.GroupBox
         Me.rtbMassNahmeOrg = New System.Windows.Forms.RichTextBox
         Me.krpUserChangeDateTextbox = New Binarymission.WinFormControls.TextControls.BinaryExtendedText
@@ -646,6 +646,6 @@ Partial Class uc_Krisenplan
     Friend WithEvents krpBemerkungTextBox As Binarymission.WinFormControls.TextControls.BinaryExtendedText
     Friend WithEvents ToolStripButtonPrint As System.Windows.Forms.ToolStripButton
     Friend WithEvents rtbMassNahmeOrg As System.Windows.Forms.RichTextBox
-    Friend WithEvents UcRTFTextBoxMassnahme As wclAhofControls.ucRTFTextBox
+    Friend WithEvents UcRTFTextBoxMassnahme As ucRTFTextBox
 
 End Class

@@ -131,9 +131,9 @@ Public Class uc_Krisenplan
                 ' A physician's save approves the entry and copies the current measure into
                 ' krpMassnahmeOrg, the last approved text. krpuserChangeDate is left alone, so the
                 ' approval date ends up later than it and the row is no longer red.
-                If QuatanexUser.UserIstArzt Then
+                If PallicareUser.UserIstArzt Then
                     .krpGenehmigtDatum = Now
-                    .krpuserGenehmigt = QuatanexUser.UserName
+                    .krpuserGenehmigt = PallicareUser.UserName
                     .krpMassnahmeOrg = .krpMassnahme
                 Else
                     ' The change set is read before the user and date are stamped below, since
@@ -145,7 +145,7 @@ Public Class uc_Krisenplan
                         Exit Sub
                     End If
 
-                    .krpuser = QuatanexUser.UserName
+                    .krpuser = PallicareUser.UserName
                     .krpuserChangeDate = Now
                     ' Any real change by a non-physician clears the approval, which marks the row
                     ' red in the list.
@@ -225,7 +225,7 @@ Public Class uc_Krisenplan
 
             ' A new entry starts with a change date and no approval date, so it shows red until a
             ' physician saves it.
-            .krpuser = QuatanexUser.UserName
+            .krpuser = PallicareUser.UserName
             .krpuserChangeDate = Now
             .krp_patid = _patid
 
@@ -376,7 +376,7 @@ Public Class uc_Krisenplan
         End If
 
         ' Checked before the confirmation dialog, so non-physicians are never asked.
-        If Not QuatanexUser.UserIstArzt Then
+        If Not PallicareUser.UserIstArzt Then
             msg(DialogArt.Benutzerinformation, "Tut uns Leid, Sie haben nicht die Berechtigung dieses Medikament zu löschen. Stellen Sie bitte die entsprechenden Dosen auf 0, so kann ein Arzt dann das Medikament löschen.")
             Exit Sub
         End If

@@ -56,7 +56,7 @@ Partial Class uc_Patient
         Me.UcPersonSmall = New dradedor.uc_person_small()
         Me.bTabPatient = New Binarymission.WinFormControls.TabControls.BinaryPowerTabStrip()
         Me.tabPatient = New Binarymission.WinFormControls.TabControls.BinaryPowerTabPage()
-        Me.UcRTFTextBox1 = New wclAhofControls.ucRTFTextBox()
+        Me.UcRTFTextBox1 = New ucRTFTextBox()
         Me.lblVerordnendeInstanz = New System.Windows.Forms.Label()
         Me.pat_vinid = New Binarymission.WinFormControls.ComboBoxControls.BinaryTextComboBox()
         Me.TblVerordnendeInstantenBindingSource = New System.Windows.Forms.BindingSource(Me.components)

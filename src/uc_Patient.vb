@@ -29,7 +29,7 @@ Partial Public Class uc_Patient
     Friend WithEvents lblAbgerechnetAm As System.Windows.Forms.Label
     Friend WithEvents cbPatZuListen As Binarymission.WinFormControls.BinaryButtonSuite.BinaryCheckBox
     Friend WithEvents bcpatIsPrivatPatient As Binarymission.WinFormControls.BinaryButtonSuite.BinaryCheckBox
-    Friend WithEvents UcRTFTextBox1 As wclAhofControls.ucRTFTextBox
+    Friend WithEvents UcRTFTextBox1 As ucRTFTextBox
 
 #Region "Declarations"
 

@@ -114,7 +114,7 @@ Partial Class uc_verlauf
     Friend WithEvents ContextMenuStripdgvTeilnehmer As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents TSTeilnehmerHerausnehmen As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TSTitelÄndern As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UcRTFTextBoxBeschreibung As wclAhofControls.ucRTFTextBox
+    Friend WithEvents UcRTFTextBoxBeschreibung As ucRTFTextBox
     Friend WithEvents LblSuchbegriff As System.Windows.Forms.Label
     Friend WithEvents TextBoxSuchbegriff As System.Windows.Forms.TextBox
     Friend WithEvents lblLeistungenFilternBis As System.Windows.Forms.Label

@@ -53,7 +53,7 @@ Partial Public Class uc_aufnahmen
     ''' This stays Nothing until a list is assigned, so reading from it before then throws a
     ''' NullReferenceException.
     ''' </summary>
-    Private mList As List(Of brataRa.Mitarbeiter)
+    Private mList As List(Of Mitarbeiter)
 
     ''' <summary>
     ''' RaiseEvent on this event does nothing when no handler is attached, so raising it needs no

@@ -31,7 +31,7 @@ Public Class uc_gkvAssessment
 
                     Dim ptext As String = "Komplexes Symptomgeschehen Assessment "
                     If SE.tblPatienten IsNot Nothing Then
-                        ptext = ptext & zalranexTools.GetShowNameByPerson(SE.tblPatienten.tblpersonen)
+                        ptext = ptext & ahoTools.GetShowNameByPerson(SE.tblPatienten.tblpersonen)
                         GroupBoxMain.Text = ptext
                     End If
                 Else
@@ -54,7 +54,7 @@ Public Class uc_gkvAssessment
 
         Dim ptext As String = "Komplexes Symptomgeschehen Assessment "
         If SE.tblPatienten IsNot Nothing Then
-            ptext = ptext & zalranexTools.GetShowNameByPerson(SE.tblPatienten.tblpersonen)
+            ptext = ptext & ahoTools.GetShowNameByPerson(SE.tblPatienten.tblpersonen)
             GroupBoxMain.Text = ptext
         End If
     End Sub
@@ -140,7 +140,7 @@ Public Class uc_gkvAssessment
         Try
             db.SubmitChanges()
         Catch ex As Data.Linq.ChangeConflictException
-            zalranexTools.UpdateTrotzKonflikt(db, Me.TblSymptomeEvaluationBindingSource, Nothing)
+            ahoTools.UpdateTrotzKonflikt(db, Me.TblSymptomeEvaluationBindingSource, Nothing)
         Catch ex As Exception
             msg(DialogArt.Systeminformation_Ausrufezeichen, "Leider konnten Ihre Daten nicht gespeichert werden. Grund: " & vbNewLine & ex.Message)
         End Try
@@ -196,7 +196,7 @@ Public Class uc_gkvAssessment
         TblSymptomeEvaluationBindingSource.DataSource = SE
         Dim ptext As String = "Komplexes Symptomgeschehen von "
         If SE.tblPatienten IsNot Nothing Then
-            ptext = ptext & zalranexTools.GetShowNameByPerson(SE.tblPatienten.tblpersonen)
+            ptext = ptext & ahoTools.GetShowNameByPerson(SE.tblPatienten.tblpersonen)
             GroupBoxMain.Text = ptext
         End If
     End Sub
@@ -234,7 +234,7 @@ Public Class uc_gkvAssessment
 
             Dim ptext As String = "Komplexes Symptomgeschehen Assessment "
             If SE.tblPatienten IsNot Nothing Then
-                ptext = ptext & zalranexTools.GetShowNameByPerson(SE.tblPatienten.tblpersonen)
+                ptext = ptext & ahoTools.GetShowNameByPerson(SE.tblPatienten.tblpersonen)
                 GroupBoxMain.Text = ptext
             End If
         End If

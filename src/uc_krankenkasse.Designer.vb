@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class uc_krankenkasse
-    Inherits selvolioOffice.uc_detail
+    Inherits uc_detail
 
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.

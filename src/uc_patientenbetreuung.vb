@@ -36,7 +36,7 @@ Partial Public Class uc_patientenbetreuung
     ''' </summary>
     Public Overrides Sub DeleteAdded()
         db.tblBetreuungsnetzPatient.DeleteOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
-        zalranexTools.ResetControlErrors()
+        ahoTools.ResetControlErrors()
     End Sub
 
     ''' <summary>
@@ -48,7 +48,7 @@ Partial Public Class uc_patientenbetreuung
         Try
             db.SubmitChanges()
         Catch ex As Exception
-            msg(zalranexTools.DialogArt.Systeminformation_Ausrufezeichen, Defaults.KommentarUpps & "Zeile kann nicht gelöscht werden." & vbNewLine & ex.Message)
+            msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, Defaults.KommentarUpps & "Zeile kann nicht gelöscht werden." & vbNewLine & ex.Message)
         End Try
     End Sub
 
@@ -212,7 +212,7 @@ Partial Public Class uc_patientenbetreuung
 
             Catch ex As Exception
                 DBError = True
-                msg(zalranexTools.DialogArt.Systeminformation_Ausrufezeichen, "Sowas! Hm. Leider konnten Ihre Daten nicht gespeichert werden. Grund: " & vbNewLine & ex.Message)
+                msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Sowas! Hm. Leider konnten Ihre Daten nicht gespeichert werden. Grund: " & vbNewLine & ex.Message)
             End Try
         End If
     End Sub
@@ -321,7 +321,7 @@ Partial Public Class uc_patientenbetreuung
         ' A perid of 0 means no service address has been chosen yet.
         If Ucpersonsmall.perid = 0 Then
             noError = False
-            msg(zalranexTools.DialogArt.Benutzerinformation, Defaults.KommentarUpps & "die Fachdienst-Adresse fehlt!")
+            msg(ahoTools.DialogArt.Benutzerinformation, Defaults.KommentarUpps & "die Fachdienst-Adresse fehlt!")
         End If
         Return noError
     End Function
@@ -430,7 +430,7 @@ Partial Public Class uc_patientenbetreuung
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
-        If msg(zalranexTools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes Then
+        If msg(ahoTools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes Then
             ' The row is deleted in the database first, while it is still Current, and only then
             ' removed from the binding source.
             db.tblBetreuungsnetzPatient.DeleteOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)

@@ -88,7 +88,7 @@ Partial Class uc_verlauf
         Me.cbHausbesuch = New Binarymission.WinFormControls.BinaryButtonSuite.BinaryCheckBox()
         Me.VlfDatumDateTimePicker = New System.Windows.Forms.DateTimePicker()
         Me.gbLeistungsbeschreibung = New System.Windows.Forms.GroupBox()
-        Me.UcRTFTextBoxBeschreibung = New wclAhofControls.ucRTFTextBox()
+        Me.UcRTFTextBoxBeschreibung = New ucRTFTextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lblMitarbeiter = New System.Windows.Forms.Label()
         Me.cbLeistung = New Binarymission.WinFormControls.ComboBoxControls.BinaryTextComboBox()

@@ -39,10 +39,10 @@ Partial Public Class uc_verlauf
             Catch ex As ChangeConflictException
                 ' DBError becomes True only when UpdateTrotzKonflikt reports that the conflict
                 ' could not be resolved.
-                DBError = Not brataRa.UpdateTrotzKonflikt(db, TblVerlaufBindingSource, Nothing)
+                DBError = Not ahoTools.UpdateTrotzKonflikt(db, TblVerlaufBindingSource, Nothing)
             Catch ex As Exception
                 DBError = True
-                brataRa.msg(brataRa.DialogArt.Systeminformation_Ausrufezeichen, "Leider konnten Ihre Daten nicht gespeichert werden. Grund: " & vbCrLf & ex.Message)
+                ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Leider konnten Ihre Daten nicht gespeichert werden. Grund: " & vbCrLf & ex.Message)
             End Try
         End If
     End Sub
@@ -287,14 +287,14 @@ Partial Public Class uc_verlauf
                 isl = True
             End If
             If isl Then
-                Select Case DirectCast(brataRa.msg(brataRa.DialogArt.Nachfrage_Ja_Nein_Abbruch, _
+                Select Case DirectCast(ahoTools.msg(ahoTools.DialogArt.Nachfrage_Ja_Nein_Abbruch, _
                                       "Sie haben Arbeitszeiten eingetragen, die ausßerhalb Ihrer Kernarbeitszeiten (Mo-Fr " & Defaults.ArbeitStart & "-" & Defaults.ArbeitEnde & ")" & _
                                       " eingetragen, ohne das Rufbereitschaftskennzeichen zu setzen. Soll das Rufbereitschaftkennzeichen jetzt gesetzt werden?"), Windows.Forms.DialogResult)
                     ' Only Cancel stops the save; No saves without the flag, Yes sets it on the
                     ' entry and saves.
                     Case Windows.Forms.DialogResult.Cancel
                         antwort = False
-                        brataRa.msg(brataRa.DialogArt.Benutzerinformation, "Daten werden nicht gespeichert.")
+                        ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Daten werden nicht gespeichert.")
                     Case Windows.Forms.DialogResult.No
                         antwort = True
                     Case Windows.Forms.DialogResult.Yes

@@ -506,7 +506,7 @@ Public Class uc_verordnung
                             .tsk_ctlid = tblverordnungenBindingSource.Current.voiid
                         End If
                         .tskTitel = "Falsches Datum in der Verordnung "
-                        .tskUser = QuatanexUser.UserName
+                        .tskUser = PallicareUser.UserName
                         .tskInserUser = "Systemautomatik"
                         ' Two days matches the wording of the question above.
                         .tskWarnenAm = DateAdd(DateInterval.Day, 2, Now)
