@@ -170,7 +170,7 @@ Public Class clsLeistungsnachweis
     ''' Counts both the first and the last day, ending early at an earlier date of death. Example:
     ''' 3rd to 10th gives 8 days; death on the 5th gives 3.
     ''' </summary>
-    Private Shared Function DaysInVerordnungen(vo As tblVerordnungen) As Integer
+    Friend Shared Function DaysInVerordnungen(vo As tblVerordnungen) As Integer
         Dim dateEnd As Date = vo.voiDatumEnde.Date
         If vo.tblVerordnungsZyklen.tblPatienten.patSterbedatum IsNot Nothing AndAlso Date.Compare(vo.tblVerordnungsZyklen.tblPatienten.patSterbedatum.Value.Date, dateEnd) < 0 Then
             dateEnd = vo.tblVerordnungsZyklen.tblPatienten.patSterbedatum.Value.Date
@@ -178,7 +178,7 @@ Public Class clsLeistungsnachweis
         Return DateDiff(DateInterval.Day, vo.voiDatumBeginn.Date, dateEnd) + 1
     End Function
 
-    Private Shared Function Enddate(vo As tblVerordnungen) As Date
+    Friend Shared Function Enddate(vo As tblVerordnungen) As Date
         Dim dateEnd As Date = vo.voiDatumEnde.Date
         If vo.tblVerordnungsZyklen.tblPatienten.patSterbedatum IsNot Nothing AndAlso Date.Compare(vo.tblVerordnungsZyklen.tblPatienten.patSterbedatum.Value.Date, dateEnd) < 0 Then
             dateEnd = vo.tblVerordnungsZyklen.tblPatienten.patSterbedatum.Value.Date

@@ -334,4 +334,84 @@ Partial Public Class fCrystal
 
     End Sub
 
+    ''' <summary>
+    ''' Died while a Teil- (masid 3) or Vollversorgung (masid 4) prescription ran, death day
+    ''' included.
+    ''' </summary>
+    Private Function TodInTV_VV(ByVal p As tblPatienten) As Boolean
+        Dim tod As Date = p.patSterbedatum.Value.Date
+        Return p.tblVerordnungsZyklen.Any(Function(z) z.tblVerordnungen.Any(Function(vo) ByGrossVerordnung(vo) _
+                                              And vo.voiDatumBeginn.Date <= tod And vo.voiDatumEnde.Date >= tod))
+    End Function
+
+    ''' <summary>
+    ''' text count times; nothing for a count below 1.
+    ''' </summary>
+    Private Function str_repeat(ByVal text As String, ByVal count As Integer) As String
+        If count < 1 Then Return ""
+        Return String.Concat(Enumerable.Repeat(text, count))
+    End Function
+
+    Private Function DaysOfVerordnungen(ByVal vo As tblVerordnungen) As Integer
+        Return clsLeistungsnachweis.DaysInVerordnungen(vo)
+    End Function
+
+    ''' <summary>
+    ''' The patient's care notes (contacts) from the prescription's first to its last day, cut at
+    ''' an earlier death.
+    ''' </summary>
+    Private Function VerlaufInVerordnung(ByVal vo As tblVerordnungen) As IQueryable(Of tblVerlauf)
+        Dim db As New PersonenDataContext
+        Dim patid As Integer = vo.tblVerordnungsZyklen.voz_patID
+        Dim von As Date = vo.voiDatumBeginn.Date
+        Dim bis As Date = clsLeistungsnachweis.Enddate(vo)
+        Return From v In db.tblVerlauf Where v.vlf_patid = patid And v.vlfDatumVon.Value.Date >= von And v.vlfDatumVon.Value.Date <= bis
+    End Function
+
+    Private Function KontakteInVerodnung(ByVal vo As tblVerordnungen) As Integer
+        Return VerlaufInVerordnung(vo).Count
+    End Function
+
+    Private Function BesucheInVerodnung(ByVal vo As tblVerordnungen) As Integer
+        Return VerlaufInVerordnung(vo).Where(Function(v) v.vlfHausbesuch = True).Count
+    End Function
+
+    ''' <summary>
+    ''' Mean distance in km of the home visits during the prescription; 0 without any.
+    ''' </summary>
+    Private Function AnfahrtswegInVerodnung(ByVal vo As tblVerordnungen) As Double
+        Dim km = (From v In VerlaufInVerordnung(vo) Where v.vlfHausbesuch = True Select v.vlfKilometer).ToList
+        If km.Count = 0 Then Return 0
+        Return km.Average(Function(x) CDbl(If(x, 0)))
+    End Function
+
+    ''' <summary>
+    ''' Outside services of the patient's during the prescription, of the kind freart (0
+    ''' Notarzteinsatz, 1 Krankenhauseinweisung).
+    ''' </summary>
+    Private Function ExterneLeistungenInVerordnung(ByVal vo As tblVerordnungen, ByVal freart As Integer) As Integer
+        Dim db As New PersonenDataContext
+        Dim patid As Integer = vo.tblVerordnungsZyklen.voz_patID
+        Dim von As Date = vo.voiDatumBeginn.Date
+        Dim bis As Date = clsLeistungsnachweis.Enddate(vo)
+        Return (From x In db.tblExterneLeistungen Where x.fre_patid = patid And x.freart = freart _
+                                                  And x.freDatum.Date >= von And x.freDatum.Date <= bis).Count
+    End Function
+
+    Private Function NotarztEinsaetzeInVerodnung(ByVal vo As tblVerordnungen) As Integer
+        Return ExterneLeistungenInVerordnung(vo, 0)
+    End Function
+
+    Private Function KHEinweisungInVerodnung(ByVal vo As tblVerordnungen) As Integer
+        Return ExterneLeistungenInVerordnung(vo, 1)
+    End Function
+
+    ''' <summary>
+    ''' Teil- or Vollversorgung (masid 3 or 4), the prescriptions with trips to the patient.
+    ''' </summary>
+    Private Function ByGrossVerordnung(ByVal vo As tblVerordnungen) As Boolean
+        Dim masid As Integer = If(vo.voi_masid, 0)
+        Return masid = 3 Or masid = 4
+    End Function
+
 End Class

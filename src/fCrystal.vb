@@ -125,6 +125,161 @@ Partial Public Class fCrystal
 
     End Sub
 
+    ''' <summary>
+    ''' Reports that users may edit lie in Defaults.ReportPfad and are meant to replace the built-in
+    ''' ones when Defaults.ReportPfadVerwenden is set. Using such a report needs a licence for edited
+    ''' reports, which this program does not hold: when a file for this report is there, the check
+    ''' fails ("Lizenzverletzung") and the report is not made.
+    ''' </summary>
+    Private Sub CheckExternalReport(ByVal report As ReportDocument, ByVal resourceName As String)
+        If Not Defaults.ReportPfadVerwenden OrElse String.IsNullOrEmpty(Defaults.ReportPfad) Then Exit Sub
+        Dim file As String = Defaults.ReportPfad & resourceName.Substring(resourceName.IndexOf(".") + 1)
+        If IO.File.Exists(file) Then
+            Throw New ApplicationException("Lizenzverletzung: für den geänderten Bericht " & file & " liegt keine Lizenz vor.")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Exports the shown report as PDF into the temp folder and hands it to Outlook as the
+    ''' attachment of a new mail; without Outlook the user is told where the file lies.
+    ''' </summary>
+    Private Sub tsbOutlook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbOutlook.Click
+        Dim rpt As ReportDocument = TryCast(CrystalReportViewer.ReportSource, ReportDocument)
+        If rpt Is Nothing Then Exit Sub
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath, If(ReportName, Text) & ".pdf")
+        rpt.ExportToDisk(ExportFormatType.PortableDocFormat, file)
+        Try
+            Process.Start("outlook.exe", "/a """ & file & """")
+        Catch ex As Exception
+            ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Outlook konnte nicht gestartet werden. Der Bericht liegt unter" & vbNewLine & file)
+        End Try
+    End Sub
+
+    Public Sub SetReportAktivePatienten()
+        Dim rpt As New rptAktivePatienten
+        CheckExternalReport(rpt, rpt.FullResourceName)
+        Text = "Aktive Patienten"
+        ReportName = "Aktive Patienten"
+        rpt.SetDataSource((New clsAktivePatientenListe).aktivePatienten)
+        CrystalReportViewer.ReportSource = rpt
+    End Sub
+
+    ''' <summary>
+    ''' Stammblatt: the patient's data with the relatives and the care network as subreports.
+    ''' </summary>
+    Public Sub SetReportDeckblatt(ByVal patid As Integer)
+        Dim rpt As New rptDeckblatt
+        CheckExternalReport(rpt, rpt.FullResourceName)
+        Text = "Patientenstammblatt"
+        ReportName = "Stammblatt"
+        rpt.SetDataSource((New clsEinzelPatienten(patid)).EinzelPatient)
+        rpt.Subreports("rptAngehoerige.rpt").SetDataSource((New clsAngehBTN.AngehörigeList(patid)).AngList)
+        rpt.Subreports("rptBetreuungsnetz.rpt").SetDataSource((New clsAngehBTN.BTNeList(patid)).BTNList)
+        CrystalReportViewer.ReportSource = rpt
+    End Sub
+
+    Public Sub SetReportBTN(ByVal patid As Integer)
+        Dim rpt As New rptBetreuungsnetz
+        CheckExternalReport(rpt, rpt.FullResourceName)
+        Text = "Betreuungsnetz"
+        ReportName = "Betreuungsnetz"
+        rpt.SetDataSource((New clsAngehBTN.BTNeList(patid)).BTNList)
+        rpt.Subreports("rptAngehoerige.rpt").SetDataSource((New clsAngehBTN.AngehörigeList(patid)).AngList)
+        CrystalReportViewer.ReportSource = rpt
+    End Sub
+
+    Public Sub SetReportDauerMedikation(ByVal patid As Integer)
+        Dim ds As New _SAPV_QUATALINDataSet
+        actReport = New rptDauerMedikation
+        CheckExternalReport(actReport, actReport.FullResourceName)
+        Text = "Dauermedikation"
+        ReportName = "Dauermedikation"
+        Call (New _SAPV_QUATALINDataSetTableAdapters.viwDauerMedikationTableAdapter).Fill(ds.viwDauerMedikation, patid)
+        actReport.SetDataSource(ds)
+        CrystalReportViewer.ReportSource = actReport
+    End Sub
+
+    Public Sub SetReportBedarfsMedikation(ByVal patid As Integer)
+        Dim ds As New _SAPV_QUATALINDataSet
+        Dim rpt As New rptBedarfsMedikation
+        CheckExternalReport(rpt, rpt.FullResourceName)
+        Text = "Bedarfsmedikation"
+        ReportName = "Bedarfsmedikation"
+        Call (New _SAPV_QUATALINDataSetTableAdapters.viwBedarfsmedikationTableAdapter).Fill(ds.viwBedarfsmedikation, patid)
+        rpt.SetDataSource(ds)
+        CrystalReportViewer.ReportSource = rpt
+    End Sub
+
+    Public Sub SetReportKrisenplan(ByVal patid As Integer)
+        Dim ds As New _SAPV_QUATALINDataSet
+        Dim rpt As New rptKrisenplan
+        CheckExternalReport(rpt, rpt.FullResourceName)
+        Text = "Krisenplan"
+        ReportName = "Krisenplan"
+        Call (New _SAPV_QUATALINDataSetTableAdapters.viwKrisenplanTableAdapter).Fill(ds.viwKrisenplan, patid)
+        rpt.SetDataSource(ds)
+        CrystalReportViewer.ReportSource = rpt
+    End Sub
+
+    Public Sub SetReportPumpen(ByVal patid As Integer)
+        Dim ds As New _SAPV_QUATALINDataSet
+        Dim rpt As New rptPumpen
+        CheckExternalReport(rpt, rpt.FullResourceName)
+        Text = "Pumpen"
+        ReportName = "Pumpen"
+        Call (New _SAPV_QUATALINDataSetTableAdapters.viwPumpenTableAdapter).Fill(ds.viwPumpen, patid)
+        rpt.SetDataSource(ds)
+        CrystalReportViewer.ReportSource = rpt
+    End Sub
+
+    ''' <summary>
+    ''' The patient's care notes; with SetDate only those from DateStart to DateEnd (days, both
+    ''' included).
+    ''' </summary>
+    Public Sub SetReportVerlauf(ByVal patid As Integer)
+        Dim ds As New _SAPV_QUATALINDataSet
+        Call (New _SAPV_QUATALINDataSetTableAdapters.viwLeistungslisteDetailTableAdapter).Fill(ds.viwLeistungslisteDetail, patid)
+        ShowVerlauf(ds, ds.viwLeistungslisteDetail, "Verlauf")
+    End Sub
+
+    Public Sub SetReportVerlaufRufbereitschaft(ByVal patid As Integer)
+        Dim ds As New _SAPV_QUATALINDataSet
+        Call (New _SAPV_QUATALINDataSetTableAdapters.viwLeistungslisteDetailRufbereitschaftTableAdapter).Fill(ds.viwLeistungslisteDetailRufbereitschaft, patid)
+        ShowVerlauf(ds, ds.viwLeistungslisteDetailRufbereitschaft, "Verlauf Rufbereitschaft")
+    End Sub
+
+    Private Sub ShowVerlauf(ByVal ds As _SAPV_QUATALINDataSet, ByVal table As DataTable, ByVal titel As String)
+        Dim rpt As New rptAktuellerVerlauf
+        CheckExternalReport(rpt, rpt.FullResourceName)
+        Text = titel
+        ReportName = titel
+        If SetDate Then
+            For Each row As DataRow In table.Select()
+                Dim von As Date = CDate(row("vlfDatumVon")).Date
+                If von < DateStart.Date OrElse von > DateEnd.Date Then row.Delete()
+            Next
+            table.AcceptChanges()
+        End If
+        rpt.SetDataSource(ds)
+        Dim datumVon As New DiscreteParameter(rpt, "DatumVon", IIf(SetDate, DateStart.Date, ""))
+        Dim datumBis As New DiscreteParameter(rpt, "DatumBis", IIf(SetDate, DateEnd.Date, ""))
+        datumVon.SetReportValues()
+        datumBis.SetReportValues()
+        CrystalReportViewer.ReportSource = rpt
+    End Sub
+
+    Public Sub SetReportProtokoll(ByVal titel As String, ByVal protokoll As String)
+        Dim rpt As New rptProtokoll
+        CheckExternalReport(rpt, rpt.FullResourceName)
+        Text = titel
+        ReportName = titel
+        Dim titelParameter As New DiscreteParameter(rpt, "Titel", titel)
+        Dim textParameter As New DiscreteParameter(rpt, "Protokoll", protokoll)
+        titelParameter.SetReportValues()
+        textParameter.SetReportValues()
+        CrystalReportViewer.ReportSource = rpt
+    End Sub
+
     Public Sub SetReportRufbereitschaft()
 
         Me.Cursor = Cursors.WaitCursor
