@@ -25,7 +25,7 @@ Partial Public Class fCrystal
             ' ends in the licence message and cancels the report.
             tablefallstatistikVerordnung.Fill(LMUdata.viwFallstatistikVerordnungen, vozid)
         Catch ex As Exception
-            zalranexTools.msg(zalranexTools.DialogArt.Systeminformation_Kritisch, "Sorry. Lizenzverletzung!")
+            ahoTools.msg(ahoTools.DialogArt.Systeminformation_Kritisch, "Sorry. Lizenzverletzung!")
             Cancel = True
             Exit Sub
         End Try
@@ -36,13 +36,13 @@ Partial Public Class fCrystal
         Try
             voz = (From v In db.tblVerordnungsZyklen Where v.vozID = vozid).FirstOrDefault
         Catch ex As Exception
-            zalranexTools.msg(zalranexTools.DialogArt.Benutzerinformation, "Fehler beim auslesen des Falles:" & vbNewLine & ex.Message)
+            ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Fehler beim auslesen des Falles:" & vbNewLine & ex.Message)
             Cancel = True
             Exit Sub
         End Try
 
         If voz Is Nothing Then
-            zalranexTools.msg(zalranexTools.DialogArt.Benutzerinformation, "Fehler beim auslesen des Falles.")
+            ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Fehler beim auslesen des Falles.")
             Cancel = True
             Exit Sub
         End If
@@ -56,7 +56,7 @@ Partial Public Class fCrystal
             ' cases land in the "no main diagnosis" message below.
             HauptdiagnoseNr = (From x In voz.tblDiagnosenInVerordnungen Where x.vdgIstHauptdiagnose.Value Select x).FirstOrDefault.vdgNummer
         Catch ex As Exception
-            zalranexTools.msg(zalranexTools.DialogArt.Benutzerinformation, "Für diesen Fall gibt es keine Hauptdieagnose! Bitte erst eine Hauptdiagnose stellen!")
+            ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Für diesen Fall gibt es keine Hauptdieagnose! Bitte erst eine Hauptdiagnose stellen!")
             Cancel = True
             Exit Sub
         End Try

@@ -270,4 +270,131 @@ Partial Public Class fCrystal
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' One line of the evaluation's symptom columns: the label (text) with the value at the
+    ''' first and at the last assessment of the cycle.
+    ''' </summary>
+    Public Class Symptom
+        Public text As String = ""
+        Public Beginn As Integer?
+        Public Ende As Integer?
+
+        Public Sub New(ByVal text As String, ByVal beginn As Integer?, ByVal ende As Integer?)
+            Me.text = text
+            Me.Beginn = beginn
+            Me.Ende = ende
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' The symptoms of a cycle by key, read from its first and last symptom assessment (ksgDatum);
+    ''' with MitKomplexitaet also the cycle's 2012 items of complexity.
+    ''' </summary>
+    Public Class Syptoms
+        Public ReadOnly SymptomeCollection As New Collection
+
+        Public Sub New(ByVal vozid As Integer, ByVal patID As Integer, ByVal MitKomplexitaet As Boolean)
+            Dim db As New PersonenDataContext
+            Dim liste = (From k In db.tblSymptomeEvaluation Where k.ksg_vozid = vozid And k.ksg_patid = patID Order By k.ksgDatum).ToList
+            Dim a = liste.FirstOrDefault, z = liste.LastOrDefault
+            Add("Schmerzsymptomatik", "Schmerzsymptomatik", a, z, Function(k) k.ksgSchmerzSymptomatik)
+            Add("gastrotestinaleSymptomatik", "Gastrointestinale Symptomatik", a, z, Function(k) k.ksgGastroSymptomatik)
+            Add("NeuroPsychoSymptomatik", "Neurologische/psychiatrische Symptomatik", a, z, Function(k) k.ksgNeuroPsychoSymptomatik)
+            Add("UlzerWundenTumore", "Ulzerierende Wunden/Tumore", a, z, Function(k) k.ksgUlzerWundenTumore)
+            Add("UroGenitaleSymptomatik", "Urogenitale Symptomatik", a, z, Function(k) k.ksgUroGenitalSymptomatik)
+            Add("RespiratKardialSymptomatik", "Respiratorische/kardiale Symptomatik", a, z, Function(k) k.ksgRespiratKardialSymptomatik)
+            Add("EthikKonflikte", "Ethische Konflikte", a, z, Function(k) k.ksgEthikKonflikte)
+            Add("sozialRechtlProbleme", "Sozialrechtliche Probleme", a, z, Function(k) k.ksgsozialRechtlProbleme)
+            Add("UnterstBezugssystem", "Unterstützung des Bezugssystems", a, z, Function(k) k.ksgUnterstBezugssystem)
+            Add("ksgKrisePatient", "Krise des Patienten", a, z, Function(k) k.ksgKrisePatient)
+            Dim sonstige As String = ""
+            If z IsNot Nothing AndAlso z.ksgSonstiges IsNot Nothing Then sonstige = z.ksgSonstiges
+            SymptomeCollection.Add(New Symptom(sonstige, If(a Is Nothing, Nothing, a.ksgSonstigeSymptomatik), If(z Is Nothing, Nothing, z.ksgSonstigeSymptomatik)), "Sonstige")
+            If MitKomplexitaet Then
+                Dim voz = (From v In db.tblVerordnungsZyklen Where v.vozID = vozid).FirstOrDefault
+                SymptomeCollection.Add(New Symptom("Palliativmedizinische Pflege", voz.vozPalliativmedizinPflege, Nothing), "PalliativmedizinPflege")
+                SymptomeCollection.Add(New Symptom("Unterstützung des Betreuungsnetzes", voz.vozUnterstuetzungBetreuungsnetz, Nothing), "UnterstuetzungBetreuungsnetz")
+                SymptomeCollection.Add(New Symptom("Sicherung der Wohnumgebung", voz.vozSicherungWohnumgebung, Nothing), "SicherungWohnumgebung")
+            End If
+        End Sub
+
+        Private Sub Add(ByVal key As String, ByVal text As String, ByVal a As tblSymptomeEvaluation, ByVal z As tblSymptomeEvaluation, ByVal wert As Func(Of tblSymptomeEvaluation, Integer))
+            SymptomeCollection.Add(New Symptom(text, If(a Is Nothing, Nothing, wert(a)), If(z Is Nothing, Nothing, wert(z))), key)
+        End Sub
+    End Class
+
+    Private Function AddSymptomToText(ByVal sym As Symptom, ByVal MitEnde As Boolean) As String
+        Return AddSymptomToText2012(sym, MitEnde, 1)
+    End Function
+
+    ''' <summary>
+    ''' "label:", Tabs tab entities, then the value at the start and, with MitEnde, the one at the
+    ''' end ("-" where none), underlined, and a line break.
+    ''' </summary>
+    Private Function AddSymptomToText2012(ByVal sym As Symptom, ByVal MitEnde As Boolean, ByVal Tabs As Integer) As String
+        Dim s As String = sym.text & ":" & str_repeat("&#9;", Tabs) & "<u>" & If(sym.Beginn.HasValue, sym.Beginn.ToString, "-")
+        If MitEnde Then s &= " / " & If(sym.Ende.HasValue, sym.Ende.ToString, "-")
+        Return s & "</u><br>"
+    End Function
+
+    ''' <summary>
+    ''' One line per measure with the number of the cycle's prescriptions.
+    ''' </summary>
+    Private Function AnzahlVerordnungsText(ByVal vozid As Integer) As String
+        Dim db As New PersonenDataContext
+        Dim summen = From voi In db.tblVerordnungen Where voi.voi_vozid = vozid Group By voi.tblMassnahmen.masText Into anzahl = Count() Select masText, anzahl
+        Dim text As String = ""
+        For Each item In summen
+            text &= item.masText & ": <u>" & item.anzahl.ToString & "</u><br>"
+        Next
+        Return text
+    End Function
+
+    ''' <summary>
+    ''' The cycle's diagnoses that are not the main one, "number text" each, one a line.
+    ''' </summary>
+    Private Function Nebendiagnosen(ByVal vozid As Integer) As String
+        Dim db As New PersonenDataContext
+        Dim voz = (From v In db.tblVerordnungsZyklen Where v.vozID = vozid).FirstOrDefault
+        If voz Is Nothing Then Return ""
+        Return String.Join("<br>", From d In voz.tblDiagnosenInVerordnungen Where Not If(d.vdgIstHauptdiagnose, False)
+                                   Select (d.vdgNummer & "").TrimEnd & " " & d.vdgText)
+    End Function
+
+    ''' <summary>
+    ''' The names of the patient's care network members whose network type has the evaluation
+    ''' field nr, for this cycle or for none.
+    ''' </summary>
+    Private Function GetBTNTexte(ByVal nr As String, ByVal vozid As Integer, ByVal patID As Integer) As String
+        Dim db As New PersonenDataContext
+        Dim netz = (From b In db.tblBetreuungsnetzPatient Where b.pfd_patid = patID).ToList
+        Return String.Join(", ", From b In netz Where (b.pfd_vozid Is Nothing OrElse b.pfd_vozid = vozid) _
+                                 AndAlso b.tblBetreuungsnetz IsNot Nothing AndAlso b.tblBetreuungsnetz.btnAuswertungsfeld = nr
+                                 Select b.fdiName)
+    End Function
+
+    ''' <summary>
+    ''' Place of death and whether it was the wished one, when the patient has died.
+    ''' </summary>
+    Private Function MakeSterbeort(ByVal zyklus As tblVerordnungsZyklen, ByVal Is2012 As Boolean) As String
+        Dim patient As tblPatienten = zyklus.tblPatienten
+        If patient.patSterbedatum Is Nothing OrElse patient.tblSterbeort Is Nothing Then Return ""
+        Dim text As String = "<b>Sterbeort:</b> <u>" & patient.tblSterbeort.stoname & "</u>"
+        If patient.patSterbeOrtNachWunsch IsNot Nothing Then
+            text &= If(Is2012, "    ", "<br>") & "<b>nach Wunsch:</b> <u>" & IIf(patient.patSterbeOrtNachWunsch.Value, "Ja", "Nein") & "</u>"
+        End If
+        Return text
+    End Function
+
+    ''' <summary>
+    ''' Number of home visits during the care (pd) and the cycle's further remarks.
+    ''' </summary>
+    Private Function MakeWeitereAngaben(ByVal zyklus As tblVerordnungsZyklen, ByVal patID As Integer, ByVal pd As Integer, ByVal Is2012 As Boolean) As String
+        Dim text As String = "<b>Anzahl Hausbesuche:</b> <u>" & pd.ToString & "</u>"
+        If zyklus.vozWeitereAngaben IsNot Nothing AndAlso zyklus.vozWeitereAngaben.Length > 0 Then
+            text &= If(Is2012, "    ", "<br>") & "<b>Weitere Angaben:</b> " & zyklus.vozWeitereAngaben
+        End If
+        Return text
+    End Function
 End Class

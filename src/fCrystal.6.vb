@@ -16,7 +16,7 @@ Partial Public Class fCrystal
     ''' generiert einen Bericht über einen Patienten für das Team und das Netzwerk
     ''' </summary>
     Public Sub SetReportEinzelfallEvaluaion2012(ByVal vozid As Integer)
-        Dim mDB As New pallicareDataContext
+        Dim mDB As New PersonenDataContext
         Dim VerlaufAdapter As New dradedor._SAPV_QUATALINDataSetTableAdapters.viwEinzelfallEvaluation_ITableAdapter
         Dim VerlaufTable As New _SAPV_QUATALINDataSet.viwEinzelfallEvaluation_IDataTable
         Dim eFV2012 As New rptEinzelfallevaluation2012

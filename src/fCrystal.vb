@@ -233,36 +233,28 @@ Partial Public Class fCrystal
     End Sub
 
     ''' <summary>
-    ''' The patient's care notes; with SetDate only those from DateStart to DateEnd (days, both
-    ''' included).
+    ''' The patient's care notes from DateStart to DateEnd, both days included.
     ''' </summary>
     Public Sub SetReportVerlauf(ByVal patid As Integer)
         Dim ds As New _SAPV_QUATALINDataSet
-        Call (New _SAPV_QUATALINDataSetTableAdapters.viwLeistungslisteDetailTableAdapter).Fill(ds.viwLeistungslisteDetail, patid)
-        ShowVerlauf(ds, ds.viwLeistungslisteDetail, "Verlauf")
+        Call (New _SAPV_QUATALINDataSetTableAdapters.viwLeistungslisteDetailTableAdapter).Fill(ds.viwLeistungslisteDetail, patid, DateStart.Date, DateEnd.Date.AddDays(1))
+        ShowVerlauf(ds, "Verlauf")
     End Sub
 
     Public Sub SetReportVerlaufRufbereitschaft(ByVal patid As Integer)
         Dim ds As New _SAPV_QUATALINDataSet
-        Call (New _SAPV_QUATALINDataSetTableAdapters.viwLeistungslisteDetailRufbereitschaftTableAdapter).Fill(ds.viwLeistungslisteDetailRufbereitschaft, patid)
-        ShowVerlauf(ds, ds.viwLeistungslisteDetailRufbereitschaft, "Verlauf Rufbereitschaft")
+        Call (New _SAPV_QUATALINDataSetTableAdapters.viwLeistungslisteDetailRufbereitschaftTableAdapter).Fill(ds.viwLeistungslisteDetailRufbereitschaft, patid, DateStart.Date, DateEnd.Date.AddDays(1))
+        ShowVerlauf(ds, "Verlauf Rufbereitschaft")
     End Sub
 
-    Private Sub ShowVerlauf(ByVal ds As _SAPV_QUATALINDataSet, ByVal table As DataTable, ByVal titel As String)
+    Private Sub ShowVerlauf(ByVal ds As _SAPV_QUATALINDataSet, ByVal titel As String)
         Dim rpt As New rptAktuellerVerlauf
         CheckExternalReport(rpt, rpt.FullResourceName)
         Text = titel
         ReportName = titel
-        If SetDate Then
-            For Each row As DataRow In table.Select()
-                Dim von As Date = CDate(row("vlfDatumVon")).Date
-                If von < DateStart.Date OrElse von > DateEnd.Date Then row.Delete()
-            Next
-            table.AcceptChanges()
-        End If
         rpt.SetDataSource(ds)
-        Dim datumVon As New DiscreteParameter(rpt, "DatumVon", IIf(SetDate, DateStart.Date, ""))
-        Dim datumBis As New DiscreteParameter(rpt, "DatumBis", IIf(SetDate, DateEnd.Date, ""))
+        Dim datumVon As New DiscreteParameter(rpt, "DatumVon", DateStart.Date)
+        Dim datumBis As New DiscreteParameter(rpt, "DatumBis", DateEnd.Date)
         datumVon.SetReportValues()
         datumBis.SetReportValues()
         CrystalReportViewer.ReportSource = rpt
