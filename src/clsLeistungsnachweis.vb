@@ -80,6 +80,52 @@ Public Class clsLeistungsnachweis
     End Sub
     Private _maxCols As Integer
 
+    ''' <summary>
+    ''' Gathers the data of the cycle vozid into the Shared fields: its prescriptions, the service
+    ''' types marked for printing (at most seven), the patient's care notes and one day list each
+    ''' for the month of the first prescription's start and the month after. Without prescriptions
+    ''' VerordnungsListe stays empty and nothing else is read.
+    ''' </summary>
+    Public Sub New(ByVal vozid As Integer)
+        db = New PersonenDataContext
+        Dim vos = (From vo In db.tblVerordnungen Where vo.voi_vozid = vozid Order By vo.voiDatumBeginn).ToList
+        _VoInMassnahmen = New Collection(Of clsVerordnungsListe)
+        For Each vo In vos
+            _VoInMassnahmen.Add(New clsVerordnungsListe(vo.tblMassnahmen.masText, vo.voiDatumBeginn.ToShortDateString, Enddate(vo).ToShortDateString, DaysInVerordnungen(vo)))
+        Next
+        If vos.Count = 0 Then Exit Sub
+
+        _patient = vos(0).tblVerordnungsZyklen.tblPatienten
+        _SterbedatumAndrucken = _patient.patSterbedatum.HasValue
+        Dim patid As Integer = _patient.patid
+        ' Teil- and Vollversorgung (measures 3 and 4) include the on-call service.
+        _VerordnungsListeBereitschaft = vos.Where(Function(x) If(x.voi_masid, 0) >= 3).ToList
+        _VerlaufsListe = (From v In db.tblVerlauf Where v.vlf_patid = patid).ToList
+
+        _LeistungsArten = New Collection(Of Leistungsart)
+        Dim arten = From l In db.tblleistungen Where l.lstDruckAnzahl = True Or l.lstDruckSumme = True Order By l.lstDruckReihenfolge
+        For Each l In arten.Take(7)
+            _LeistungsArten.Add(New Leistungsart With {.lstID = l.lstid, .lstName = l.lsttext, .lstColumn = _LeistungsArten.Count + 1,
+                                                      .lstWay = If(l.lstDruckAnzahl = True, colWay.Anzahl, colWay.Summe)})
+        Next
+
+        Dim netz = (From b In db.tblBetreuungsnetzPatient Where b.pfd_patid = patid).ToList
+        _Fachdienste = String.Join(", ", From b In netz Where b.pfd_vozid Is Nothing OrElse b.pfd_vozid = vozid Select b.fdiName)
+
+        Dim monat1 As New Date(vos(0).voiDatumBeginn.Year, vos(0).voiDatumBeginn.Month, 1)
+        Dim monat2 As Date = monat1.AddMonths(1)
+        _Monat1 = monat1.ToString("MMMM yyyy")
+        _Monat2 = monat2.ToString("MMMM yyyy")
+        _LeistungsListe1 = InitializeLeistungsListe()
+        _LeistungsListe2 = InitializeLeistungsListe()
+        For tag As Integer = 1 To Date.DaysInMonth(monat1.Year, monat1.Month)
+            MakeListEntry(tag, monat1.AddDays(tag - 1), _LeistungsListe1)
+        Next
+        For tag As Integer = 1 To Date.DaysInMonth(monat2.Year, monat2.Month)
+            MakeListEntry(tag, monat2.AddDays(tag - 1), _LeistungsListe2)
+        Next
+    End Sub
+
     Public ReadOnly Property VerordnungsListe() As Collection(Of clsVerordnungsListe)
         Get
             Return _VoInMassnahmen
