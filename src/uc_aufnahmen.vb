@@ -67,3 +67,7 @@ Partial Public Class uc_aufnahmen
     Public InternalCall As Boolean
 
 End Class
+
+''' <summary> Meldet den Wechsel des angezeigten Falles (vozID) an fPatientenstammblatt
+''' </summary>
+Public Delegate Sub AufnahmeChangedEventHandler(ByVal new_vozID As Integer)
