@@ -70,4 +70,3 @@ End Class
 
 ''' <summary> Meldet den Wechsel des angezeigten Falles (vozID) an fPatientenstammblatt
 ''' </summary>
-Public Delegate Sub AufnahmeChangedEventHandler(ByVal new_vozID As Integer)
