@@ -2636,6 +2636,10 @@ Partial Public Class _SAPV_QUATALINDataSet
             Me.columnlstid.Unique = true
             Me.columnlsttext.MaxLength = 1000
             Me.columnlstZiffer.MaxLength = 50
+            Me.columnlstDruckAnzahl.DefaultValue = CType(false,Boolean)
+            Me.columnlstDruckAnzahl.AllowDBNull = false
+            Me.columnlstDruckReihenfolge.DefaultValue = CType(0,Integer)
+            Me.columnlstDruckReihenfolge.AllowDBNull = false
         End Sub
         
         Public Function NewtblleistungenRow() As tblleistungenRow
@@ -7192,11 +7196,7 @@ Partial Public Class _SAPV_QUATALINDataSet
         
         Public Property lstDruckAnzahl() As Boolean
             Get
-                Try 
-                    Return CType(Me(Me.tabletblleistungen.lstDruckAnzahlColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte lstDruckAnzahl in Tabelle tblleistungen ist DBNull.", e)
-                End Try
+                Return CType(Me(Me.tabletblleistungen.lstDruckAnzahlColumn),Boolean)
             End Get
             Set
                 Me(Me.tabletblleistungen.lstDruckAnzahlColumn) = value
@@ -7205,11 +7205,7 @@ Partial Public Class _SAPV_QUATALINDataSet
         
         Public Property lstDruckReihenfolge() As Integer
             Get
-                Try 
-                    Return CType(Me(Me.tabletblleistungen.lstDruckReihenfolgeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte lstDruckReihenfolge in Tabelle tblleistungen ist DBNull.", e)
-                End Try
+                Return CType(Me(Me.tabletblleistungen.lstDruckReihenfolgeColumn),Integer)
             End Get
             Set
                 Me(Me.tabletblleistungen.lstDruckReihenfolgeColumn) = value
@@ -7268,22 +7264,6 @@ Partial Public Class _SAPV_QUATALINDataSet
         
         Public Sub SetlstDruckSummeNull()
             Me(Me.tabletblleistungen.lstDruckSummeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function IslstDruckAnzahlNull() As Boolean
-            Return Me.IsNull(Me.tabletblleistungen.lstDruckAnzahlColumn)
-        End Function
-        
-        Public Sub SetlstDruckAnzahlNull()
-            Me(Me.tabletblleistungen.lstDruckAnzahlColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function IslstDruckReihenfolgeNull() As Boolean
-            Return Me.IsNull(Me.tabletblleistungen.lstDruckReihenfolgeColumn)
-        End Function
-        
-        Public Sub SetlstDruckReihenfolgeNull()
-            Me(Me.tabletblleistungen.lstDruckReihenfolgeColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function IslstActiveNull() As Boolean
