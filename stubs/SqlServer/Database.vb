@@ -23,13 +23,14 @@ Namespace SqlServerStandIn
             db = New SqliteConnection("Data Source=" & file)
             db.Open()
             Run("CREATE TABLE IF NOT EXISTS __logins (name TEXT PRIMARY KEY COLLATE NOCASE, password TEXT, isadmin INT)")
+            Run("CREATE TABLE IF NOT EXISTS __procedures (name TEXT PRIMARY KEY COLLATE NOCASE, params TEXT, body TEXT)")
             Run("CREATE TABLE IF NOT EXISTS __constraints (name TEXT PRIMARY KEY COLLATE NOCASE, tbl TEXT, type TEXT)")
             Const Hidden As String = " m.type IN ('table','view') AND m.name NOT LIKE 'sqlite%' AND substr(m.name,1,2) <> '__'"
-            Run("CREATE TEMP VIEW INFORMATION_SCHEMA_TABLES AS SELECT 'pallicare' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, CASE m.type WHEN 'table' THEN 'BASE TABLE' ELSE 'VIEW' END AS TABLE_TYPE FROM main.sqlite_master m WHERE" & Hidden)
-            Run("CREATE TEMP VIEW INFORMATION_SCHEMA_VIEWS AS SELECT 'pallicare' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, m.sql AS VIEW_DEFINITION FROM main.sqlite_master m WHERE m.type = 'view'")
-            Run("CREATE TEMP VIEW INFORMATION_SCHEMA_COLUMNS AS SELECT 'pallicare' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.dflt_value AS COLUMN_DEFAULT, CASE p.""notnull"" WHEN 1 THEN 'NO' ELSE 'YES' END AS IS_NULLABLE, lower(CASE WHEN instr(p.type,'(') > 0 THEN trim(substr(p.type, 1, instr(p.type,'(') - 1)) ELSE p.type END) AS DATA_TYPE FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE" & Hidden)
-            Run("CREATE TEMP VIEW INFORMATION_SCHEMA_TABLE_CONSTRAINTS AS SELECT 'pallicare' AS CONSTRAINT_CATALOG, 'dbo' AS CONSTRAINT_SCHEMA, name AS CONSTRAINT_NAME, tbl AS TABLE_NAME, type AS CONSTRAINT_TYPE FROM main.__constraints")
-            Run("CREATE TEMP VIEW SYS_SYSOBJECTS AS SELECT m.rowid AS id, m.name AS name, CASE m.type WHEN 'table' THEN 'U' ELSE 'V' END AS xtype, CASE m.type WHEN 'table' THEN 'U' ELSE 'V' END AS type FROM main.sqlite_master m WHERE" & Hidden &
+            Run("CREATE TEMP VIEW INFORMATION_SCHEMA_TABLES AS SELECT 'pallicare' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name COLLATE NOCASE AS TABLE_NAME, CASE m.type WHEN 'table' THEN 'BASE TABLE' ELSE 'VIEW' END AS TABLE_TYPE FROM main.sqlite_master m WHERE" & Hidden)
+            Run("CREATE TEMP VIEW INFORMATION_SCHEMA_VIEWS AS SELECT 'pallicare' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name COLLATE NOCASE AS TABLE_NAME, m.sql AS VIEW_DEFINITION FROM main.sqlite_master m WHERE m.type = 'view'")
+            Run("CREATE TEMP VIEW INFORMATION_SCHEMA_COLUMNS AS SELECT 'pallicare' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name COLLATE NOCASE AS TABLE_NAME, p.name COLLATE NOCASE AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.dflt_value AS COLUMN_DEFAULT, CASE p.""notnull"" WHEN 1 THEN 'NO' ELSE 'YES' END AS IS_NULLABLE, lower(CASE WHEN instr(p.type,'(') > 0 THEN trim(substr(p.type, 1, instr(p.type,'(') - 1)) ELSE p.type END) AS DATA_TYPE, CASE WHEN lower(p.type) NOT LIKE '%char%' THEN NULL WHEN lower(p.type) LIKE '%max%' THEN -1 WHEN instr(p.type,'(') > 0 THEN CAST(trim(substr(p.type, instr(p.type,'(') + 1), ' )') AS INTEGER) END AS CHARACTER_MAXIMUM_LENGTH FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE" & Hidden)
+            Run("CREATE TEMP VIEW INFORMATION_SCHEMA_TABLE_CONSTRAINTS AS SELECT 'pallicare' AS CONSTRAINT_CATALOG, 'dbo' AS CONSTRAINT_SCHEMA, name AS CONSTRAINT_NAME, tbl COLLATE NOCASE AS TABLE_NAME, type AS CONSTRAINT_TYPE FROM main.__constraints")
+            Run("CREATE TEMP VIEW SYS_SYSOBJECTS AS SELECT m.rowid AS id, m.name COLLATE NOCASE AS name, CASE m.type WHEN 'table' THEN 'U' ELSE 'V' END AS xtype, CASE m.type WHEN 'table' THEN 'U' ELSE 'V' END AS type FROM main.sqlite_master m WHERE" & Hidden &
                 " UNION ALL SELECT rowid + 100000, name, CASE type WHEN 'PRIMARY KEY' THEN 'PK' WHEN 'FOREIGN KEY' THEN 'F' WHEN 'DEFAULT' THEN 'D' ELSE 'C' END, CASE type WHEN 'PRIMARY KEY' THEN 'K' WHEN 'FOREIGN KEY' THEN 'F' WHEN 'DEFAULT' THEN 'D' ELSE 'C' END FROM main.__constraints")
             Run("CREATE TEMP VIEW SYS_SYSUSERS AS SELECT rowid + 4 AS uid, name AS name FROM main.__logins UNION ALL SELECT 1, 'dbo'")
             Run("CREATE TEMP VIEW SYS_SYSLOGINS AS SELECT name AS name, name AS loginname FROM main.__logins")
@@ -219,7 +220,18 @@ Namespace SqlServerStandIn
                 Case "SET"
                     If t.Count > 2 AndAlso t(1).Is_("NOCOUNT") AndAlso s IsNot Nothing Then s.NoCount = t(2).Is_("ON")
                     Return
-                Case "DECLARE", "PRINT", "USE", "GRANT", "DENY", "RETURN", "GO", "REVOKE"
+                Case "DECLARE"
+                    ' A table variable becomes a temporary table of that name.
+                    If t.Count > 3 AndAlso t(2).Is_("TABLE") Then
+                        Run("DROP TABLE IF EXISTS temp.""" & t(1).Text & """")
+                        SqlRewriter.TableVariables.Add(t(1).Text)
+                        Dim name As String = t(1).Text
+                        t.RemoveRange(0, 3)
+                        t.InsertRange(0, {New Token("w"c, "CREATE"), New Token("w"c, "TEMP"), New Token("w"c, "TABLE"), New Token("w"c, name, True)})
+                        Exec(SqlRewriter.Rewrite(t), args, Nothing, 0)
+                    End If
+                    Return
+                Case "PRINT", "USE", "GRANT", "DENY", "RETURN", "GO", "REVOKE"
                     Return
                 Case "BEGIN"
                     BeginTran(s) : Return
@@ -236,6 +248,17 @@ Namespace SqlServerStandIn
             If head = "CREATE LOGIN" Then
                 Dim pw As Integer = t.FindIndex(Function(x) x.Is_("PASSWORD"))
                 SetLogin(t(2).Text, t(pw + 2).Text.Trim("'"c).Replace("''", "'"), 0)
+                Return
+            End If
+            If head = "CREATE PROCEDURE" OrElse head = "CREATE PROC" OrElse head = "ALTER PROCEDURE" Then
+                ' Kept with its parameter names; Procedures runs the body when no VB procedure stands for it.
+                Dim asAt As Integer = t.FindIndex(Function(x) x.Is_("AS"))
+                Using cmd As New SqliteCommand("INSERT OR REPLACE INTO __procedures (name, params, body) VALUES (@n, @p, @b)", db)
+                    cmd.Parameters.AddWithValue("@n", NameAt(t, 2))
+                    cmd.Parameters.AddWithValue("@p", String.Join(",", t.Take(asAt).Where(Function(x) x.Kind = "v"c).Select(Function(x) x.Text)))
+                    cmd.Parameters.AddWithValue("@b", String.Join(" ", t.Skip(asAt + 1).Select(Function(x) If(x.Quoted, "[" & x.Text & "]", x.Text))))
+                    cmd.ExecuteNonQuery()
+                End Using
                 Return
             End If
             If {"CREATE USER", "ALTER USER", "CREATE ROLE", "ALTER ROLE", "ALTER LOGIN", "DROP USER", "CREATE PROCEDURE", "CREATE PROC", "ALTER PROCEDURE", "ALTER PROC",
@@ -323,7 +346,7 @@ Namespace SqlServerStandIn
                     End If
                 Next
                 Dim sql As String = SqlRewriter.Rewrite(col)
-                If col.Count > 1 AndAlso col(1).Kind = "w"c AndAlso col(1).Text.ToLower Like "*char*" OrElse col(1).Text.ToLower.EndsWith("text") Then
+                If col.Count > 1 AndAlso (col(1).Text.ToLower Like "*char*" OrElse col(1).Text.ToLower.EndsWith("text")) Then
                     SqlRewriter.TextColumns.Add(col(0).Text)
                     sql &= " COLLATE NOCASE"
                 End If
@@ -458,6 +481,18 @@ Namespace SqlServerStandIn
             Procedures.Run(s, name, values, results)
         End Sub
 
+        Friend Function FindProcedure(ByVal name As String, ByRef params As String, ByRef body As String) As Boolean
+            Using cmd As New SqliteCommand("SELECT params, body FROM __procedures WHERE name = @n", db)
+                cmd.Parameters.AddWithValue("@n", name)
+                Using r = cmd.ExecuteReader
+                    If Not r.Read Then Return False
+                    params = r.GetString(0)
+                    body = r.GetString(1)
+                    Return True
+                End Using
+            End Using
+        End Function
+
         Friend Sub RunSql(ByVal sql As String, ByVal args As Dictionary(Of String, Object), ByVal results As ResultWriter, ByVal cmdKind As Integer)
             Exec(sql, args, results, cmdKind)
         End Sub
@@ -477,11 +512,23 @@ Namespace SqlServerStandIn
                     Case "drop_login"
                         ' @db, @user, @admin
                         Database.RunSql("DELETE FROM __logins WHERE name = @user", New Dictionary(Of String, Object) From {{"@user", v(1)}}, Nothing, 0)
-                    Case "deleteinactivepatients"
-                        Database.RunSql("DELETE FROM tblPatienten WHERE pataktiv = 0", New Dictionary(Of String, Object), results, &HC4)
+                    Case "sicherung_pallicare"
+                        ' @DatenbankName, @SicherungsPfad: a copy of the database as <Pfad><Name>_backup.bak.
+                        Dim file As String = (v(1) & v(0) & "_backup.bak").Replace("\", "/")
+                        If IO.File.Exists(file) Then IO.File.Delete(file)
+                        Database.RunSql("VACUUM INTO @f", New Dictionary(Of String, Object) From {{"@f", file}}, Nothing, 0)
                     Case "sp_reset_connection"
                     Case Else
-                        Throw New SqlError(2812, "Could not find stored procedure '" & name & "'.")
+                        Dim params As String = Nothing, body As String = Nothing
+                        If Not Database.FindProcedure(name, params, body) Then Throw New SqlError(2812, "Could not find stored procedure '" & name & "'.")
+                        Dim args As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+                        Dim names() As String = params.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
+                        For i As Integer = 0 To Math.Min(names.Length, values.Count) - 1
+                            args(names(i)) = values(i)
+                        Next
+                        Dim noCount As Boolean = s IsNot Nothing AndAlso s.NoCount
+                        Database.Execute(s, body, args, results)
+                        If s IsNot Nothing Then s.NoCount = noCount
                 End Select
             End SyncLock
         End Sub

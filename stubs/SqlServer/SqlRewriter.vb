@@ -26,6 +26,8 @@ Namespace SqlServerStandIn
     Public Module SqlRewriter
         ''' <summary>Text columns of the database, for telling string + from numeric +.</summary>
         Public TextColumns As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>DECLARE @name TABLE variables, kept as temporary tables of that name.</summary>
+        Public TableVariables As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
         Private ReadOnly Starters() As String = {"SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "ALTER", "DROP", "IF", "BEGIN",
             "END", "ELSE", "SET", "DECLARE", "EXEC", "EXECUTE", "COMMIT", "ROLLBACK", "PRINT", "RETURN", "TRUNCATE", "GRANT", "USE", "WHILE"}
@@ -233,7 +235,7 @@ Namespace SqlServerStandIn
                             Case "@@TRANCOUNT" : sb.Append(If(Database.InTransaction, "1 ", "0 "))
                             Case "@@ROWCOUNT" : sb.Append("changes() ")
                             Case "@@SPID" : sb.Append("51 ")
-                            Case Else : sb.Append(x.Text).Append(" ")
+                            Case Else : sb.Append(If(TableVariables.Contains(x.Text), Quote(x.Text), x.Text)).Append(" ")
                         End Select
                     Case Else
                         ' dbo. and database. prefixes go.
