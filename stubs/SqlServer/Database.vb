@@ -20,6 +20,7 @@ Namespace SqlServerStandIn
         Public Sub Open(ByVal file As String, ByVal schema As String)
             Dim isNew As Boolean = Not IO.File.Exists(file)
             If isNew Then Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(file)))
+            SqliteFunction.RegisterFunction(GetType(SoundexFunction))
             db = New SqliteConnection("Data Source=" & file)
             db.Open()
             Run("CREATE TABLE IF NOT EXISTS __logins (name TEXT PRIMARY KEY COLLATE NOCASE, password TEXT, isadmin INT)")
@@ -497,6 +498,29 @@ Namespace SqlServerStandIn
             Exec(sql, args, results, cmdKind)
         End Sub
     End Module
+
+    ''' <summary>SQL Server's SOUNDEX: the first letter and three digits for the consonants that follow.</summary>
+    <SqliteFunction(Name:="soundex", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Public Class SoundexFunction
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(ByVal args() As Object) As Object
+            If args(0) Is Nothing OrElse TypeOf args(0) Is DBNull Then Return Nothing
+            Dim word As String = CStr(args(0)).ToUpper.Trim
+            Const Codes As String = "01230120022455012623010202"
+            Dim first As Integer = word.IndexOfAny("ABCDEFGHIJKLMNOPQRSTUVWXYZ".ToCharArray)
+            If first < 0 Then Return ""
+            Dim result As String = word(first)
+            Dim last As Char = Codes(AscW(word(first)) - 65)
+            For i As Integer = first + 1 To word.Length - 1
+                If word(i) < "A"c OrElse word(i) > "Z"c Then Continue For
+                Dim code As Char = Codes(AscW(word(i)) - 65)
+                If code <> "0"c AndAlso code <> last Then result &= code
+                If word(i) <> "H"c AndAlso word(i) <> "W"c Then last = code
+                If result.Length = 4 Then Exit For
+            Next
+            Return result.PadRight(4, "0"c)
+        End Function
+    End Class
 
     ''' <summary>The stored procedures the program calls, done in VB on the stand-in's tables.</summary>
     Public Module Procedures

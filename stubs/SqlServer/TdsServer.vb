@@ -61,6 +61,11 @@ Namespace SqlServerStandIn
                     Dim type As Integer, status As Integer
                     Dim payload() As Byte = ReadMessage(type, status)
                     If payload Is Nothing Then Exit Do
+                    If (status And &H18) <> 0 Then
+                        ' RESETCONNECTION: a pooled connection is handed on, as sp_reset_connection would.
+                        NoCount = False
+                        Database.RollbackTran(Me)
+                    End If
                     Select Case type
                         Case &H12 : PreLogin()
                         Case &H10 : Login(payload)
@@ -588,6 +593,8 @@ Namespace SqlServerStandIn
                             c.Kind = "float" : c.Size = 8
                         ElseIf TypeOf v Is Byte() Then
                             c.Kind = "binary"
+                        ElseIf data.All(Function(r2) r2(col) Is Nothing OrElse TypeOf r2(col) Is DBNull OrElse Text.RegularExpressions.Regex.IsMatch(r2(col).ToString, "^\d{4}-\d\d-\d\d( \d\d:\d\d:\d\d(\.\d+)?)?$")) Then
+                            c.Kind = "datetime"
                         End If
                         Exit For
                     Next
