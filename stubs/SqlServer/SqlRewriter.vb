@@ -178,7 +178,22 @@ Namespace SqlServerStandIn
             Return """" & name.Replace("""", """""") & """"
         End Function
 
-        Private ReadOnly StringFunctions() As String = {"LTRIM", "RTRIM", "UPPER", "LOWER", "SUBSTRING", "LEFT", "RIGHT", "REPLACE", "CONVERT", "CAST", "STR", "CHAR", "NCHAR"}
+        Private ReadOnly StringFunctions() As String = {"LTRIM", "RTRIM", "UPPER", "LOWER", "SUBSTRING", "LEFT", "RIGHT", "REPLACE", "STR", "CHAR", "NCHAR"}
+
+        ''' <summary>True when the call whose name is at k gives text: a string function, or CONVERT/CAST to a char type.</summary>
+        Private Function TextCall(ByVal t As List(Of Token), ByVal k As Integer, ByVal args As IDictionary(Of String, Object)) As Boolean
+            If StringFunctions.Contains(t(k).Text.ToUpper) Then Return True
+            If t(k).Is_("ISNULL", "COALESCE") Then Return IsText(t, k + 2, 1, args)
+            Dim type As Token = Nothing
+            If t(k).Is_("CONVERT") AndAlso k + 2 < t.Count Then type = t(k + 2)
+            If t(k).Is_("CAST") Then
+                Dim close As Integer = Closing(t, k + 1)
+                For j As Integer = close - 1 To k + 2 Step -1
+                    If t(j).Is_("AS") Then type = t(j + 1) : Exit For
+                Next
+            End If
+            Return type IsNot Nothing AndAlso (type.Text.ToLower.Contains("char") OrElse type.Text.ToLower.Contains("text"))
+        End Function
 
         ''' <summary>True when the operand beside a + at k (looking in direction dir) is text.</summary>
         Private Function IsText(ByVal t As List(Of Token), ByVal k As Integer, ByVal dir As Integer, ByVal args As IDictionary(Of String, Object)) As Boolean
@@ -192,20 +207,15 @@ Namespace SqlServerStandIn
                     If t(j).Text = ")" Then depth += 1
                     If t(j).Text = "(" Then depth -= 1
                     If depth = 0 Then
-                        If j > 0 AndAlso StringFunctions.Contains(t(j - 1).Text.ToUpper) Then Return True
-                        If j > 0 AndAlso t(j - 1).Is_("ISNULL", "COALESCE") Then Return IsText(t, j + 1, 1, args)
-                        Return IsText(t, j - 1, -1, args)
+                        If j > 0 AndAlso t(j - 1).Kind = "w"c Then Return TextCall(t, j - 1, args)
+                        Return IsText(t, j + 1, 1, args)
                     End If
                 Next
                 Return False
             End If
             If dir > 0 AndAlso x.Text = "(" Then Return IsText(t, k + 1, 1, args)
             If x.Kind <> "w"c Then Return False
-            If dir > 0 AndAlso k + 1 < t.Count AndAlso t(k + 1).Text = "(" Then
-                If StringFunctions.Contains(x.Text.ToUpper) Then Return True
-                If x.Is_("ISNULL", "COALESCE") Then Return IsText(t, k + 2, 1, args)
-                Return False
-            End If
+            If dir > 0 AndAlso k + 1 < t.Count AndAlso t(k + 1).Text = "(" Then Return TextCall(t, k, args)
             If dir > 0 AndAlso k + 2 < t.Count AndAlso t(k + 1).Text = "." Then Return IsText(t, k + 2, 1, args)
             Return TextColumns.Contains(x.Text)
         End Function
