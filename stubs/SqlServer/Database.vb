@@ -18,8 +18,7 @@ Namespace SqlServerStandIn
         End Property
 
         Public Sub Open(ByVal file As String, ByVal schema As String)
-            Dim isNew As Boolean = Not IO.File.Exists(file)
-            If isNew Then Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(file)))
+            Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(file)))
             SqliteFunction.RegisterFunction(GetType(SoundexFunction))
             db = New SqliteConnection("Data Source=" & file)
             db.Open()
@@ -37,7 +36,11 @@ Namespace SqlServerStandIn
             Run("CREATE TEMP VIEW SYS_SYSLOGINS AS SELECT name AS name, name AS loginname FROM main.__logins")
             Run("CREATE TEMP VIEW SYS_SERVER_PRINCIPALS AS SELECT name AS name, 'S' AS type FROM main.__logins")
             Run("CREATE TEMP VIEW SYS_DATABASE_PRINCIPALS AS SELECT name AS name, 'S' AS type FROM main.__logins")
-            If isNew Then
+            Dim tables As Long
+            Using cmd As New SqliteCommand("SELECT count(*) FROM main.sqlite_master WHERE type = 'table' AND substr(name,1,2) <> '__' AND name NOT LIKE 'sqlite%'", db)
+                tables = CLng(cmd.ExecuteScalar)
+            End Using
+            If tables = 0 Then
                 If IO.File.Exists(schema) Then
                     Console.WriteLine("Creating " & file & " from " & schema)
                     For Each part In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(schema), "^\s*GO\s*;?\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
