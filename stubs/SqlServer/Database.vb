@@ -51,6 +51,13 @@ Namespace SqlServerStandIn
                 End If
             End If
             LoadTextColumns()
+            Using cmd As New SqliteCommand("SELECT sql FROM main.sqlite_master WHERE type = 'view'", db)
+                Using r = cmd.ExecuteReader
+                    While r.Read
+                        SqlRewriter.NoteCasts(r.GetString(0))
+                    End While
+                End Using
+            End Using
         End Sub
 
         Private Sub Run(ByVal sql As String)
@@ -280,6 +287,7 @@ Namespace SqlServerStandIn
         End Sub
 
         Private Sub Exec(ByVal sql As String, ByVal args As Dictionary(Of String, Object), ByVal results As ResultWriter, ByVal cmdKind As Integer)
+            SqlRewriter.NoteCasts(sql)
             Using cmd As New SqliteCommand(sql, db)
                 AddArgs(cmd, args)
                 Using r = cmd.ExecuteReader
@@ -287,7 +295,9 @@ Namespace SqlServerStandIn
                         Dim names As New List(Of String), declared As New List(Of String), rows As New List(Of Object())
                         For c As Integer = 0 To r.FieldCount - 1
                             names.Add(r.GetName(c))
-                            declared.Add(r.GetDataTypeName(c))
+                            Dim type As String = r.GetDataTypeName(c)
+                            If String.IsNullOrEmpty(type) Then SqlRewriter.CastTypes.TryGetValue(r.GetName(c), type)
+                            declared.Add(type)
                         Next
                         While r.Read
                             Dim row(r.FieldCount - 1) As Object

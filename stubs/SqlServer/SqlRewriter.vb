@@ -28,6 +28,21 @@ Namespace SqlServerStandIn
         Public TextColumns As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
         ''' <summary>DECLARE @name TABLE variables, kept as temporary tables of that name.</summary>
         Public TableVariables As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>Result names given to CAST(... AS decimal/bit) AS name, so those columns keep their type.</summary>
+        Public CastTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+
+        Public Sub NoteCasts(ByVal sql As String)
+            If sql.IndexOf("CAST", StringComparison.OrdinalIgnoreCase) < 0 Then Return
+            Dim t As List(Of Token) = Tokenize(sql)
+            For k As Integer = 0 To t.Count - 2
+                If Not (t(k).Is_("CAST") AndAlso t(k + 1).Text = "(") Then Continue For
+                Dim close As Integer = Closing(t, k + 1)
+                If close + 2 >= t.Count OrElse Not t(close + 1).Is_("AS") Then Continue For
+                Dim asAt As Integer = t.FindLastIndex(close, close - k, Function(x) x.Is_("AS"))
+                Dim type As String = String.Join("", t.Skip(asAt + 1).Take(close - asAt - 1).Select(Function(x) x.Text))
+                If type.ToLower Like "decimal*" OrElse type.ToLower Like "numeric*" OrElse type.ToLower = "bit" Then CastTypes(t(close + 2).Text) = type
+            Next
+        End Sub
 
         Private ReadOnly Starters() As String = {"SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "ALTER", "DROP", "IF", "BEGIN",
             "END", "ELSE", "SET", "DECLARE", "EXEC", "EXECUTE", "COMMIT", "ROLLBACK", "PRINT", "RETURN", "TRUNCATE", "GRANT", "USE", "WHILE"}
@@ -358,8 +373,10 @@ Namespace SqlServerStandIn
             Select Case tn
                 Case "date" : Return "date(" & value & ")"
                 Case "datetime", "smalldatetime", "datetime2" : Return "strftime('%Y-%m-%d %H:%M:%f'," & value & ")"
-                Case "int", "bigint", "smallint", "tinyint", "bit" : Return "CAST(" & value & " AS INTEGER)"
-                Case "float", "real", "decimal", "numeric", "money" : Return "CAST(" & value & " AS REAL)"
+                Case "int", "bigint", "smallint", "tinyint" : Return "CAST(" & value & " AS INTEGER)"
+                Case "bit", "decimal", "numeric" : Return "CAST(" & value & " AS " & String.Join("", type.Select(Function(x) x.Text)) & ")"
+                Case "money" : Return "CAST(" & value & " AS decimal(19,4))"
+                Case "float", "real" : Return "CAST(" & value & " AS REAL)"
                 Case "varchar", "nvarchar", "char", "nchar", "text", "ntext"
                     Select Case style
                         Case "104" : Return "strftime('%d.%m.%Y'," & value & ")"
