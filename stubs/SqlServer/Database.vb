@@ -46,6 +46,17 @@ Namespace SqlServerStandIn
                     For Each part In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(schema), "^\s*GO\s*;?\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
                         If part.Trim <> "" Then Execute(Nothing, part, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase), Nothing)
                     Next
+                    ' Date literals of the script are stored in the one form that parameters and GETDATE() use.
+                    Dim dateColumns As New List(Of String)
+                    Using cmd As New SqliteCommand("SELECT c.TABLE_NAME, c.COLUMN_NAME FROM INFORMATION_SCHEMA_COLUMNS c JOIN INFORMATION_SCHEMA_TABLES t ON t.TABLE_NAME = c.TABLE_NAME WHERE t.TABLE_TYPE = 'BASE TABLE' AND c.DATA_TYPE IN ('datetime', 'smalldatetime', 'date', 'datetime2')", db)
+                        Using r = cmd.ExecuteReader
+                            While r.Read
+                                Dim col As String = """" & r.GetString(1) & """"
+                                dateColumns.Add("UPDATE """ & r.GetString(0) & """ SET " & col & " = strftime('%Y-%m-%d %H:%M:%f', " & col & ") WHERE " & col & " IS NOT NULL")
+                            End While
+                        End Using
+                    End Using
+                    dateColumns.ForEach(AddressOf Run)
                 Else
                     Console.WriteLine("No schema script at " & schema & ": the database starts empty.")
                 End If
