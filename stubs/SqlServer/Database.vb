@@ -448,14 +448,7 @@ Namespace SqlServerStandIn
                 If rest(0).Is_("CONSTRAINT") Then
                     Dim type As String = If(rest(2).Is_("PRIMARY"), "PRIMARY KEY", If(rest(2).Is_("FOREIGN"), "FOREIGN KEY", rest(2).Text.ToUpper))
                     Remember(rest(1).Text, table, type)
-                    Dim forAt As Integer = rest.FindIndex(Function(x) x.Is_("FOR"))
-                    If type = "DEFAULT" AndAlso forAt > 0 Then
-                        ' The default applies to new rows as SQLite can't change a column's default: kept for the record only.
-                    End If
-                    If rest.Count > forAt + 2 AndAlso forAt > 0 AndAlso type = "DEFAULT" Then
-                        Dim follow As List(Of Token) = rest.Skip(forAt + 2).ToList
-                        If follow.Count > 0 Then Statement(Nothing, follow, none, results, False)
-                    End If
+                    ' SQLite can't change a column's default afterwards: the name is kept for the record only.
                     Return
                 End If
                 Dim cols = SqlRewriter.Arguments(New List(Of Token)({New Token("p"c, "(")}).Concat(rest).Concat({New Token("p"c, ")")}).ToList, 0, rest.Count + 1)
