@@ -599,6 +599,17 @@ Namespace SqlServerStandIn
                         Exit For
                     Next
             End Select
+            If c.Kind = "decimal" Then
+                ' SQLite keeps what it was given: the scale grows so that stored values come back unrounded.
+                For Each row In data
+                    If row(col) Is Nothing OrElse TypeOf row(col) Is DBNull Then Continue For
+                    Dim m As Decimal
+                    If Not Decimal.TryParse(Convert.ToString(row(col), Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, m) Then Continue For
+                    m /= 1.0000000000000000000000000000D
+                    c.Scale = Math.Min(Math.Max(c.Scale, (Decimal.GetBits(m)(3) >> 16) And 255), 10)
+                    c.Precision = Math.Min(Math.Max(c.Precision, c.Scale + Decimal.Truncate(Math.Abs(m)).ToString.Length), 38)
+                Next
+            End If
             Return c
         End Function
 
