@@ -462,7 +462,11 @@ Namespace SqlServerStandIn
                     End If
                     ' SQLite won't add a NOT NULL column without a default.
                     If col.Any(Function(x) x.Is_("NOT")) AndAlso Not col.Any(Function(x) x.Is_("DEFAULT")) Then sql = sql.Replace("NOT NULL", "NULL")
+                    ' Nor with a default that isn't constant (GETDATE()): existing rows get its value instead.
+                    Dim now As Boolean = sql.Contains("strftime(")
+                    If now Then sql = Text.RegularExpressions.Regex.Replace(sql, "(NOT\s+NULL|DEFAULT\s*\(.*\))", "", Text.RegularExpressions.RegexOptions.IgnoreCase)
                     Exec("ALTER TABLE """ & table & """ ADD COLUMN " & sql, none, results, 0)
+                    If now Then Run("UPDATE """ & table & """ SET """ & col(0).Text & """ = " & SqlRewriter.NowExpr)
                 Next
             ElseIf rest(0).Is_("DROP") AndAlso rest.Count > 1 AndAlso rest(1).Is_("CONSTRAINT") Then
                 Using cmd As New SqliteCommand("DELETE FROM __constraints WHERE name = @n", db)
