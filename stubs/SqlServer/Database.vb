@@ -283,12 +283,12 @@ Namespace SqlServerStandIn
                 End Using
                 Return
             End If
-            If {"CREATE USER", "ALTER USER", "CREATE ROLE", "ALTER ROLE", "ALTER LOGIN", "DROP USER", "CREATE PROCEDURE", "CREATE PROC", "ALTER PROCEDURE", "ALTER PROC",
+            If {"CREATE USER", "ALTER USER", "CREATE ROLE", "ALTER ROLE", "ALTER LOGIN", "DROP USER", "ALTER PROC",
                 "CREATE FUNCTION", "CREATE TRIGGER", "CREATE SCHEMA", "CREATE DATABASE", "ALTER DATABASE", "DROP PROCEDURE", "DROP LOGIN", "CREATE STATISTICS"}.Contains(head) Then Return
             If head = "CREATE TABLE" Then CreateTable(t, results) : Return
             If head = "ALTER TABLE" Then AlterTable(t, results) : Return
             If head = "ALTER VIEW" Then
-                Exec("DROP VIEW IF EXISTS " & """" & NameAt(t, 2) & """", args, results, 0)
+                Exec("DROP VIEW IF EXISTS """ & NameAt(t, 2) & """", args, Nothing, 0)
                 t(0) = New Token("w"c, "CREATE")
             End If
             If head = "CREATE INDEX" OrElse (first = "CREATE" AndAlso t.Any(Function(x) x.Is_("INDEX"))) Then Return
