@@ -26,6 +26,23 @@ Namespace SqlServerStandIn
     Public Module SqlRewriter
         ''' <summary>Text columns of the database, for telling string + from numeric +.</summary>
         Public TextColumns As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>DECLARE @name TABLE variables, kept as temporary tables of that name.</summary>
+        Public TableVariables As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>Result names given to CAST(... AS decimal/bit) AS name, so those columns keep their type.</summary>
+        Public CastTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+
+        Public Sub NoteCasts(ByVal sql As String)
+            If sql.IndexOf("CAST", StringComparison.OrdinalIgnoreCase) < 0 Then Return
+            Dim t As List(Of Token) = Tokenize(sql)
+            For k As Integer = 0 To t.Count - 2
+                If Not (t(k).Is_("CAST") AndAlso t(k + 1).Text = "(") Then Continue For
+                Dim close As Integer = Closing(t, k + 1)
+                If close + 2 >= t.Count OrElse Not t(close + 1).Is_("AS") Then Continue For
+                Dim asAt As Integer = t.FindLastIndex(close, close - k, Function(x) x.Is_("AS"))
+                Dim type As String = String.Join("", t.Skip(asAt + 1).Take(close - asAt - 1).Select(Function(x) x.Text))
+                If type.ToLower Like "decimal*" OrElse type.ToLower Like "numeric*" OrElse type.ToLower = "bit" Then CastTypes(t(close + 2).Text) = type
+            Next
+        End Sub
 
         Private ReadOnly Starters() As String = {"SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "ALTER", "DROP", "IF", "BEGIN",
             "END", "ELSE", "SET", "DECLARE", "EXEC", "EXECUTE", "COMMIT", "ROLLBACK", "PRINT", "RETURN", "TRUNCATE", "GRANT", "USE", "WHILE"}
@@ -176,7 +193,22 @@ Namespace SqlServerStandIn
             Return """" & name.Replace("""", """""") & """"
         End Function
 
-        Private ReadOnly StringFunctions() As String = {"LTRIM", "RTRIM", "UPPER", "LOWER", "SUBSTRING", "LEFT", "RIGHT", "REPLACE", "CONVERT", "CAST", "STR", "CHAR", "NCHAR"}
+        Private ReadOnly StringFunctions() As String = {"LTRIM", "RTRIM", "UPPER", "LOWER", "SUBSTRING", "LEFT", "RIGHT", "REPLACE", "STR", "CHAR", "NCHAR"}
+
+        ''' <summary>True when the call whose name is at k gives text: a string function, or CONVERT/CAST to a char type.</summary>
+        Private Function TextCall(ByVal t As List(Of Token), ByVal k As Integer, ByVal args As IDictionary(Of String, Object)) As Boolean
+            If StringFunctions.Contains(t(k).Text.ToUpper) Then Return True
+            If t(k).Is_("ISNULL", "COALESCE") Then Return IsText(t, k + 2, 1, args)
+            Dim type As Token = Nothing
+            If t(k).Is_("CONVERT") AndAlso k + 2 < t.Count Then type = t(k + 2)
+            If t(k).Is_("CAST") Then
+                Dim close As Integer = Closing(t, k + 1)
+                For j As Integer = close - 1 To k + 2 Step -1
+                    If t(j).Is_("AS") Then type = t(j + 1) : Exit For
+                Next
+            End If
+            Return type IsNot Nothing AndAlso (type.Text.ToLower.Contains("char") OrElse type.Text.ToLower.Contains("text"))
+        End Function
 
         ''' <summary>True when the operand beside a + at k (looking in direction dir) is text.</summary>
         Private Function IsText(ByVal t As List(Of Token), ByVal k As Integer, ByVal dir As Integer, ByVal args As IDictionary(Of String, Object)) As Boolean
@@ -190,20 +222,15 @@ Namespace SqlServerStandIn
                     If t(j).Text = ")" Then depth += 1
                     If t(j).Text = "(" Then depth -= 1
                     If depth = 0 Then
-                        If j > 0 AndAlso StringFunctions.Contains(t(j - 1).Text.ToUpper) Then Return True
-                        If j > 0 AndAlso t(j - 1).Is_("ISNULL", "COALESCE") Then Return IsText(t, j + 1, 1, args)
-                        Return IsText(t, j - 1, -1, args)
+                        If j > 0 AndAlso t(j - 1).Kind = "w"c Then Return TextCall(t, j - 1, args)
+                        Return IsText(t, j + 1, 1, args)
                     End If
                 Next
                 Return False
             End If
             If dir > 0 AndAlso x.Text = "(" Then Return IsText(t, k + 1, 1, args)
             If x.Kind <> "w"c Then Return False
-            If dir > 0 AndAlso k + 1 < t.Count AndAlso t(k + 1).Text = "(" Then
-                If StringFunctions.Contains(x.Text.ToUpper) Then Return True
-                If x.Is_("ISNULL", "COALESCE") Then Return IsText(t, k + 2, 1, args)
-                Return False
-            End If
+            If dir > 0 AndAlso k + 1 < t.Count AndAlso t(k + 1).Text = "(" Then Return TextCall(t, k, args)
             If dir > 0 AndAlso k + 2 < t.Count AndAlso t(k + 1).Text = "." Then Return IsText(t, k + 2, 1, args)
             Return TextColumns.Contains(x.Text)
         End Function
@@ -233,7 +260,7 @@ Namespace SqlServerStandIn
                             Case "@@TRANCOUNT" : sb.Append(If(Database.InTransaction, "1 ", "0 "))
                             Case "@@ROWCOUNT" : sb.Append("changes() ")
                             Case "@@SPID" : sb.Append("51 ")
-                            Case Else : sb.Append(x.Text).Append(" ")
+                            Case Else : sb.Append(If(TableVariables.Contains(x.Text), Quote(x.Text), x.Text)).Append(" ")
                         End Select
                     Case Else
                         ' dbo. and database. prefixes go.
@@ -346,8 +373,10 @@ Namespace SqlServerStandIn
             Select Case tn
                 Case "date" : Return "date(" & value & ")"
                 Case "datetime", "smalldatetime", "datetime2" : Return "strftime('%Y-%m-%d %H:%M:%f'," & value & ")"
-                Case "int", "bigint", "smallint", "tinyint", "bit" : Return "CAST(" & value & " AS INTEGER)"
-                Case "float", "real", "decimal", "numeric", "money" : Return "CAST(" & value & " AS REAL)"
+                Case "int", "bigint", "smallint", "tinyint" : Return "CAST(" & value & " AS INTEGER)"
+                Case "bit", "decimal", "numeric" : Return "CAST(" & value & " AS " & String.Join("", type.Select(Function(x) x.Text)) & ")"
+                Case "money" : Return "CAST(" & value & " AS decimal(19,4))"
+                Case "float", "real" : Return "CAST(" & value & " AS REAL)"
                 Case "varchar", "nvarchar", "char", "nchar", "text", "ntext"
                     Select Case style
                         Case "104" : Return "strftime('%d.%m.%Y'," & value & ")"
