@@ -1364,7 +1364,7 @@ INSERT INTO [dbo].[tblMedikamentengruppe] ([mgrName]) VALUES ('Analgetika'), ('A
 -- Intake hours: a patient's schedule ("8;12;16;20") names hours 1 to 24, i.e. these ids.
 INSERT INTO [dbo].[tblDauerMedikationenZeitplan] ([mzpZeit]) VALUES ('01:00'), ('02:00'), ('03:00'), ('04:00'), ('05:00'), ('06:00'), ('07:00'), ('08:00'), ('09:00'), ('10:00'), ('11:00'), ('12:00'), ('13:00'), ('14:00'), ('15:00'), ('16:00'), ('17:00'), ('18:00'), ('19:00'), ('20:00'), ('21:00'), ('22:00'), ('23:00'), ('24:00');
 -- Services: SYSTEM/TELEFON-ID points at 2, DEFAULTIDS/lstid_Teambesprechung at 3.
-INSERT INTO [dbo].[tblleistungen] ([lsttext], [lst_berID], [lstDruckSumme], [lstDruckAnzahl], [lstDruckReihenfolge], [lstActive]) VALUES ('Hausbesuch', NULL, 1, 1, 1, 1), ('Telefonat', NULL, 1, 1, 2, 1), ('Teambesprechung', NULL, 1, 1, 3, 1);
+INSERT INTO [dbo].[tblleistungen] ([lsttext], [lst_berID], [lstDruckSumme], [lstDruckAnzahl], [lstDruckReihenfolge], [lstActive]) VALUES ('Hausbesuch', 1, 1, 1, 1, 1), ('Telefonat', 1, 1, 1, 2, 1), ('Teambesprechung', 1, 1, 1, 3, 1);
 
 -- The team's own address (SYSTEM/Heimadresse, parint1 = fdiid 1) and the first user's person.
 INSERT INTO [dbo].[tblpersonen] ([perName1], [perName2], [pername3], [perstr], [perplz], [perort], [per_lndid], [per_adaid], [per_anrid], [perinsertuser]) VALUES ('Palliativteam', NULL, 'Ansprechpartner', 'Straße 1', '00000', 'Ort', 1, 2, 1, 'admin');
