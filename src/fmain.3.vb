@@ -146,14 +146,84 @@ Partial Public Class fmain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Each patient is a root node "pat_<id>" with its cases (and their prescriptions and
+    ''' assessments), its course entries by employee and its care network below it.
+    ''' ToolStripComboBoxAktive picks active, all, inactive or marked patients (patZuListen),
+    ''' "Verstorbene ausblenden" leaves out patients with a date of death, and the filter text keeps
+    ''' those whose number, surname or first name contains it ("*" is ignored).
+    ''' </summary>
+    Private Sub MakePatientenTree()
+        Dim suche As String = ToolStripTextBoxFilter.Text.Replace("*", "").Trim
+        tvLeft.Nodes.Clear()
+        db = New PersonenDataContext
+        Me.Patientensuche = True
+
+        Dim erg As IQueryable(Of tblPatienten) = db.tblPatienten
+        Select Case ToolStripComboBoxAktive.SelectedIndex
+            Case 0
+                erg = From p In erg Where p.pataktiv = True
+            Case 2
+                erg = From p In erg Where p.pataktiv Is Nothing Or p.pataktiv = False
+            Case 3
+                erg = From p In erg Where p.patZuListen = True
+        End Select
+        If AusblendenToolStripMenuItem.Checked Then
+            erg = From p In erg Where p.patSterbedatum Is Nothing
+        End If
+        If suche.Length > 0 Then
+            erg = From p In erg
+                  Where p.patNummer.Contains(suche) Or p.tblpersonen.perName1.Contains(suche) Or p.tblpersonen.perName2.Contains(suche)
+        End If
+
+        ListCounter = 0
+        For Each pat In From p In erg Order By p.tblpersonen.perName1, p.tblpersonen.perName2
+            Dim node As TreeNode = AddPatientNode(pat, tvLeft.Nodes)
+            AddAufnahmen(pat.tblVerordnungsZyklen, node)
+            AddVerlauf(pat.tblVerlauf, node)
+            Addbtn(pat.tblBetreuungsnetzPatient, node)
+            ListCounter += 1
+        Next
+        lblTitel.Text = "Patienten (" + ListCounter.ToString + ")"
+    End Sub
+
+    ''' <summary>
+    ''' Lists the prescriptions of all open cases (no end date), by patient, under one root node
+    ''' with the number of cases; their traffic lights show how soon they run out.
+    ''' </summary>
+    Private Sub MakeVerordnungsTree()
+        lblTitel.Text = ""
+        tvLeft.Nodes.Clear()
+        db = New PersonenDataContext
+        Me.Patientensuche = False
+
+        Dim erg = From voz In db.tblVerordnungsZyklen
+                  Where voz.vozDatumEnde Is Nothing
+                  Order By voz.tblPatienten.tblpersonen.perName1, voz.tblPatienten.tblpersonen.perName2
+        ListCounter = erg.Count
+        If ListCounter > 0 Then
+            Dim ParentNode As TreeNode = tvLeft.Nodes.Add("_open_voz", "Offene Fälle" + " (" + ListCounter.ToString + ")", "verordnung", "verordnung")
+            For Each voz In erg
+                AddVerordnungen(voz.tblVerordnungen, ParentNode, True)
+            Next
+            ParentNode.Expand()
+        End If
+    End Sub
+
     Private Function AddPatientNode(ByVal patient As tblPatienten, ByVal parent_tree As TreeNode) As TreeNode
+        Return AddPatientNode(patient, parent_tree.Nodes)
+    End Function
+    ''' <summary>
+    ''' Called with tvLeft.Nodes, the patient node becomes a root, as the patient tree needs.
+    ''' </summary>
+    Private Function AddPatientNode(ByVal patient As tblPatienten, ByVal parent_tree As TreeNodeCollection) As TreeNode
         Dim name As String = ahoTools.GetShowNameByPerson(patient.tblpersonen)
         Dim img_1 = IIf(patient.patIstWeiblich, "frau_aktiv", "mann_aktiv")
         Dim img_2 = IIf(patient.patIstWeiblich, "frau_inaktiv", "mann_inaktiv")
 
         ' The tag holds the patient id. The inactive image is the normal icon and the active one
         ' is shown when selected.
-        Dim node As TreeNode = parent_tree.Nodes.Add("pat_" + CStr(patient.patid), name, img_2, img_1)
+        Dim node As TreeNode = parent_tree.Add("pat_" + CStr(patient.patid), name, img_2, img_1)
         node.Tag = patient.patid
         Return node
     End Function

@@ -307,6 +307,33 @@ Partial Public Class uc_verlauf
     Private Sub vlfFahrtZeitextBox_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles vlfFahrtZeitextBox.Validating
         e.Cancel = ZahlenFehler(vlfFahrtZeitextBox.Text)
     End Sub
+    ''' <summary>
+    ''' Fills colMitarbLeistungen (addressed from 1) and cbLeistung, in the same order, with the
+    ''' active services of the employee's work areas, and selects the current entry's service when it
+    ''' is among them. The employee is the current entry's when AusVerlauf is set, otherwise the one
+    ''' chosen in cbMitarbeiter. cbLeistung's handler is off meanwhile, so filling writes nothing to
+    ''' the entry.
+    ''' </summary>
+    Private Sub SetMitarbeiterLeistungen(ByVal AusVerlauf As Boolean)
+        Dim mitid As Integer = 0
+        If AusVerlauf Then
+            If _verlauf IsNot Nothing Then mitid = _verlauf.vlf_mitid
+        ElseIf cbMitarbeiter.SelectedValue IsNot Nothing Then
+            mitid = CInt(cbMitarbeiter.SelectedValue)
+        End If
+        Dim bereiche = (From mab In db.tblMitarbeiterArbeitsbereiche Where mab.mtt_mitID = mitid Select mab.mtt_berid).ToList
+        Dim liste = (From lst In db.tblleistungen Where lst.lstActive = True Order By lst.lsttext).ToList
+
+        RemoveHandler cbLeistung.SelectedValueChanged, AddressOf cbLeistung_SelectedValueChanged
+        colMitarbLeistungen = New Collection
+        cbLeistung.Items.Clear()
+        For Each lst In liste.Where(Function(x) bereiche.Contains(x.lst_berID))
+            colMitarbLeistungen.Add(New Leistung With {.ID = lst.lstid, .lName = lst.lsttext})
+            cbLeistung.Items.Add(lst.lsttext)
+            If _verlauf IsNot Nothing AndAlso _verlauf.vlf_lstID = lst.lstid Then cbLeistung.SelectedIndex = cbLeistung.Items.Count - 1
+        Next
+        AddHandler cbLeistung.SelectedValueChanged, AddressOf cbLeistung_SelectedValueChanged
+    End Sub
     Private Sub cbLeistung_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbLeistung.SelectedValueChanged
         ' The list is addressed from 1 here, so combobox index 0 maps to element 1.
         Dim lstid As Integer = colMitarbLeistungen(cbLeistung.SelectedIndex + 1).ID
