@@ -1,0 +1,34 @@
+''' <summary>
+''' Look-up list of the applications (tblApplikationen), in the style of fEinheiten. Opened from the
+''' menu it edits the list through the typed DataSet. The medication pages hand in their own
+''' BindingSource (medikation_settings.ShowApplikationen): then the grid shows their list, read-only,
+''' and moving in it moves their current record.
+''' </summary>
+Public Class fApplikationen
+
+    Public actPos As Integer = 0
+
+    Private Sub TblApplikationenBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblApplikationenBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.TblApplikationenBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
+    End Sub
+
+    Private Sub fApplikationen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TblApplikationenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblApplikationen)
+    End Sub
+
+    ''' <summary>
+    ''' True shows the items that add, delete and save entries and lets the grid be edited.
+    ''' </summary>
+    Public Sub ShowItems(ByVal value As Boolean)
+        BindingNavigatorAddNewItem.Visible = value
+        BindingNavigatorDeleteItem.Visible = value
+        TblApplikationenBindingNavigatorSaveItem.Visible = value
+        dgvApplikationen.ReadOnly = Not value
+    End Sub
+
+    Private Sub dgvApplikationen_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvApplikationen.DataError
+
+    End Sub
+End Class
