@@ -28,7 +28,6 @@ Module ahoTools
     ''' </summary>
     Public Class Hilfsobject
         Public ItemIDval As Integer
-        Public ItemText As String
     End Class
 
     ''' <summary>

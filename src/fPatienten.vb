@@ -125,7 +125,7 @@ Public Class fPatienten
 
                 ' The node key is "pat_" plus the id, and the Tag holds the numeric patid.
                 Dim TN As TreeNode = tvmain.Nodes.Add("pat_" & single_pat.patid, nodeName, img, imgakey)
-                Dim text As String = single_pat.tblpersonen.GetAddress(True)
+                Dim text As String = single_pat.tblpersonen.Adresse(True)
 
                 TN.Tag = single_pat.patid
                 TN.ToolTipText = text

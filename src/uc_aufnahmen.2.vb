@@ -158,11 +158,11 @@ Partial Public Class uc_aufnahmen
                 UcgkvAssessment.Save()
                 ' Relatives and care details are saved only after the admission itself was stored
                 ' and has an id.
-                If ucangehoerige.IsActive(_id) Then
+                If ucangehoerige.IstAufnahmeAngehoerige(_id) Then
                     ucangehoerige.vozid = _id
                     ucangehoerige.save()
                 End If
-                If UcPatientenBetreuung.IsActive(_id) Then
+                If UcPatientenBetreuung.IstAufnahmeBetreuung(_id) Then
                     UcPatientenBetreuung.vozid = _id
                     UcPatientenBetreuung.save()
                 End If
