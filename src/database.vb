@@ -484,7 +484,7 @@ Module database
                 lngMinus = lngMinus * -1
                 ' The offset is vlfZeitSystemisch negated and times 3600. For example, 1.5 gives
                 ' -5400 applied to vlfDatumBis.
-                Dim dte As Date = DateAdd(Stunden, CDbl(lngMinus.Value) * 3600, vr.vlfDatumBis)
+                Dim dte As Date = DateAdd(CType(Stunden, DateInterval), CDbl(lngMinus.Value) * 3600, vr.vlfDatumBis)
                 vr.vlfDatumVon = dte
             Next
             vc.SubmitChanges()

@@ -61,7 +61,7 @@ Public Class fPatienten
     ''' appended in every case.
     ''' </summary>
     Public Overrides Sub Fill_Tvmain()
-        Dim db_pat As New PallicareDBDataContext
+        Dim db_pat As New PersonenDataContext
         Dim SqlString As String = "Select * From tblPersonen Inner Join tblpatienten on pat_perid = perid left join tbltitel on per_titid = titid where per_adaID = 1 "
         Dim queryParams As Object() = New Object() {}
 

@@ -716,7 +716,7 @@ Public Class fPatientenstammblatt
 
 
     Private Sub ArztbriefToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArztbriefToolStripMenuItem.Click
-        Dim x_office = New selvolioOffice.clsOffice
+        Dim x_office = New ahofOffice.clsOffice
         Dim xpat = New clsEinzelPatienten(Me.ucPatient.id)
         Dim explorer = New clsExplorer
         Dim fpath As String = Nothing
@@ -728,7 +728,7 @@ Public Class fPatientenstammblatt
         x_office.CreateArztBrief(PallicareUser.UserName, My.Settings.pallicareConnectionString, xpat.EinzelPatient, fpath)
     End Sub
     Private Sub BriefAnKrankenkasseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BriefAnKrankenkasseToolStripMenuItem.Click
-        Dim x_office = New selvolioOffice.clsOffice
+        Dim x_office = New ahofOffice.clsOffice
         Dim xpat = New clsEinzelPatienten(Me.ucPatient.id)
         Dim explorer = New clsExplorer
         Dim fpath As String = Nothing
