@@ -224,7 +224,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Function
 
         Public Sub ExportToDisk(ByVal formatType As ExportFormatType, ByVal fileName As String)
-            IO.File.WriteAllText(fileName, ToText, System.Text.Encoding.UTF8)
+            IO.File.WriteAllText(fileName, ToText, New System.Text.UTF8Encoding(False))
         End Sub
 
         Public Sub Export()

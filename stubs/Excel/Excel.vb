@@ -79,7 +79,7 @@ Namespace Microsoft.Office.Interop.Excel
             For i As Integer = 0 To Worksheets.Items.Count - 1
                 Dim sheet = Worksheets.Items(i)
                 Dim path = basePath & If(i = 0, "", "-" & sheet.Name) & ".txt"
-                IO.File.WriteAllText(path, sheet.ToText, System.Text.Encoding.UTF8)
+                IO.File.WriteAllText(path, sheet.ToText, New System.Text.UTF8Encoding(False))
             Next
         End Sub
     End Class

@@ -2,7 +2,7 @@
 ' word processor that can't be had here. It writes the letter for the patient the program passes
 ' as an RTF document into the patient's folder (or the temp folder when none is given) and opens
 ' it; the templates are plain texts that EditArztBriefVorlage/EditVersicherungsVorlage let the user
-' edit. The patient items are read late-bound by the names of the program's clsEinzelPatientItem.
+' edit. The patient items' properties are read by the names of the program's clsEinzelPatientItem.
 
 Namespace ahofOffice
 
@@ -14,7 +14,7 @@ Namespace ahofOffice
         ''' <summary>Letter to the referring doctor of each patient item given.</summary>
         Public Sub CreateArztBrief(ByVal UserName As String, ByVal ConnectionString As String, ByVal Patienten As Object, ByVal Pfad As String)
             For Each p In Patienten
-                Dim an = {p.ÜberweisenderArztName, p.ÜberweisenderArztStrasse, p.ÜberweisenderArzt_PLZ_Ort}
+                Dim an = {Feld(p, "ÜberweisenderArztName"), Feld(p, "ÜberweisenderArztStrasse"), Feld(p, "ÜberweisenderArzt_PLZ_Ort")}
                 WriteLetter(ArztVorlage, UserName, p, an, Pfad)
             Next
         End Sub
@@ -22,7 +22,7 @@ Namespace ahofOffice
         ''' <summary>Letter to the health insurer of each patient item given.</summary>
         Public Sub CreateVersicherungsBrief(ByVal UserName As String, ByVal ConnectionString As String, ByVal Patienten As Object, ByVal Pfad As String)
             For Each p In Patienten
-                Dim an = {p.KrankenKasseName, p.KrankenKasseAnsprechPartner, p.KrankenKasseStrasse, p.KrankenKassePLZ_Ort}
+                Dim an = {Feld(p, "KrankenKasseName"), Feld(p, "KrankenKasseAnsprechPartner"), Feld(p, "KrankenKasseStrasse"), Feld(p, "KrankenKassePLZ_Ort")}
                 WriteLetter(VersicherungsVorlage, UserName, p, an, Pfad)
             Next
         End Sub
@@ -58,25 +58,23 @@ Namespace ahofOffice
             End Using
         End Sub
 
-        Private Shared Sub WriteLetter(ByVal vorlage As String, ByVal userName As String, ByVal p As Object, ByVal an As Object(), ByVal pfad As String)
+        Private Shared Sub WriteLetter(ByVal vorlage As String, ByVal userName As String, ByVal p As Object, ByVal an As String(), ByVal pfad As String)
             Dim lines As New List(Of String)
-            For Each a In an
-                If a IsNot Nothing AndAlso CStr(a).Length > 0 Then lines.Add(CStr(a))
-            Next
+            lines.AddRange(an.Where(Function(a) a.Length > 0))
             lines.Add("")
             lines.Add(Now.ToShortDateString)
             lines.Add("")
-            lines.Add("Betreff: " & p.Vorname & " " & p.Zuname & ", geb. " & CDate(p.geboren).ToShortDateString &
-                      ", Pat.-Nr. " & p.Nummer & ", Vers.-Nr. " & p.VersicherungsNummer)
-            lines.Add("Diagnose: " & p.HauptDiagnoseICD10_Key & " " & p.HauptDiagnose)
-            If CStr(p.Todestag).Length > 0 Then lines.Add("verstorben: " & p.Todestag)
+            lines.Add("Betreff: " & Feld(p, "Vorname") & " " & Feld(p, "Zuname") & ", geb. " & CDate(Feld(p, "geboren")).ToShortDateString &
+                      ", Pat.-Nr. " & Feld(p, "Nummer") & ", Vers.-Nr. " & Feld(p, "VersicherungsNummer"))
+            lines.Add("Diagnose: " & Feld(p, "HauptDiagnoseICD10_Key") & " " & Feld(p, "HauptDiagnose"))
+            If Feld(p, "Todestag").Length > 0 Then lines.Add("verstorben: " & Feld(p, "Todestag"))
             lines.Add("")
             lines.AddRange(ReadTemplate(vorlage).Replace(vbCrLf, vbLf).Split(CChar(vbLf)))
             lines.Add(userName)
 
             Dim folder = If(String.IsNullOrEmpty(pfad), IO.Path.GetTempPath, pfad)
             IO.Directory.CreateDirectory(folder)
-            Dim file = IO.Path.Combine(folder, vorlage & " " & p.Zuname & " " & Now.ToString("yyyy-MM-dd HH-mm-ss") & ".rtf")
+            Dim file = IO.Path.Combine(folder, vorlage & " " & Feld(p, "Zuname") & " " & Now.ToString("yyyy-MM-dd HH-mm-ss") & ".rtf")
             Dim rtf As New System.Text.StringBuilder("{\rtf1\ansi\deff0{\fonttbl{\f0 Arial;}}\f0\fs22 ")
             For Each l In lines
                 rtf.Append(RtfText(l)).Append("\par ")
@@ -89,6 +87,13 @@ Namespace ahofOffice
                 MessageBox.Show("Der Brief wurde gespeichert unter" & vbCrLf & file, vorlage)
             End Try
         End Sub
+
+        ''' <summary>A property of the patient item as text; "" when it is empty or missing.</summary>
+        Private Shared Function Feld(ByVal p As Object, ByVal name As String) As String
+            Dim prop = p.GetType.GetProperty(name)
+            If prop Is Nothing Then Return ""
+            Return Convert.ToString(prop.GetValue(p, Nothing))
+        End Function
 
         Private Shared Function RtfText(ByVal s As String) As String
             Dim sb As New System.Text.StringBuilder
