@@ -79,6 +79,60 @@ Partial Public Class fLeistungsNachweis
         Me.dgvright.Columns.Add(col2)
     End Sub
 
+    ''' <summary>
+    ''' Fills the sheet for the cycle vozid from clsLeistungsnachweis: provider and patient, the
+    ''' prescriptions with their days, and a grid for each of the two months with a row per day
+    ''' and a column per service type marked for printing. Without prescriptions only the header
+    ''' is filled.
+    ''' </summary>
+    Private Sub fLeistungsNachweis_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        With Heimatadresse
+            lblLeistungserbringer.Text = ahoTools.ExtendNamesIfNotEmpty(.Name1, .Name2, vbNewLine)
+            lblAnschrift.Text = .Strasse & vbNewLine & .PLZ & " " & .Ort
+            lblInstistutskennzeichen.Text = .Institutskennzeichen
+            lblLEGS.Text = .LEGS
+            lblOrtDatumToFill.Text = .Ort & ", den " & FormatDateTime(Now, DateFormat.ShortDate)
+            lblArztToFill.Text = .Ansprechpartner
+        End With
+
+        Dim daten As New clsLeistungsnachweis(vozid)
+        If daten.VerordnungsListe.Count = 0 Then Exit Sub
+        _patient = daten.Patient
+        With _patient
+            lblName.Text = ahoTools.GetShowNameByPerson(.tblpersonen)
+            lblAnschriftPatient.Text = .tblpersonen.perstr & vbNewLine & .tblpersonen.perplz & " " & .tblpersonen.perort
+            lblGeburtsdatum.Text = FormatDateTime(.patGeburtstag, DateFormat.ShortDate)
+            lblVersichertennummer.Text = If(.patVersichertennummer, "")
+            lblKrankenkasse.Text = .tblKrankenkassen.gkvName
+        End With
+        For Each vo In daten.VerordnungsListe
+            dgvVerordnungen.Rows.Add(vo.Massnahme, vo.Beginn, vo.Ende, vo.Tage)
+        Next
+        If daten.Fachdienste.Length > 0 Then lblBeteiligt.Text = daten.Fachdienste
+        lblMonat1.Text = "Monat: " & daten.Monat1
+        lblMonat2.Text = "Monat: " & daten.Monat2
+
+        Dim titel As New List(Of String) From {"Tag", "Bereitschaft", "Anzahl Besuche", "Dauer Besuche", "Fahrtdauer"}
+        For Each art In daten.LeistungsArten
+            titel.Add(If(art.lstWay = clsLeistungsnachweis.colWay.Anzahl, "Anzahl ", "Dauer ") & art.lstName)
+        Next
+        For Each t In titel
+            AddCol(New DataGridViewTextBoxColumn With {.HeaderText = t, .SortMode = DataGridViewColumnSortMode.NotSortable})
+        Next
+        For Each zeile In daten.LeistungsListe1
+            dgvLeft.Rows.Add(TagesZeile(zeile, titel.Count))
+        Next
+        For Each zeile In daten.LeistungsListe2
+            dgvright.Rows.Add(TagesZeile(zeile, titel.Count))
+        Next
+    End Sub
+
+    Private Function TagesZeile(ByVal zeile As clsLeistungsListenItem, ByVal spalten As Integer) As Object()
+        Dim werte() As Object = {zeile.Tag, zeile.Bereitschaft, zeile.AnzahlBesuche, zeile.DauerBesuche, zeile.Fahrtdauer,
+                                 zeile.Zusatzfeld1, zeile.Zusatzfeld2, zeile.Zusatzfeld3, zeile.Zusatzfeld4, zeile.Zusatzfeld5, zeile.Zusatzfeld6, zeile.Zusatzfeld7}
+        Return werte.Take(spalten).ToArray
+    End Function
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
