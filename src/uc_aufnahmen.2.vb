@@ -256,7 +256,7 @@ Partial Public Class uc_aufnahmen
     ''' <summary> Zeigt den aktuellen Fall der Liste
     ''' </summary>
     Public Overrides Sub InitControl()
-        If TblVerordnungsZyklenBindingSource.Count = 0 Then Exit Sub
+        If TblVerordnungsZyklenBindingSource.Current Is Nothing Then Exit Sub
         _VerordnungsZyklus = TblVerordnungsZyklenBindingSource.Current
         If _VerordnungsZyklus.vozDatumEnde IsNot Nothing Then
             _oldDateEnde = _VerordnungsZyklus.vozDatumEnde
@@ -434,8 +434,8 @@ Partial Public Class uc_aufnahmen
     End Sub
 
     Private Sub vozPatientenWunschLevel_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vozPatientenWunschLevel.ValueChanged, cbvoz_ansIDErwartungenKongruent.SelectedIndexChanged
-        ' The changed value goes into the case at once, not only when the control is left.
-        If _VerordnungsZyklus Is Nothing Then Exit Sub
+        ' The user's change goes into the case at once, not only when the control is left.
+        If _VerordnungsZyklus Is Nothing OrElse Not CType(sender, Control).Focused Then Exit Sub
         For Each b As Binding In CType(sender, Control).DataBindings
             b.WriteValue()
         Next
