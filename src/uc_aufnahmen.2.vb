@@ -289,8 +289,8 @@ Partial Public Class uc_aufnahmen
     ''' <summary> Die Mitarbeiterliste des Falles; Position 0 ist "kein Mitarbeiter" (mitID 0)
     ''' </summary>
     Public Overrides Sub FillUnboundControls()
-        mList = New List(Of brataRa.Mitarbeiter)
-        mList.Add(New brataRa.Mitarbeiter)
+        mList = New List(Of Mitarbeiter)
+        mList.Add(New Mitarbeiter)
         Dim mitid As Integer = 0
         If _VerordnungsZyklus IsNot Nothing Then mitid = If(_VerordnungsZyklus.voz_mitID, 0)
         mList.AddRange(From m In MitarbeiterListe Where m.mitaktiv OrElse m.mitID = mitid)

@@ -67,6 +67,3 @@ Partial Public Class uc_aufnahmen
     Public InternalCall As Boolean
 
 End Class
-
-''' <summary> Meldet den Wechsel des angezeigten Falles (vozID) an fPatientenstammblatt
-''' </summary>
