@@ -309,10 +309,10 @@ Partial Public Class uc_verlauf
     End Sub
     ''' <summary>
     ''' Fills colMitarbLeistungen (addressed from 1) and cbLeistung, in the same order, with the
-    ''' active services of the employee's work areas, and selects the current entry's service when it
-    ''' is among them. The employee is the current entry's when AusVerlauf is set, otherwise the one
-    ''' chosen in cbMitarbeiter. cbLeistung's handler is off meanwhile, so filling writes nothing to
-    ''' the entry.
+    ''' active services of the employee's work areas and of no work area, and selects the current
+    ''' entry's service when it is among them. The employee is the current entry's when AusVerlauf
+    ''' is set, otherwise the one chosen in cbMitarbeiter. cbLeistung's handler is off meanwhile, so
+    ''' filling writes nothing to the entry.
     ''' </summary>
     Private Sub SetMitarbeiterLeistungen(ByVal AusVerlauf As Boolean)
         Dim mitid As Integer = 0
@@ -327,7 +327,7 @@ Partial Public Class uc_verlauf
         RemoveHandler cbLeistung.SelectedValueChanged, AddressOf cbLeistung_SelectedValueChanged
         colMitarbLeistungen = New Collection
         cbLeistung.Items.Clear()
-        For Each lst In liste.Where(Function(x) bereiche.Contains(x.lst_berID))
+        For Each lst In liste.Where(Function(x) x.lst_berID Is Nothing OrElse bereiche.Contains(x.lst_berID))
             colMitarbLeistungen.Add(New Leistung With {.ID = lst.lstid, .lName = lst.lsttext})
             cbLeistung.Items.Add(lst.lsttext)
             If _verlauf IsNot Nothing AndAlso _verlauf.vlf_lstID = lst.lstid Then cbLeistung.SelectedIndex = cbLeistung.Items.Count - 1
