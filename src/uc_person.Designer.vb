@@ -1032,8 +1032,8 @@ Partial Class uc_person
         '
         'TblkommunikationBindingSource
         '
-        Me.TblkommunikationBindingSource.DataMember = "tblkommunikation"
-        Me.TblkommunikationBindingSource.DataSource = Me.TblpersonenBindingSource
+        ' Mono: typed, not chained to TblpersonenBindingSource, where Mono keeps a stale position; the code binds the contacts.
+        Me.TblkommunikationBindingSource.DataSource = GetType(dradedor.tblkommunikation)
         '
         'gbKommunikation
         '
