@@ -25,7 +25,7 @@ Partial Class uc_Bedarfsmedikation
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uc_Bedarfsmedikation))
         Me.TblBedarfsMedikationenBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
-        Me.TblBedarfsMedikationenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblBedarfsMedikationenBindingSource = New MonoBindingSource(Me.components)
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton

@@ -17,7 +17,7 @@ Partial Class uc_Dauermedikation
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uc_Dauermedikation))
-        Me.TblDauerMedikationenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblDauerMedikationenBindingSource = New MonoBindingSource(Me.components)
         Me.TblDauerMedikationenZeitplanBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TblDauerMedikationenZeitplanDosisBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TblRoteListeLightBindingSource = New System.Windows.Forms.BindingSource(Me.components)

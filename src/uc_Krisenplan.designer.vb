@@ -24,7 +24,7 @@ Partial Class uc_Krisenplan
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uc_Krisenplan))
-        Me.TblKrisenplanBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblKrisenplanBindingSource = New MonoBindingSource(Me.components)
         Me.TblKrisenplanBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton

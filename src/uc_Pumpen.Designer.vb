@@ -24,7 +24,7 @@ Partial Class uc_Pumpen
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uc_Pumpen))
-        Me.TblPumpenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblPumpenBindingSource = New MonoBindingSource(Me.components)
         Me.TblPumpenBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
