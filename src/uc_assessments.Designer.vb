@@ -35,7 +35,7 @@ Partial Class uc_assessments
         Me.dgvksg = New System.Windows.Forms.DataGridView
         Me.ksgDatum = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ksgUser = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.TblSymptomeEvaluationBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblSymptomeEvaluationBindingSource = New MonoBindingSource(Me.components)
         Me.TblSymptomeEvaluationBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
