@@ -42,7 +42,7 @@ Public Class fTelefonat
             .TextBox.BackColor = Color.White
             .gbTextBox.Text = "detaillierte Beschreibung"
             .TextBox.ScrollBars = RichTextBoxScrollBars.ForcedVertical
-            .DataBindings.Add(New System.Windows.Forms.Binding("Rtf", TblVerlaufBindingSource, "vlfBeschreibung", True))
+            .DataBindings.Add(MonoBindings.Formatted(New System.Windows.Forms.Binding("Rtf", TblVerlaufBindingSource, "vlfBeschreibung", True)))
         End With
         ' The new entry was appended last, so this makes it Current. The start time below and
         ' StopTimer write to Current.

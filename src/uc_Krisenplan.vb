@@ -33,7 +33,7 @@ Public Class uc_Krisenplan
             .gbTextBox.Text = "Massnahme"
             .TextBox.ScrollBars = RichTextBoxScrollBars.ForcedVertical
 
-            .DataBindings.Add(New Binding("Rtf", TblKrisenplanBindingSource, "krpMassnahme", True))
+            .DataBindings.Add(MonoBindings.Formatted(New Binding("Rtf", TblKrisenplanBindingSource, "krpMassnahme", True)))
 
         End With
 

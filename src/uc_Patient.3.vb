@@ -199,7 +199,7 @@ Partial Public Class uc_Patient
             .TextBox.ScrollBars = RichTextBoxScrollBars.ForcedVertical
             ' The True argument turns on formatting for the binding, so patBemDeckBlatt receives
             ' the Rtf markup, not plain text.
-            .TextBox.DataBindings.Add(New Binding("Rtf", TblPatientenBindingSource, "patBemDeckBlatt", True))
+            .TextBox.DataBindings.Add(MonoBindings.Formatted(New Binding("Rtf", TblPatientenBindingSource, "patBemDeckBlatt", True)))
 
         End With
 

@@ -183,5 +183,10 @@ Public Class uc_detail
     End Sub
     Public Overridable Sub InitControl()
     End Sub
+    Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+        ' For Mono, whose Binding constructor drops formattingEnabled: see MonoBindings.
+        MonoBindings.EnableFormatting(Me)
+        MyBase.OnBindingContextChanged(e)
+    End Sub
 
 End Class

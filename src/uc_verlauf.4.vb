@@ -71,7 +71,7 @@ Partial Public Class uc_verlauf
             .TextBox.BackColor = Color.Cornsilk
             .gbTextBox.Text = "detaillierte Beschreibung"
             .TextBox.ScrollBars = RichTextBoxScrollBars.ForcedVertical
-            .DataBindings.Add(New Binding("Rtf", TblVerlaufBindingSource, "vlfBeschreibung", True))
+            .DataBindings.Add(MonoBindings.Formatted(New Binding("Rtf", TblVerlaufBindingSource, "vlfBeschreibung", True)))
         End With
     End Sub
     Private Sub dgvVerlauf_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvVerlauf.CellMouseDown
