@@ -30,7 +30,8 @@ Public Class ucRTFTextBox
             _colFamilies = New Collection
             For Each Family In FontFamily.Families
                 ' Families without a regular style go into neither the list nor the collection.
-                If Family.IsStyleAvailable(FontStyle.Regular) Then
+                ' Mono: its font list (fontconfig) can name a family twice; the first one is kept.
+                If Family.IsStyleAvailable(FontStyle.Regular) AndAlso Not _colFamilies.Contains(Family.Name) Then
                     fdx = .Items.Add(Family.Name)
                     'Zeiger auf FontFamilyobjekt zu jeden Fontnamen
                     _colFamilies.Add(Family, Family.Name, Nothing, Nothing)
