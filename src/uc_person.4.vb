@@ -118,6 +118,8 @@ Partial Public Class uc_person
             ' Keeps the caret at the end after the text was changed in code.
             PerortTextBox.SelectionStart = PerortTextBox.Text.Length
             PerortTextBox.ScrollToCaret()
+            ' The letter was added above, so the text box must not add it a second time.
+            e.Handled = True
             Me.Cursor = Cursors.Default
         End If
     End Sub
