@@ -1,0 +1,81 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+
+''' <summary>
+''' A fresh database for the job tests: the SQL Server stand-in from stubs/ on a free local port,
+''' created from the project's schema; the program logs in to it through FLogin.CheckLogin as the
+''' first user, which sets the connection strings every job reads.
+''' </summary>
+Public Class Datenbank
+    Implements IDisposable
+
+    Public ReadOnly Port As Integer
+    Public ReadOnly Server As String
+    Public ReadOnly AnmeldeName As String
+    Private ReadOnly _prozess As Process
+
+    Public Sub New()
+        Dim frei As New TcpListener(IPAddress.Loopback, 0)
+        frei.Start()
+        Port = CType(frei.LocalEndpoint, IPEndPoint).Port
+        frei.Stop()
+        Server = "127.0.0.1," & Port
+        Dim root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+        Dim datei As String = Path.Combine(Path.GetTempPath(), "dradedor-test-" & Port & ".db")
+        File.Delete(datei)
+        Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""",
+            Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe"), Port, datei,
+            Path.Combine(root, "src", "Datenbank", "schema.sql"))) With {.UseShellExecute = False}
+        _prozess = Process.Start(info)
+        For i As Integer = 1 To 100
+            Try
+                Using c As New TcpClient("127.0.0.1", Port)
+                End Using
+                Exit For
+            Catch ex As SocketException
+                Threading.Thread.Sleep(200)
+            End Try
+        Next
+        Dim login As New FLogin
+        AnmeldeName = login.CheckLogin(Server, "admin", "admin")
+        module_main.conn.ConnectionString = Global.dradedor.My.MySettings.Default.pallicareConnectionString
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not _prozess.HasExited Then _prozess.Kill()
+    End Sub
+End Class
+
+<CollectionDefinition("Datenbank")>
+Public Class DatenbankSammlung
+    Implements ICollectionFixture(Of Datenbank)
+End Class
+
+''' <summary>
+''' Answers the program's message boxes as a user would (Enter on the default button) while an
+''' action runs, and gives back their texts.
+''' </summary>
+Public Module Dialoge
+    Public Function Beantworte(ByVal aktion As Action) As List(Of String)
+        Dim texte As New List(Of String)
+        Dim t As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList
+                                   If f.GetType.Name.Contains("MessageBox") Then
+                                       ' Mono's message box draws its text itself and keeps it in a private field.
+                                       Dim feld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                       texte.Add(If(feld Is Nothing, f.Text, CStr(feld.GetValue(f))))
+                                       f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            aktion()
+        Finally
+            t.Stop()
+        End Try
+        Return texte
+    End Function
+End Module
