@@ -223,19 +223,20 @@ Module ahoTools
     ''' </summary>
     Public Function NotComittedMedikaments(ByVal Anzeigen As Boolean) As Integer
         Dim pdc As New PersonenDataContext
-        Dim Liste As New List(Of tblPatienten)
-        Liste.AddRange(From m In pdc.tblDauerMedikationen Where m.mddGenehmigtDatum Is Nothing Select m.tblPatienten)
-        Liste.AddRange(From m In pdc.tblBedarfsMedikationen Where m.mdbGenehmigtDatum Is Nothing Select m.tblPatienten)
-        Liste.AddRange(From m In pdc.tblPumpen Where m.pmpGenehmigtDatum Is Nothing Select m.tblPatienten)
-        Liste.AddRange(From m In pdc.tblKrisenplan Where m.krpGenehmigtDatum Is Nothing Select m.tblPatienten)
-        If Anzeigen AndAlso Liste.Count > 0 Then
+        Dim PatIDs As New List(Of Integer)
+        PatIDs.AddRange(From m In pdc.tblDauerMedikationen Where m.mddGenehmigtDatum Is Nothing Select m.mdd_patid)
+        PatIDs.AddRange(From m In pdc.tblBedarfsMedikationen Where m.mdbGenehmigtDatum Is Nothing Select m.mdb_patid)
+        PatIDs.AddRange(From m In pdc.tblPumpen Where m.pmpGenehmigtDatum Is Nothing Select m.pmp_patid)
+        PatIDs.AddRange(From m In pdc.tblKrisenplan Where m.krpGenehmigtDatum Is Nothing Select m.krp_patid)
+        If Anzeigen AndAlso PatIDs.Count > 0 Then
             Dim Text As String = "Nicht genehmigte Medikationen:" & vbCrLf
-            For Each g In Liste.Where(Function(x) x IsNot Nothing).GroupBy(Function(x) x.patid)
-                Text &= GetShowNameByPerson(g.First.tblpersonen) & ": " & g.Count & vbCrLf
+            For Each g In PatIDs.GroupBy(Function(x) x)
+                Dim Person As tblpersonen = (From p In pdc.tblPatienten Where p.patid = g.Key Select p.tblpersonen).FirstOrDefault
+                Text &= GetShowNameByPerson(Person) & ": " & g.Count & vbCrLf
             Next
             msg(DialogArt.Benutzerinformation, Text)
         End If
-        Return Liste.Count
+        Return PatIDs.Count
     End Function
 
     ''' <summary>
