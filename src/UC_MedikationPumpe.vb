@@ -18,9 +18,9 @@ Namespace ucMedikationPumpe
         Private _UserName As String
         Private _IstArzt As Boolean
         Private db As PersonenDataContext
-        Private bsPumpen As New BindingSource
-        Private bsHeader As New BindingSource
-        Private bsInhalte As New BindingSource
+        Private WithEvents bsPumpen As New BindingSource
+        Private WithEvents bsHeader As New BindingSource
+        Private WithEvents bsInhalte As New BindingSource
 
         Friend WithEvents dgvPumpen As DataGridView
         Friend WithEvents dgvHeader As DataGridView
@@ -98,15 +98,49 @@ Namespace ucMedikationPumpe
                 colWirkstoff.DataSource = (From r In db.tblRoteListeLight Order By r.rllWirkstoffe).ToList
                 Dim Patient As tblPatienten = db.tblPatienten.Single(Function(p) p.patid = _patid)
                 bsPumpen.DataSource = Patient.tblPumpeName
-                bsHeader.DataSource = bsPumpen
-                bsHeader.DataMember = "tblPumpenHeader"
-                bsInhalte.DataSource = bsHeader
-                bsInhalte.DataMember = "tblPumpenInhalte"
             End Set
         End Property
 
-        Private Sub dgvHeader_DefaultValuesNeeded(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) Handles dgvHeader.DefaultValuesNeeded
-            e.Row.Cells(0).Value = Now
+        ''' <summary>
+        ''' The settings follow the chosen pump, the contents the chosen settings.
+        ''' </summary>
+        Private Sub bsPumpen_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsPumpen.CurrentChanged, bsPumpen.PositionChanged, bsPumpen.ListChanged
+            Dim p As tblPumpeName = TryCast(Aktuell(bsPumpen), tblPumpeName)
+            Dim Liste As Object = If(p Is Nothing, CObj(GetType(tblPumpenHeader)), p.tblPumpenHeader)
+            If bsHeader.DataSource IsNot Liste Then bsHeader.DataSource = Liste
+        End Sub
+
+        Private Function Aktuell(ByVal bs As BindingSource) As Object
+            If bs.Position < 0 OrElse bs.Position >= bs.Count Then Return Nothing
+            Return bs.List(bs.Position)
+        End Function
+
+        Private Sub bsHeader_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsHeader.CurrentChanged, bsHeader.PositionChanged, bsHeader.ListChanged
+            Dim h As tblPumpenHeader = TryCast(Aktuell(bsHeader), tblPumpenHeader)
+            Dim Liste As Object = If(h Is Nothing, CObj(GetType(tblPumpenInhalte)), h.tblPumpenInhalte)
+            If bsInhalte.DataSource IsNot Liste Then bsInhalte.DataSource = Liste
+        End Sub
+
+        ''' <summary>
+        ''' A new pump, setting or content joins the list of the chosen patient, pump or setting and is
+        ''' saved with the next save.
+        ''' </summary>
+        Private Sub bsPumpen_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsPumpen.AddingNew
+            Dim p As New tblPumpeName With {.pmn_patid = _patid}
+            db.tblPumpeName.InsertOnSubmit(p)
+            e.NewObject = p
+        End Sub
+
+        Private Sub bsHeader_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsHeader.AddingNew
+            Dim h As New tblPumpenHeader With {.pmhLaeuftab = Now, .pmhSperrzeit = "", .pmhuser = _UserName, .pmhuserChangeDate = Now}
+            db.tblPumpenHeader.InsertOnSubmit(h)
+            e.NewObject = h
+        End Sub
+
+        Private Sub bsInhalte_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsInhalte.AddingNew
+            Dim i As New tblPumpenInhalte With {.pmiuser = _UserName, .pmiuserChangeDate = Now}
+            db.tblPumpenInhalte.InsertOnSubmit(i)
+            e.NewObject = i
         End Sub
 
         Private Sub Grid_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) Handles dgvPumpen.UserDeletingRow, dgvHeader.UserDeletingRow, dgvInhalte.UserDeletingRow

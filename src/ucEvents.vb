@@ -23,6 +23,7 @@ Namespace ucEventManagement
         Friend WithEvents dgvEvents As DataGridView
         Friend WithEvents dgvPersonen As DataGridView
         Friend WithEvents cbPerson As ComboBox
+        Friend WithEvents btnNeu As Button
         Friend WithEvents btnTeilnehmer As Button
         Friend WithEvents btnSpeichern As Button
         Friend WithEvents btnSchliessen As Button
@@ -32,9 +33,10 @@ Namespace ucEventManagement
         End Sub
 
         Private Sub InitializeComponent()
-            dgvEvents = New DataGridView With {.Name = "dgvEvents", .Dock = DockStyle.Fill, .AutoGenerateColumns = False}
+            dgvEvents = New DataGridView With {.Name = "dgvEvents", .Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False}
             dgvPersonen = New DataGridView With {.Name = "dgvPersonen", .Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False}
             cbPerson = New ComboBox With {.Name = "cbPerson", .DropDownStyle = ComboBoxStyle.DropDownList}
+            btnNeu = New Button With {.Name = "btnNeu", .Text = "Neue Veranstaltung"}
             btnTeilnehmer = New Button With {.Name = "btnTeilnehmer", .Text = "Teilnehmer hinzufügen"}
             btnSpeichern = New Button With {.Name = "btnSpeichern", .Text = "Speichern"}
             btnSchliessen = New Button With {.Name = "btnSchliessen", .Text = "Schließen"}
@@ -42,6 +44,7 @@ Namespace ucEventManagement
             btnTeilnehmer.SetBounds(309, 3, 150, 23)
             btnSpeichern.SetBounds(465, 3, 100, 23)
             btnSchliessen.SetBounds(571, 3, 100, 23)
+            btnNeu.SetBounds(677, 3, 130, 23)
 
             AddColumn(dgvEvents, "evtDate", "Datum", 120)
             AddColumn(dgvEvents, "evtText", "Veranstaltung", 300)
@@ -55,7 +58,7 @@ Namespace ucEventManagement
 
             Dim split As New SplitContainer With {.Dock = DockStyle.Fill, .Orientation = Orientation.Horizontal}
             Dim pnl As New Panel With {.Dock = DockStyle.Top, .Height = 30}
-            pnl.Controls.AddRange(New Control() {cbPerson, btnTeilnehmer, btnSpeichern, btnSchliessen})
+            pnl.Controls.AddRange(New Control() {cbPerson, btnTeilnehmer, btnSpeichern, btnSchliessen, btnNeu})
             split.Panel1.Controls.Add(dgvEvents)
             split.Panel2.Controls.Add(dgvPersonen)
             split.Panel2.Controls.Add(pnl)
@@ -133,7 +136,7 @@ Namespace ucEventManagement
         ''' Shows the participants of the chosen event only.
         ''' </summary>
         Private Sub ShowPersonen()
-            Dim ev As DataRowView = TryCast(bsEvents.Current, DataRowView)
+            Dim ev As DataRowView = AktuellesEvent()
             If ev Is Nothing OrElse IsDBNull(ev("evtid")) Then
                 bsPersonen.Filter = "evp_evtid = -1"
             Else
@@ -141,14 +144,28 @@ Namespace ucEventManagement
             End If
         End Sub
 
+        ''' <summary>
+        ''' The chosen event; Nothing while the list is empty or being reset.
+        ''' </summary>
+        Private Function AktuellesEvent() As DataRowView
+            If bsEvents.Position < 0 OrElse bsEvents.Position >= bsEvents.Count Then Return Nothing
+            Return TryCast(bsEvents.List(bsEvents.Position), DataRowView)
+        End Function
+
+        Private Sub btnNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNeu.Click
+            dsEvents.Tables("tblEvents").Rows.Add(dsEvents.Tables("tblEvents").NewRow)
+            bsEvents.MoveLast()
+        End Sub
+
         Private Sub btnTeilnehmer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTeilnehmer.Click
-            If cbPerson.SelectedItem Is Nothing OrElse bsEvents.Current Is Nothing Then Exit Sub
+            Dim ev As DataRowView = AktuellesEvent()
+            If cbPerson.SelectedItem Is Nothing OrElse ev Is Nothing Then Exit Sub
             ' A new event gets its id on saving, so it is saved before a participant joins it.
-            If IsDBNull(bsEvents.Current("evtid")) AndAlso Not Speichern() Then Exit Sub
+            If IsDBNull(ev("evtid")) AndAlso Not Speichern() Then Exit Sub
             Dim pers As DataRowView = cbPerson.SelectedItem
             Dim r As DataRow = dsEvents.Tables("tblEventsPersons").NewRow
             r("evp_perID") = pers("perid")
-            r("evp_evtid") = bsEvents.Current("evtid")
+            r("evp_evtid") = ev("evtid")
             r("pername1") = pers("pername1")
             r("pername2") = pers("pername2")
             r("evpUser") = _UserName
