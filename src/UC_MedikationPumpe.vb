@@ -104,22 +104,25 @@ Namespace ucMedikationPumpe
         ''' <summary>
         ''' The settings follow the chosen pump, the contents the chosen settings.
         ''' </summary>
-        Private Sub bsPumpen_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsPumpen.CurrentChanged, bsPumpen.PositionChanged, bsPumpen.ListChanged
+        Private Sub Auswahl_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsPumpen.CurrentChanged, bsPumpen.PositionChanged, bsPumpen.ListChanged, _
+                                                                                                 bsHeader.CurrentChanged, bsHeader.PositionChanged, bsHeader.ListChanged
             Dim p As tblPumpeName = TryCast(Aktuell(bsPumpen), tblPumpeName)
-            Dim Liste As Object = If(p Is Nothing, CObj(GetType(tblPumpenHeader)), p.tblPumpenHeader)
-            If bsHeader.DataSource IsNot Liste Then bsHeader.DataSource = Liste
+            Folgen(bsHeader, If(p Is Nothing, CObj(GetType(tblPumpenHeader)), p.tblPumpenHeader))
+            Dim h As tblPumpenHeader = TryCast(Aktuell(bsHeader), tblPumpenHeader)
+            Folgen(bsInhalte, If(h Is Nothing, CObj(GetType(tblPumpenInhalte)), h.tblPumpenInhalte))
         End Sub
 
+        Private Sub Folgen(ByVal bs As BindingSource, ByVal Liste As Object)
+            If bs.DataSource IsNot Liste Then bs.DataSource = Liste
+        End Sub
+
+        ''' <summary>
+        ''' The current entry; Nothing while the list is empty or being reset.
+        ''' </summary>
         Private Function Aktuell(ByVal bs As BindingSource) As Object
             If bs.Position < 0 OrElse bs.Position >= bs.Count Then Return Nothing
             Return bs.List(bs.Position)
         End Function
-
-        Private Sub bsHeader_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsHeader.CurrentChanged, bsHeader.PositionChanged, bsHeader.ListChanged
-            Dim h As tblPumpenHeader = TryCast(Aktuell(bsHeader), tblPumpenHeader)
-            Dim Liste As Object = If(h Is Nothing, CObj(GetType(tblPumpenInhalte)), h.tblPumpenInhalte)
-            If bsInhalte.DataSource IsNot Liste Then bsInhalte.DataSource = Liste
-        End Sub
 
         ''' <summary>
         ''' A new pump, setting or content joins the list of the chosen patient, pump or setting and is
