@@ -37,7 +37,7 @@ Public Class clsAngehoerigenItem
     End Property
     Public ReadOnly Property Adresse() As String
         Get
-            _Adresse = _angehöriger.tblpersonen(False)
+            _Adresse = _angehöriger.tblpersonen.Adresse(False)
             Return _Adresse
         End Get
     End Property

@@ -45,7 +45,7 @@ Public Class clsBetreuungsNetz
     End Property
     Public ReadOnly Property Adresse() As String
         Get
-            _Adresse = _BTN.tblfachdienste.tblpersonen(False)
+            _Adresse = _BTN.tblfachdienste.tblpersonen.Adresse(False)
             Return _Adresse
         End Get
     End Property

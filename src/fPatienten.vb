@@ -61,7 +61,7 @@ Public Class fPatienten
     ''' appended in every case.
     ''' </summary>
     Public Overrides Sub Fill_Tvmain()
-        Dim db_pat As New PallicareDBDataContext
+        Dim db_pat As New PersonenDataContext
         Dim SqlString As String = "Select * From tblPersonen Inner Join tblpatienten on pat_perid = perid left join tbltitel on per_titid = titid where per_adaID = 1 "
         Dim queryParams As Object() = New Object() {}
 
@@ -125,7 +125,7 @@ Public Class fPatienten
 
                 ' The node key is "pat_" plus the id, and the Tag holds the numeric patid.
                 Dim TN As TreeNode = tvmain.Nodes.Add("pat_" & single_pat.patid, nodeName, img, imgakey)
-                Dim text As String = single_pat.tblpersonen.GetAddress(True)
+                Dim text As String = single_pat.tblpersonen.Adresse(True)
 
                 TN.Tag = single_pat.patid
                 TN.ToolTipText = text

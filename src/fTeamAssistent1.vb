@@ -58,7 +58,7 @@ Public Class fTeamAssistent1
         'Textparameter eintragen ... und sonst ?
         If Not _PatientenAuswahl Then
             PatientenComboBox.SelectedItem = _Patient
-            LabelPatient.Text = _Patient.tblpersonen(False)
+            LabelPatient.Text = _Patient.tblpersonen.Adresse(False)
         End If
     End Sub
 
@@ -514,7 +514,7 @@ Public Class fTeamAssistent1
 
             Else
                 _Patient = .SelectedItem
-                LabelPatient.Text = _Patient.tblpersonen(False)
+                LabelPatient.Text = _Patient.tblpersonen.Adresse(False)
             End If
         End With
     End Sub

@@ -40,7 +40,7 @@ Public Class fadressverwaltung
             Dim strNodename As String
             For Each z As tblpersonen In liste
                 strNodename = ahoTools.GetShowNameByPerson(z)
-                Dim strToolTip As String = z(False)
+                Dim strToolTip As String = z.Adresse(False)
                 Tnode = tvmain.Nodes.Add("per_" & z.perid, strNodename, 0, 1)
                 Tnode.Tag = z.perid
                 Tnode.ToolTipText = strToolTip

@@ -56,7 +56,7 @@ Public Class ffachdienst
             Dim strNodename As String
             For Each z In liste
                 strNodename = ahoTools.GetShowNameByPerson(z.tblpersonen)
-                Dim strToolTip As String = z.tblpersonen(False)
+                Dim strToolTip As String = z.tblpersonen.Adresse(False)
                 Tnode = tvmain.Nodes.Add("fdi_" & z.fdiid, strNodename, 0, 1)
                 Tnode.Tag = z.fdiid
                 Tnode.ToolTipText = strToolTip
