@@ -85,7 +85,7 @@ Public Class uc_mitarbeiter
             db.SubmitChanges()
 
             DBError = False
-            Dim b As Boolean = Me.bn(True)
+            Dim b As Boolean = Me.IsDirty(True)
             ' mitid is read after SubmitChanges, so a record inserted by this save passes its
             ' stored id.
             SetID(mitarbeiter.mitid)
