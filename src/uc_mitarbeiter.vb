@@ -108,6 +108,24 @@ Public Class uc_mitarbeiter
         Me.TblMitarbeiterBindingSource.DataSource = mitarbeiter
         UcPersonSmall.perid = 0
     End Sub
+    Overrides Sub SetBindings()
+        ' A new context each time, because Undo disposes the old one before it calls this.
+        db = New PersonenDataContext
+        MitarbeiterList = From m As tblMitarbeiter In db.tblMitarbeiter Where m.mitid = Me.id
+        mitarbeiter = MitarbeiterList.FirstOrDefault
+
+        Me.TblMitarbeiterBindingSource.DataSource = mitarbeiter
+        Me.TblArbeitsbereicheBindingSource.DataSource = db.tblArbeitsbereiche
+        Me.TblMitarbeiterArbeitsbereicheBindingSource.DataSource = mitarbeiter.tblMitarbeiterArbeitsbereiche
+        Me.dgvmtt.DataSource = Me.TblMitarbeiterArbeitsbereicheBindingSource
+
+        ' The address is shown as chosen in UcPersonSmall, read-only on the address tab.
+        UcPersonSmall.EnableKarteButton = True
+        UcPersonSmall.FilterString = _FilterString
+        UcPersonSmall.perid = mitarbeiter.mit_perid
+        ucTabPerson.id = mitarbeiter.mit_perid
+        ucTabPerson.Enable(False)
+    End Sub
     Overrides Sub SetAddBindings()
         ' An existing context is reused, so changes already pending in it are submitted with this
         ' record.
