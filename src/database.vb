@@ -479,7 +479,7 @@ Module database
         Dim vlf As IQueryable(Of tblVerlauf) = From v As tblVerlauf In vc.tblVerlauf Where v.vlfDatumVon = Nothing
         If vlf.Count > 0 Then
             For Each vr As tblVerlauf In vlf
-                Dim Stunden As DateInterval = 9
+                Dim Stunden As Integer = 9
                 Dim lngMinus As Decimal? = vr.vlfZeitSystemisch
                 lngMinus = lngMinus * -1
                 ' The offset is vlfZeitSystemisch negated and times 3600. For example, 1.5 gives

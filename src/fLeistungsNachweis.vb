@@ -24,55 +24,6 @@ Partial Public Class fLeistungsNachweis
         AddHandler Me.Load, AddressOf fLeistungsNachweis_Load
     End Sub
 
-    ''' <summary>
-    ''' Shows the data of the printed report, as clsLeistungsnachweis gathers them for the cycle
-    ''' vozid: the prescriptions, one day list each for the first month and the month after, and
-    ''' the care services involved. A cycle without prescriptions leaves the form empty.
-    ''' </summary>
-    Private Sub fLeistungsNachweis_Load(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim lnw As New clsLeistungsnachweis(vozid)
-        If lnw.VerordnungsListe.Count = 0 Then Exit Sub
-        _patient = lnw.Patient
-
-        With Heimatadresse
-            lblLEGS.Text = .LEGS
-            lblInstistutskennzeichen.Text = .Institutskennzeichen
-            lblLeistungserbringer.Text = ahoTools.ExtendNamesIfNotEmpty(ahoTools.ExtendNamesIfNotEmpty(.Name1, .Name2, vbNewLine), .Name3, vbNewLine)
-            lblAnschrift.Text = .Strasse & vbNewLine & .PLZ & " " & .Ort
-            lblOrtDatumToFill.Text = .Ort & ", den " & FormatDateTime(Now, DateFormat.ShortDate)
-        End With
-        With _patient
-            lblName.Text = ahoTools.GetShowNameByPerson(.tblpersonen)
-            lblAnschriftPatient.Text = .tblpersonen.perstr & vbNewLine & .tblpersonen.perplz & " " & .tblpersonen.perort
-            lblGeburtsdatum.Text = FormatDateTime(.patGeburtstag, DateFormat.ShortDate)
-            lblVersichertennummer.Text = If(.patVersichertennummer, "")
-            lblKrankenkasse.Text = .tblKrankenkassen.gkvName
-        End With
-
-        For Each vo In lnw.VerordnungsListe
-            dgvVerordnungen.Rows.Add(vo.Massnahme, vo.Beginn, vo.Ende, vo.Tage)
-        Next
-        lblMonat1.Text = "Monat: " & lnw.Monat1
-        lblMonat2.Text = "Monat: " & lnw.Monat2
-        If lnw.Fachdienste <> "" Then lblBeteiligt.Text = lnw.Fachdienste
-
-        ' Both grids get the same columns: the fixed ones of a day, then one per service type in
-        ' its Zusatzfeld, where the daily total takes Zusatzfeld7 when it is switched on.
-        Dim spalten As New List(Of String()) From {New String() {"Tag", "Tag"}, New String() {"Bereitschaft", "Bereitschaft"},
-            New String() {"AnzahlBesuche", "Anzahl Hausbesuche"}, New String() {"DauerBesuche", "Dauer Hausbesuche"}, New String() {"Fahrtdauer", "Fahrtdauer"}}
-        For Each l In lnw.LeistungsArten.Take(If(Defaults.DruckeSummeInLeistungsnachweis, 6, 7))
-            spalten.Add(New String() {"Zusatzfeld" & l.lstColumn, If(l.lstWay = clsLeistungsnachweis.colWay.Anzahl, "Anzahl ", "Dauer ") & l.lstName})
-        Next
-        If Defaults.DruckeSummeInLeistungsnachweis Then spalten.Add(New String() {"Zusatzfeld7", "Gesamtleistungen / Tag"})
-        dgvLeft.AutoGenerateColumns = False
-        dgvright.AutoGenerateColumns = False
-        For Each spalte In spalten
-            AddCol(New DataGridViewTextBoxColumn With {.DataPropertyName = spalte(0), .HeaderText = spalte(1), .Width = 30})
-        Next
-        dgvLeft.DataSource = lnw.LeistungsListe1
-        dgvright.DataSource = lnw.LeistungsListe2
-    End Sub
-
     Private Sub PrintForm()
         With Me.pfLeistungsnachweis
             .PrinterSettings.DefaultPageSettings.Margins.Left = Defaults.LeistungsNachweiMarginLeft

@@ -178,17 +178,6 @@ Public Class uc_person_small
     End Sub
 #Region "Formularhandling"
 
-    Private Sub SetBindings()
-        ' Without a context handed in by the parent the control uses its own. A care service is
-        ' looked up by _fdiid, and its address becomes the shown person.
-        If db Is Nothing Then db = New PersonenDataContext
-        If _IstFachdienst Then _perid = (From f As tblfachdienste In db.tblfachdienste Where f.fdiid = _fdiid Select f.fdi_perid).FirstOrDefault
-        personListe = From p As tblpersonen In db.tblpersonen Where p.perid = _perid
-        _person = personListe.FirstOrDefault
-        _titel = _person.tbltitel
-        _kommListe = _person.tblkommunikation
-    End Sub
-
     Private Sub ClearForm()
 
         TextBoxName1.Text = ""
