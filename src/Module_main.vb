@@ -850,7 +850,7 @@ Module module_main
     Public Function GetIDOfActualAufnahme(ByVal patID As Integer) As Integer
         Dim pac As New PersonenDataContext
         Dim az = From v In pac.tblVerordnungsZyklen Where (v.voz_patID = patID) AndAlso _
-            (v.vozDatumBeginn <= Now AndAlso (v.vozDatumEnde >= Now Or v.vozDatumEnde = Nothing))
+            (v.vozDatumBeginn <= Now AndAlso (v.vozDatumEnde >= Now Or v.vozDatumEnde Is Nothing))
         ' If several cycles match, the one returned depends on database order, because no ordering
         ' is given.
         GetIDOfActualAufnahme = If(az.Count > 0, az.First.vozID, Nothing)

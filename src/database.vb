@@ -476,7 +476,7 @@ Module database
         ' No guard; this runs on every start. It touches only rows whose vlfDatumVon is unset, so
         ' once they are filled the query finds none.
         Dim vc As New PersonenDataContext
-        Dim vlf As IQueryable(Of tblVerlauf) = From v As tblVerlauf In vc.tblVerlauf Where v.vlfDatumVon = Nothing
+        Dim vlf As IQueryable(Of tblVerlauf) = From v As tblVerlauf In vc.tblVerlauf Where v.vlfDatumVon Is Nothing
         If vlf.Count > 0 Then
             For Each vr As tblVerlauf In vlf
                 Dim Stunden As Integer = 9
