@@ -41,7 +41,7 @@ Module ahoTools
     ''' </summary>
     Public Function msg(Optional ByVal Art As DialogArt = DialogArt.Benutzerinformation, Optional ByVal Text As String = "") As MsgBoxResult
         Dim Stil As MsgBoxStyle
-        Dim Titel As String = "pallicare.net"
+        Dim Titel As String = "Information"
         Select Case Art
             Case DialogArt.Systeminformation
                 Stil = MsgBoxStyle.OkOnly Or MsgBoxStyle.Information
