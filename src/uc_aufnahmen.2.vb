@@ -64,8 +64,8 @@ Partial Public Class uc_aufnahmen
             c.Enabled = value
         Next
         ' Runs after the loop, so the details group stays disabled while the admission is flagged
-        ' without patient wishes, even when enabling.
-        If _VerordnungsZyklus IsNot Nothing Then gbAngaben.Enabled = Not _VerordnungsZyklus.vozPatientenWunschOhneAngabe
+        ' without patient wishes, even when enabling; an empty flag counts as set, as in SetBindings.
+        If _VerordnungsZyklus IsNot Nothing Then gbAngaben.Enabled = Not If(_VerordnungsZyklus.vozPatientenWunschOhneAngabe, True)
     End Sub
 
 
@@ -86,7 +86,7 @@ Partial Public Class uc_aufnahmen
 
         If db Is Nothing Then db = New PersonenDataContext
         With Me
-            ._VerordnungsZyklusListe = (From a In db.tblVerordnungsZyklen Where a.vozDatumEnde = Nothing AndAlso a.voz_patID = patid Order By a.vozDatumBeginn Descending Select a)
+            ._VerordnungsZyklusListe = (From a In db.tblVerordnungsZyklen Where a.vozDatumEnde Is Nothing AndAlso a.voz_patID = patid Order By a.vozDatumBeginn Descending Select a)
             If ._VerordnungsZyklusListe.Count > 0 Then
                 ' Of the matching admissions, the one with the latest begin date becomes current.
                 ._VerordnungsZyklus = ._VerordnungsZyklusListe.First
@@ -256,7 +256,10 @@ Partial Public Class uc_aufnahmen
     ''' <summary> Zeigt den aktuellen Fall der Liste
     ''' </summary>
     Public Overrides Sub InitControl()
-        If TblVerordnungsZyklenBindingSource.Current Is Nothing Then Exit Sub
+        ' Mono reports a position change while the list is still being set, before Current is valid.
+        With TblVerordnungsZyklenBindingSource
+            If .Position < 0 OrElse .Position >= .Count Then Exit Sub
+        End With
         _VerordnungsZyklus = TblVerordnungsZyklenBindingSource.Current
         If _VerordnungsZyklus.vozDatumEnde IsNot Nothing Then
             _oldDateEnde = _VerordnungsZyklus.vozDatumEnde
@@ -276,7 +279,10 @@ Partial Public Class uc_aufnahmen
         _id = _VerordnungsZyklus.vozID
         SetID(_id)
         ' The pick lists may be filled after the case was bound, so its values are read again.
-        TblVerordnungsZyklenBindingSource.ResetCurrentItem()
+        For Each b As Binding In TblVerordnungsZyklenBindingSource.CurrencyManager.Bindings
+            b.ReadValue()
+        Next
+        If _VerordnungsZyklus.vozDatumEnde Is Nothing Then vozDatumEndeField.Value = Now.Date
         vozDatumEndeField.Checked = _VerordnungsZyklus.vozDatumEnde IsNot Nothing
         If Not BrbErstKontaktimKH.Checked Then BrbErstKontaktimAmbulant.Checked = True
         vozGrundSonstiges.Enabled = rbSonstiges.Checked
@@ -314,20 +320,14 @@ Partial Public Class uc_aufnahmen
     ''' <summary> Leert die Wünsche und Erwartungen des Patienten
     ''' </summary>
     Private Sub ClearErwartungen()
-        For Each c As Control In gbAngaben.Controls
-            If TypeOf c Is NumericUpDown Then CType(c, NumericUpDown).Value = 0
-            If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedIndex = -1
+        For Each b As Binding In TblVerordnungsZyklenBindingSource.CurrencyManager.Bindings
+            If gbAngaben.Contains(b.Control) Then
+                If _VerordnungsZyklus IsNot Nothing Then GetType(tblVerordnungsZyklen).GetProperty(b.BindingMemberInfo.BindingField).SetValue(_VerordnungsZyklus, Nothing)
+                If TypeOf b.Control Is NumericUpDown Then CType(b.Control, NumericUpDown).Value = 0
+                If TypeOf b.Control Is ComboBox Then CType(b.Control, ComboBox).SelectedIndex = -1
+                If TypeOf b.Control Is TextBox Then b.Control.Text = ""
+            End If
         Next
-        PatWunschTextBox.Text = ""
-        vozPatientenWunschLevel.Value = 0
-        If _VerordnungsZyklus Is Nothing Then Exit Sub
-        For Each c As Control In gbAngaben.Controls
-            For Each b As Binding In c.DataBindings
-                b.WriteValue()
-            Next
-        Next
-        PatWunschTextBox.DataBindings("Text").WriteValue()
-        vozPatientenWunschLevel.DataBindings("Value").WriteValue()
     End Sub
 
     Public ReadOnly Property AufnahmeDatum() As Date

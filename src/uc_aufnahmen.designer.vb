@@ -564,7 +564,7 @@ Partial Class uc_aufnahmen
         Me.vozDatumEndeField.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.vozDatumEndeField.Location = New System.Drawing.Point(6, 19)
         Me.vozDatumEndeField.Size = New System.Drawing.Size(150, 20)
-        Me.vozDatumEndeField.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TblVerordnungsZyklenBindingSource, "vozDatumEnde", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Now.Date))
+        Me.vozDatumEndeField.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TblVerordnungsZyklenBindingSource, "vozDatumEnde", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.DateTimePicker.MinimumDateTime))
         Me.gbAbschluss.Controls.Add(Me.vozDatumEndeField)
         Me.gbAbschluss.Location = New System.Drawing.Point(6, 6)
         Me.gbAbschluss.Size = New System.Drawing.Size(390, 50)
@@ -668,16 +668,10 @@ Partial Class uc_aufnahmen
         Me.TabStripAufnahme.Size = New System.Drawing.Size(816, 380)
         Me.TabStripAufnahme.Name = "TabStripAufnahme"
         '
-        'The up-downs show 0 for an empty value and hand their Decimal on as Integer
-        '
-        For Each nud As System.Windows.Forms.NumericUpDown In New System.Windows.Forms.NumericUpDown() {Me.VozPflegestufeNumericUpDown, Me.VozPflegeGradBeginnNumericUpDown, Me.vozPalliativeRehabilitation, Me.vozSymptomlinderung, Me.vozKeinKrankenhaus, Me.vozKeineLebensverlaengerndenMassnahmen, Me.vozInRuheGelassenWerden, Me.vozSelbstbestimmung, Me.vozPatientenWunschLevel, Me.vozUnterstuetzungBetreuungsnetz, Me.vozSicherung, Me.vozPalliativMedPflege, Me.UpDownPflegeEnde, Me.UpDownPflegeGradEnde}
-            nud.DataBindings("Value").NullValue = 0D
-            AddHandler nud.DataBindings("Value").Parse, AddressOf NumericUpDownValue_Parse
-        Next
-        '
         'uc_aufnahmen
         '
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabStripAufnahme, Me.gbAufnahmen, Me.gbFallMitarbeiter, Me.BNAufnahme})
+        SetNullValues(Me)
         Me.BackColor = System.Drawing.Color.FromArgb(200, 255, 255)
         Me.Name = "uc_aufnahmen"
         Me.Size = New System.Drawing.Size(826, 560)
@@ -686,9 +680,23 @@ Partial Class uc_aufnahmen
 
     End Sub
 
-    ''' <summary> Mono's Binding turns no Decimal into a Nullable(Of Integer), so the value is handed on as
-    ''' Integer.
+    ''' <summary> Mono's Binding turns neither a Decimal nor DBNull into a Nullable(Of Integer): each
+    ''' binding of this control (not of the user controls on it) writes Nothing for an empty value,
+    ''' and an up-down hands its value on as Integer.
     ''' </summary>
+    Private Sub SetNullValues(ByVal parent As System.Windows.Forms.Control)
+        For Each c As System.Windows.Forms.Control In parent.Controls
+            For Each b As System.Windows.Forms.Binding In c.DataBindings
+                b.DataSourceNullValue = Nothing
+                If TypeOf c Is System.Windows.Forms.NumericUpDown Then
+                    b.NullValue = 0D
+                    AddHandler b.Parse, AddressOf NumericUpDownValue_Parse
+                End If
+            Next
+            If Not TypeOf c Is System.Windows.Forms.UserControl Then SetNullValues(c)
+        Next
+    End Sub
+
     Private Sub NumericUpDownValue_Parse(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs)
         e.Value = CInt(e.Value)
     End Sub
