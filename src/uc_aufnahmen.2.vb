@@ -275,12 +275,17 @@ Partial Public Class uc_aufnahmen
         End If
         gbAngaben.Enabled = Not _VerordnungsZyklus.vozPatientenWunschOhneAngabe
         TblMitarbeiterBindingSource.DataSource = SelectableMitarbeiter
+        ' Mono's grid fails when the list under its new-row line changes, so the grid is bound anew.
+        dgvFallMitarbeiter.DataSource = Nothing
         TblFallMitarbeiterBindingSource.DataSource = _VerordnungsZyklus.tblFallMitarbeiter
+        dgvFallMitarbeiter.DataSource = TblFallMitarbeiterBindingSource
         _id = _VerordnungsZyklus.vozID
         SetID(_id)
         ' The pick lists may be filled after the case was bound, so its values are read again.
         For Each b As Binding In TblVerordnungsZyklenBindingSource.CurrencyManager.Bindings
             b.ReadValue()
+            ' An empty value shows no item, not the list's first one.
+            If b.PropertyName = "SelectedValue" AndAlso GetType(tblVerordnungsZyklen).GetProperty(b.BindingMemberInfo.BindingField).GetValue(_VerordnungsZyklus) Is Nothing Then CType(b.Control, ComboBox).SelectedIndex = -1
         Next
         If _VerordnungsZyklus.vozDatumEnde Is Nothing Then vozDatumEndeField.Value = Now.Date
         vozDatumEndeField.Checked = _VerordnungsZyklus.vozDatumEnde IsNot Nothing

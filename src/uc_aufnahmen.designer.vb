@@ -383,6 +383,7 @@ Partial Class uc_aufnahmen
         Me.Pat_wosIDLabel.Text = "Wohnsituation:"
         Me.Pat_wosIDLabel.Location = New System.Drawing.Point(6, 22)
         Me.Pat_wosIDLabel.AutoSize = True
+        Me.Voz_wosIDComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Voz_wosIDComboBox.DataSource = Me.TblWohnsituationenBindingSource
         Me.Voz_wosIDComboBox.DisplayMember = "wosBezeichnung"
         Me.Voz_wosIDComboBox.ValueMember = "wosID"
@@ -392,6 +393,7 @@ Partial Class uc_aufnahmen
         Me.Label1.Text = "ARGE-Status:"
         Me.Label1.Location = New System.Drawing.Point(6, 49)
         Me.Label1.AutoSize = True
+        Me.voz_agsid.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.voz_agsid.DataSource = Me.TblARGEStatusBindingSource
         Me.voz_agsid.DisplayMember = "agsname"
         Me.voz_agsid.ValueMember = "agsid"
@@ -426,6 +428,7 @@ Partial Class uc_aufnahmen
         Me.GbPflegeGrad.Location = New System.Drawing.Point(206, 194)
         Me.GbPflegeGrad.Size = New System.Drawing.Size(190, 50)
         Me.GbPflegeGrad.Text = "Pflegegrad bei Beginn"
+        Me.voz_dgaid.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.voz_dgaid.DataSource = Me.TblDiagnoseartenBindingSource
         Me.voz_dgaid.DisplayMember = "dganame"
         Me.voz_dgaid.ValueMember = "dgaid"
@@ -504,6 +507,7 @@ Partial Class uc_aufnahmen
         Me.Label3.Text = "Erwartungen kongruent:"
         Me.Label3.Location = New System.Drawing.Point(6, 238)
         Me.Label3.AutoSize = True
+        Me.cbvoz_ansIDErwartungenKongruent.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbvoz_ansIDErwartungenKongruent.DataSource = Me.TblAnswersBindingSourceKongruent
         Me.cbvoz_ansIDErwartungenKongruent.DisplayMember = "ansText"
         Me.cbvoz_ansIDErwartungenKongruent.ValueMember = "ansid"
@@ -513,6 +517,7 @@ Partial Class uc_aufnahmen
         Me.Label2.Text = "Erwartungen realisierbar:"
         Me.Label2.Location = New System.Drawing.Point(6, 265)
         Me.Label2.AutoSize = True
+        Me.cbvoz_voz_ansIDErwartungenRealisierbar.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbvoz_voz_ansIDErwartungenRealisierbar.DataSource = Me.TblAnswersBindingSourceRealisierbar
         Me.cbvoz_voz_ansIDErwartungenRealisierbar.DisplayMember = "ansText"
         Me.cbvoz_voz_ansIDErwartungenRealisierbar.ValueMember = "ansid"
@@ -544,6 +549,7 @@ Partial Class uc_aufnahmen
         Me.Label16.Text = "Tatsächliche Maßnahme:"
         Me.Label16.Location = New System.Drawing.Point(6, 102)
         Me.Label16.AutoSize = True
+        Me.BinaryTextComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.BinaryTextComboBox1.DataSource = Me.TblMassnahmenBindingSource
         Me.BinaryTextComboBox1.DisplayMember = "masText"
         Me.BinaryTextComboBox1.ValueMember = "masid"
@@ -628,6 +634,7 @@ Partial Class uc_aufnahmen
         Me.gbPflegeGradEnde.Location = New System.Drawing.Point(402, 62)
         Me.gbPflegeGradEnde.Size = New System.Drawing.Size(190, 50)
         Me.gbPflegeGradEnde.Text = "Pflegegrad bei Ende"
+        Me.cbPatWunschErfuellt.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbPatWunschErfuellt.DataSource = Me.TblPatientenWunschErfuelltBindingSource
         Me.cbPatWunschErfuellt.DisplayMember = "pweText"
         Me.cbPatWunschErfuellt.ValueMember = "pweid"
