@@ -476,7 +476,7 @@ Module database
         ' No guard; this runs on every start. It touches only rows whose vlfDatumVon is unset, so
         ' once they are filled the query finds none.
         Dim vc As New PersonenDataContext
-        Dim vlf As IQueryable(Of tblVerlauf) = From v As tblVerlauf In vc.tblVerlauf Where v.vlfDatumVon = Nothing
+        Dim vlf As IQueryable(Of tblVerlauf) = From v As tblVerlauf In vc.tblVerlauf Where v.vlfDatumVon Is Nothing
         If vlf.Count > 0 Then
             For Each vr As tblVerlauf In vlf
                 Dim Stunden As Integer = 9
@@ -484,7 +484,7 @@ Module database
                 lngMinus = lngMinus * -1
                 ' The offset is vlfZeitSystemisch negated and times 3600. For example, 1.5 gives
                 ' -5400 applied to vlfDatumBis.
-                Dim dte As Date = DateAdd(Stunden, CDbl(lngMinus.Value) * 3600, vr.vlfDatumBis)
+                Dim dte As Date = DateAdd(CType(Stunden, DateInterval), CDbl(lngMinus.Value) * 3600, vr.vlfDatumBis)
                 vr.vlfDatumVon = dte
             Next
             vc.SubmitChanges()
