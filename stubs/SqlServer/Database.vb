@@ -292,6 +292,7 @@ Namespace SqlServerStandIn
                 t(0) = New Token("w"c, "CREATE")
             End If
             If head = "CREATE INDEX" OrElse (first = "CREATE" AndAlso t.Any(Function(x) x.Is_("INDEX"))) Then Return
+            t = SqlRewriter.Lateral(t)
             Dim sql As String = SqlRewriter.Rewrite(t, args)
             Dim cmdKind As Integer = If(first = "INSERT", &HC3, If(first = "DELETE", &HC4, If(first = "UPDATE", &HC5, 0)))
             Exec(sql, args, results, cmdKind)

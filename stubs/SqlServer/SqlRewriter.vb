@@ -323,6 +323,70 @@ Namespace SqlServerStandIn
             Return sb.ToString
         End Function
 
+        ''' <summary>The items of the select list of the SELECT at k; head ends after SELECT [DISTINCT] [TOP n], fromAt is its FROM (or end).</summary>
+        Public Function SelectItems(ByVal t As List(Of Token), ByVal k As Integer, ByRef head As Integer, ByRef fromAt As Integer) As List(Of List(Of Token))
+            head = k + 1
+            If head < t.Count AndAlso t(head).Is_("DISTINCT") Then head += 1
+            If head + 1 < t.Count AndAlso t(head).Is_("TOP") Then head = If(t(head + 1).Text = "(", Closing(t, head + 1) + 1, head + 2)
+            Dim items As New List(Of List(Of Token)) From {New List(Of Token)}
+            Dim depth As Integer = 0
+            fromAt = head
+            While fromAt < t.Count
+                Dim x As Token = t(fromAt)
+                If x.Text = "(" Then depth += 1
+                If x.Text = ")" Then depth -= 1
+                If depth < 0 OrElse (depth = 0 AndAlso x.Is_("FROM", "UNION", "WHERE", "INTO")) Then Exit While
+                If depth = 0 AndAlso x.Text = "," Then items.Add(New List(Of Token)) Else items(items.Count - 1).Add(x)
+                fromAt += 1
+            End While
+            Return items
+        End Function
+
+        ''' <summary>The name a select item gives its column: its alias or the column it reads.</summary>
+        Private Function ItemName(ByVal item As List(Of Token)) As String
+            Return If(item.Count = 0, "", item(item.Count - 1).Text)
+        End Function
+
+        ''' <summary>A select item without its alias.</summary>
+        Private Function ItemExpr(ByVal item As List(Of Token)) As List(Of Token)
+            Dim n As Integer = item.Count
+            If n > 2 AndAlso item(n - 2).Is_("AS") Then Return item.Take(n - 2).ToList
+            If n > 1 AndAlso item(n - 1).Kind = "w"c AndAlso item(n - 2).Text <> "." AndAlso Not item(n - 1).Is_("END") Then Return item.Take(n - 1).ToList
+            Return item
+        End Function
+
+        ''' <summary>OUTER/CROSS APPLY (SELECT ...) AS a, which SQLite lacks: each a.column becomes the correlated subquery
+        ''' (SELECT [TOP n] column FROM ...), the same one row for the aggregates and TOP (1) that LINQ to SQL applies.</summary>
+        Public Function Lateral(ByVal t As List(Of Token)) As List(Of Token)
+            Dim k As Integer = t.FindIndex(Function(x) x.Is_("APPLY"))
+            While k > 0 AndAlso t(k - 1).Is_("OUTER", "CROSS") AndAlso k + 2 < t.Count AndAlso t(k + 1).Text = "(" AndAlso t(k + 2).Is_("SELECT")
+                Dim close As Integer = Closing(t, k + 1)
+                Dim aliasAt As Integer = If(close + 1 < t.Count AndAlso t(close + 1).Is_("AS"), close + 2, close + 1)
+                Dim name As String = t(aliasAt).Text
+                Dim inner As List(Of Token) = t.GetRange(k + 2, close - k - 2)
+                Dim head As Integer, fromAt As Integer
+                Dim columns As New Dictionary(Of String, List(Of Token))(StringComparer.OrdinalIgnoreCase)
+                For Each item In SelectItems(inner, 0, head, fromAt)
+                    Dim q As New List(Of Token) From {New Token("p"c, "(")}
+                    q.AddRange(inner.Take(head))
+                    q.AddRange(ItemExpr(item))
+                    q.AddRange(inner.Skip(fromAt))
+                    q.Add(New Token("p"c, ")"))
+                    columns(ItemName(item)) = q
+                Next
+                t.RemoveRange(k - 1, aliasAt - k + 2)
+                For j As Integer = t.Count - 3 To 0 Step -1
+                    If t(j).Kind = "w"c AndAlso t(j).Text = name AndAlso t(j + 1).Text = "." AndAlso columns.ContainsKey(t(j + 2).Text) Then
+                        Dim q As List(Of Token) = columns(t(j + 2).Text)
+                        t.RemoveRange(j, 3)
+                        t.InsertRange(j, q)
+                    End If
+                Next
+                k = t.FindIndex(Function(x) x.Is_("APPLY"))
+            End While
+            Return t
+        End Function
+
         Public Const NowExpr As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
 
         Private Function RewriteFunction(ByVal name As String, ByVal a As List(Of List(Of Token)), ByVal args As IDictionary(Of String, Object)) As String
