@@ -85,6 +85,18 @@ Namespace SqlServerStandIn
                     End While
                 End Using
             End Using
+            LoadColumnTypes()
+        End Sub
+
+        Private Sub LoadColumnTypes()
+            SqlRewriter.ColumnTypes.Clear()
+            Using cmd As New SqliteCommand("SELECT m.name, p.name, p.type FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table' AND substr(m.name,1,2) <> '__'", db)
+                Using r = cmd.ExecuteReader
+                    While r.Read
+                        SqlRewriter.NoteColumn(r.GetString(0), r.GetString(1), r.GetString(2))
+                    End While
+                End Using
+            End Using
         End Sub
 
         Public Function ToDate(ByVal v As Object) As DateTime
@@ -285,8 +297,8 @@ Namespace SqlServerStandIn
             End If
             If {"CREATE USER", "ALTER USER", "CREATE ROLE", "ALTER ROLE", "ALTER LOGIN", "DROP USER", "ALTER PROC",
                 "CREATE FUNCTION", "CREATE TRIGGER", "CREATE SCHEMA", "CREATE DATABASE", "ALTER DATABASE", "DROP PROCEDURE", "DROP LOGIN", "CREATE STATISTICS"}.Contains(head) Then Return
-            If head = "CREATE TABLE" Then CreateTable(t, results) : Return
-            If head = "ALTER TABLE" Then AlterTable(t, results) : Return
+            If head = "CREATE TABLE" Then CreateTable(t, results) : LoadColumnTypes() : Return
+            If head = "ALTER TABLE" Then AlterTable(t, results) : LoadColumnTypes() : Return
             If head = "ALTER VIEW" Then
                 Exec("DROP VIEW IF EXISTS """ & NameAt(t, 2) & """", args, Nothing, 0)
                 t(0) = New Token("w"c, "CREATE")
@@ -295,10 +307,11 @@ Namespace SqlServerStandIn
             t = SqlRewriter.Lateral(t)
             Dim sql As String = SqlRewriter.Rewrite(t, args)
             Dim cmdKind As Integer = If(first = "INSERT", &HC3, If(first = "DELETE", &HC4, If(first = "UPDATE", &HC5, 0)))
-            Exec(sql, args, results, cmdKind)
+            Exec(sql, args, results, cmdKind, t)
         End Sub
 
-        Private Sub Exec(ByVal sql As String, ByVal args As Dictionary(Of String, Object), ByVal results As ResultWriter, ByVal cmdKind As Integer)
+        ''' <summary>Runs one SQLite statement; source is the T-SQL it came from, which types the computed result columns.</summary>
+        Private Sub Exec(ByVal sql As String, ByVal args As Dictionary(Of String, Object), ByVal results As ResultWriter, ByVal cmdKind As Integer, Optional ByVal source As List(Of Token) = Nothing)
             SqlRewriter.NoteCasts(sql)
             Using cmd As New SqliteCommand(sql, db)
                 AddArgs(cmd, args)
@@ -308,6 +321,7 @@ Namespace SqlServerStandIn
                         For c As Integer = 0 To r.FieldCount - 1
                             names.Add(r.GetName(c))
                             Dim type As String = r.GetDataTypeName(c)
+                            If String.IsNullOrEmpty(type) Then type = SqlRewriter.ResultType(source, c, r.GetName(c), args)
                             If String.IsNullOrEmpty(type) Then SqlRewriter.CastTypes.TryGetValue(r.GetName(c), type)
                             declared.Add(type)
                         Next

@@ -323,6 +323,16 @@ Namespace SqlServerStandIn
             Return sb.ToString
         End Function
 
+        ''' <summary>Declared types of the tables' columns as "table.column", and as "column" where the name has one type in every table.</summary>
+        Public ColumnTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+
+        Public Sub NoteColumn(ByVal table As String, ByVal column As String, ByVal type As String)
+            type = type.Replace(" ", "")
+            ColumnTypes(table & "." & column) = type
+            Dim known As String = Nothing
+            ColumnTypes(column) = If(ColumnTypes.TryGetValue(column, known) AndAlso known <> type, "", type)
+        End Sub
+
         ''' <summary>The items of the select list of the SELECT at k; head ends after SELECT [DISTINCT] [TOP n], fromAt is its FROM (or end).</summary>
         Public Function SelectItems(ByVal t As List(Of Token), ByVal k As Integer, ByRef head As Integer, ByRef fromAt As Integer) As List(Of List(Of Token))
             head = k + 1
@@ -385,6 +395,114 @@ Namespace SqlServerStandIn
                 k = t.FindIndex(Function(x) x.Is_("APPLY"))
             End While
             Return t
+        End Function
+
+        ''' <summary>The type SQL Server gives result column c (named name) of the SELECT t where SQLite declares none: that of
+        ''' the column it reads, of the aggregate over it, the CAST/CONVERT target or the literal; Nothing when unknown.</summary>
+        Public Function ResultType(ByVal t As List(Of Token), ByVal c As Integer, ByVal name As String, ByVal args As IDictionary(Of String, Object)) As String
+            If t Is Nothing OrElse t.Count = 0 OrElse Not t(0).Is_("SELECT") Then Return Nothing
+            Dim head As Integer, fromAt As Integer
+            Dim items = SelectItems(t, 0, head, fromAt)
+            Dim item As List(Of Token)
+            If c < items.Count AndAlso Not items.Any(Function(i) i.Count > 0 AndAlso i(i.Count - 1).Text = "*") Then
+                item = items(c)
+            Else
+                item = items.FirstOrDefault(Function(i) String.Equals(ItemName(i), name, StringComparison.OrdinalIgnoreCase))
+            End If
+            Return If(item Is Nothing, Nothing, ExprType(ItemExpr(item), t, args))
+        End Function
+
+        Private Function ExprType(ByVal e As List(Of Token), ByVal scope As List(Of Token), ByVal args As IDictionary(Of String, Object)) As String
+            If e.Count = 0 Then Return Nothing
+            If e(0).Text = "(" AndAlso Closing(e, 0) = e.Count - 1 Then
+                Dim inner As List(Of Token) = e.Skip(1).Take(e.Count - 2).ToList
+                If inner.Count > 0 AndAlso inner(0).Is_("SELECT") Then Return ResultType(inner, 0, "", args)
+                Return ExprType(inner, scope, args)
+            End If
+            If e.Count = 1 Then
+                Dim x As Token = e(0)
+                Select Case x.Kind
+                    Case "s"c : Return "varchar"
+                    Case "n"c
+                        If x.Text.ToLower.Contains("e") Then Return "float"
+                        If x.Text.Contains(".") Then Return "decimal(38," & (x.Text.Length - x.Text.IndexOf(".") - 1) & ")"
+                        Return If(x.Text.Length > 9, "bigint", "int")
+                    Case "v"c
+                        Dim v As Object = Nothing
+                        If args Is Nothing OrElse Not args.TryGetValue(x.Text, v) OrElse v Is Nothing Then Return Nothing
+                        If TypeOf v Is Integer OrElse TypeOf v Is Short OrElse TypeOf v Is Byte Then Return "int"
+                        If TypeOf v Is Long Then Return "bigint"
+                        If TypeOf v Is Decimal Then Return "decimal(38," & ((Decimal.GetBits(CDec(v))(3) >> 16) And 255) & ")"
+                        If TypeOf v Is Double Then Return "float"
+                        If TypeOf v Is Boolean Then Return "bit"
+                        If TypeOf v Is DateTime Then Return "datetime"
+                        If TypeOf v Is String Then Return "nvarchar"
+                    Case "w"c
+                        Dim known As String = Nothing
+                        If ColumnTypes.TryGetValue(x.Text, known) AndAlso known <> "" Then Return known
+                End Select
+                Return Nothing
+            End If
+            If e.Count = 3 AndAlso e(1).Text = "." Then
+                ' alias.column: a column of the table, or of the derived table (SELECT ...), that has this alias.
+                For j As Integer = 1 To scope.Count - 1
+                    If Not (scope(j).Kind = "w"c AndAlso scope(j).Text = e(0).Text AndAlso (j + 1 >= scope.Count OrElse scope(j + 1).Text <> ".")) Then Continue For
+                    Dim at As Integer = If(scope(j - 1).Is_("AS"), j - 2, j - 1)
+                    If at < 0 Then Continue For
+                    Dim known As String = Nothing
+                    If scope(at).Text = ")" Then
+                        Dim open As Integer = at, depth As Integer = 0
+                        For o As Integer = at To 0 Step -1
+                            If scope(o).Text = ")" Then depth += 1
+                            If scope(o).Text = "(" Then depth -= 1
+                            If depth = 0 Then open = o : Exit For
+                        Next
+                        Return ResultType(scope.Skip(open + 1).Take(at - open - 1).ToList, Integer.MaxValue, e(2).Text, args)
+                    ElseIf scope(at).Kind = "w"c AndAlso ColumnTypes.TryGetValue(scope(at).Text & "." & e(2).Text, known) Then
+                        Return known
+                    End If
+                Next
+                Return ExprType(e.Skip(2).ToList, scope, args)
+            End If
+            If e(0).Kind = "w"c AndAlso e(1).Text = "(" AndAlso Closing(e, 1) = e.Count - 1 Then
+                Dim a = Arguments(e, 1, e.Count - 1)
+                Dim first As String = If(a.Count > 0, ExprType(a(0), scope, args), Nothing)
+                Select Case e(0).Text.ToUpper
+                    Case "COUNT", "YEAR", "MONTH", "DAY", "DATEPART", "DATEDIFF", "LEN", "CHARINDEX", "DATALENGTH" : Return "int"
+                    Case "COUNT_BIG" : Return "bigint"
+                    Case "GETDATE", "DATEADD", "SYSDATETIME" : Return "datetime"
+                    Case "MIN", "MAX", "ABS", "ROUND", "FLOOR", "CEILING" : Return first
+                    Case "ISNULL", "COALESCE" : Return If(first, If(a.Count > 1, ExprType(a(1), scope, args), Nothing))
+                    Case "SUM", "AVG"
+                        Dim d As String = If(first, "").ToLower
+                        If d Like "*int" Then Return If(d = "bigint", "bigint", "int")
+                        If d.StartsWith("decimal") OrElse d.StartsWith("numeric") Then
+                            Dim scale As Integer = If(d.Contains(","), CInt(d.Substring(d.IndexOf(",") + 1).TrimEnd(")"c)), 0)
+                            Return "decimal(38," & If(e(0).Is_("AVG"), Math.Max(scale, 6), scale) & ")"
+                        End If
+                        If d.Contains("money") Then Return "money"
+                        If d = "float" OrElse d = "real" Then Return "float"
+                        Return Nothing
+                    Case "CAST"
+                        Dim asAt As Integer = a(0).FindLastIndex(Function(x) x.Is_("AS"))
+                        Return String.Join("", a(0).Skip(asAt + 1).Select(Function(x) x.Text))
+                    Case "CONVERT"
+                        Return String.Join("", a(0).Select(Function(x) x.Text))
+                End Select
+                Return If(StringFunctions.Contains(e(0).Text.ToUpper), "varchar", Nothing)
+            End If
+            If e(0).Is_("CASE") Then
+                Dim thenAt As Integer = e.FindIndex(Function(x) x.Is_("THEN"))
+                If thenAt < 0 Then Return Nothing
+                Dim depth As Integer = 0, last As Integer = thenAt + 1
+                While last < e.Count AndAlso Not (depth = 0 AndAlso e(last).Is_("WHEN", "ELSE", "END"))
+                    If e(last).Text = "(" Then depth += 1
+                    If e(last).Text = ")" Then depth -= 1
+                    last += 1
+                End While
+                Return ExprType(e.Skip(thenAt + 1).Take(last - thenAt - 1).ToList, scope, args)
+            End If
+            Return Nothing
         End Function
 
         Public Const NowExpr As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
