@@ -235,6 +235,19 @@ Namespace SqlServerStandIn
             Return TextColumns.Contains(x.Text)
         End Function
 
+        ''' <summary>True when the = at k sets a column in an UPDATE's SET list.</summary>
+        Private Function Assigns(ByVal t As List(Of Token), ByVal k As Integer) As Boolean
+            If Not t(0).Is_("UPDATE") Then Return False
+            Dim depth As Integer = 0, inSet As Boolean = False
+            For j As Integer = 0 To k - 1
+                If t(j).Text = "(" Then depth += 1
+                If t(j).Text = ")" Then depth -= 1
+                If depth = 0 AndAlso t(j).Is_("SET") Then inSet = True
+                If depth = 0 AndAlso t(j).Is_("WHERE", "FROM") Then inSet = False
+            Next
+            Return inSet AndAlso depth = 0
+        End Function
+
         ''' <summary>Rewrites a statement's tokens to SQLite text.</summary>
         Public Function Rewrite(ByVal t As List(Of Token), Optional ByVal args As IDictionary(Of String, Object) = Nothing) As String
             Dim sb As New StringBuilder
@@ -250,6 +263,9 @@ Namespace SqlServerStandIn
                     Case "n"c, "p"c
                         If x.Text = "+" AndAlso (IsText(t, k - 1, -1, args) OrElse IsText(t, k + 1, 1, args)) Then
                             sb.Append("|| ")
+                        ElseIf (x.Text = "=" OrElse x.Text = "<>" OrElse x.Text = "!=") AndAlso k + 1 < t.Count AndAlso t(k + 1).Is_("NULL") AndAlso Not Assigns(t, k) Then
+                            ' LINQ to SQL sends a comparison with Nothing as "= NULL", which SQL Server's provider sends as IS [NOT] NULL.
+                            sb.Append(If(x.Text = "=", "IS ", "IS NOT "))
                         Else
                             sb.Append(x.Text).Append(" ")
                         End If
