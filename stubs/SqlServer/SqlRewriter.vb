@@ -518,7 +518,25 @@ Namespace SqlServerStandIn
                 End While
                 Return ExprType(e.Skip(thenAt + 1).Take(last - thenAt - 1).ToList, scope, args)
             End If
-            Return Nothing
+            ' Arithmetic: the operand type of highest precedence (float, decimal, money, bigint, int); text when + joins text.
+            Dim parts As New List(Of List(Of Token)) From {New List(Of Token)}
+            Dim level As Integer = 0
+            For j As Integer = 0 To e.Count - 1
+                If e(j).Text = "(" Then level += 1
+                If e(j).Text = ")" Then level -= 1
+                If level = 0 AndAlso j > 0 AndAlso e(j).Kind = "p"c AndAlso "+-*/%".Contains(e(j).Text) AndAlso parts(parts.Count - 1).Count > 0 Then
+                    parts.Add(New List(Of Token))
+                Else
+                    parts(parts.Count - 1).Add(e(j))
+                End If
+            Next
+            If parts.Count < 2 Then Return Nothing
+            Dim types = parts.Select(Function(x) If(ExprType(x, scope, args), "").ToLower).ToList
+            Dim rank As Func(Of String, Integer) = Function(x) If(x Like "*char*" OrElse x = "text", 6, If(x Like "date*", 5, If(x = "float" OrElse x = "real", 4, If(x Like "decimal*" OrElse x Like "numeric*", 3, If(x Like "*money", 2, If(x = "bigint", 1, If(x Like "*int" OrElse x = "bit", 0, -1)))))))
+            If types.Any(Function(x) rank(x) < 0) Then Return Nothing
+            Dim top As String = types.OrderByDescending(rank).First
+            If Not top.StartsWith("decimal") AndAlso Not top.StartsWith("numeric") Then Return If(top = "bit", "int", top)
+            Return "decimal(38," & types.Where(Function(x) x.Contains(",")).Select(Function(x) CInt(x.Substring(x.IndexOf(",") + 1).TrimEnd(")"c))).DefaultIfEmpty(0).Max & ")"
         End Function
 
         Public Const NowExpr As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
