@@ -3,12 +3,16 @@ Public Class fEinheiten
     Private Sub TblEinheitenBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblEinheitenBindingNavigatorSaveItem.Click
         ' Commit the pending cell and row edit first, or UpdateAll misses the last change.
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's open cell is committed here.
+        Me.TblEinheitenDataGridView.EndEdit()
         Me.TblEinheitenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
 
     End Sub
 
     Private Sub fEinheiten_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.TblEinheitenDataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.TblEinheitenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblEinheiten)
 
     End Sub

@@ -12,6 +12,8 @@ Public Class fKrisen
     End Sub
 
     Private Sub fKrisen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.TblKrisenDataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.TblKrisenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblKrisen)
 
     End Sub

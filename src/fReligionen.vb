@@ -3,6 +3,8 @@ Public Class fReligionen
     Private Sub TblReligionenBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblReligionenBindingNavigatorSaveItem.Click
         ' Commit the cell and row still in edit first, or UpdateAll misses them.
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's open cell is committed here.
+        Me.TblReligionenDataGridView.EndEdit()
         Me.TblReligionenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
 
@@ -10,6 +12,8 @@ Public Class fReligionen
 
     Private Sub fReligionen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so rows are replaced, not appended.
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.TblReligionenDataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.TblReligionenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblReligionen)
 
     End Sub

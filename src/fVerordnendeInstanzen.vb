@@ -1,6 +1,8 @@
 Public Class fVerordnendeInstanzen
 
     Private Sub fVerordnendeInstanzen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.TblVerordnendeInstantenDataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.TblVerordnendeInstantenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblVerordnendeInstanten)
 
     End Sub
@@ -13,6 +15,8 @@ Public Class fVerordnendeInstanzen
         ' Validate and EndEdit commit the cell and row still in edit, else UpdateAll misses the
         ' last change.
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's open cell is committed here.
+        Me.TblVerordnendeInstantenDataGridView.EndEdit()
         Me.TblVerordnendeInstantenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
     End Sub

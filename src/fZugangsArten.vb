@@ -4,12 +4,16 @@ Public Class fZugangsArten
         ' Commit the grid's pending cell edit and current row first, otherwise UpdateAll never
         ' sees them.
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's open cell is committed here.
+        Me.TblZugangsartenDataGridView.EndEdit()
         Me.TblZugangsartenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
 
     End Sub
 
     Private Sub fZugangsArten_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.TblZugangsartenDataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.TblZugangsartenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblZugangsarten)
 
     End Sub

@@ -4,12 +4,16 @@ Public Class fleistungen
         ' Validate and EndEdit commit the cell and row still being edited; otherwise UpdateAll
         ' would not see them.
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's open cell is committed here.
+        Me.TblleistungenDataGridView.EndEdit()
         Me.TblleistungenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
 
     End Sub
 
     Private Sub fleistungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.TblleistungenDataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         ' Work areas load first so the combo column can resolve each service's lst_berID when the
         ' rows bind.
         Me.TblArbeitsbereicheTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblArbeitsbereiche)

@@ -4,6 +4,8 @@ Public Class fwohnsituation
         Me.Validate()
         ' Validate and EndEdit commit the open cell and row first; otherwise UpdateAll skips the
         ' last edit.
+        ' Mono's Validate does nothing, so the grid's open cell is committed here.
+        Me.TblWohnsituationenDataGridView.EndEdit()
         Me.TblWohnsituationenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
 
@@ -11,6 +13,8 @@ Public Class fwohnsituation
 
     Private Sub fwohnsituation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so each fill replaces the rows already loaded.
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.TblWohnsituationenDataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.TblWohnsituationenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblWohnsituationen)
 
     End Sub
