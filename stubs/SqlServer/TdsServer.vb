@@ -61,6 +61,11 @@ Namespace SqlServerStandIn
                     Dim type As Integer, status As Integer
                     Dim payload() As Byte = ReadMessage(type, status)
                     If payload Is Nothing Then Exit Do
+                    If (status And &H18) <> 0 Then
+                        ' RESETCONNECTION: a pooled connection is handed on, as sp_reset_connection would.
+                        NoCount = False
+                        Database.RollbackTran(Me)
+                    End If
                     Select Case type
                         Case &H12 : PreLogin()
                         Case &H10 : Login(payload)
@@ -588,10 +593,23 @@ Namespace SqlServerStandIn
                             c.Kind = "float" : c.Size = 8
                         ElseIf TypeOf v Is Byte() Then
                             c.Kind = "binary"
+                        ElseIf data.All(Function(r2) r2(col) Is Nothing OrElse TypeOf r2(col) Is DBNull OrElse Text.RegularExpressions.Regex.IsMatch(r2(col).ToString, "^\d{4}-\d\d-\d\d( \d\d:\d\d:\d\d(\.\d+)?)?$")) Then
+                            c.Kind = "datetime"
                         End If
                         Exit For
                     Next
             End Select
+            If c.Kind = "decimal" Then
+                ' SQLite keeps what it was given: the scale grows so that stored values come back unrounded.
+                For Each row In data
+                    If row(col) Is Nothing OrElse TypeOf row(col) Is DBNull Then Continue For
+                    Dim m As Decimal
+                    If Not Decimal.TryParse(Convert.ToString(row(col), Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, m) Then Continue For
+                    m /= 1.0000000000000000000000000000D
+                    c.Scale = Math.Min(Math.Max(c.Scale, (Decimal.GetBits(m)(3) >> 16) And 255), 10)
+                    c.Precision = Math.Min(Math.Max(c.Precision, c.Scale + Decimal.Truncate(Math.Abs(m)).ToString.Length), 38)
+                Next
+            End If
             Return c
         End Function
 
