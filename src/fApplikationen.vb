@@ -10,11 +10,15 @@ Public Class fApplikationen
 
     Private Sub TblApplikationenBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblApplikationenBindingNavigatorSaveItem.Click
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's open cell is committed here.
+        Me.dgvApplikationen.EndEdit()
         Me.TblApplikationenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
     End Sub
 
     Private Sub fApplikationen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.dgvApplikationen.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.TblApplikationenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblApplikationen)
     End Sub
 

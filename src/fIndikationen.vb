@@ -10,11 +10,15 @@ Public Class fIndikationen
 
     Private Sub TblIndikationenBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblIndikationenBindingNavigatorSaveItem.Click
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's open cell is committed here.
+        Me.dgvIndikationen.EndEdit()
         Me.TblIndikationenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
     End Sub
 
     Private Sub fIndikationen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid turns its new-row line into a pending empty row on each fill or delete; rows are added with the + button there.
+        Me.dgvIndikationen.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.TblIndikationenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblIndikationen)
     End Sub
 
