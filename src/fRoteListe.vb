@@ -47,6 +47,12 @@ Public Class fRoteListe
     ''' </summary>
     Private Sub Save()
         Me.Validate()
+        ' Mono's Validate does nothing, so the focused field's binding is written here.
+        If Me.ActiveControl IsNot Nothing Then
+            For Each b As Binding In Me.ActiveControl.DataBindings
+                b.WriteValue()
+            Next
+        End If
         DataChanged = True
         TblRoteListeLightBindingSource.EndEdit()
         ' Checkfields only looks at the text boxes, so only the row shown at the moment is
@@ -190,6 +196,8 @@ Public Class fRoteListe
     End Sub
 
     Private Sub TblRoteListeLightBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblRoteListeLightBindingSource.PositionChanged
+        ' Mono reports position -1 while it binds a filled list, where Current throws.
+        If TblRoteListeLightBindingSource.Position < 0 Then Exit Sub
         _RoteListeLight = CType(TblRoteListeLightBindingSource.Current, tblRoteListeLight)
     End Sub
 
