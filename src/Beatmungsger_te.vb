@@ -22,4 +22,9 @@ Public Class fBeatmungsgeräte
     Private Sub TblBeatmungsgeräteDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblBeatmungsgeräteDataGridView.DataError
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblBeatmungsgeräteDataGridView.EndEdit()
+    End Sub
 End Class

@@ -35,4 +35,9 @@ Public Class fApplikationen
     Private Sub dgvApplikationen_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvApplikationen.DataError
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.dgvApplikationen.EndEdit()
+    End Sub
 End Class

@@ -17,4 +17,9 @@ Public Class fBetreuungsnetz
         Me.TblBetreuungsnetzTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblBetreuungsnetz)
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.dgvbtn.EndEdit()
+    End Sub
 End Class

@@ -23,4 +23,9 @@ Public Class fEinheiten
     Private Sub TblEinheitenDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblEinheitenDataGridView.DataError
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblEinheitenDataGridView.EndEdit()
+    End Sub
 End Class

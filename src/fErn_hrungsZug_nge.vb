@@ -21,4 +21,9 @@ Public Class fErnährungsZugänge
     Private Sub TblErnährungsZugängeDataGridView_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblErnährungsZugängeDataGridView.CurrentCellDirtyStateChanged
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblErnährungsZugängeDataGridView.EndEdit()
+    End Sub
 End Class

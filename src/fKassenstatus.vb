@@ -17,4 +17,9 @@ Public Class fKassenstatus
         Me.TblKassenStatusTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblKassenStatus)
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.dgvStatus.EndEdit()
+    End Sub
 End Class

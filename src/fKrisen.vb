@@ -18,4 +18,8 @@ Public Class fKrisen
 
     End Sub
 
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblKrisenDataGridView.EndEdit()
+    End Sub
 End Class

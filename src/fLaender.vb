@@ -21,4 +21,9 @@ Public Class fLaender
     Private Sub TbllaenderDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TbllaenderDataGridView.DataError
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TbllaenderDataGridView.EndEdit()
+    End Sub
 End Class

@@ -15,4 +15,8 @@ Public Class fSterbeort
         Me.TblSterbeortTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblSterbeort)
     End Sub
 
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblSterbeortDataGridView.EndEdit()
+    End Sub
 End Class

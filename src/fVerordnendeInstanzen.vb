@@ -27,4 +27,8 @@ Public Class fVerordnendeInstanzen
         TblVerordnendeInstantenDataGridView.Height = Height - 180
     End Sub
 
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblVerordnendeInstantenDataGridView.EndEdit()
+    End Sub
 End Class

@@ -17,4 +17,9 @@ Public Class fZugangsArten
         Me.TblZugangsartenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblZugangsarten)
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblZugangsartenDataGridView.EndEdit()
+    End Sub
 End Class

@@ -34,4 +34,9 @@ Public Class fleistungen
     Private Sub TblleistungenDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblleistungenDataGridView.DataError
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblleistungenDataGridView.EndEdit()
+    End Sub
 End Class

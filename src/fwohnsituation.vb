@@ -18,4 +18,9 @@ Public Class fwohnsituation
         Me.TblWohnsituationenTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblWohnsituationen)
 
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's navigator adds the row without validating, so the grid's open cell is committed first.
+        Me.TblWohnsituationenDataGridView.EndEdit()
+    End Sub
 End Class
