@@ -196,8 +196,8 @@ Public Class fRoteListe
     End Sub
 
     Private Sub TblRoteListeLightBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblRoteListeLightBindingSource.PositionChanged
-        ' Mono reports position -1 while it binds a filled list, where Current throws.
-        If TblRoteListeLightBindingSource.Position < 0 Then Exit Sub
+        ' Mono reports position -1 while it binds a filled list, where Current throws; an empty list still clears the entry.
+        If TblRoteListeLightBindingSource.Position < 0 AndAlso TblRoteListeLightBindingSource.Count > 0 Then Exit Sub
         _RoteListeLight = CType(TblRoteListeLightBindingSource.Current, tblRoteListeLight)
     End Sub
 
