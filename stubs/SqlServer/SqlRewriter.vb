@@ -403,7 +403,12 @@ Namespace SqlServerStandIn
                 t.RemoveRange(k - 1, aliasAt - k + 2)
                 For j As Integer = t.Count - 3 To 0 Step -1
                     If t(j).Kind = "w"c AndAlso t(j).Text = name AndAlso t(j + 1).Text = "." AndAlso columns.ContainsKey(t(j + 2).Text) Then
-                        Dim q As List(Of Token) = columns(t(j + 2).Text)
+                        Dim q As New List(Of Token)(columns(t(j + 2).Text))
+                        ' A select item keeps the column's name.
+                        If j > 0 AndAlso (t(j - 1).Text = "," OrElse t(j - 1).Is_("SELECT")) AndAlso (j + 3 = t.Count OrElse t(j + 3).Text = "," OrElse t(j + 3).Is_("FROM")) Then
+                            q.Add(New Token("w"c, "AS"))
+                            q.Add(New Token("w"c, t(j + 2).Text, True))
+                        End If
                         t.RemoveRange(j, 3)
                         t.InsertRange(j, q)
                     End If
