@@ -261,7 +261,9 @@ Namespace SqlServerStandIn
                     Case "s"c
                         sb.Append(x.Text).Append(" ")
                     Case "n"c, "p"c
-                        If x.Text = "+" AndAlso (IsText(t, k - 1, -1, args) OrElse IsText(t, k + 1, 1, args)) Then
+                        If x.Text = "." AndAlso k > 0 AndAlso t(k - 1).Is_("FROM", "JOIN") Then
+                            ' An empty database name: FROM .INFORMATION_SCHEMA.COLUMNS
+                        ElseIf x.Text = "+" AndAlso (IsText(t, k - 1, -1, args) OrElse IsText(t, k + 1, 1, args)) Then
                             sb.Append("|| ")
                         ElseIf (x.Text = "=" OrElse x.Text = "<>" OrElse x.Text = "!=") AndAlso k + 1 < t.Count AndAlso t(k + 1).Is_("NULL") AndAlso Not Assigns(t, k) Then
                             ' LINQ to SQL sends a comparison with Nothing as "= NULL", which SQL Server's provider sends as IS [NOT] NULL.
@@ -283,7 +285,7 @@ Namespace SqlServerStandIn
                         If x.Is_("dbo") AndAlso nextText = "." Then
                             k += 2 : Continue While
                         End If
-                        If nextText = "." AndAlso k + 2 < t.Count AndAlso (t(k + 2).Is_("dbo", "INFORMATION_SCHEMA") OrElse t(k + 2).Text = ".") Then
+                        If nextText = "." AndAlso k + 2 < t.Count AndAlso (t(k + 2).Is_("dbo", "INFORMATION_SCHEMA") OrElse t(k + 2).Text = ".") AndAlso Not x.Is_("FROM", "JOIN") Then
                             k += If(t(k + 2).Text = ".", 3, 2) : Continue While
                         End If
                         If x.Is_("INFORMATION_SCHEMA", "sys") AndAlso nextText = "." AndAlso k + 2 < t.Count Then
