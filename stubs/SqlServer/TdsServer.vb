@@ -644,7 +644,8 @@ Namespace SqlServerStandIn
                 Select Case Kind
                     Case "int"
                         If isNull Then w.Write(CByte(0)) : Return
-                        Dim n As Long = Convert.ToInt64(If(TypeOf v Is String, Double.Parse(CStr(v), Globalization.CultureInfo.InvariantCulture), v))
+                        ' SQL Server truncates to int (AVG over int, a fraction stored in an int column).
+                        Dim n As Long = If(TypeOf v Is Long, CLng(v), CLng(Math.Truncate(Convert.ToDouble(v, Globalization.CultureInfo.InvariantCulture))))
                         w.Write(CByte(Size))
                         Select Case Size
                             Case 1 : w.Write(CByte(n And 255))
