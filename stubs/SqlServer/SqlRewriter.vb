@@ -404,7 +404,7 @@ Namespace SqlServerStandIn
                 Next
                 t.RemoveRange(k - 1, aliasAt - k + 2)
                 For j As Integer = t.Count - 3 To 0 Step -1
-                    If t(j).Kind = "w"c AndAlso t(j).Text = name AndAlso t(j + 1).Text = "." AndAlso columns.ContainsKey(t(j + 2).Text) Then
+                    If t(j).Kind = "w"c AndAlso String.Equals(t(j).Text, name, StringComparison.OrdinalIgnoreCase) AndAlso t(j + 1).Text = "." AndAlso columns.ContainsKey(t(j + 2).Text) Then
                         Dim q As New List(Of Token)(columns(t(j + 2).Text))
                         ' A select item keeps the column's name.
                         If j > 0 AndAlso (t(j - 1).Text = "," OrElse t(j - 1).Is_("SELECT")) AndAlso (j + 3 = t.Count OrElse t(j + 3).Text = "," OrElse t(j + 3).Is_("FROM")) Then
@@ -469,7 +469,7 @@ Namespace SqlServerStandIn
             If e.Count = 3 AndAlso e(1).Text = "." Then
                 ' alias.column: a column of the table, or of the derived table (SELECT ...), that has this alias.
                 For j As Integer = 1 To scope.Count - 1
-                    If Not (scope(j).Kind = "w"c AndAlso scope(j).Text = e(0).Text AndAlso (j + 1 >= scope.Count OrElse scope(j + 1).Text <> ".")) Then Continue For
+                    If Not (scope(j).Kind = "w"c AndAlso String.Equals(scope(j).Text, e(0).Text, StringComparison.OrdinalIgnoreCase) AndAlso (j + 1 >= scope.Count OrElse scope(j + 1).Text <> ".")) Then Continue For
                     Dim at As Integer = If(scope(j - 1).Is_("AS"), j - 2, j - 1)
                     If at < 0 Then Continue For
                     Dim known As String = Nothing
