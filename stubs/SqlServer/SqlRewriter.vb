@@ -261,7 +261,9 @@ Namespace SqlServerStandIn
                     Case "s"c
                         sb.Append(x.Text).Append(" ")
                     Case "n"c, "p"c
-                        If x.Text = "+" AndAlso (IsText(t, k - 1, -1, args) OrElse IsText(t, k + 1, 1, args)) Then
+                        If x.Text = "." AndAlso k > 0 AndAlso t(k - 1).Is_("FROM", "JOIN") Then
+                            ' An empty database name: FROM .INFORMATION_SCHEMA.COLUMNS
+                        ElseIf x.Text = "+" AndAlso (IsText(t, k - 1, -1, args) OrElse IsText(t, k + 1, 1, args)) Then
                             sb.Append("|| ")
                         ElseIf (x.Text = "=" OrElse x.Text = "<>" OrElse x.Text = "!=") AndAlso k + 1 < t.Count AndAlso t(k + 1).Is_("NULL") AndAlso Not Assigns(t, k) Then
                             ' LINQ to SQL sends a comparison with Nothing as "= NULL", which SQL Server's provider sends as IS [NOT] NULL.
@@ -283,7 +285,7 @@ Namespace SqlServerStandIn
                         If x.Is_("dbo") AndAlso nextText = "." Then
                             k += 2 : Continue While
                         End If
-                        If nextText = "." AndAlso k + 2 < t.Count AndAlso (t(k + 2).Is_("dbo", "INFORMATION_SCHEMA") OrElse t(k + 2).Text = ".") Then
+                        If nextText = "." AndAlso k + 2 < t.Count AndAlso (t(k + 2).Is_("dbo", "INFORMATION_SCHEMA") OrElse t(k + 2).Text = ".") AndAlso Not x.Is_("FROM", "JOIN") Then
                             k += If(t(k + 2).Text = ".", 3, 2) : Continue While
                         End If
                         If x.Is_("INFORMATION_SCHEMA", "sys") AndAlso nextText = "." AndAlso k + 2 < t.Count Then
@@ -402,8 +404,13 @@ Namespace SqlServerStandIn
                 Next
                 t.RemoveRange(k - 1, aliasAt - k + 2)
                 For j As Integer = t.Count - 3 To 0 Step -1
-                    If t(j).Kind = "w"c AndAlso t(j).Text = name AndAlso t(j + 1).Text = "." AndAlso columns.ContainsKey(t(j + 2).Text) Then
-                        Dim q As List(Of Token) = columns(t(j + 2).Text)
+                    If t(j).Kind = "w"c AndAlso String.Equals(t(j).Text, name, StringComparison.OrdinalIgnoreCase) AndAlso t(j + 1).Text = "." AndAlso columns.ContainsKey(t(j + 2).Text) Then
+                        Dim q As New List(Of Token)(columns(t(j + 2).Text))
+                        ' A select item keeps the column's name.
+                        If j > 0 AndAlso (t(j - 1).Text = "," OrElse t(j - 1).Is_("SELECT")) AndAlso (j + 3 = t.Count OrElse t(j + 3).Text = "," OrElse t(j + 3).Is_("FROM")) Then
+                            q.Add(New Token("w"c, "AS"))
+                            q.Add(New Token("w"c, t(j + 2).Text, True))
+                        End If
                         t.RemoveRange(j, 3)
                         t.InsertRange(j, q)
                     End If
@@ -462,7 +469,7 @@ Namespace SqlServerStandIn
             If e.Count = 3 AndAlso e(1).Text = "." Then
                 ' alias.column: a column of the table, or of the derived table (SELECT ...), that has this alias.
                 For j As Integer = 1 To scope.Count - 1
-                    If Not (scope(j).Kind = "w"c AndAlso scope(j).Text = e(0).Text AndAlso (j + 1 >= scope.Count OrElse scope(j + 1).Text <> ".")) Then Continue For
+                    If Not (scope(j).Kind = "w"c AndAlso String.Equals(scope(j).Text, e(0).Text, StringComparison.OrdinalIgnoreCase) AndAlso (j + 1 >= scope.Count OrElse scope(j + 1).Text <> ".")) Then Continue For
                     Dim at As Integer = If(scope(j - 1).Is_("AS"), j - 2, j - 1)
                     If at < 0 Then Continue For
                     Dim known As String = Nothing
