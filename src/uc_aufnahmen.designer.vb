@@ -383,6 +383,7 @@ Partial Class uc_aufnahmen
         Me.Pat_wosIDLabel.Text = "Wohnsituation:"
         Me.Pat_wosIDLabel.Location = New System.Drawing.Point(6, 22)
         Me.Pat_wosIDLabel.AutoSize = True
+        Me.Voz_wosIDComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Voz_wosIDComboBox.DataSource = Me.TblWohnsituationenBindingSource
         Me.Voz_wosIDComboBox.DisplayMember = "wosBezeichnung"
         Me.Voz_wosIDComboBox.ValueMember = "wosID"
@@ -392,6 +393,7 @@ Partial Class uc_aufnahmen
         Me.Label1.Text = "ARGE-Status:"
         Me.Label1.Location = New System.Drawing.Point(6, 49)
         Me.Label1.AutoSize = True
+        Me.voz_agsid.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.voz_agsid.DataSource = Me.TblARGEStatusBindingSource
         Me.voz_agsid.DisplayMember = "agsname"
         Me.voz_agsid.ValueMember = "agsid"
@@ -426,6 +428,7 @@ Partial Class uc_aufnahmen
         Me.GbPflegeGrad.Location = New System.Drawing.Point(206, 194)
         Me.GbPflegeGrad.Size = New System.Drawing.Size(190, 50)
         Me.GbPflegeGrad.Text = "Pflegegrad bei Beginn"
+        Me.voz_dgaid.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.voz_dgaid.DataSource = Me.TblDiagnoseartenBindingSource
         Me.voz_dgaid.DisplayMember = "dganame"
         Me.voz_dgaid.ValueMember = "dgaid"
@@ -504,6 +507,7 @@ Partial Class uc_aufnahmen
         Me.Label3.Text = "Erwartungen kongruent:"
         Me.Label3.Location = New System.Drawing.Point(6, 238)
         Me.Label3.AutoSize = True
+        Me.cbvoz_ansIDErwartungenKongruent.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbvoz_ansIDErwartungenKongruent.DataSource = Me.TblAnswersBindingSourceKongruent
         Me.cbvoz_ansIDErwartungenKongruent.DisplayMember = "ansText"
         Me.cbvoz_ansIDErwartungenKongruent.ValueMember = "ansid"
@@ -513,6 +517,7 @@ Partial Class uc_aufnahmen
         Me.Label2.Text = "Erwartungen realisierbar:"
         Me.Label2.Location = New System.Drawing.Point(6, 265)
         Me.Label2.AutoSize = True
+        Me.cbvoz_voz_ansIDErwartungenRealisierbar.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbvoz_voz_ansIDErwartungenRealisierbar.DataSource = Me.TblAnswersBindingSourceRealisierbar
         Me.cbvoz_voz_ansIDErwartungenRealisierbar.DisplayMember = "ansText"
         Me.cbvoz_voz_ansIDErwartungenRealisierbar.ValueMember = "ansid"
@@ -544,6 +549,7 @@ Partial Class uc_aufnahmen
         Me.Label16.Text = "Tatsächliche Maßnahme:"
         Me.Label16.Location = New System.Drawing.Point(6, 102)
         Me.Label16.AutoSize = True
+        Me.BinaryTextComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.BinaryTextComboBox1.DataSource = Me.TblMassnahmenBindingSource
         Me.BinaryTextComboBox1.DisplayMember = "masText"
         Me.BinaryTextComboBox1.ValueMember = "masid"
@@ -564,7 +570,7 @@ Partial Class uc_aufnahmen
         Me.vozDatumEndeField.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.vozDatumEndeField.Location = New System.Drawing.Point(6, 19)
         Me.vozDatumEndeField.Size = New System.Drawing.Size(150, 20)
-        Me.vozDatumEndeField.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TblVerordnungsZyklenBindingSource, "vozDatumEnde", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Now.Date))
+        Me.vozDatumEndeField.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TblVerordnungsZyklenBindingSource, "vozDatumEnde", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.DateTimePicker.MinimumDateTime))
         Me.gbAbschluss.Controls.Add(Me.vozDatumEndeField)
         Me.gbAbschluss.Location = New System.Drawing.Point(6, 6)
         Me.gbAbschluss.Size = New System.Drawing.Size(390, 50)
@@ -628,6 +634,7 @@ Partial Class uc_aufnahmen
         Me.gbPflegeGradEnde.Location = New System.Drawing.Point(402, 62)
         Me.gbPflegeGradEnde.Size = New System.Drawing.Size(190, 50)
         Me.gbPflegeGradEnde.Text = "Pflegegrad bei Ende"
+        Me.cbPatWunschErfuellt.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbPatWunschErfuellt.DataSource = Me.TblPatientenWunschErfuelltBindingSource
         Me.cbPatWunschErfuellt.DisplayMember = "pweText"
         Me.cbPatWunschErfuellt.ValueMember = "pweid"
@@ -668,16 +675,10 @@ Partial Class uc_aufnahmen
         Me.TabStripAufnahme.Size = New System.Drawing.Size(816, 380)
         Me.TabStripAufnahme.Name = "TabStripAufnahme"
         '
-        'The up-downs show 0 for an empty value and hand their Decimal on as Integer
-        '
-        For Each nud As System.Windows.Forms.NumericUpDown In New System.Windows.Forms.NumericUpDown() {Me.VozPflegestufeNumericUpDown, Me.VozPflegeGradBeginnNumericUpDown, Me.vozPalliativeRehabilitation, Me.vozSymptomlinderung, Me.vozKeinKrankenhaus, Me.vozKeineLebensverlaengerndenMassnahmen, Me.vozInRuheGelassenWerden, Me.vozSelbstbestimmung, Me.vozPatientenWunschLevel, Me.vozUnterstuetzungBetreuungsnetz, Me.vozSicherung, Me.vozPalliativMedPflege, Me.UpDownPflegeEnde, Me.UpDownPflegeGradEnde}
-            nud.DataBindings("Value").NullValue = 0D
-            AddHandler nud.DataBindings("Value").Parse, AddressOf NumericUpDownValue_Parse
-        Next
-        '
         'uc_aufnahmen
         '
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabStripAufnahme, Me.gbAufnahmen, Me.gbFallMitarbeiter, Me.BNAufnahme})
+        SetNullValues(Me)
         Me.BackColor = System.Drawing.Color.FromArgb(200, 255, 255)
         Me.Name = "uc_aufnahmen"
         Me.Size = New System.Drawing.Size(826, 560)
@@ -686,9 +687,23 @@ Partial Class uc_aufnahmen
 
     End Sub
 
-    ''' <summary> Mono's Binding turns no Decimal into a Nullable(Of Integer), so the value is handed on as
-    ''' Integer.
+    ''' <summary> Mono's Binding turns neither a Decimal nor DBNull into a Nullable(Of Integer): each
+    ''' binding of this control (not of the user controls on it) writes Nothing for an empty value,
+    ''' and an up-down hands its value on as Integer.
     ''' </summary>
+    Private Sub SetNullValues(ByVal parent As System.Windows.Forms.Control)
+        For Each c As System.Windows.Forms.Control In parent.Controls
+            For Each b As System.Windows.Forms.Binding In c.DataBindings
+                b.DataSourceNullValue = Nothing
+                If TypeOf c Is System.Windows.Forms.NumericUpDown Then
+                    b.NullValue = 0D
+                    AddHandler b.Parse, AddressOf NumericUpDownValue_Parse
+                End If
+            Next
+            If Not TypeOf c Is System.Windows.Forms.UserControl Then SetNullValues(c)
+        Next
+    End Sub
+
     Private Sub NumericUpDownValue_Parse(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs)
         e.Value = CInt(e.Value)
     End Sub

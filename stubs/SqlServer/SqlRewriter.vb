@@ -235,6 +235,19 @@ Namespace SqlServerStandIn
             Return TextColumns.Contains(x.Text)
         End Function
 
+        ''' <summary>True when the = at k sets a column in an UPDATE's SET list.</summary>
+        Private Function Assigns(ByVal t As List(Of Token), ByVal k As Integer) As Boolean
+            If Not t(0).Is_("UPDATE") Then Return False
+            Dim depth As Integer = 0, inSet As Boolean = False
+            For j As Integer = 0 To k - 1
+                If t(j).Text = "(" Then depth += 1
+                If t(j).Text = ")" Then depth -= 1
+                If depth = 0 AndAlso t(j).Is_("SET") Then inSet = True
+                If depth = 0 AndAlso t(j).Is_("WHERE", "FROM") Then inSet = False
+            Next
+            Return inSet AndAlso depth = 0
+        End Function
+
         ''' <summary>Rewrites a statement's tokens to SQLite text.</summary>
         Public Function Rewrite(ByVal t As List(Of Token), Optional ByVal args As IDictionary(Of String, Object) = Nothing) As String
             Dim sb As New StringBuilder
@@ -248,8 +261,13 @@ Namespace SqlServerStandIn
                     Case "s"c
                         sb.Append(x.Text).Append(" ")
                     Case "n"c, "p"c
-                        If x.Text = "+" AndAlso (IsText(t, k - 1, -1, args) OrElse IsText(t, k + 1, 1, args)) Then
+                        If x.Text = "." AndAlso k > 0 AndAlso t(k - 1).Is_("FROM", "JOIN") Then
+                            ' An empty database name: FROM .INFORMATION_SCHEMA.COLUMNS
+                        ElseIf x.Text = "+" AndAlso (IsText(t, k - 1, -1, args) OrElse IsText(t, k + 1, 1, args)) Then
                             sb.Append("|| ")
+                        ElseIf (x.Text = "=" OrElse x.Text = "<>" OrElse x.Text = "!=") AndAlso k + 1 < t.Count AndAlso t(k + 1).Is_("NULL") AndAlso Not Assigns(t, k) Then
+                            ' LINQ to SQL sends a comparison with Nothing as "= NULL", which SQL Server's provider sends as IS [NOT] NULL.
+                            sb.Append(If(x.Text = "=", "IS ", "IS NOT "))
                         Else
                             sb.Append(x.Text).Append(" ")
                         End If
@@ -267,7 +285,7 @@ Namespace SqlServerStandIn
                         If x.Is_("dbo") AndAlso nextText = "." Then
                             k += 2 : Continue While
                         End If
-                        If nextText = "." AndAlso k + 2 < t.Count AndAlso (t(k + 2).Is_("dbo", "INFORMATION_SCHEMA") OrElse t(k + 2).Text = ".") Then
+                        If nextText = "." AndAlso k + 2 < t.Count AndAlso (t(k + 2).Is_("dbo", "INFORMATION_SCHEMA") OrElse t(k + 2).Text = ".") AndAlso Not x.Is_("FROM", "JOIN") Then
                             k += If(t(k + 2).Text = ".", 3, 2) : Continue While
                         End If
                         If x.Is_("INFORMATION_SCHEMA", "sys") AndAlso nextText = "." AndAlso k + 2 < t.Count Then
@@ -321,6 +339,211 @@ Namespace SqlServerStandIn
             End While
             If limits.ContainsKey(t.Count) Then sb.Append(" LIMIT " & limits(t.Count))
             Return sb.ToString
+        End Function
+
+        ''' <summary>Declared types of the tables' columns as "table.column", and as "column" where the name has one type in every table.</summary>
+        Public ColumnTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+
+        Public Sub NoteColumn(ByVal table As String, ByVal column As String, ByVal type As String)
+            type = type.Replace(" ", "")
+            ColumnTypes(table & "." & column) = type
+            Dim known As String = Nothing
+            ColumnTypes(column) = If(ColumnTypes.TryGetValue(column, known) AndAlso known <> type, "", type)
+        End Sub
+
+        ''' <summary>The items of the select list of the SELECT at k; head ends after SELECT [DISTINCT] [TOP n], fromAt is its FROM (or end).</summary>
+        Public Function SelectItems(ByVal t As List(Of Token), ByVal k As Integer, ByRef head As Integer, ByRef fromAt As Integer) As List(Of List(Of Token))
+            head = k + 1
+            If head < t.Count AndAlso t(head).Is_("DISTINCT") Then head += 1
+            If head + 1 < t.Count AndAlso t(head).Is_("TOP") Then head = If(t(head + 1).Text = "(", Closing(t, head + 1) + 1, head + 2)
+            Dim items As New List(Of List(Of Token)) From {New List(Of Token)}
+            Dim depth As Integer = 0
+            fromAt = head
+            While fromAt < t.Count
+                Dim x As Token = t(fromAt)
+                If x.Text = "(" Then depth += 1
+                If x.Text = ")" Then depth -= 1
+                If depth < 0 OrElse (depth = 0 AndAlso x.Is_("FROM", "UNION", "WHERE", "INTO")) Then Exit While
+                If depth = 0 AndAlso x.Text = "," Then items.Add(New List(Of Token)) Else items(items.Count - 1).Add(x)
+                fromAt += 1
+            End While
+            Return items
+        End Function
+
+        ''' <summary>The name a select item gives its column: its alias or the column it reads.</summary>
+        Private Function ItemName(ByVal item As List(Of Token)) As String
+            Return If(item.Count = 0, "", item(item.Count - 1).Text)
+        End Function
+
+        ''' <summary>A select item without its alias.</summary>
+        Private Function ItemExpr(ByVal item As List(Of Token)) As List(Of Token)
+            Dim n As Integer = item.Count
+            If n > 2 AndAlso item(n - 2).Is_("AS") Then Return item.Take(n - 2).ToList
+            If n > 1 AndAlso item(n - 1).Kind = "w"c AndAlso item(n - 2).Text <> "." AndAlso Not item(n - 1).Is_("END") Then Return item.Take(n - 1).ToList
+            Return item
+        End Function
+
+        ''' <summary>OUTER/CROSS APPLY (SELECT ...) AS a, which SQLite lacks: each a.column becomes the correlated subquery
+        ''' (SELECT [TOP n] column FROM ...), the same one row for the aggregates and TOP (1) that LINQ to SQL applies.</summary>
+        Public Function Lateral(ByVal t As List(Of Token)) As List(Of Token)
+            Dim k As Integer = t.FindIndex(Function(x) x.Is_("APPLY"))
+            While k > 0 AndAlso t(k - 1).Is_("OUTER", "CROSS") AndAlso k + 2 < t.Count AndAlso t(k + 1).Text = "(" AndAlso t(k + 2).Is_("SELECT")
+                Dim close As Integer = Closing(t, k + 1)
+                Dim aliasAt As Integer = If(close + 1 < t.Count AndAlso t(close + 1).Is_("AS"), close + 2, close + 1)
+                Dim name As String = t(aliasAt).Text
+                Dim inner As List(Of Token) = t.GetRange(k + 2, close - k - 2)
+                Dim head As Integer, fromAt As Integer
+                Dim columns As New Dictionary(Of String, List(Of Token))(StringComparer.OrdinalIgnoreCase)
+                For Each item In SelectItems(inner, 0, head, fromAt)
+                    Dim q As New List(Of Token) From {New Token("p"c, "(")}
+                    q.AddRange(inner.Take(head))
+                    q.AddRange(ItemExpr(item))
+                    q.AddRange(inner.Skip(fromAt))
+                    q.Add(New Token("p"c, ")"))
+                    columns(ItemName(item)) = q
+                Next
+                t.RemoveRange(k - 1, aliasAt - k + 2)
+                For j As Integer = t.Count - 3 To 0 Step -1
+                    If t(j).Kind = "w"c AndAlso String.Equals(t(j).Text, name, StringComparison.OrdinalIgnoreCase) AndAlso t(j + 1).Text = "." AndAlso columns.ContainsKey(t(j + 2).Text) Then
+                        Dim q As New List(Of Token)(columns(t(j + 2).Text))
+                        ' A select item keeps the column's name.
+                        If j > 0 AndAlso (t(j - 1).Text = "," OrElse t(j - 1).Is_("SELECT")) AndAlso (j + 3 = t.Count OrElse t(j + 3).Text = "," OrElse t(j + 3).Is_("FROM")) Then
+                            q.Add(New Token("w"c, "AS"))
+                            q.Add(New Token("w"c, t(j + 2).Text, True))
+                        End If
+                        t.RemoveRange(j, 3)
+                        t.InsertRange(j, q)
+                    End If
+                Next
+                k = t.FindIndex(Function(x) x.Is_("APPLY"))
+            End While
+            Return t
+        End Function
+
+        ''' <summary>The type SQL Server gives result column c (named name) of the SELECT t where SQLite declares none: that of
+        ''' the column it reads, of the aggregate over it, the CAST/CONVERT target or the literal; Nothing when unknown.</summary>
+        Public Function ResultType(ByVal t As List(Of Token), ByVal c As Integer, ByVal name As String, ByVal args As IDictionary(Of String, Object)) As String
+            If t Is Nothing OrElse t.Count = 0 OrElse Not t(0).Is_("SELECT") Then Return Nothing
+            Dim head As Integer, fromAt As Integer
+            Dim items = SelectItems(t, 0, head, fromAt)
+            Dim item As List(Of Token)
+            If c < items.Count AndAlso Not items.Any(Function(i) i.Count > 0 AndAlso i(i.Count - 1).Text = "*") Then
+                item = items(c)
+            Else
+                item = items.FirstOrDefault(Function(i) String.Equals(ItemName(i), name, StringComparison.OrdinalIgnoreCase))
+            End If
+            Return If(item Is Nothing, Nothing, ExprType(ItemExpr(item), t, args))
+        End Function
+
+        Private Function ExprType(ByVal e As List(Of Token), ByVal scope As List(Of Token), ByVal args As IDictionary(Of String, Object)) As String
+            If e.Count = 0 Then Return Nothing
+            If e(0).Text = "(" AndAlso Closing(e, 0) = e.Count - 1 Then
+                Dim inner As List(Of Token) = e.Skip(1).Take(e.Count - 2).ToList
+                If inner.Count > 0 AndAlso inner(0).Is_("SELECT") Then Return ResultType(inner, 0, "", args)
+                Return ExprType(inner, scope, args)
+            End If
+            If e.Count = 1 Then
+                Dim x As Token = e(0)
+                Select Case x.Kind
+                    Case "s"c : Return "varchar"
+                    Case "n"c
+                        If x.Text.ToLower.Contains("e") Then Return "float"
+                        If x.Text.Contains(".") Then Return "decimal(38," & (x.Text.Length - x.Text.IndexOf(".") - 1) & ")"
+                        Return If(x.Text.Length > 9, "bigint", "int")
+                    Case "v"c
+                        Dim v As Object = Nothing
+                        If args Is Nothing OrElse Not args.TryGetValue(x.Text, v) OrElse v Is Nothing Then Return Nothing
+                        If TypeOf v Is Integer OrElse TypeOf v Is Short OrElse TypeOf v Is Byte Then Return "int"
+                        If TypeOf v Is Long Then Return "bigint"
+                        If TypeOf v Is Decimal Then Return "decimal(38," & ((Decimal.GetBits(CDec(v))(3) >> 16) And 255) & ")"
+                        If TypeOf v Is Double Then Return "float"
+                        If TypeOf v Is Boolean Then Return "bit"
+                        If TypeOf v Is DateTime Then Return "datetime"
+                        If TypeOf v Is String Then Return "nvarchar"
+                    Case "w"c
+                        Dim known As String = Nothing
+                        If ColumnTypes.TryGetValue(x.Text, known) AndAlso known <> "" Then Return known
+                End Select
+                Return Nothing
+            End If
+            If e.Count = 3 AndAlso e(1).Text = "." Then
+                ' alias.column: a column of the table, or of the derived table (SELECT ...), that has this alias.
+                For j As Integer = 1 To scope.Count - 1
+                    If Not (scope(j).Kind = "w"c AndAlso String.Equals(scope(j).Text, e(0).Text, StringComparison.OrdinalIgnoreCase) AndAlso (j + 1 >= scope.Count OrElse scope(j + 1).Text <> ".")) Then Continue For
+                    Dim at As Integer = If(scope(j - 1).Is_("AS"), j - 2, j - 1)
+                    If at < 0 Then Continue For
+                    Dim known As String = Nothing
+                    If scope(at).Text = ")" Then
+                        Dim open As Integer = at, depth As Integer = 0
+                        For o As Integer = at To 0 Step -1
+                            If scope(o).Text = ")" Then depth += 1
+                            If scope(o).Text = "(" Then depth -= 1
+                            If depth = 0 Then open = o : Exit For
+                        Next
+                        Return ResultType(scope.Skip(open + 1).Take(at - open - 1).ToList, Integer.MaxValue, e(2).Text, args)
+                    ElseIf scope(at).Kind = "w"c AndAlso ColumnTypes.TryGetValue(scope(at).Text & "." & e(2).Text, known) Then
+                        Return known
+                    End If
+                Next
+                Return ExprType(e.Skip(2).ToList, scope, args)
+            End If
+            If e(0).Kind = "w"c AndAlso e(1).Text = "(" AndAlso Closing(e, 1) = e.Count - 1 Then
+                Dim a = Arguments(e, 1, e.Count - 1)
+                Dim first As String = If(a.Count > 0, ExprType(a(0), scope, args), Nothing)
+                Select Case e(0).Text.ToUpper
+                    Case "COUNT", "YEAR", "MONTH", "DAY", "DATEPART", "DATEDIFF", "LEN", "CHARINDEX", "DATALENGTH" : Return "int"
+                    Case "COUNT_BIG" : Return "bigint"
+                    Case "GETDATE", "DATEADD", "SYSDATETIME" : Return "datetime"
+                    Case "MIN", "MAX", "ABS", "ROUND", "FLOOR", "CEILING" : Return first
+                    Case "ISNULL", "COALESCE" : Return If(first, If(a.Count > 1, ExprType(a(1), scope, args), Nothing))
+                    Case "SUM", "AVG"
+                        Dim d As String = If(first, "").ToLower
+                        If d Like "*int" Then Return If(d = "bigint", "bigint", "int")
+                        If d.StartsWith("decimal") OrElse d.StartsWith("numeric") Then
+                            Dim scale As Integer = If(d.Contains(","), CInt(d.Substring(d.IndexOf(",") + 1).TrimEnd(")"c)), 0)
+                            Return "decimal(38," & If(e(0).Is_("AVG"), Math.Max(scale, 6), scale) & ")"
+                        End If
+                        If d.Contains("money") Then Return "money"
+                        If d = "float" OrElse d = "real" Then Return "float"
+                        Return Nothing
+                    Case "CAST"
+                        Dim asAt As Integer = a(0).FindLastIndex(Function(x) x.Is_("AS"))
+                        Return String.Join("", a(0).Skip(asAt + 1).Select(Function(x) x.Text))
+                    Case "CONVERT"
+                        Return String.Join("", a(0).Select(Function(x) x.Text))
+                End Select
+                Return If(StringFunctions.Contains(e(0).Text.ToUpper), "varchar", Nothing)
+            End If
+            If e(0).Is_("CASE") Then
+                Dim thenAt As Integer = e.FindIndex(Function(x) x.Is_("THEN"))
+                If thenAt < 0 Then Return Nothing
+                Dim depth As Integer = 0, last As Integer = thenAt + 1
+                While last < e.Count AndAlso Not (depth = 0 AndAlso e(last).Is_("WHEN", "ELSE", "END"))
+                    If e(last).Text = "(" Then depth += 1
+                    If e(last).Text = ")" Then depth -= 1
+                    last += 1
+                End While
+                Return ExprType(e.Skip(thenAt + 1).Take(last - thenAt - 1).ToList, scope, args)
+            End If
+            ' Arithmetic: the operand type of highest precedence (float, decimal, money, bigint, int); text when + joins text.
+            Dim parts As New List(Of List(Of Token)) From {New List(Of Token)}
+            Dim level As Integer = 0
+            For j As Integer = 0 To e.Count - 1
+                If e(j).Text = "(" Then level += 1
+                If e(j).Text = ")" Then level -= 1
+                If level = 0 AndAlso j > 0 AndAlso e(j).Kind = "p"c AndAlso "+-*/%".Contains(e(j).Text) AndAlso parts(parts.Count - 1).Count > 0 Then
+                    parts.Add(New List(Of Token))
+                Else
+                    parts(parts.Count - 1).Add(e(j))
+                End If
+            Next
+            If parts.Count < 2 Then Return Nothing
+            Dim types = parts.Select(Function(x) If(ExprType(x, scope, args), "").ToLower).ToList
+            Dim rank As Func(Of String, Integer) = Function(x) If(x Like "*char*" OrElse x = "text", 6, If(x Like "date*", 5, If(x = "float" OrElse x = "real", 4, If(x Like "decimal*" OrElse x Like "numeric*", 3, If(x Like "*money", 2, If(x = "bigint", 1, If(x Like "*int" OrElse x = "bit", 0, -1)))))))
+            If types.Any(Function(x) rank(x) < 0) Then Return Nothing
+            Dim top As String = types.OrderByDescending(rank).First
+            If Not top.StartsWith("decimal") AndAlso Not top.StartsWith("numeric") Then Return If(top = "bit", "int", top)
+            Return "decimal(38," & types.Where(Function(x) x.Contains(",")).Select(Function(x) CInt(x.Substring(x.IndexOf(",") + 1).TrimEnd(")"c))).DefaultIfEmpty(0).Max & ")"
         End Function
 
         Public Const NowExpr As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
