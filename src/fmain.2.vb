@@ -90,6 +90,8 @@ Partial Public Class fmain
     ''' check appear over a visible form.
     ''' </summary>
     Private Sub fmain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Mono lays the split panels out only after the last Resize, so the tree is sized again here.
+        resize_form()
         If PallicareUser.UserIstArzt Then
             With Me.TimerMedikation
                 .Enabled = True
