@@ -31,6 +31,20 @@ Public Class DruckTests
     End Sub
 
     <Fact>
+    Public Sub Einzelfallevaluation_ohne_Verordnung_meldet_dass_keine_moeglich_ist()
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.tblPatienten.patNummer = "P-1001")
+        Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportEinzelfallEvaluaion(fall.vozID))
+        Assert.Contains(meldungen, Function(m) m.Contains("keine Verordnungen"))
+    End Sub
+
+    <Fact>
+    Public Sub Statistik_ohne_Stellen_des_Jahres_wird_nicht_erstellt()
+        Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportStatistik("1990", "1"))
+        Assert.Contains(meldungen, Function(m) m.Contains("1990 kann keine Statistik"))
+    End Sub
+
+    <Fact>
     Public Sub Patienten_in_Excel_schreibt_jeden_aktiven_Patienten_in_eine_Zeile()
         Dim datei As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mappe1.txt")
         IO.File.Delete(datei)
