@@ -1,3 +1,5 @@
+Imports System.ComponentModel
+
 ''' <summary>
 ''' For Mono: a BindingSource that raises PositionChanged as .NET does. Mono raises it on every list
 ''' reset, also when an empty list stays without a position, so a handler that clears the form and
@@ -24,8 +26,62 @@ End Class
 ''' For Mono: its Binding constructor drops the formattingEnabled argument, so the designer's
 ''' bindings, all made with True, would throw where .NET reports a value that a control cannot
 ''' show (a new record's empty date) or parse. This switches formatting on as the designer asked.
+''' The designers also bind check boxes' CheckState to Boolean fields and up-downs' Decimal Value
+''' to Nullable number fields; .NET's binding converts between these itself, Mono's asks the
+''' types' converters and fails with an invalid cast, so Register adds those conversions.
 ''' </summary>
 Module MonoBindings
+
+    Friend Sub Register()
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        TypeDescriptor.AddAttributes(GetType(Boolean), New TypeConverterAttribute(GetType(BooleanToCheckStateConverter)))
+        TypeDescriptor.AddAttributes(GetType(CheckState), New TypeConverterAttribute(GetType(CheckStateToBooleanConverter)))
+        TypeDescriptor.AddAttributes(GetType(Decimal), New TypeConverterAttribute(GetType(DecimalToNullableConverter)))
+    End Sub
+
+    Friend Class BooleanToCheckStateConverter
+        Inherits BooleanConverter
+
+        Public Overrides Function CanConvertTo(ByVal context As ITypeDescriptorContext, ByVal destinationType As Type) As Boolean
+            Return destinationType Is GetType(CheckState) OrElse MyBase.CanConvertTo(context, destinationType)
+        End Function
+
+        Public Overrides Function ConvertTo(ByVal context As ITypeDescriptorContext, ByVal culture As Globalization.CultureInfo, ByVal value As Object, ByVal destinationType As Type) As Object
+            If destinationType Is GetType(CheckState) Then Return If(CBool(value), CheckState.Checked, CheckState.Unchecked)
+            Return MyBase.ConvertTo(context, culture, value, destinationType)
+        End Function
+    End Class
+
+    Friend Class CheckStateToBooleanConverter
+        Inherits EnumConverter
+
+        Public Sub New(ByVal type As Type)
+            MyBase.New(type)
+        End Sub
+
+        Public Overrides Function CanConvertTo(ByVal context As ITypeDescriptorContext, ByVal destinationType As Type) As Boolean
+            Return destinationType Is GetType(Boolean) OrElse destinationType Is GetType(Boolean?) OrElse MyBase.CanConvertTo(context, destinationType)
+        End Function
+
+        Public Overrides Function ConvertTo(ByVal context As ITypeDescriptorContext, ByVal culture As Globalization.CultureInfo, ByVal value As Object, ByVal destinationType As Type) As Object
+            If destinationType Is GetType(Boolean) OrElse destinationType Is GetType(Boolean?) Then Return CType(value, CheckState) <> CheckState.Unchecked
+            Return MyBase.ConvertTo(context, culture, value, destinationType)
+        End Function
+    End Class
+
+    Friend Class DecimalToNullableConverter
+        Inherits DecimalConverter
+
+        Public Overrides Function CanConvertTo(ByVal context As ITypeDescriptorContext, ByVal destinationType As Type) As Boolean
+            Return Nullable.GetUnderlyingType(destinationType) IsNot Nothing OrElse MyBase.CanConvertTo(context, destinationType)
+        End Function
+
+        Public Overrides Function ConvertTo(ByVal context As ITypeDescriptorContext, ByVal culture As Globalization.CultureInfo, ByVal value As Object, ByVal destinationType As Type) As Object
+            Dim zahl As Type = Nullable.GetUnderlyingType(destinationType)
+            If zahl IsNot Nothing Then Return Convert.ChangeType(value, zahl)
+            Return MyBase.ConvertTo(context, culture, value, destinationType)
+        End Function
+    End Class
 
     ''' <summary>
     ''' For a binding that the code adds itself, since Add pushes the value at once.
