@@ -37,6 +37,20 @@ Module MonoBindings
         TypeDescriptor.AddAttributes(GetType(Boolean), New TypeConverterAttribute(GetType(BooleanToCheckStateConverter)))
         TypeDescriptor.AddAttributes(GetType(CheckState), New TypeConverterAttribute(GetType(CheckStateToBooleanConverter)))
         TypeDescriptor.AddAttributes(GetType(Decimal), New TypeConverterAttribute(GetType(DecimalToNullableConverter)))
+        AddHandler Application.ThreadException, AddressOf OnThreadException
+    End Sub
+
+    ''' <summary>
+    ''' .NET hands an exception met while a grid reads a cell's value for display to the grid's
+    ''' DataError event and shows the cell empty; Mono lets it out of the message loop, which then
+    ''' ends the program. Such an exception is dropped here; any other is shown as .NET shows it.
+    ''' </summary>
+    Private Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        Dim frames = New Diagnostics.StackTrace(e.Exception).GetFrames()
+        If frames IsNot Nothing AndAlso frames.Any(Function(f) f.GetMethod().DeclaringType Is GetType(DataGridViewCell) AndAlso f.GetMethod().Name = "GetValue") Then Exit Sub
+        Using dialog As New ThreadExceptionDialog(e.Exception)
+            If dialog.ShowDialog() = DialogResult.Abort Then Application.Exit()
+        End Using
     End Sub
 
     Friend Class BooleanToCheckStateConverter
@@ -90,6 +104,19 @@ Module MonoBindings
         b.FormattingEnabled = True
         Return b
     End Function
+
+    ''' <summary>
+    ''' For Mono: a control whose bindings or list DataSource the designer set before it had a
+    ''' parent does not get the BindingContext when its parents get it later, so it neither shows
+    ''' nor writes its field and lists nothing; .NET hands the context on. Handing it over binds it.
+    ''' </summary>
+    Sub ConnectToContext(ByVal c As Control)
+        If c.BindingContext Is Nothing Then Exit Sub
+        For Each child As Control In c.Controls
+            If child.DataBindings.Count > 0 OrElse (TypeOf child Is ListControl AndAlso CType(child, ListControl).DataSource IsNot Nothing) Then child.BindingContext = c.BindingContext
+            ConnectToContext(child)
+        Next
+    End Sub
 
     Sub EnableFormatting(ByVal c As Control)
         For Each b As Binding In c.DataBindings

@@ -184,8 +184,9 @@ Public Class uc_detail
     Public Overridable Sub InitControl()
     End Sub
     Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
-        ' For Mono, whose Binding constructor drops formattingEnabled: see MonoBindings.
+        ' For Mono, whose Binding constructor drops formattingEnabled and leaves designer-set bindings unbound: see MonoBindings.
         MonoBindings.EnableFormatting(Me)
+        MonoBindings.ConnectToContext(Me)
         MyBase.OnBindingContextChanged(e)
     End Sub
 

@@ -52,7 +52,7 @@ Partial Class uc_verlauf
         Me.ContextMenuStripdgvVerlauf = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.TSGruppeAnlegen = New System.Windows.Forms.ToolStripMenuItem()
         Me.TSGruppeAdd = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TblVerlaufBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblVerlaufBindingSource = New MonoBindingSource(Me.components)
         Me.pbTabPage1 = New System.Windows.Forms.PictureBox()
         Me.TabPageTeilnehmer = New System.Windows.Forms.TabPage()
         Me.dgvTeilnehmer = New System.Windows.Forms.DataGridView()
