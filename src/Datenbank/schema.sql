@@ -1350,6 +1350,9 @@ INSERT INTO [dbo].[tblSterbeort] ([stoname]) VALUES ('zu Hause'), ('Krankenhaus'
 INSERT INTO [dbo].[tblVollmachtarten] ([vmaname]) VALUES ('nicht bekannt'), ('vorhanden'), ('nicht vorhanden');
 INSERT INTO [dbo].[tblVerordnendeInstanten] ([vinBezeichnung], [vinActive]) VALUES ('nicht bekannt', 1), ('Krankenhaus', 1), ('Pflegedienst', 1), ('sonstige', 1);
 INSERT INTO [dbo].[tblARGEStatus] ([agsname]) VALUES ('nicht bekannt');
+INSERT INTO [dbo].[tblRechsStati] ([jusName], [jusaktiv]) VALUES ('nicht bekannt', 1);
+INSERT INTO [dbo].[tblPflegeStati] ([spfname], [spfaktiv]) VALUES ('nicht bekannt', 1);
+INSERT INTO [dbo].[tblAngehoerigenBeziehung] ([astText], [astaktiv]) VALUES ('nicht bekannt', 1);
 INSERT INTO [dbo].[tblDiagnosearten] ([dganame]) VALUES ('Tumorerkrankung'), ('Nicht-Tumorerkrankung');
 -- The rows AddNewColumns seeds in the blocks that a complete schema skips.
 INSERT INTO [dbo].[tblAnswers] ([ansText], [ansAktiv]) VALUES ('unbekannt', 1), ('ja', 1), ('nein', 1), ('teilweise', 1);
