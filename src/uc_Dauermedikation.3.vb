@@ -425,6 +425,8 @@ Partial Public Class uc_Dauermedikation
 
             _Zeiten = zeiten.ToList
 
+            ' Mono: its grid takes the first row added to the empty list for a row the user adds and fails; the grid shows the rows after the loop.
+            dgvZeitDosis.DataSource = Nothing
             For Each zeit As String In zeiten
                 Dim zpd As New tblDauerMedikationenZeitplanDosis
                 ' Each entry in the schedule string must be an integer schedule id, e.g. "1;3;5"
@@ -432,6 +434,7 @@ Partial Public Class uc_Dauermedikation
                 zpd.mzd_mzpid = CInt(zeit)
                 TblDauerMedikationenZeitplanDosisBindingSource.Add(zpd)
             Next
+            dgvZeitDosis.DataSource = TblDauerMedikationenZeitplanDosisBindingSource
         End If
 
         _isNewAdded = True

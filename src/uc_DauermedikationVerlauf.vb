@@ -73,7 +73,6 @@ Public Class uc_DauermedikationVerlauf
         C = New DataGridViewTextBoxColumn
         C.Name = "mdvID"
         C.HeaderText = ""
-        C.Width = "0"
         C.DefaultCellStyle = s
         C.Visible = False
         C.ReadOnly = True
