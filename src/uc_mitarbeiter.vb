@@ -116,6 +116,7 @@ Public Class uc_mitarbeiter
 
         Me.TblMitarbeiterBindingSource.DataSource = mitarbeiter
         Me.TblArbeitsbereicheBindingSource.DataSource = db.tblArbeitsbereiche
+        Me.dgvmtt.DataSource = Nothing ' for Mono: its grid keeps the old rows' position and loses the cells' binding when the list under it is replaced
         Me.TblMitarbeiterArbeitsbereicheBindingSource.DataSource = mitarbeiter.tblMitarbeiterArbeitsbereiche
         Me.dgvmtt.DataSource = Me.TblMitarbeiterArbeitsbereicheBindingSource
 
@@ -147,6 +148,7 @@ Public Class uc_mitarbeiter
         Me.TblArbeitsbereicheBindingSource.DataSource = db.tblArbeitsbereiche
         ' The area grid is bound to the new record's child collection, so rows added in the grid
         ' belong to this record.
+        Me.dgvmtt.DataSource = Nothing ' for Mono: its grid keeps the old rows' position and loses the cells' binding when the list under it is replaced
         Me.TblMitarbeiterArbeitsbereicheBindingSource.DataSource = mitarbeiter.tblMitarbeiterArbeitsbereiche
 
         Me.dgvmtt.DataSource = Me.TblMitarbeiterArbeitsbereicheBindingSource
