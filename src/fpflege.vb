@@ -340,6 +340,7 @@ Public Class fpflege
             ' SelectedPesonObject.
             Me.Cancel = False
             GetPersonenObject()
+            Me.DialogResult = DialogResult.OK ' for Mono: ends the dialog as closing does, so the other windows are enabled again (Hide alone leaves them disabled)
             Me.Hide()
             If Me.Parent IsNot Nothing Then Me.Parent.Focus()
         End If
