@@ -340,7 +340,8 @@ Public Class fpflege
             ' SelectedPesonObject.
             Me.Cancel = False
             GetPersonenObject()
-            Me.DialogResult = DialogResult.OK ' for Mono: ends the dialog as closing does, so the other windows are enabled again (Hide alone leaves them disabled)
+            ' Mono: hiding alone leaves a dialog's owners disabled; a DialogResult ends it as on .NET.
+            If Me.Modal Then Me.DialogResult = DialogResult.OK
             Me.Hide()
             If Me.Parent IsNot Nothing Then Me.Parent.Focus()
         End If
