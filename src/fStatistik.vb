@@ -5,6 +5,8 @@ Public Class fStatistik
 
     Private Sub fStatistik_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TblStatistikTableAdapter.Fill(Me._SAPV_QUATALINDataSet.tblStatistik)
+        ' Mono leaves a filled list at position -1, where Current throws; the first row is current as on .NET.
+        Me.TblStatistikBindingSource.Position = 0
         Enable()
         CalculateSum()
     End Sub
@@ -113,10 +115,14 @@ Public Class fStatistik
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         JustAdded = True
         SetEnableState(True)
+        ' Mono's navigator adds the row after this handler and leaves the old row current; the new last row is made current once it is added.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.TblStatistikBindingSource.MoveLast))
     End Sub
     Private Sub TblStatistikBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblStatistikBindingNavigatorSaveItem.Click
         ' Validate pushes any pending text box edit into the row before EndEdit and UpdateAll.
         Me.Validate()
+        ' Mono's Validate does nothing, so the text boxes' bindings are validated here.
+        Me.ValidateChildren()
         Me.TblStatistikBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
         CalculateSum()
