@@ -94,6 +94,9 @@ Module MonoBindings
     Sub EnableFormatting(ByVal c As Control)
         For Each b As Binding In c.DataBindings
             b.FormattingEnabled = True
+            ' Mono writes an empty choice back as DBNull, which neither an entity reference nor a Nullable field takes (validation fails and the form stays open); .NET writes Nothing there.
+            Dim feld As PropertyDescriptor = If(TypeOf b.DataSource Is ITypedList, CType(b.DataSource, ITypedList).GetItemProperties(Nothing).Find(b.BindingMemberInfo.BindingField, True), Nothing)
+            If feld IsNot Nothing AndAlso (b.PropertyName = "SelectedItem" OrElse Nullable.GetUnderlyingType(feld.PropertyType) IsNot Nothing) Then b.DataSourceNullValue = Nothing
         Next
         For Each child As Control In c.Controls
             EnableFormatting(child)

@@ -101,8 +101,6 @@ Partial Public Class uc_person
     ''' </summary>
     Public Sub New()
         InitializeComponent()
-        ' for Mono: an empty choice is written back as Nothing, as on .NET, not as DBNull (which fails validation and keeps the form open)
-        Me.per_relidCombobox.DataBindings(0).DataSourceNullValue = Nothing : Me.per_lndidHerkunftComboBox.DataBindings(0).DataSourceNullValue = Nothing
     End Sub
 
 End Class
