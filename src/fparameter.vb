@@ -3,6 +3,8 @@ Public Class fparameter
         ' Commits the focused field and current row into the dataset first, or UpdateAll would
         ' skip the last edit.
         Me.Validate()
+        ' for Mono: its Validate does nothing, so the focused field's binding is written here
+        If ActiveControl IsNot Nothing Then ActiveControl.DataBindings.Cast(Of Binding).ToList.ForEach(Sub(b) b.WriteValue())
         Me.TblParameterBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._SAPV_QUATALINDataSet)
 
