@@ -292,7 +292,8 @@ Module module_tools
                 If _AdminConnection Is Nothing Then
                     _AdminConnection = New SqlClient.SqlConnection()
                 End If
-                _AdminConnection.ConnectionString = conn.ConnectionString
+                ' An open connection (fbackup opens it) refuses a new string.
+                If _AdminConnection.State = ConnectionState.Closed Then _AdminConnection.ConnectionString = conn.ConnectionString
             End If
             Return _AdminConnection
         End Get
