@@ -65,7 +65,7 @@ Public Class fTelefonat
         ' Seconds become decimal hours, e.g. 1350 s / 3600 = 0.375, shown as 0.38 with two
         ' decimals.
         Dim vdiffstd As Double = vdiff / 3600
-        Me.TblVerlaufBindingSource.Current.VlfZeitPatient()
+        Me.TblVerlaufBindingSource.Current.VlfZeitPatient = Math.Round(vdiffstd, 2)
         Me.VlfZeitPatientTextBox.Text = vdiffstd.ToString("##0.00")
         Me.SummeTextBox.Text = Me.VlfZeitPatientTextBox.Text
     End Sub
