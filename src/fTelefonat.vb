@@ -30,6 +30,9 @@ Public Class fTelefonat
             .vlfIstRufBereitschaft = False
         End With
 
+        ' For Mono, whose Binding constructor drops formattingEnabled (see MonoBindings): the date
+        ' pickers then pass over the new entry's empty dates, as on .NET, instead of throwing.
+        MonoBindings.EnableFormatting(Me)
         Dim qVerlauf = From v In db.tblVerlauf
         Me.TblVerlaufBindingSource.DataSource = qVerlauf
         ' Registers the new row so that SubmitChanges inserts it.
