@@ -1216,7 +1216,7 @@ SELECT m.masText AS Massnahme, m.masPreis AS Preis, v.voiDatumBeginn AS [Datum B
     CASE WHEN v.voiIstKHArzt = 1 THEN 'KH-Arzt' ELSE 'Vertragsarzt' END AS [Verordnet durch]
 FROM dbo.tblVerordnungen v
     INNER JOIN dbo.tblMassnahmen m ON v.voi_masid = m.masid
-    LEFT JOIN dbo.tblVerordnungsstatus s ON v.voi_stvid = s.stvid
+    INNER JOIN dbo.tblVerordnungsstatus s ON v.voi_stvid = s.stvid
 GO
 CREATE VIEW [dbo].[viwKrisenplan] AS
 SELECT k.kriName, kp.krp_patid, kp.krpMassnahmeOrg, p.perName1, p.perName2, t.titname
