@@ -28,7 +28,8 @@ Public Class fPrintRezept
     End Sub
 
     Private Sub fPrintRezept_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        RezeptDatum.Text = CStr(Now)
+        ' For Mono, whose DateTimePicker.Text takes only its own short date format: the value itself.
+        RezeptDatum.Value = Now
     End Sub
 
     Private Sub SelectToolstripItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectToolstripItem.Click
