@@ -1,6 +1,7 @@
 Public Class fassessment
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         btnPrint.Visible = False
+        pfAssessment.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
         btnPrint.Visible = True
     End Sub
 
