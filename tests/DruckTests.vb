@@ -38,6 +38,32 @@ Public Class DruckTests
         Dim zeilen() As String = IO.File.ReadAllLines(datei)
         Assert.Contains("Muster", String.Join(vbLf, zeilen.Skip(1)))
     End Sub
+
+    <Fact>
+    Public Sub Rezept_traegt_Patient_Text_und_Datum_des_Formulars()
+        Dim patid As Integer = Patienten.Anlegen("P-1001", "Muster", "Erika")
+        Dim formular As New fPrintRezept With {.patid = patid}
+        formular.Show()
+        Dim f As New fCrystal
+        f.SetReportRezept(patid, "Morphin 10 mg", fCrystal.Rezepttyp.Normal, CDate(formular.RezeptDatum.Text), False, False, False)
+        formular.Close()
+        Dim text As String = Inhalt(f)
+        Assert.Contains("Morphin 10 mg", text)
+        Assert.Contains("Muster", text)
+        Assert.Contains(Now.Date.ToString, text)
+    End Sub
+
+    <Fact>
+    Public Sub Assessment_Druckknopf_druckt_das_Formular()
+        Dim datei As String = IO.Path.Combine(IO.Path.GetTempPath, "assessment-" & Guid.NewGuid.ToString & ".png")
+        Dim f As New fassessment
+        f.Show()
+        f.pfAssessment.PrintAction = Drawing.Printing.PrintAction.PrintToFile
+        f.pfAssessment.PrintFileName = datei
+        f.btnPrint.PerformClick()
+        f.Close()
+        Assert.True(IO.File.Exists(datei))
+    End Sub
 End Class
 
 ''' <summary>Patients with an open case, written through the program's LINQ classes.</summary>
