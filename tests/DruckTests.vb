@@ -39,6 +39,19 @@ Public Class DruckTests
     End Sub
 
     <Fact>
+    Public Sub Einzelfallevaluation_ohne_Wohnsituation_meldet_die_fehlenden_Angaben()
+        Dim patid As Integer = Patienten.Anlegen("P-1002", "Beispiel", "Otto")
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
+        If Not fall.tblVerordnungen.Any Then
+            fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 1})
+            dc.SubmitChanges()
+        End If
+        Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportEinzelfallEvaluaion(fall.vozID))
+        Assert.Contains(meldungen, Function(m) m.Contains("Hauptdiagnosen") AndAlso Not m.Contains("constraints"))
+    End Sub
+
+    <Fact>
     Public Sub Statistik_ohne_Stellen_des_Jahres_wird_nicht_erstellt()
         Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportStatistik("1990", "1"))
         Assert.Contains(meldungen, Function(m) m.Contains("1990 kann keine Statistik"))
