@@ -39,6 +39,19 @@ Public Class DruckTests
     End Sub
 
     <Fact>
+    Public Sub Einzelfallevaluation_ohne_Wohnsituation_meldet_die_fehlenden_Angaben()
+        Dim patid As Integer = Patienten.Anlegen("P-1002", "Beispiel", "Otto")
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
+        If Not fall.tblVerordnungen.Any Then
+            fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 1})
+            dc.SubmitChanges()
+        End If
+        Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportEinzelfallEvaluaion(fall.vozID))
+        Assert.Contains(meldungen, Function(m) m.Contains("Hauptdiagnosen") AndAlso Not m.Contains("constraints"))
+    End Sub
+
+    <Fact>
     Public Sub Statistik_ohne_Stellen_des_Jahres_wird_nicht_erstellt()
         Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportStatistik("1990", "1"))
         Assert.Contains(meldungen, Function(m) m.Contains("1990 kann keine Statistik"))
@@ -51,6 +64,32 @@ Public Class DruckTests
         ListPatientenInExcel()
         Dim zeilen() As String = IO.File.ReadAllLines(datei)
         Assert.Contains("Muster", String.Join(vbLf, zeilen.Skip(1)))
+    End Sub
+
+    <Fact>
+    Public Sub Rezept_traegt_Patient_Text_und_Datum_des_Formulars()
+        Dim patid As Integer = Patienten.Anlegen("P-1001", "Muster", "Erika")
+        Dim formular As New fPrintRezept With {.patid = patid}
+        formular.Show()
+        Dim f As New fCrystal
+        f.SetReportRezept(patid, "Morphin 10 mg", fCrystal.Rezepttyp.Normal, CDate(formular.RezeptDatum.Text), False, False, False)
+        formular.Close()
+        Dim text As String = Inhalt(f)
+        Assert.Contains("Morphin 10 mg", text)
+        Assert.Contains("Muster", text)
+        Assert.Contains(Now.Date.ToString, text)
+    End Sub
+
+    <Fact>
+    Public Sub Assessment_Druckknopf_druckt_das_Formular()
+        Dim datei As String = IO.Path.Combine(IO.Path.GetTempPath, "assessment-" & Guid.NewGuid.ToString & ".png")
+        Dim f As New fassessment
+        f.Show()
+        f.pfAssessment.PrintAction = Drawing.Printing.PrintAction.PrintToFile
+        f.pfAssessment.PrintFileName = datei
+        f.btnPrint.PerformClick()
+        f.Close()
+        Assert.True(IO.File.Exists(datei))
     End Sub
 End Class
 
