@@ -100,4 +100,16 @@ Module MonoBindings
         Next
     End Sub
 
+    ''' <summary>
+    ''' Mono hands a user control's binding context on to none of its controls: a pick list whose
+    ''' DataSource was set before it had one stays without items. This gives each list the context.
+    ''' </summary>
+    Sub ConnectLists(ByVal parent As Control, ByVal context As BindingContext)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        For Each c As Control In parent.Controls
+            If TypeOf c Is ListControl AndAlso CType(c, ListControl).DataSource IsNot Nothing Then c.BindingContext = context
+            If Not TypeOf c Is UserControl Then ConnectLists(c, context)
+        Next
+    End Sub
+
 End Module

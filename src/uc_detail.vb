@@ -187,6 +187,8 @@ Public Class uc_detail
         ' For Mono, whose Binding constructor drops formattingEnabled: see MonoBindings.
         MonoBindings.EnableFormatting(Me)
         MyBase.OnBindingContextChanged(e)
+        ' Mono: the pick lists on it get its binding context, see MonoBindings.ConnectLists.
+        MonoBindings.ConnectLists(Me, BindingContext)
     End Sub
 
 End Class
