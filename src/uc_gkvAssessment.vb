@@ -46,11 +46,11 @@ Public Class uc_gkvAssessment
 
         SE = New tblSymptomeEvaluation
         db.tblSymptomeEvaluation.InsertOnSubmit(SE)
-        TblSymptomeEvaluationBindingSource.DataSource = SE
 
         SE.ksgDatum = Now
         SE.ksg_patid = _patid
         SE.ksg_vozid = _vozid
+        TblSymptomeEvaluationBindingSource.DataSource = SE
 
         Dim ptext As String = "Komplexes Symptomgeschehen Assessment "
         If SE.tblPatienten IsNot Nothing Then
