@@ -101,6 +101,16 @@ Module MonoBindings
     End Sub
 
     ''' <summary>
+    ''' For Mono, whose EndEdit writes no control's value into the record as .NET's does: an edit
+    ''' whose control was not left before saving would be lost.
+    ''' </summary>
+    Sub WriteValues(ByVal bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Mono hands a user control's binding context on to none of its controls: a pick list whose
     ''' DataSource was set before it had one stays without items. This gives each list the context.
     ''' </summary>

@@ -104,6 +104,7 @@ Partial Public Class uc_aufnahmen
     Public Overrides Sub save()
         ' Pushes pending control edits into the bound admission before the field check and the
         ' assignments below read it.
+        MonoBindings.WriteValues(TblVerordnungsZyklenBindingSource) ' Mono: EndEdit writes no control's value.
         TblVerordnungsZyklenBindingSource.EndEdit()
         With dgvFallMitarbeiter
             If .CurrentCell IsNot Nothing Then
