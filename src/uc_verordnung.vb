@@ -99,6 +99,7 @@ Public Class uc_verordnung
     Public Overrides Sub save()
 
         ' EndEdit pushes pending control values into the entity before they are checked.
+        MonoBindings.WriteValues(tblverordnungenBindingSource) ' Mono: EndEdit writes no control's value.
         tblverordnungenBindingSource.EndEdit()
 
         If Not Me.CheckFields Then
