@@ -407,7 +407,8 @@ Partial Public Class uc_aufnahmen
         Me.Cursor = Cursors.WaitCursor
         setReport(fda)
         Me.Cursor = Cursors.Default
-        If Not fda.Cancel Then fda.ShowDialog()
+        ' A report that failed to fill has closed itself.
+        If Not fda.Cancel AndAlso Not fda.IsDisposed Then fda.ShowDialog()
     End Sub
 
     Private Sub EvaluationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EvaluationToolStripMenuItem.Click

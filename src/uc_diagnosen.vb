@@ -25,12 +25,13 @@ Public Class uc_diagnosen
         btnUebernehmen = New Button
         Dim pnl As New Panel With {.Dock = DockStyle.Top, .Height = 28}
 
-        cbICD.SetBounds(3, 3, 400, 21)
+        cbICD.Dock = DockStyle.Fill
         cbICD.DropDownStyle = ComboBoxStyle.DropDown
         cbICD.AutoCompleteMode = AutoCompleteMode.SuggestAppend
         cbICD.AutoCompleteSource = AutoCompleteSource.ListItems
         cbICD.Name = "cbICD"
         btnUebernehmen.SetBounds(409, 2, 100, 23)
+        btnUebernehmen.Dock = DockStyle.Right
         btnUebernehmen.Text = "Übernehmen"
         btnUebernehmen.Name = "btnUebernehmen"
         pnl.Controls.Add(cbICD)
