@@ -79,6 +79,8 @@ Public Class uc_diagnosen
             .vdgVersion = "ICD10 2010"
             .vdgIstHauptdiagnose = TblDiagnosenInVerordnungenBindingSource.Count = 1
         End With
+        ' Mono: its EndEdit ends no AddNew, and only that puts the diagnosis into the case's set.
+        CType(TblDiagnosenInVerordnungenBindingSource.List, System.ComponentModel.ICancelAddNew).EndNew(TblDiagnosenInVerordnungenBindingSource.IndexOf(Diagnose))
         TblDiagnosenInVerordnungenBindingSource.EndEdit()
     End Sub
 
