@@ -1351,6 +1351,8 @@ INSERT INTO [dbo].[tblVollmachtarten] ([vmaname]) VALUES ('nicht bekannt'), ('vo
 INSERT INTO [dbo].[tblVerordnendeInstanten] ([vinBezeichnung], [vinActive]) VALUES ('nicht bekannt', 1), ('Krankenhaus', 1), ('Pflegedienst', 1), ('sonstige', 1);
 INSERT INTO [dbo].[tblARGEStatus] ([agsname]) VALUES ('nicht bekannt');
 INSERT INTO [dbo].[tblDiagnosearten] ([dganame]) VALUES ('Tumorerkrankung'), ('Nicht-Tumorerkrankung');
+-- No screen keeps this pick list of the case's end (Patientenwunsch erfüllt).
+INSERT INTO [dbo].[tblPatientenWunschErfuellt] ([pweText]) VALUES ('ja'), ('nein'), ('teilweise'), ('nicht bekannt');
 -- The rows AddNewColumns seeds in the blocks that a complete schema skips.
 INSERT INTO [dbo].[tblAnswers] ([ansText], [ansAktiv]) VALUES ('unbekannt', 1), ('ja', 1), ('nein', 1), ('teilweise', 1);
 INSERT INTO [dbo].[tblZugangsarten] ([zuaBezeichnung]) VALUES ('Subkutan'), ('Port');
