@@ -100,6 +100,8 @@ Module MonoBindings
         Next
         For Each child As Control In c.Controls
             EnableFormatting(child)
+            ' Mono gives a tab page a binding context without handing it on to the page's controls, whose bindings and lists then stay idle; it is handed on anew.
+            If TypeOf child Is TabPage AndAlso c.BindingContext IsNot Nothing Then child.BindingContext = Nothing : child.BindingContext = c.BindingContext
         Next
     End Sub
 

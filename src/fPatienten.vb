@@ -10,8 +10,6 @@ Public Class fPatienten
     ''' </summary>
     Private Sub fKrankenkassen_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Me.Detailbereich = ucdetail
-        ' Mono gives the sheet's first page a binding context without handing it on to the page's controls, whose lists then stay empty; it is handed on anew.
-        ucdetail.tabPatient.BindingContext = Nothing : ucdetail.tabPatient.BindingContext = ucdetail.BindingContext
 
         ucdetail.BackColor = Color.Wheat
         ucdetail.Enable(False)
