@@ -121,9 +121,36 @@ Module MonoBindings
     Sub EnableFormatting(ByVal c As Control)
         For Each b As Binding In c.DataBindings
             b.FormattingEnabled = True
+            ' Mono writes an empty choice back as DBNull, which neither an entity reference nor a Nullable field takes (validation fails and the form stays open); .NET writes Nothing there.
+            Dim feld As PropertyDescriptor = If(TypeOf b.DataSource Is ITypedList, CType(b.DataSource, ITypedList).GetItemProperties(Nothing).Find(b.BindingMemberInfo.BindingField, True), Nothing)
+            If feld IsNot Nothing AndAlso (b.PropertyName = "SelectedItem" OrElse Nullable.GetUnderlyingType(feld.PropertyType) IsNot Nothing) Then b.DataSourceNullValue = Nothing
         Next
         For Each child As Control In c.Controls
             EnableFormatting(child)
+            ' Mono gives a tab page a binding context without handing it on to the page's controls, whose bindings and lists then stay idle; it is handed on anew.
+            If TypeOf child Is TabPage AndAlso c.BindingContext IsNot Nothing Then child.BindingContext = Nothing : child.BindingContext = c.BindingContext
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' For Mono, whose EndEdit writes no control's value into the record as .NET's does: an edit
+    ''' whose control was not left before saving would be lost.
+    ''' </summary>
+    Sub WriteValues(ByVal bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono hands a user control's binding context on to none of its controls: a pick list whose
+    ''' DataSource was set before it had one stays without items. This gives each list the context.
+    ''' </summary>
+    Sub ConnectLists(ByVal parent As Control, ByVal context As BindingContext)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        For Each c As Control In parent.Controls
+            If TypeOf c Is ListControl AndAlso CType(c, ListControl).DataSource IsNot Nothing Then c.BindingContext = context
+            If Not TypeOf c Is UserControl Then ConnectLists(c, context)
         Next
     End Sub
 

@@ -104,6 +104,7 @@ Partial Public Class uc_aufnahmen
     Public Overrides Sub save()
         ' Pushes pending control edits into the bound admission before the field check and the
         ' assignments below read it.
+        MonoBindings.WriteValues(TblVerordnungsZyklenBindingSource) ' Mono: EndEdit writes no control's value.
         TblVerordnungsZyklenBindingSource.EndEdit()
         With dgvFallMitarbeiter
             If .CurrentCell IsNot Nothing Then
@@ -406,7 +407,8 @@ Partial Public Class uc_aufnahmen
         Me.Cursor = Cursors.WaitCursor
         setReport(fda)
         Me.Cursor = Cursors.Default
-        If Not fda.Cancel Then fda.ShowDialog()
+        ' A report that failed to fill has closed itself.
+        If Not fda.Cancel AndAlso Not fda.IsDisposed Then fda.ShowDialog()
     End Sub
 
     Private Sub EvaluationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EvaluationToolStripMenuItem.Click

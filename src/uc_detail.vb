@@ -188,6 +188,8 @@ Public Class uc_detail
         MonoBindings.EnableFormatting(Me)
         MonoBindings.ConnectToContext(Me)
         MyBase.OnBindingContextChanged(e)
+        ' Mono: the pick lists on it get its binding context, see MonoBindings.ConnectLists.
+        MonoBindings.ConnectLists(Me, BindingContext)
     End Sub
 
 End Class

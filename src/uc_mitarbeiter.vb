@@ -116,6 +116,7 @@ Public Class uc_mitarbeiter
 
         Me.TblMitarbeiterBindingSource.DataSource = mitarbeiter
         Me.TblArbeitsbereicheBindingSource.DataSource = db.tblArbeitsbereiche
+        Me.dgvmtt.DataSource = Nothing ' for Mono: its grid keeps the old rows' position and loses the cells' binding when the list under it is replaced
         Me.TblMitarbeiterArbeitsbereicheBindingSource.DataSource = mitarbeiter.tblMitarbeiterArbeitsbereiche
         Me.dgvmtt.DataSource = Me.TblMitarbeiterArbeitsbereicheBindingSource
 
@@ -147,6 +148,7 @@ Public Class uc_mitarbeiter
         Me.TblArbeitsbereicheBindingSource.DataSource = db.tblArbeitsbereiche
         ' The area grid is bound to the new record's child collection, so rows added in the grid
         ' belong to this record.
+        Me.dgvmtt.DataSource = Nothing ' for Mono: its grid keeps the old rows' position and loses the cells' binding when the list under it is replaced
         Me.TblMitarbeiterArbeitsbereicheBindingSource.DataSource = mitarbeiter.tblMitarbeiterArbeitsbereiche
 
         Me.dgvmtt.DataSource = Me.TblMitarbeiterArbeitsbereicheBindingSource
@@ -312,6 +314,14 @@ Public Class uc_mitarbeiter
         '               en-us;909337).                       '
         '------------------------------------------------------'
         msg(DialogArt.Systeminformation, "Spalte: " & e.ColumnIndex & " Zeile: " & e.RowIndex & vbNewLine & e.Exception.Message)
+    End Sub
+
+    Private Sub dgvmtt_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvmtt.CellFormatting
+        ' Mono's combo cell shows the work area's id; its name is shown here.
+        If e.ColumnIndex = cbmtt_berid.Index AndAlso TypeOf e.Value Is Integer Then
+            Dim ber = TblArbeitsbereicheBindingSource.List.Cast(Of tblArbeitsbereiche).FirstOrDefault(Function(b) b.berid = CInt(e.Value))
+            If ber IsNot Nothing Then e.Value = ber.bername : e.FormattingApplied = True
+        End If
     End Sub
     Private Sub dgvmtt_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgvmtt.RowValidating
     End Sub
