@@ -218,10 +218,13 @@ Public Class uc_Pumpen
         Try
             ' Inserting at Count appends the row. MoveLast below makes it current, which raises
             ' PositionChanged and sets _Medikament and _id 0.
+            ' Mono: its grid takes the first row added to an empty list for a row the user adds and adds a blank one; the grid is detached meanwhile.
+            dgvPumpen.DataSource = Nothing
             TblPumpenBindingSource.Insert(TblPumpenBindingSource.Count, _Medikament)
 
         Catch ex As Exception
         End Try
+        dgvPumpen.DataSource = TblPumpenBindingSource
         ' Registers the pending insert, so the next SubmitChanges writes the row and the change
         ' set counts it.
         db.tblPumpen.InsertOnSubmit(_Medikament)
