@@ -117,7 +117,13 @@ Module MonoBindings
     Sub ConnectLists(ByVal parent As Control, ByVal context As BindingContext)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
         For Each c As Control In parent.Controls
-            If TypeOf c Is ListControl AndAlso CType(c, ListControl).DataSource IsNot Nothing Then c.BindingContext = context
+            If TypeOf c Is ListControl AndAlso CType(c, ListControl).DataSource IsNot Nothing Then
+                c.BindingContext = context
+                ' The record's value is shown again, now that the list has its items.
+                For Each b As Binding In c.DataBindings
+                    b.ReadValue()
+                Next
+            End If
             If Not TypeOf c Is UserControl Then ConnectLists(c, context)
         Next
     End Sub

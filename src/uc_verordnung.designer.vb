@@ -35,7 +35,7 @@ Partial Class uc_verordnung
         Me.voiIstErstverordnung = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.voistvid = New System.Windows.Forms.DataGridViewComboBoxColumn
         Me.TblVerordnungsstatusBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.tblverordnungenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.tblverordnungenBindingSource = New MonoBindingSource(Me.components) ' Mono: PositionChanged as on .NET.
         Me.gbVerordnungen = New System.Windows.Forms.GroupBox
         Me.tblverordnungenBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
