@@ -37,6 +37,20 @@ Module MonoBindings
         TypeDescriptor.AddAttributes(GetType(Boolean), New TypeConverterAttribute(GetType(BooleanToCheckStateConverter)))
         TypeDescriptor.AddAttributes(GetType(CheckState), New TypeConverterAttribute(GetType(CheckStateToBooleanConverter)))
         TypeDescriptor.AddAttributes(GetType(Decimal), New TypeConverterAttribute(GetType(DecimalToNullableConverter)))
+        AddHandler Application.ThreadException, AddressOf OnThreadException
+    End Sub
+
+    ''' <summary>
+    ''' .NET hands an exception met while a grid reads a cell's value for display to the grid's
+    ''' DataError event and shows the cell empty; Mono lets it out of the message loop, which then
+    ''' ends the program. Such an exception is dropped here; any other is shown as .NET shows it.
+    ''' </summary>
+    Private Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        Dim frames = New Diagnostics.StackTrace(e.Exception).GetFrames()
+        If frames IsNot Nothing AndAlso frames.Any(Function(f) f.GetMethod().DeclaringType Is GetType(DataGridViewCell) AndAlso f.GetMethod().Name = "GetValue") Then Exit Sub
+        Using dialog As New ThreadExceptionDialog(e.Exception)
+            If dialog.ShowDialog() = DialogResult.Abort Then Application.Exit()
+        End Using
     End Sub
 
     Friend Class BooleanToCheckStateConverter
@@ -91,12 +105,30 @@ Module MonoBindings
         Return b
     End Function
 
+    ''' <summary>
+    ''' For Mono: a control whose bindings or list DataSource the designer set before it had a
+    ''' parent does not get the BindingContext when its parents get it later, so it neither shows
+    ''' nor writes its field and lists nothing; .NET hands the context on. Handing it over binds it.
+    ''' </summary>
+    Sub ConnectToContext(ByVal c As Control)
+        If c.BindingContext Is Nothing Then Exit Sub
+        For Each child As Control In c.Controls
+            If child.DataBindings.Count > 0 OrElse (TypeOf child Is ListControl AndAlso CType(child, ListControl).DataSource IsNot Nothing) Then child.BindingContext = c.BindingContext
+            ConnectToContext(child)
+        Next
+    End Sub
+
     Sub EnableFormatting(ByVal c As Control)
         For Each b As Binding In c.DataBindings
             b.FormattingEnabled = True
+            ' Mono writes an empty choice back as DBNull, which neither an entity reference nor a Nullable field takes (validation fails and the form stays open); .NET writes Nothing there.
+            Dim feld As PropertyDescriptor = If(TypeOf b.DataSource Is ITypedList, CType(b.DataSource, ITypedList).GetItemProperties(Nothing).Find(b.BindingMemberInfo.BindingField, True), Nothing)
+            If feld IsNot Nothing AndAlso (b.PropertyName = "SelectedItem" OrElse Nullable.GetUnderlyingType(feld.PropertyType) IsNot Nothing) Then b.DataSourceNullValue = Nothing
         Next
         For Each child As Control In c.Controls
             EnableFormatting(child)
+            ' Mono gives a tab page a binding context without handing it on to the page's controls, whose bindings and lists then stay idle; it is handed on anew.
+            If TypeOf child Is TabPage AndAlso c.BindingContext IsNot Nothing Then child.BindingContext = Nothing : child.BindingContext = c.BindingContext
         Next
     End Sub
 

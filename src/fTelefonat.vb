@@ -30,6 +30,9 @@ Public Class fTelefonat
             .vlfIstRufBereitschaft = False
         End With
 
+        ' For Mono, whose Binding constructor drops formattingEnabled (see MonoBindings): the date
+        ' pickers then pass over the new entry's empty dates, as on .NET, instead of throwing.
+        MonoBindings.EnableFormatting(Me)
         Dim qVerlauf = From v In db.tblVerlauf
         Me.TblVerlaufBindingSource.DataSource = qVerlauf
         ' Registers the new row so that SubmitChanges inserts it.
@@ -65,7 +68,7 @@ Public Class fTelefonat
         ' Seconds become decimal hours, e.g. 1350 s / 3600 = 0.375, shown as 0.38 with two
         ' decimals.
         Dim vdiffstd As Double = vdiff / 3600
-        Me.TblVerlaufBindingSource.Current.VlfZeitPatient()
+        Me.TblVerlaufBindingSource.Current.VlfZeitPatient = Math.Round(vdiffstd, 2)
         Me.VlfZeitPatientTextBox.Text = vdiffstd.ToString("##0.00")
         Me.SummeTextBox.Text = Me.VlfZeitPatientTextBox.Text
     End Sub

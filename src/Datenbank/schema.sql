@@ -1178,8 +1178,8 @@ FROM dbo.tblVerordnungsZyklen z
     INNER JOIN dbo.tblPatienten pat ON z.voz_patID = pat.patid
     LEFT JOIN dbo.tblKrankenkassen kk ON pat.pat_gkvid = kk.gkvid
     LEFT JOIN dbo.tblDiagnosenInVerordnungen d ON d.vdg_vozid = z.vozID
-    LEFT JOIN dbo.tblVerordnungen v ON v.voi_vozid = z.vozID
-    LEFT JOIN dbo.tblWohnsituationen w ON z.voz_wosID = w.wosID
+    INNER JOIN dbo.tblVerordnungen v ON v.voi_vozid = z.vozID
+    INNER JOIN dbo.tblWohnsituationen w ON z.voz_wosID = w.wosID
     LEFT JOIN dbo.tblGrundLetzteEinweisung g ON pat.pat_gleid = g.gleid
 GO
 CREATE VIEW [dbo].[viwFachdienste] AS
@@ -1216,7 +1216,7 @@ SELECT m.masText AS Massnahme, m.masPreis AS Preis, v.voiDatumBeginn AS [Datum B
     CASE WHEN v.voiIstKHArzt = 1 THEN 'KH-Arzt' ELSE 'Vertragsarzt' END AS [Verordnet durch]
 FROM dbo.tblVerordnungen v
     INNER JOIN dbo.tblMassnahmen m ON v.voi_masid = m.masid
-    LEFT JOIN dbo.tblVerordnungsstatus s ON v.voi_stvid = s.stvid
+    INNER JOIN dbo.tblVerordnungsstatus s ON v.voi_stvid = s.stvid
 GO
 CREATE VIEW [dbo].[viwKrisenplan] AS
 SELECT k.kriName, kp.krp_patid, kp.krpMassnahmeOrg, p.perName1, p.perName2, t.titname
@@ -1350,6 +1350,9 @@ INSERT INTO [dbo].[tblSterbeort] ([stoname]) VALUES ('zu Hause'), ('Krankenhaus'
 INSERT INTO [dbo].[tblVollmachtarten] ([vmaname]) VALUES ('nicht bekannt'), ('vorhanden'), ('nicht vorhanden');
 INSERT INTO [dbo].[tblVerordnendeInstanten] ([vinBezeichnung], [vinActive]) VALUES ('nicht bekannt', 1), ('Krankenhaus', 1), ('Pflegedienst', 1), ('sonstige', 1);
 INSERT INTO [dbo].[tblARGEStatus] ([agsname]) VALUES ('nicht bekannt');
+INSERT INTO [dbo].[tblRechsStati] ([jusName], [jusaktiv]) VALUES ('nicht bekannt', 1);
+INSERT INTO [dbo].[tblPflegeStati] ([spfname], [spfaktiv]) VALUES ('nicht bekannt', 1);
+INSERT INTO [dbo].[tblAngehoerigenBeziehung] ([astText], [astaktiv]) VALUES ('nicht bekannt', 1);
 INSERT INTO [dbo].[tblDiagnosearten] ([dganame]) VALUES ('Tumorerkrankung'), ('Nicht-Tumorerkrankung');
 -- No screen keeps this pick list of the case's end (Patientenwunsch erfüllt).
 INSERT INTO [dbo].[tblPatientenWunschErfuellt] ([pweText]) VALUES ('ja'), ('nein'), ('teilweise'), ('nicht bekannt');
