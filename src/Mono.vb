@@ -143,6 +143,16 @@ Module MonoBindings
     End Sub
 
     ''' <summary>
+    ''' For Mono, whose bindings do not reread a record that the code changed (.NET's do, on the
+    ''' record's change event): the bound controls show its values again.
+    ''' </summary>
+    Sub ReadValues(ByVal bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            b.ReadValue()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Mono hands a user control's binding context on to none of its controls: a pick list whose
     ''' DataSource was set before it had one stays without items. This gives each list the context.
     ''' </summary>

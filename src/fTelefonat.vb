@@ -55,6 +55,8 @@ Public Class fTelefonat
         Else
             TblVerlaufBindingSource.Current.VlfDatumVon = Now()
         End If
+        ' Mono: the fields show what the code wrote into the entry.
+        MonoBindings.ReadValues(TblVerlaufBindingSource)
     End Sub
     Private Sub StopTimer()
         ' Commits pending edits before the end time and hours are written.
@@ -71,6 +73,8 @@ Public Class fTelefonat
         Me.TblVerlaufBindingSource.Current.VlfZeitPatient = Math.Round(vdiffstd, 2)
         Me.VlfZeitPatientTextBox.Text = vdiffstd.ToString("##0.00")
         Me.SummeTextBox.Text = Me.VlfZeitPatientTextBox.Text
+        ' Mono: the end time shows in its field.
+        MonoBindings.ReadValues(TblVerlaufBindingSource)
     End Sub
 
     Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
