@@ -36,6 +36,8 @@ Namespace ucMedikationPumpe
                 Grids(i) = New DataGridView With {.Dock = DockStyle.Fill, .Name = "dgv" & Tabellen(i)(0)}
                 Dim tp As New TabPage(Tabellen(i)(0))
                 tp.Controls.Add(Grids(i))
+                ' Mono: a grid binds anew when its handle is made, which drops the columns that Laden sets up and the rows typed in; the handle is made before.
+                Dim handle As IntPtr = Grids(i).Handle
                 tc.TabPages.Add(tp)
             Next
             Controls.Add(tc)
@@ -111,7 +113,11 @@ Namespace ucMedikationPumpe
                     For i As Integer = 0 To 2
                         Grids(i).EndEdit()
                         If Daten(i) Is Nothing Then Continue For
+                        ' The row being typed in is added to the table.
+                        Grids(i).BindingContext(Daten(i)).EndCurrentEdit()
                         For Each r As DataRow In Daten(i).Rows
+                            ' Mono: its grid adds an empty row of its own before the one typed in; that row, holding the patient alone, is not stored.
+                            If r.RowState = DataRowState.Added AndAlso r.ItemArray.Count(Function(v) Not IsDBNull(v)) = 1 Then Continue For
                             Dim cmd As SqlCommand = MakeCommand(r, Tabellen(i)(1), Tabellen(i)(2), cn)
                             If cmd IsNot Nothing Then cmd.ExecuteNonQuery()
                         Next
