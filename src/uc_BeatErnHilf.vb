@@ -36,7 +36,7 @@ Namespace ucMedikationPumpe
                 Grids(i) = New DataGridView With {.Dock = DockStyle.Fill, .Name = "dgv" & Tabellen(i)(0)}
                 Dim tp As New TabPage(Tabellen(i)(0))
                 tp.Controls.Add(Grids(i))
-                ' Mono: a grid binds anew when its handle is made, which drops the columns that Laden sets up and the rows typed in; the handle is made before.
+                ' Mono: a grid binds anew when its handle is made, which drops the columns that Laden sets up; the handle is made before.
                 Dim handle As IntPtr = Grids(i).Handle
                 tc.TabPages.Add(tp)
             Next

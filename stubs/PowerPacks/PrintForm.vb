@@ -21,7 +21,19 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Property DocumentName() As String = "document"
         Public Property Form() As Form
         Public Property PrintAction() As PrintAction = PrintAction.PrintToPrinter
-        Public Property PrinterSettings() As New PrinterSettings
+        Private _printerSettings As New PrinterSettings
+
+        Public Property PrinterSettings() As PrinterSettings
+            Get
+                Return _printerSettings
+            End Get
+            Set(ByVal value As PrinterSettings)
+                ' Mono: settings read from a .resx come without Mono's printing services, so their
+                ' page settings throw; new settings take over their printer and copies.
+                _printerSettings = New PrinterSettings With {.Copies = value.Copies}
+                If value.PrinterName <> "" Then _printerSettings.PrinterName = value.PrinterName
+            End Set
+        End Property
         Public Property PrintFileName() As String
 
         Public Sub New()
