@@ -160,4 +160,20 @@ Module MonoBindings
         Next
     End Sub
 
+    ''' <summary>
+    ''' For Mono, whose grid removes the selected rows on Delete without raising UserDeletingRow, so
+    ''' a handler that asks and queues the record's deletion is passed over. Called from the grid's
+    ''' KeyDown, which comes first, this switches the grid's own deleting off, hands each selected
+    ''' row to the handler and removes the rows it does not cancel, as .NET's grid does.
+    ''' </summary>
+    Sub DeleteRows(ByVal grid As DataGridView, ByVal e As KeyEventArgs, ByVal deleting As DataGridViewRowCancelEventHandler)
+        If e.KeyCode <> Keys.Delete OrElse Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        grid.AllowUserToDeleteRows = False
+        For Each row As DataGridViewRow In grid.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
+            Dim args As New DataGridViewRowCancelEventArgs(row)
+            deleting(grid, args)
+            If Not args.Cancel Then CType(grid.BindingContext(grid.DataSource, grid.DataMember), CurrencyManager).List.Remove(row.DataBoundItem)
+        Next
+    End Sub
+
 End Module

@@ -471,7 +471,25 @@ Partial Public Class uc_aufnahmen
     End Sub
 
     Private Sub dgvFallMitarbeiter_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvFallMitarbeiter.DataError
+        ' Mono: its combo cell parses the shown name as the mitid; the chosen item's mitid is set here.
+        If TypeOf dgvFallMitarbeiter.EditingControl Is ComboBox Then dgvFallMitarbeiter(e.ColumnIndex, e.RowIndex).Value = CType(dgvFallMitarbeiter.EditingControl, ComboBox).SelectedValue
+    End Sub
 
+    Private Sub dgvFallMitarbeiter_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvFallMitarbeiter.CellFormatting
+        ' Mono: its combo cell shows the mitid; the staff member's name is shown here.
+        If e.ColumnIndex <> dgv_fmi_mitID.Index OrElse Not TypeOf e.Value Is Integer Then Exit Sub
+        Dim m As tblMitarbeiter = TblMitarbeiterBindingSource.List.Cast(Of tblMitarbeiter).FirstOrDefault(Function(x) x.mitid = CInt(e.Value))
+        If m IsNot Nothing Then e.Value = m.TitelZunameVorname : e.FormattingApplied = True
+    End Sub
+
+    Private Sub btnFallMitarbeiterNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFallMitarbeiterNeu.Click
+        Dim neu As Object = TblFallMitarbeiterBindingSource.AddNew()
+        ' Mono: its EndEdit ends no AddNew, and only that puts the staff row into the case's set.
+        CType(TblFallMitarbeiterBindingSource.List, System.ComponentModel.ICancelAddNew).EndNew(TblFallMitarbeiterBindingSource.IndexOf(neu))
+    End Sub
+
+    Private Sub dgvFallMitarbeiter_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvFallMitarbeiter.KeyDown
+        MonoBindings.DeleteRows(dgvFallMitarbeiter, e, AddressOf dgvFallMitarbeiter_UserDeletingRow) ' Mono: Delete raises no UserDeletingRow.
     End Sub
 
     Private Sub dgvFallMitarbeiter_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvFallMitarbeiter.UserDeletingRow

@@ -118,6 +118,7 @@ Partial Class uc_aufnahmen
     Friend WithEvents FallstatistikIxritiaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents gbFallMitarbeiter As System.Windows.Forms.GroupBox
     Friend WithEvents dgvFallMitarbeiter As System.Windows.Forms.DataGridView
+    Friend WithEvents btnFallMitarbeiterNeu As System.Windows.Forms.Button
     Friend WithEvents TblMitarbeiterBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TblFallMitarbeiterBindingSource As System.Windows.Forms.BindingSource
     'UserControl overrides dispose to clean up the component list.
@@ -177,6 +178,7 @@ Partial Class uc_aufnahmen
         Me.VozAbschlussUserDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.gbFallMitarbeiter = New System.Windows.Forms.GroupBox()
         Me.dgvFallMitarbeiter = New System.Windows.Forms.DataGridView()
+        Me.btnFallMitarbeiterNeu = New System.Windows.Forms.Button()
         Me.dgv_fmi_mitID = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.dgvFallMitarbeiterSort = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TabStripAufnahme = New Binarymission.WinFormControls.TabControls.BinaryPowerTabStrip()
@@ -348,7 +350,14 @@ Partial Class uc_aufnahmen
         Me.dgvFallMitarbeiter.DataSource = Me.TblFallMitarbeiterBindingSource
         Me.dgvFallMitarbeiter.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvFallMitarbeiter.Name = "dgvFallMitarbeiter"
+        ' Mono: its grid turns the new-row line into a staff row on each click; rows are added with the Neu button there.
+        Me.dgvFallMitarbeiter.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
+        Me.btnFallMitarbeiterNeu.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.btnFallMitarbeiterNeu.Name = "btnFallMitarbeiterNeu"
+        Me.btnFallMitarbeiterNeu.Text = "Neu"
+        Me.btnFallMitarbeiterNeu.Visible = Not Me.dgvFallMitarbeiter.AllowUserToAddRows
         Me.gbFallMitarbeiter.Controls.Add(Me.dgvFallMitarbeiter)
+        Me.gbFallMitarbeiter.Controls.Add(Me.btnFallMitarbeiterNeu)
         Me.gbFallMitarbeiter.Location = New System.Drawing.Point(409, 28)
         Me.gbFallMitarbeiter.Size = New System.Drawing.Size(410, 140)
         Me.gbFallMitarbeiter.Name = "gbFallMitarbeiter"
