@@ -156,8 +156,64 @@ Module MonoBindings
                     b.ReadValue()
                 Next
             End If
+            ' Mono: a grid's combo columns get cells that show and take the DisplayMember, see MonoComboBoxCell.
+            If TypeOf c Is DataGridView Then MonoComboBoxCell.Attach(CType(c, DataGridView))
             If Not TypeOf c Is UserControl Then ConnectLists(c, context)
         Next
     End Sub
 
 End Module
+
+''' <summary>
+''' For Mono, whose combo box cell formats and parses its value as a plain cell does: it shows the
+''' ValueMember (an id) instead of the DisplayMember, and parses a chosen name as the id, which fails.
+''' This cell shows the item's DisplayMember and takes the chosen item's ValueMember, as .NET does.
+''' </summary>
+Public Class MonoComboBoxCell
+    Inherits DataGridViewComboBoxCell
+
+    ''' <summary>Gives each combo column of the grid this cell, with the column's list.</summary>
+    Shared Sub Attach(ByVal grid As DataGridView)
+        For Each col As DataGridViewColumn In grid.Columns
+            If Not TypeOf col Is DataGridViewComboBoxColumn OrElse TypeOf col.CellTemplate Is MonoComboBoxCell Then Continue For
+            Dim alt = CType(col.CellTemplate, DataGridViewComboBoxCell)
+            col.CellTemplate = New MonoComboBoxCell With {.DataSource = alt.DataSource, .DisplayMember = alt.DisplayMember, .ValueMember = alt.ValueMember, .DisplayStyle = alt.DisplayStyle, .FlatStyle = alt.FlatStyle}
+        Next
+    End Sub
+
+    ''' <summary>The list item whose member (ValueMember or DisplayMember) equals the value.</summary>
+    Private Function FindItem(ByVal member As String, ByVal value As Object) As Object
+        If DataSource Is Nothing OrElse String.IsNullOrEmpty(member) OrElse value Is Nothing OrElse IsDBNull(value) Then Return Nothing
+        For Each item In CType(ListBindingHelper.GetList(DataSource), IEnumerable)
+            Dim feld = TypeDescriptor.GetProperties(item).Find(member, True)
+            If feld IsNot Nothing AndAlso Object.Equals(feld.GetValue(item)?.ToString(), value.ToString()) Then Return item
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function MemberOf(ByVal item As Object, ByVal member As String) As Object
+        Return TypeDescriptor.GetProperties(item).Find(member, True).GetValue(item)
+    End Function
+
+    Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
+        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        ' The open list shows the cell's item, not its first one.
+        Dim item = FindItem(ValueMember, GetValue(rowIndex))
+        If item IsNot Nothing AndAlso TypeOf DataGridView.EditingControl Is ComboBox Then CType(DataGridView.EditingControl, ComboBox).SelectedItem = item
+    End Sub
+
+    Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, ByVal valueTypeConverter As TypeConverter, ByVal formattedValueTypeConverter As TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
+        Dim item = FindItem(ValueMember, value)
+        If item IsNot Nothing AndAlso Not String.IsNullOrEmpty(DisplayMember) Then value = MemberOf(item, DisplayMember)
+        Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+    End Function
+
+    Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
+        ' The item chosen in the open list is taken first, since two items may show the same name.
+        Dim liste = If(DataGridView IsNot Nothing AndAlso DataGridView.CurrentCell Is Me, TryCast(DataGridView.EditingControl, ComboBox), Nothing)
+        Dim item = If(liste IsNot Nothing AndAlso liste.SelectedItem IsNot Nothing AndAlso liste.Text = CStr(formattedValue), liste.SelectedItem, FindItem(DisplayMember, formattedValue))
+        If item IsNot Nothing AndAlso Not String.IsNullOrEmpty(ValueMember) Then Return MemberOf(item, ValueMember)
+        Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+    End Function
+
+End Class

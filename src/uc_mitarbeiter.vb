@@ -316,13 +316,6 @@ Public Class uc_mitarbeiter
         msg(DialogArt.Systeminformation, "Spalte: " & e.ColumnIndex & " Zeile: " & e.RowIndex & vbNewLine & e.Exception.Message)
     End Sub
 
-    Private Sub dgvmtt_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvmtt.CellFormatting
-        ' Mono's combo cell shows the work area's id; its name is shown here.
-        If e.ColumnIndex = cbmtt_berid.Index AndAlso TypeOf e.Value Is Integer Then
-            Dim ber = TblArbeitsbereicheBindingSource.List.Cast(Of tblArbeitsbereiche).FirstOrDefault(Function(b) b.berid = CInt(e.Value))
-            If ber IsNot Nothing Then e.Value = ber.bername : e.FormattingApplied = True
-        End If
-    End Sub
     Private Sub dgvmtt_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgvmtt.RowValidating
     End Sub
     Private Sub dgvmtt_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvmtt.UserAddedRow
