@@ -174,6 +174,7 @@ Public Class MonoComboBoxCell
 
     ''' <summary>Gives each combo column of the grid this cell, with the column's list.</summary>
     Shared Sub Attach(ByVal grid As DataGridView)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
         For Each col As DataGridViewColumn In grid.Columns
             If Not TypeOf col Is DataGridViewComboBoxColumn OrElse TypeOf col.CellTemplate Is MonoComboBoxCell Then Continue For
             Dim alt = CType(col.CellTemplate, DataGridViewComboBoxCell)
