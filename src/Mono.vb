@@ -47,7 +47,7 @@ Module MonoBindings
     ''' </summary>
     Private Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
         Dim frames = New Diagnostics.StackTrace(e.Exception).GetFrames()
-        If frames IsNot Nothing AndAlso frames.Any(Function(f) f.GetMethod().DeclaringType Is GetType(DataGridViewCell) AndAlso f.GetMethod().Name = "GetValue") Then Exit Sub
+        If frames IsNot Nothing AndAlso frames.Any(Function(f) f.GetMethod() IsNot Nothing AndAlso f.GetMethod().DeclaringType Is GetType(DataGridViewCell) AndAlso f.GetMethod().Name = "GetValue") Then Exit Sub
         Using dialog As New ThreadExceptionDialog(e.Exception)
             If dialog.ShowDialog() = DialogResult.Abort Then Application.Exit()
         End Using
