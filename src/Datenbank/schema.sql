@@ -315,7 +315,7 @@ CREATE TABLE [dbo].[tblAngehoerige] (
     [ang_patid] int NOT NULL,
     [angKommentar] varchar(8000) NULL,
     [ang_vozid] int NULL,
-    [angaktiv] int NULL,
+    [angaktiv] bit NULL,
     [angAktivBeiStart] bit NULL,
     [angShowOnTree] bit NULL,
     CONSTRAINT [FK_tblAngehoerige_tblpersonen_ang_Perid] FOREIGN KEY ([ang_Perid]) REFERENCES [dbo].[tblpersonen] ([perid]),
