@@ -184,7 +184,7 @@ Module MonoBindings
         For Each row As DataGridViewRow In grid.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
             Dim args As New DataGridViewRowCancelEventArgs(row)
             deleting(grid, args)
-            If Not args.Cancel Then CType(grid.BindingContext(grid.DataSource, grid.DataMember), CurrencyManager).List.Remove(row.DataBoundItem)
+            If Not args.Cancel Then If grid.DataSource Is Nothing Then grid.Rows.Remove(row) Else CType(grid.BindingContext(grid.DataSource, grid.DataMember), CurrencyManager).List.Remove(row.DataBoundItem)
         Next
     End Sub
 

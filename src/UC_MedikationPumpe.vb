@@ -146,6 +146,10 @@ Namespace ucMedikationPumpe
             e.NewObject = i
         End Sub
 
+        Private Sub Grid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgvPumpen.KeyDown, dgvHeader.KeyDown, dgvInhalte.KeyDown
+            MonoBindings.DeleteRows(CType(sender, DataGridView), e, AddressOf Grid_UserDeletingRow) ' Mono: Delete raises no UserDeletingRow.
+        End Sub
+
         Private Sub Grid_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) Handles dgvPumpen.UserDeletingRow, dgvHeader.UserDeletingRow, dgvInhalte.UserDeletingRow
             If msg(DialogArt.Loeschanfrage, "") <> MsgBoxResult.Yes Then
                 e.Cancel = True

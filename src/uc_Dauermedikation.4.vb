@@ -240,6 +240,10 @@ Partial Public Class uc_Dauermedikation
         medikation_settings.ShowApplikationen(TblApplikationenBindingSource)
     End Sub
 
+    Private Sub dgvZeitDosis_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvZeitDosis.KeyDown
+        MonoBindings.DeleteRows(dgvZeitDosis, e, AddressOf dgvZeitDosis_UserDeletingRow) ' Mono: Delete raises no UserDeletingRow.
+    End Sub
+
     Private Sub dgvZeitDosis_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvZeitDosis.UserDeletingRow
         ' Yes goes on to delete and No cancels the row removal.
         Select Case msg(DialogArt.Loeschanfrage, "")

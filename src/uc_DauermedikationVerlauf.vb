@@ -321,6 +321,10 @@ Public Class uc_DauermedikationVerlauf
         db.tblDauermedikationVerlauf.DeleteAllOnSubmit(_VerlaufListeToDelete)
     End Sub
 
+    Private Sub dgvVerlauf_KeyDown(sender As Object, e As KeyEventArgs) Handles dgvVerlauf.KeyDown
+        MonoBindings.DeleteRows(dgvVerlauf, e, AddressOf dgvVerlauf_UserDeletingRow) ' Mono: Delete raises no UserDeletingRow.
+    End Sub
+
     Private Sub dgvVerlauf_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs) Handles dgvVerlauf.UserDeletingRow
         ' Only Yes lets the row go; it leaves the grid only, and the database delete happens in
         ' GetChanges.

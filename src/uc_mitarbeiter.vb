@@ -322,6 +322,10 @@ Public Class uc_mitarbeiter
         Dim _mitID = mitarbeiter.mitid
     End Sub
 
+    Private Sub dgvmtt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvmtt.KeyDown
+        MonoBindings.DeleteRows(dgvmtt, e, AddressOf dgvmtt_UserDeletingRow) ' Mono: Delete raises no UserDeletingRow.
+    End Sub
+
     Private Sub dgvmtt_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvmtt.UserDeletingRow
         ' Yes queues the area row for deletion, and No keeps the row in the grid. A failing
         ' DeleteOnSubmit is ignored.

@@ -389,6 +389,10 @@ Partial Public Class uc_person
 
     End Sub
 
+    Private Sub TblkommunikationDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TblkommunikationDataGridView.KeyDown
+        MonoBindings.DeleteRows(TblkommunikationDataGridView, e, AddressOf TblkommunikationDataGridView_UserDeletingRow) ' Mono: Delete raises no UserDeletingRow.
+    End Sub
+
     Private Sub TblkommunikationDataGridView_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles TblkommunikationDataGridView.UserDeletingRow
         Dim myResult As Microsoft.VisualBasic.MsgBoxResult
         myResult = msg(DialogArt.Loeschanfrage, "")
