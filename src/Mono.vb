@@ -168,6 +168,7 @@ Module MonoBindings
             End If
             ' Mono: a grid's combo columns get cells that show and take the DisplayMember, see MonoComboBoxCell.
             If TypeOf c Is DataGridView Then MonoComboBoxCell.Attach(CType(c, DataGridView))
+            If TypeOf c Is DataGridView Then MonoTextBoxCell.Attach(CType(c, DataGridView))
             If Not TypeOf c Is UserControl Then ConnectLists(c, context)
         Next
     End Sub
@@ -241,6 +242,32 @@ Public Class MonoComboBoxCell
         Dim item = If(liste IsNot Nothing AndAlso liste.SelectedItem IsNot Nothing AndAlso liste.Text = CStr(formattedValue), liste.SelectedItem, FindItem(DisplayMember, formattedValue))
         If item IsNot Nothing AndAlso Not String.IsNullOrEmpty(ValueMember) Then Return MemberOf(item, ValueMember)
         Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+    End Function
+
+End Class
+
+''' <summary>
+''' For Mono, whose cell lets out an exception thrown by the record's property it shows (a computed
+''' column of a new row): met while painting, it replaces the grid with a red cross for good. .NET
+''' hands it to the grid's DataError and shows the cell empty; this cell shows it empty.
+''' </summary>
+Public Class MonoTextBoxCell
+    Inherits DataGridViewTextBoxCell
+
+    ''' <summary>Gives each text column of the grid this cell.</summary>
+    Shared Sub Attach(ByVal grid As DataGridView)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        For Each col As DataGridViewColumn In grid.Columns
+            If TypeOf col Is DataGridViewTextBoxColumn AndAlso Not TypeOf col.CellTemplate Is MonoTextBoxCell Then col.CellTemplate = New MonoTextBoxCell
+        Next
+    End Sub
+
+    Protected Overrides Function GetValue(ByVal rowIndex As Integer) As Object
+        Try
+            Return MyBase.GetValue(rowIndex)
+        Catch ex As Exception
+            Return Nothing
+        End Try
     End Function
 
 End Class
