@@ -17,6 +17,9 @@ Partial Public Class uc_aufnahmen
         End Get
         Set(ByVal value As Integer)
             _patid = value
+            ' Relatives and care services entered on a case are stored with its patient.
+            ucangehoerige.SetPatid(value)
+            UcPatientenBetreuung.SetPatid(value)
             ' Patient id 0 means no patient: the print button is hidden and nothing is loaded.
             If value = 0 Then
                 TBPrintLeistungsnachweis.Visible = False
