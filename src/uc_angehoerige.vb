@@ -252,6 +252,8 @@ Public Class uc_angehoerige
         UcPersonSmall.FilterString = _FilterString
         UcPersonSmall.EnableKarteButton = False
         UcPersonSmall.Person = Nothing
+        ' Person = Nothing keeps the previous relative's address id, which the check and the save read.
+        UcPersonSmall.perid = 0
         UcPersonSmall.Focus()
     End Sub
 
