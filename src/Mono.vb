@@ -161,6 +161,7 @@ Module MonoBindings
         For Each c As Control In parent.Controls
             If TypeOf c Is ListControl AndAlso CType(c, ListControl).DataSource IsNot Nothing Then
                 c.BindingContext = context
+                If TypeOf c Is ComboBox Then KeepSelection(CType(c, ComboBox), context)
                 ' The record's value is shown again, now that the list has its items.
                 For Each b As Binding In c.DataBindings
                     b.ReadValue()
@@ -171,6 +172,22 @@ Module MonoBindings
             If TypeOf c Is DataGridView Then MonoTextBoxCell.Attach(CType(c, DataGridView))
             If Not TypeOf c Is UserControl Then ConnectLists(c, context)
         Next
+    End Sub
+
+    Private ReadOnly _keepingSelection As New HashSet(Of Tuple(Of ComboBox, BindingContext, Object))
+
+    ''' <summary>
+    ''' For Mono, whose pick list loses its selection when its list is reset (a BindingSource's
+    ''' ResetBindings or new DataSource) and keeps only the text, so that its SelectedItem binding
+    ''' writes Nothing; .NET's selects the list's current position again, as this does.
+    ''' </summary>
+    Sub KeepSelection(ByVal combo As ComboBox, ByVal context As BindingContext)
+        Dim quelle = combo.DataSource
+        If Not _keepingSelection.Add(Tuple.Create(combo, context, quelle)) Then Exit Sub
+        Dim cm = CType(context(quelle), CurrencyManager)
+        AddHandler cm.ListChanged, Sub(s, e)
+                                       If e.ListChangedType = ListChangedType.Reset AndAlso combo.BindingContext Is context AndAlso combo.DataSource Is quelle AndAlso cm.Position < combo.Items.Count Then combo.SelectedIndex = cm.Position
+                                   End Sub
     End Sub
 
     ''' <summary>

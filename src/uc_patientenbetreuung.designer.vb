@@ -29,7 +29,7 @@ Partial Class uc_patientenbetreuung
         Me.bTabPatBetreuung = New Binarymission.WinFormControls.TabControls.BinaryPowerTabStrip()
         Me.tabPageBetreuung = New Binarymission.WinFormControls.TabControls.BinaryPowerTabPage()
         Me.ckAkktiveBeiStart = New Binarymission.WinFormControls.BinaryButtonSuite.BinaryCheckBox()
-        Me.TblBetreuungsnetzPatientBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblBetreuungsnetzPatientBindingSource = New MonoBindingSource(Me.components) ' Mono: PositionChanged as on .NET.
         Me.Ucpersonsmall = New dradedor.uc_person_small()
         Me.chkAktiv = New Binarymission.WinFormControls.BinaryButtonSuite.BinaryCheckBox()
         Me.TblBetreuungsnetzPatientBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
