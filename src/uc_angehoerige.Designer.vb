@@ -31,7 +31,7 @@ Partial Class uc_angehoerige
         Me.bTabAngehoerige = New Binarymission.WinFormControls.TabControls.BinaryPowerTabStrip
         Me.tabPageAngehoeriger = New Binarymission.WinFormControls.TabControls.BinaryPowerTabPage
         Me.TblAngehoerigeBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
-        Me.TblAngehoerigeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblAngehoerigeBindingSource = New MonoBindingSource(Me.components) ' Mono: PositionChanged as on .NET.
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton
