@@ -227,6 +227,10 @@ Public Class fPatientenstammblatt
         Save()
     End Sub
 
+    Private Sub SchließenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchließenToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
     ''' <summary>
     ''' Worked numbers at the designer size: the side bar's Top is 24 + 25 + 14 = 63. With Me.Height
     ''' 764, its Height is 764 - 63 - 65 = 636.
