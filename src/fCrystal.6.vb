@@ -220,8 +220,8 @@ Partial Public Class fCrystal
         Dim keinSelbst As String = CInt(vozyklus.vozSelbstbestimmung)
         Dim strSonstiges As String = "<b>Sonstiges:</b> "
 
-        Dim strWunschIdentisch As String = vozyklus.tblAnswers1.ansText
-        Dim strWunschrealisierbar As String = vozyklus.tblAnswers.ansText
+        Dim strWunschIdentisch As String = vozyklus.tblAnswers.ansText
+        Dim strWunschrealisierbar As String = vozyklus.tblAnswers1.ansText
         If Not vozyklus.vozPatientenWunsch Is Nothing Then
             ' The wish text is cut to 70 characters plus "..." to fit the report field.
             If vozyklus.vozPatientenWunsch.Length > 70 Then
