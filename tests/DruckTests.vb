@@ -1,6 +1,6 @@
 Imports CrystalDecisions.CrystalReports.Engine
 
-' The prints fmain offers: the list of active patients, the on-call list and the patients in Excel.
+' The prints fmain and a patient's case offer: the list of active patients, the on-call list, the patients in Excel and the case's evaluations.
 <Collection("Datenbank")>
 Public Class DruckTests
     Private ReadOnly db As Datenbank
@@ -49,6 +49,72 @@ Public Class DruckTests
         End If
         Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportEinzelfallEvaluaion(fall.vozID))
         Assert.Contains(meldungen, Function(m) m.Contains("Hauptdiagnosen") AndAlso Not m.Contains("constraints"))
+    End Sub
+
+    ''' <summary>
+    ''' A case documented for the evaluations: a first prescription, the living situation, a care
+    ''' note, a nurse in the team, and through the Diagnosen page C25 (the main diagnosis) and I50.
+    ''' </summary>
+    Private Shared Function DokumentierterFall() As Integer
+        ' The working areas as InitDefaults reads them (SYSTEM/ARZT_PFLEGEID): 1 Arzt, 2 Pflege.
+        SystemIDs.ArztKennung = 1
+        SystemIDs.PflegeKennung = 2
+        Dim patid As Integer = Patienten.Anlegen("P-1003", "Krause", "Hans")
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
+        If fall.tblDiagnosenInVerordnungen.Any Then Return fall.vozID
+        fall.tblWohnsituationen = New tblWohnsituationen With {.wosBezeichnung = "allein"}
+        fall.tblPatienten.pat_vinid = 1
+        fall.voz_pweid = 4
+        fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 1, .voi_stvid = 3, .voiIstErstverordnung = True})
+        dc.tblVerlauf.InsertOnSubmit(New tblVerlauf With {.vlf_patid = patid, .vlf_lstID = 1, .vlf_mitid = 1, .vlfDatumVon = Now, .vlfDatumBis = Now, .vlfZeitPatient = 30, .vlfZeitAngehoerige = 0, .vlfZeitSystemisch = 0})
+        Dim pflege As New tblMitarbeiter With {.mitgeburtstag = #1/1/1980#, .mitaktivab = #1/1/2000#,
+            .tblpersonen = New tblpersonen With {.perName1 = "Pflege", .per_lndid = 1, .per_adaid = 1, .per_anrid = 2}}
+        pflege.tblMitarbeiterArbeitsbereiche.Add(New tblMitarbeiterArbeitsbereiche With {.mtt_berid = 2})
+        dc.tblMitarbeiter.InsertOnSubmit(pflege)
+        Dim ucd As New uc_diagnosen
+        Dim seite As New Windows.Forms.Form
+        seite.Controls.Add(ucd)
+        seite.Show()
+        ucd.TblDiagnosenInVerordnungenBindingSource.DataSource = fall.tblDiagnosenInVerordnungen
+        For Each nummer In {"C25", "I50"}
+            ucd.cbICD.SelectedItem = CType(ucd.cbICD.DataSource, List(Of icd10_2010)).Single(Function(i) i.icdNummer = nummer)
+            ucd.btnUebernehmen.PerformClick()
+        Next
+        dc.SubmitChanges()
+        seite.Close()
+        Return fall.vozID
+    End Function
+
+    <Fact>
+    Public Sub Zwei_Diagnosen_mit_einer_Hauptdiagnose_erscheinen_in_Fallstatistik_und_Einzelfallevaluation()
+        Dim vozid As Integer = DokumentierterFall()
+        Dim statistik As New fCrystal
+        statistik.SetReportFallstatistik(vozid)
+        Assert.Contains("Diagnosekriterium: C25", Inhalt(statistik))
+        Dim evaluation As New fCrystal
+        evaluation.SetReportEinzelfallEvaluaion(vozid)
+        Dim text As String = Inhalt(evaluation)
+        Assert.Contains("Bösartige Neubildung des Pankreas", text)
+        Assert.Contains("NebenDiagnosen: I50 Herzinsuffizienz", text)
+    End Sub
+
+    <Fact>
+    Public Sub Evaluation_2012_zeigt_Kongruenz_und_Realisierbarkeit_des_Wunsches_an_ihrem_Platz()
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.Single(Function(v) v.vozID = DokumentierterFall())
+        ' The patient's wishes, their levels and the answers ja (2) and teilweise (4).
+        With fall
+            .vozPalliativeRehabilitation = 1 : .vozSymptomlinderung = 2 : .vozKeinKrankenhaus = 3
+            .vozKeineLebensverlaengerndenMassnahmen = 0 : .vozInRuhegelassenwerden = 0 : .vozSelbstbestimmung = 1
+            .voz_ansIDErwartungenKongruent = 2
+            .voz_ansIDErwartungenRealisierbar = 4
+        End With
+        dc.SubmitChanges()
+        Dim f As New fCrystal
+        f.SetReportEinzelfallEvaluaion2012(fall.vozID)
+        Assert.Contains("WunschIdentisch: ja", Inhalt(f))
+        Assert.Contains("Wunschrealisierbar: teilweise", Inhalt(f))
     End Sub
 
     <Fact>
