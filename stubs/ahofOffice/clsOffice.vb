@@ -67,12 +67,14 @@ Namespace ahofOffice
             lines.Add("Betreff: " & Feld(p, "Vorname") & " " & Feld(p, "Zuname") & ", geb. " & CDate(Feld(p, "geboren")).ToShortDateString &
                       ", Pat.-Nr. " & Feld(p, "Nummer") & ", Vers.-Nr. " & Feld(p, "VersicherungsNummer"))
             lines.Add("Diagnose: " & Feld(p, "HauptDiagnoseICD10_Key") & " " & Feld(p, "HauptDiagnose"))
-            If Feld(p, "Todestag").Length > 0 Then lines.Add("verstorben: " & Feld(p, "Todestag"))
+            ' A living patient's Todestag is the text of an empty date.
+            If Feld(p, "Todestag").Length > 0 AndAlso Feld(p, "Todestag") <> CStr(New Date) Then lines.Add("verstorben: " & Feld(p, "Todestag"))
             lines.Add("")
             lines.AddRange(ReadTemplate(vorlage).Replace(vbCrLf, vbLf).Split(CChar(vbLf)))
             lines.Add(userName)
 
-            Dim folder = If(String.IsNullOrEmpty(pfad), IO.Path.GetTempPath, pfad)
+            ' One spelling of a Windows path for the folder and the file (under MONO_IOMAP the two differed).
+            Dim folder = If(String.IsNullOrEmpty(pfad), IO.Path.GetTempPath, pfad).Replace("\"c, IO.Path.DirectorySeparatorChar)
             IO.Directory.CreateDirectory(folder)
             Dim file = IO.Path.Combine(folder, vorlage & " " & Feld(p, "Zuname") & " " & Now.ToString("yyyy-MM-dd HH-mm-ss") & ".rtf")
             Dim rtf As New System.Text.StringBuilder("{\rtf1\ansi\deff0{\fonttbl{\f0 Arial;}}\f0\fs22 ")
