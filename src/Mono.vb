@@ -208,6 +208,11 @@ Public Class MonoComboBoxCell
         Next
     End Sub
 
+    ''' <summary>The cell template for a combo column that the code makes: this cell under Mono, else .NET's own.</summary>
+    Shared Function ForMono() As DataGridViewComboBoxCell
+        Return If(Type.GetType("Mono.Runtime") Is Nothing, New DataGridViewComboBoxCell, New MonoComboBoxCell)
+    End Function
+
     ''' <summary>The list item whose member (ValueMember or DisplayMember) equals the value.</summary>
     Private Function FindItem(ByVal member As String, ByVal value As Object) As Object
         If DataSource Is Nothing OrElse String.IsNullOrEmpty(member) OrElse value Is Nothing OrElse IsDBNull(value) Then Return Nothing

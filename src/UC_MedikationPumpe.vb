@@ -50,7 +50,8 @@ Namespace ucMedikationPumpe
             AddColumn(dgvHeader, "pmhmlGesamt", "ml gesamt", 70)
             AddColumn(dgvHeader, "pmhBemerkung", "Bemerkung", 200)
             AddColumn(dgvHeader, "pmhGenehmigtDatum", "Genehmigt", 110).ReadOnly = True
-            colWirkstoff = New DataGridViewComboBoxColumn With {.DataPropertyName = "pmi_rllid", .HeaderText = "Wirkstoff", .Width = 300, _
+            ' Mono: the column's cells show and take the drug's name, see MonoComboBoxCell.
+            colWirkstoff = New DataGridViewComboBoxColumn With {.CellTemplate = MonoComboBoxCell.ForMono(), .DataPropertyName = "pmi_rllid", .HeaderText = "Wirkstoff", .Width = 300, _
                                                                .ValueMember = "rllid", .DisplayMember = "rllWirkstoffe"}
             dgvInhalte.Columns.Add(colWirkstoff)
             AddColumn(dgvInhalte, "pmiDosis24h", "Dosis/24h", 80)
@@ -65,6 +66,14 @@ Namespace ucMedikationPumpe
             tl.Controls.Add(dgvHeader, 0, 1)
             tl.Controls.Add(dgvInhalte, 0, 2)
             Controls.Add(tl)
+            ' Mono: its grid fails on a row typed into the new-row line of a bound list (it adds the record twice and drops it, or stops at an index out of range); rows are added with these buttons there.
+            Dim neu As New ToolStrip With {.Visible = Type.GetType("Mono.Runtime") IsNot Nothing}
+            For Each g As DataGridView In New DataGridView() {dgvPumpen, dgvHeader, dgvInhalte}
+                Dim bs As BindingSource = CType(g.DataSource, BindingSource)
+                g.AllowUserToAddRows = Not neu.Visible
+                neu.Items.Add({"Neue Pumpe", "Neue Einstellung", "Neuer Inhalt"}(neu.Items.Count), Nothing, Sub() NeueZeile(bs))
+            Next
+            Controls.Add(neu)
             Name = "UC_MedikationPumpe"
             Size = New Size(800, 500)
         End Sub
@@ -130,20 +139,25 @@ Namespace ucMedikationPumpe
         ''' </summary>
         Private Sub bsPumpen_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsPumpen.AddingNew
             Dim p As New tblPumpeName With {.pmn_patid = _patid}
-            db.tblPumpeName.InsertOnSubmit(p)
             e.NewObject = p
         End Sub
 
         Private Sub bsHeader_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsHeader.AddingNew
             Dim h As New tblPumpenHeader With {.pmhLaeuftab = Now, .pmhSperrzeit = "", .pmhuser = _UserName, .pmhuserChangeDate = Now}
-            db.tblPumpenHeader.InsertOnSubmit(h)
             e.NewObject = h
         End Sub
 
         Private Sub bsInhalte_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsInhalte.AddingNew
             Dim i As New tblPumpenInhalte With {.pmiuser = _UserName, .pmiuserChangeDate = Now}
-            db.tblPumpenInhalte.InsertOnSubmit(i)
             e.NewObject = i
+        End Sub
+
+        ''' <summary>
+        ''' A new row from the buttons; ending its AddNew (Mono's BindingSource ends none) puts it into its patient's, pump's or setting's list.
+        ''' </summary>
+        Private Sub NeueZeile(ByVal bs As BindingSource)
+            Dim neu As Object = bs.AddNew()
+            CType(bs.List, System.ComponentModel.ICancelAddNew).EndNew(bs.IndexOf(neu))
         End Sub
 
         Private Sub Grid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgvPumpen.KeyDown, dgvHeader.KeyDown, dgvInhalte.KeyDown
@@ -182,40 +196,40 @@ Namespace ucMedikationPumpe
             If db Is Nothing Then Exit Sub
             dgvPumpen.EndEdit() : dgvHeader.EndEdit() : dgvInhalte.EndEdit()
             bsPumpen.EndEdit() : bsHeader.EndEdit() : bsInhalte.EndEdit()
-            Dim cs As ChangeSet = db.GetChangeSet
-            For Each o As Object In cs.Inserts.Concat(cs.Updates)
-                If TypeOf o Is tblPumpenHeader Then
-                    Dim h As tblPumpenHeader = o
-                    h.pmhuser = _UserName
-                    h.pmhuserChangeDate = Now
-                    If _IstArzt Then
-                        h.pmhuserGenehmigt = _UserName
-                        h.pmhGenehmigtDatum = Now
-                        h.pmhLaufratemlOrg = h.pmhLaufrateml
-                        h.pmhLaufratemmOrg = h.pmhLaufratemm
-                        h.pmhBolusOrg = h.pmhBolus
-                        h.pmhBolusPerHOrg = h.pmhBolusPerH
-                        h.pmhSperrzeitOrg = h.pmhSperrzeit
-                        h.pmhKassettengroesseOrg = h.pmhKassettengroesse
-                    Else
-                        h.pmhuserGenehmigt = Nothing
-                        h.pmhGenehmigtDatum = Nothing
-                    End If
-                ElseIf TypeOf o Is tblPumpenInhalte Then
-                    Dim i As tblPumpenInhalte = o
-                    i.pmiuser = _UserName
-                    i.pmiuserChangeDate = Now
-                    If _IstArzt Then
-                        i.pmiuserGenehmigt = _UserName
-                        i.pmiGenehmigtDatum = Now
-                        i.pmiDosis24hOrg = i.pmiDosis24h
-                    Else
-                        i.pmiuserGenehmigt = Nothing
-                        i.pmiGenehmigtDatum = Nothing
-                    End If
-                End If
-            Next
             Try
+                Dim cs As ChangeSet = db.GetChangeSet
+                For Each o As Object In cs.Inserts.Concat(cs.Updates)
+                    If TypeOf o Is tblPumpenHeader Then
+                        Dim h As tblPumpenHeader = o
+                        h.pmhuser = _UserName
+                        h.pmhuserChangeDate = Now
+                        If _IstArzt Then
+                            h.pmhuserGenehmigt = _UserName
+                            h.pmhGenehmigtDatum = Now
+                            h.pmhLaufratemlOrg = h.pmhLaufrateml
+                            h.pmhLaufratemmOrg = h.pmhLaufratemm
+                            h.pmhBolusOrg = h.pmhBolus
+                            h.pmhBolusPerHOrg = h.pmhBolusPerH
+                            h.pmhSperrzeitOrg = h.pmhSperrzeit
+                            h.pmhKassettengroesseOrg = h.pmhKassettengroesse
+                        Else
+                            h.pmhuserGenehmigt = Nothing
+                            h.pmhGenehmigtDatum = Nothing
+                        End If
+                    ElseIf TypeOf o Is tblPumpenInhalte Then
+                        Dim i As tblPumpenInhalte = o
+                        i.pmiuser = _UserName
+                        i.pmiuserChangeDate = Now
+                        If _IstArzt Then
+                            i.pmiuserGenehmigt = _UserName
+                            i.pmiGenehmigtDatum = Now
+                            i.pmiDosis24hOrg = i.pmiDosis24h
+                        Else
+                            i.pmiuserGenehmigt = Nothing
+                            i.pmiGenehmigtDatum = Nothing
+                        End If
+                    End If
+                Next
                 cs = db.GetChangeSet
                 db.SubmitChanges()
                 DBError = False

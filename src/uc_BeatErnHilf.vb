@@ -89,7 +89,8 @@ Namespace ucMedikationPumpe
                             Dim daListe As New SqlDataAdapter("Select [" & t(6) & "], [" & t(7) & "] from [" & t(5) & "] order by [" & t(7) & "]", cn)
                             daListe.Fill(Liste)
                             Dim alt As DataGridViewColumn = Grids(i).Columns(t(4))
-                            Dim neu As New DataGridViewComboBoxColumn With {.Name = t(4), .DataPropertyName = t(4), .HeaderText = alt.HeaderText, _
+                            ' Mono: the column's cells show and take the item's name, see MonoComboBoxCell.
+                            Dim neu As New DataGridViewComboBoxColumn With {.CellTemplate = MonoComboBoxCell.ForMono(), .Name = t(4), .DataPropertyName = t(4), .HeaderText = alt.HeaderText, _
                                                                            .DataSource = Liste, .ValueMember = t(6), .DisplayMember = t(7)}
                             Grids(i).Columns.Insert(alt.Index, neu)
                             Grids(i).Columns.Remove(alt)
