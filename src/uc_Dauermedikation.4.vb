@@ -26,7 +26,10 @@ Partial Public Class uc_Dauermedikation
                 medikation_settings.SetMedLock(New TextBox() {mddNameTextBox, mddGenericTextBox}, False)
             End If
             _oldUserChangeDate = _Medikament.mdduserChangeDate
+            ' Mono: its grid keeps its old row in the new, shorter schedule list and fails; the grid is detached while the list changes.
+            dgvZeitDosis.DataSource = Nothing
             TblDauerMedikationenZeitplanDosisBindingSource.DataSource = _Medikament.tblDauerMedikationenZeitplanDosis
+            dgvZeitDosis.DataSource = TblDauerMedikationenZeitplanDosisBindingSource
 
             ' Both branches bind the history list, even an empty one; only the title and the grid
             ' enabling differ.

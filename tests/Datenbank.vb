@@ -58,11 +58,11 @@ Public Class DatenbankSammlung
 End Class
 
 ''' <summary>
-''' Answers the program's message boxes as a user would (Enter on the default button) while an
-''' action runs, and gives back their texts.
+''' Answers the program's message boxes as a user would (Enter on the default button, or Ja) while
+''' an action runs, and gives back their texts.
 ''' </summary>
 Public Module Dialoge
-    Public Function Beantworte(ByVal aktion As Action) As List(Of String)
+    Public Function Beantworte(ByVal aktion As Action, Optional ByVal ja As Boolean = False) As List(Of String)
         Dim texte As New List(Of String)
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -71,7 +71,7 @@ Public Module Dialoge
                                        ' Mono's message box draws its text itself and keeps it in a private field.
                                        Dim feld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                        texte.Add(If(feld Is Nothing, f.Text, CStr(feld.GetValue(f))))
-                                       f.Close()
+                                       If ja Then f.DialogResult = Windows.Forms.DialogResult.Yes Else f.Close()
                                    End If
                                Next
                            End Sub

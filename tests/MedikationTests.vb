@@ -1,4 +1,5 @@
-' The medication timer: it counts and lists the medications no doctor has approved yet.
+' The medication timer, which counts and lists the medications no doctor has approved yet, and the
+' patient's medication pages: Dauermedikation and the new pumps (Pumpen Neu).
 <Collection("Datenbank")>
 Public Class MedikationTests
     Private ReadOnly db As Datenbank
@@ -23,5 +24,69 @@ Public Class MedikationTests
         med.mddGenehmigtDatum = Now
         dc.SubmitChanges()
         Assert.Equal(vorher, NotComittedMedikaments(False))
+    End Sub
+
+    <Fact>
+    Public Sub Zweite_Dauermedikation_wird_angelegt_und_die_nicht_bestaetigte_im_Baum_gezeigt()
+        Dim patid As Integer = Patienten.Anlegen("P-1003", "Zweimal", "Erna")
+        Defaults.Zeitplan = "8;12;16;20"
+        PallicareUser.UserIstArzt = False
+        Dim f As New Windows.Forms.Form
+        Dim uc As New uc_Dauermedikation With {.Dock = Windows.Forms.DockStyle.Fill}
+        f.Controls.Add(uc)
+        f.Show()
+        uc.patid = patid
+        For Each name As String In {"Morphin", "Metamizol"}
+            ' Neu with the standard schedule; the schedule grid stands on its last row.
+            Dialoge.Beantworte(Sub() uc.BindingNavigatorAddNewItem.PerformClick(), True)
+            uc.dgvZeitDosis.CurrentCell = uc.dgvZeitDosis.Rows(3).Cells(1)
+            Dim med As tblDauerMedikationen = uc.TblDauerMedikationenBindingSource.Current
+            med.mddName = name : med.mdd_appid = 1 : med.mdd_indid = 1 : med.mdd_mgrid = 1
+            Assert.Empty(Dialoge.Beantworte(Sub() uc.save()))
+        Next
+        Dim gespeichert = (New PersonenDataContext).tblDauerMedikationen.Where(Function(m) m.mdd_patid = patid).ToList
+        Assert.Equal(2, gespeichert.Count)
+        Assert.All(gespeichert, Sub(m) Assert.Equal(4, m.tblDauerMedikationenZeitplanDosis.Count))
+        f.Dispose()
+
+        Dim haupt As New fmain
+        Dialoge.Beantworte(Sub() haupt.Show())
+        haupt.cmdButtonMedikationen.PerformClick()
+        Assert.Equal(2, haupt.tvLeft.Nodes("_open_mdd").Nodes("pat_" & patid).Nodes.Count)
+        haupt.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Neue_Pumpe_mit_Einstellung_und_Inhalt_wird_gespeichert()
+        Dim patid As Integer = Patienten.Anlegen("P-1004", "Pumpe", "Paul")
+        Dim dc As New PersonenDataContext
+        Dim wirkstoff As New tblRoteListeLight With {.rllWirkstoffe = "Morphin", .rllStandardMedikament = "Morphin", .rllWirkstoffMenge = "10 mg"}
+        dc.tblRoteListeLight.InsertOnSubmit(wirkstoff)
+        dc.SubmitChanges()
+        Dim f As New Windows.Forms.Form
+        Dim uc As New ucMedikationPumpe.UC_MedikationPumpe With {.Dock = Windows.Forms.DockStyle.Fill}
+        f.Controls.Add(uc)
+        f.Show()
+        uc.InitUser("", False, True, 1, "admin", "")
+        uc.ConnectionString = Global.dradedor.My.MySettings.Default.pallicareConnectionString
+        uc.patid = patid
+        Dim neu As Windows.Forms.ToolStrip = uc.Controls.OfType(Of Windows.Forms.ToolStrip).Single
+        neu.Items(0).PerformClick()
+        CType(uc.dgvPumpen.Rows(0).DataBoundItem, tblPumpeName).pmnName = "Pumpe A"
+        neu.Items(1).PerformClick()
+        CType(uc.dgvHeader.Rows(0).DataBoundItem, tblPumpenHeader).pmhLaufrateml = 3
+        neu.Items(2).PerformClick()
+        With CType(uc.dgvInhalte.Rows(0).DataBoundItem, tblPumpenInhalte)
+            .pmi_rllid = wirkstoff.rllid
+            .pmiDosis24h = 10
+        End With
+        Assert.Empty(Dialoge.Beantworte(Sub() uc.save()))
+        f.Dispose()
+
+        Dim pumpe = (New PersonenDataContext).tblPumpeName.Single(Function(p) p.pmn_patid = patid)
+        Assert.Equal("Pumpe A", pumpe.pmnName)
+        Dim inhalt = pumpe.tblPumpenHeader.Single.tblPumpenInhalte.Single
+        Assert.Equal(wirkstoff.rllid, inhalt.pmi_rllid)
+        Assert.NotNull(inhalt.pmiGenehmigtDatum)
     End Sub
 End Class
