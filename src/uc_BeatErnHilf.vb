@@ -32,6 +32,8 @@ Namespace ucMedikationPumpe
 
         Private Sub InitializeComponent()
             Dim tc As New TabControl With {.Dock = DockStyle.Fill, .Name = "tcBeatErnHilf"}
+            ' Mono: its grid fails on a row typed into the new-row line (it stops at an index out of range); rows are added with this button there.
+            Dim neu As New ToolStrip With {.Visible = Type.GetType("Mono.Runtime") IsNot Nothing}
             For i As Integer = 0 To 2
                 Grids(i) = New DataGridView With {.Dock = DockStyle.Fill, .Name = "dgv" & Tabellen(i)(0)}
                 Dim tp As New TabPage(Tabellen(i)(0))
@@ -39,8 +41,11 @@ Namespace ucMedikationPumpe
                 ' Mono: a grid binds anew when its handle is made, which drops the columns that Laden sets up; the handle is made before.
                 Dim handle As IntPtr = Grids(i).Handle
                 tc.TabPages.Add(tp)
+                Grids(i).AllowUserToAddRows = Not neu.Visible
             Next
+            neu.Items.Add("Neu", Nothing, Sub() If Daten(tc.SelectedIndex) IsNot Nothing Then Daten(tc.SelectedIndex).Rows.Add(Daten(tc.SelectedIndex).NewRow()))
             Controls.Add(tc)
+            Controls.Add(neu)
             Name = "uc_BeatErnHilf"
             Size = New Size(800, 500)
         End Sub
