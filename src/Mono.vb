@@ -188,6 +188,27 @@ Module MonoBindings
         Next
     End Sub
 
+    ''' <summary>
+    ''' For Mono, whose grid turns its new-row line into blank records as soon as the line becomes
+    ''' current (by a click or Tab), which are then stored, and throws out of the message loop when
+    ''' a row typed there is ended with Tab (ArgumentOutOfRangeException in OnUserAddedRow). As in
+    ''' the list forms, the line is switched off and a Neu button below the grid, which fills its
+    ''' box above it, adds a record; the button shows while the grid may be edited.
+    ''' </summary>
+    Sub AddRowsByButton(ByVal grid As DataGridView)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        grid.AllowUserToAddRows = False
+        grid.Dock = DockStyle.Fill
+        Dim neu As New Button With {.Text = "Neu", .Dock = DockStyle.Bottom, .Visible = Not grid.ReadOnly}
+        AddHandler grid.ReadOnlyChanged, Sub() neu.Visible = Not grid.ReadOnly
+        AddHandler neu.Click, Sub()
+                                  Dim bs = CType(grid.DataSource, BindingSource)
+                                  ' Mono's EndEdit ends no AddNew, and only that puts the record into its set.
+                                  CType(bs.List, ICancelAddNew).EndNew(bs.IndexOf(bs.AddNew()))
+                              End Sub
+        grid.Parent.Controls.Add(neu)
+    End Sub
+
 End Module
 
 ''' <summary>
@@ -241,6 +262,19 @@ Public Class MonoComboBoxCell
         Dim item = If(liste IsNot Nothing AndAlso liste.SelectedItem IsNot Nothing AndAlso liste.Text = CStr(formattedValue), liste.SelectedItem, FindItem(DisplayMember, formattedValue))
         If item IsNot Nothing AndAlso Not String.IsNullOrEmpty(ValueMember) Then Return MemberOf(item, ValueMember)
         Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+    End Function
+
+End Class
+
+''' <summary>
+''' For Mono, whose tool strip text box asks its text box for its width, which is as wide as its
+''' text (none: 0 px), so an empty search box is not seen. .NET's keeps the width it was given.
+''' </summary>
+Public Class MonoToolStripTextBox
+    Inherits ToolStripTextBox
+
+    Public Overrides Function GetPreferredSize(ByVal constrainingSize As Drawing.Size) As Drawing.Size
+        Return New Drawing.Size(Width, MyBase.GetPreferredSize(constrainingSize).Height)
     End Function
 
 End Class

@@ -45,7 +45,7 @@ Partial Class fmain
     Friend WithEvents Applikationen As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Sterbeorte As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripComboBoxAktive As System.Windows.Forms.ToolStripComboBox
-    Friend WithEvents ToolStripTextBoxFilter As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBoxFilter As MonoToolStripTextBox
     Friend WithEvents ToolStripButtonSearch As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripLabelAnzeigen As System.Windows.Forms.ToolStripLabel
 End Class

@@ -88,7 +88,7 @@ Partial Class fmain
         Me.ToolStripLabelAnzeigen = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripComboBoxAktive = New System.Windows.Forms.ToolStripComboBox
         Me.ToolStripButtonSearch = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripTextBoxFilter = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBoxFilter = New MonoToolStripTextBox ' Mono: keeps its width, see MonoToolStripTextBox
         Me.tbVerstorben = New System.Windows.Forms.ToolStripDropDownButton
         Me.AusblendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TblPatientenBindingSource = New System.Windows.Forms.BindingSource(Me.components)

@@ -322,6 +322,10 @@ Public Class uc_mitarbeiter
         Dim _mitID = mitarbeiter.mitid
     End Sub
 
+    Private Sub uc_mitarbeiter_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        MonoBindings.AddRowsByButton(dgvmtt) ' Mono: no new-row line, see AddRowsByButton.
+    End Sub
+
     Private Sub dgvmtt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvmtt.KeyDown
         MonoBindings.DeleteRows(dgvmtt, e, AddressOf dgvmtt_UserDeletingRow) ' Mono: Delete raises no UserDeletingRow.
     End Sub

@@ -101,6 +101,7 @@ Partial Public Class uc_person
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        MonoBindings.AddRowsByButton(TblkommunikationDataGridView) ' Mono: no new-row line, see AddRowsByButton.
     End Sub
 
 End Class
