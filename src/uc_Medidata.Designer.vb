@@ -57,7 +57,7 @@ Partial Class Uc_Medidata
         Dim DataGridViewCellStyle40 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle52 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.TblVerlaufPatientBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
-        Me.TblVerlaufPatientBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblVerlaufPatientBindingSource = New MonoBindingSource(Me.components) ' Mono: PositionChanged as on .NET.
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton

@@ -112,6 +112,9 @@ Partial Public Class Uc_Medidata
         End If
     End Sub
     Private Sub VpaGewichtTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles VpaGewichtTextBox.Validating
+        ' Mono validates a box whose check failed again on every later focus change and on closing,
+        ' though the user is not leaving it; as on .NET, only the box being left is checked.
+        If Not VpaGewichtTextBox.Focused Then Exit Sub
         ' Empty text is not numeric, so focus stays in the box until a number is entered.
         If Not IsNumeric(VpaGewichtTextBox.Text) Then
             ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Sie müssen einen numerischen Wert eingeben")
@@ -121,6 +124,7 @@ Partial Public Class Uc_Medidata
     End Sub
 
     Private Sub VpaGroesseTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles VpaGroesseTextBox.Validating
+        If Not VpaGroesseTextBox.Focused Then Exit Sub ' Mono: see above.
         If Not IsNumeric(VpaGroesseTextBox.Text) Then
             ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Sie müssen einen numerischen Wert eingeben")
             e.Cancel = True
