@@ -33,4 +33,25 @@ Public Class AuswahllistenTests
         ta.Update(wieder.tblEinheiten)
         Assert.Equal(anzahl, ta.GetData.Count)
     End Sub
+
+    <Fact>
+    Public Sub Mitarbeiter_mit_zwei_Arbeitsbereichen_wird_gespeichert()
+        Dim f As New fmitarbeiter
+        Dialoge.Beantworte(Sub() f.Show())
+        f.ToolStripButton_Add.PerformClick()
+        Dim mitarbeiter = CType(f.Detailbereich, uc_mitarbeiter)
+        ' The address as the address book hands it over (person_changed).
+        Dim perid As Integer = (New PersonenDataContext).tblpersonen.First(Function(p) p.per_adaid = 1).perid
+        mitarbeiter.UcPersonSmall.perid = perid
+        mitarbeiter.ucTabPerson.id = perid
+        Dim bereiche = mitarbeiter.dgvmtt
+        For Each berid As Integer In {1, 2}
+            bereiche.Parent.Controls.OfType(Of Windows.Forms.Button).Single(Function(b) b.Text = "Neu").PerformClick()
+            bereiche.CurrentCell = bereiche(0, bereiche.Rows.Count - 1)
+            CType(bereiche.CurrentRow.DataBoundItem, tblMitarbeiterArbeitsbereiche).mtt_berid = berid
+        Next
+        Assert.Empty(Dialoge.Beantworte(Sub() f.ToolStripButton_Save.PerformClick()))
+        Assert.Equal(2, (New PersonenDataContext).tblMitarbeiterArbeitsbereiche.Count(Function(a) a.mtt_mitID = mitarbeiter.id))
+        f.Dispose()
+    End Sub
 End Class

@@ -39,11 +39,12 @@ Public Class Datenbank
         Next
         Dim login As New FLogin
         AnmeldeName = login.CheckLogin(Server, "admin", "admin")
-        ' As InitDefaults: the shared connection takes the login's string and names the database.
+        ' As InitDefaults: the shared connection takes the login's string, names the database and loads the defaults.
         module_main.conn.ConnectionString = Global.dradedor.My.MySettings.Default.pallicareConnectionString
         module_main.conn.Open()
         DataBaseName = module_main.conn.Database
         ServerName = module_main.conn.DataSource
+        Get_DefaultIDs()
         module_main.conn.Close()
     End Sub
 
