@@ -1,7 +1,7 @@
 Imports dradedor._SAPV_QUATALINDataSetTableAdapters
 
 ' The look-up lists (Verwaltung, Auswahllisten) keep their rows in the typed DataSet and save them
-' through its TableAdapters.
+' through its TableAdapters; Verwaltung's staff sheet saves a staff member with its work areas.
 <Collection("Datenbank")>
 Public Class AuswahllistenTests
     Private ReadOnly db As Datenbank

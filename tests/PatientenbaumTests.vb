@@ -1,5 +1,5 @@
 ' fmain's patient tree: each patient a root node "pat_<id>", filtered by the search text and by
-' the active/all/inactive choice.
+' the active/all/inactive choice; a new patient is saved from the patient sheet.
 <Collection("Datenbank")>
 Public Class PatientenbaumTests
     Private ReadOnly db As Datenbank
