@@ -325,5 +325,8 @@ Partial Public Class fmain
         Me.Height = 800
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' Mono keeps no window within the screen as Windows does (MaxWindowTrackSize), so the right end of
+        ' the tool bar, with the search box and Suchen, lay beyond the screen.
+        Size = New Size(Math.Min(Width, SystemInformation.MaxWindowTrackSize.Width), Math.Min(Height, SystemInformation.MaxWindowTrackSize.Height))
     End Sub
 End Class
