@@ -38,6 +38,94 @@ Module MonoBindings
         TypeDescriptor.AddAttributes(GetType(CheckState), New TypeConverterAttribute(GetType(CheckStateToBooleanConverter)))
         TypeDescriptor.AddAttributes(GetType(Decimal), New TypeConverterAttribute(GetType(DecimalToNullableConverter)))
         AddHandler Application.ThreadException, AddressOf OnThreadException
+        Application.AddMessageFilter(New EndEditFilter)
+    End Sub
+
+    ''' <summary>
+    ''' For Mono, whose EndEdit (its CurrencyManager's EndCurrentEdit) writes no control's value into
+    ''' the record as .NET's does, and whose bindings do not reread a record that the code changed.
+    ''' Tool bars and menus take no focus, so a save from them would miss the field being edited.
+    ''' Before a click or a key that may save or leave (Return, Tab, a shortcut), the open forms'
+    ''' bindings that .NET's EndEdit would pull are written: those changed since their record's value
+    ''' was shown (see Prepare), and the control that has the focus. After the click or key, a
+    ''' control whose record's value the code changed shows it again.
+    ''' </summary>
+    Private Class EndEditFilter
+        Implements IMessageFilter
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Const WM_KEYDOWN As Integer = &H100, WM_SYSKEYDOWN As Integer = &H104, WM_LBUTTONDOWN As Integer = &H201
+            Dim taste As Keys = CType(m.WParam.ToInt32(), Keys)
+            If Not (m.Msg = WM_LBUTTONDOWN OrElse m.Msg = WM_SYSKEYDOWN OrElse (m.Msg = WM_KEYDOWN AndAlso (taste = Keys.Return OrElse taste = Keys.Tab OrElse (Control.ModifierKeys And Keys.Control) <> 0))) Then Return False
+            ' A click into the control being edited leaves it as it is.
+            Dim ziel As Control = If(m.Msg = WM_LBUTTONDOWN, Control.FromChildHandle(m.HWnd), Nothing)
+            Dim werte As New Dictionary(Of Binding, Object)
+            Dim formen = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.IsHandleCreated).ToList
+            For Each f In formen
+                WriteEdited(f, ziel, werte)
+            Next
+            If formen.Count > 0 Then formen(0).BeginInvoke(New Action(Sub()
+                                                                           For Each w In werte
+                                                                               If w.Key.IsBinding AndAlso Not Object.Equals(FieldValue(w.Key), w.Value) Then w.Key.ReadValue()
+                                                                           Next
+                                                                       End Sub))
+            Return False
+        End Function
+
+        Private Shared Sub WriteEdited(ByVal c As Control, ByVal ziel As Control, ByVal werte As Dictionary(Of Binding, Object))
+            For Each b As Binding In c.DataBindings
+                If Not b.IsBinding OrElse b.BindingManagerBase.Count = 0 OrElse b.BindingManagerBase.Position < 0 Then Continue For
+                If If(Prepare(b), b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation, c.ContainsFocus AndAlso (ziel Is Nothing OrElse Not (c Is ziel OrElse c.Contains(ziel)))) Then b.WriteValue()
+                werte(b) = FieldValue(b)
+            Next
+            For Each child As Control In c.Controls
+                WriteEdited(child, ziel, werte)
+            Next
+        End Sub
+    End Class
+
+    Private Function FieldValue(ByVal b As Binding) As Object
+        If b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Count = 0 OrElse b.BindingManagerBase.Position < 0 Then Return Nothing
+        Dim item As Object = b.BindingManagerBase.Current
+        Dim feld As PropertyDescriptor = TypeDescriptor.GetProperties(item).Find(b.BindingMemberInfo.BindingField, True)
+        Return If(feld Is Nothing, Nothing, feld.GetValue(item))
+    End Function
+
+    ''' <summary>The bindings set up by Prepare, each with whether its changes are followed.</summary>
+    Private ReadOnly Vorbereitet As New Runtime.CompilerServices.ConditionalWeakTable(Of Binding, Object)
+
+    ''' <summary>
+    ''' Sets a binding up once, as the designer asked (see the module's summary). As on .NET, a value
+    ''' is written only once its control changed it since its record's value was shown, also when a
+    ''' pick list moves to its first item while a new record holds 0 or Nothing; Mono wrote every
+    ''' value on validation, so an untouched empty list failed its record's number field and kept the
+    ''' focus, and an untouched empty text made its record changed. Between a change and its write
+    ''' the binding stays OnValidation, else Never. Gives back whether the changes are followed.
+    ''' </summary>
+    Function Prepare(ByVal b As Binding) As Boolean
+        Dim gefolgt As Object = Nothing
+        If Vorbereitet.TryGetValue(b, gefolgt) Then Return CBool(gefolgt)
+        b.FormattingEnabled = True
+        ' Mono writes an empty choice back as DBNull, which neither an entity reference nor a Nullable field takes (validation fails and the form stays open); .NET writes Nothing there.
+        Dim feld As PropertyDescriptor = If(TypeOf b.DataSource Is ITypedList, CType(b.DataSource, ITypedList).GetItemProperties(Nothing).Find(b.BindingMemberInfo.BindingField, True), Nothing)
+        If feld IsNot Nothing AndAlso (b.PropertyName = "SelectedItem" OrElse Nullable.GetUnderlyingType(feld.PropertyType) IsNot Nothing) Then b.DataSourceNullValue = Nothing
+        Dim geaendert As EventDescriptor = If(b.Control Is Nothing, Nothing, TypeDescriptor.GetEvents(b.Control).Find(b.PropertyName & "Changed", False))
+        gefolgt = geaendert IsNot Nothing AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
+        Vorbereitet.Add(b, gefolgt)
+        If Not CBool(gefolgt) Then Return False
+        Dim wert As Object = FieldValue(b)
+        If Not (TypeOf b.Control Is ListControl AndAlso CType(b.Control, ListControl).SelectedIndex >= 0 AndAlso (wert Is Nothing OrElse IsDBNull(wert) OrElse (TypeOf wert Is ValueType AndAlso IsNumeric(wert) AndAlso CDec(wert) = 0))) Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        Dim aendern As New EventHandler(Sub() b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation)
+        geaendert.AddEventHandler(b.Control, aendern)
+        ' An up-down's typed text changes its value only when read.
+        AddHandler b.Control.TextChanged, aendern
+        AddHandler b.BindingComplete, Sub(s, e) If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate OrElse e.BindingCompleteState = BindingCompleteState.Success Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        Return True
+    End Function
+
+    ''' <summary>Mono shows a list item whose DisplayMember is empty by its type's name; .NET shows it empty.</summary>
+    Private Sub ShowEmptyItemText(ByVal sender As Object, ByVal e As ListControlConvertEventArgs)
+        If e.Value Is e.ListItem AndAlso Not String.IsNullOrEmpty(CType(sender, ListControl).DisplayMember) Then e.Value = ""
     End Sub
 
     ''' <summary>
@@ -120,10 +208,7 @@ Module MonoBindings
 
     Sub EnableFormatting(ByVal c As Control)
         For Each b As Binding In c.DataBindings
-            b.FormattingEnabled = True
-            ' Mono writes an empty choice back as DBNull, which neither an entity reference nor a Nullable field takes (validation fails and the form stays open); .NET writes Nothing there.
-            Dim feld As PropertyDescriptor = If(TypeOf b.DataSource Is ITypedList, CType(b.DataSource, ITypedList).GetItemProperties(Nothing).Find(b.BindingMemberInfo.BindingField, True), Nothing)
-            If feld IsNot Nothing AndAlso (b.PropertyName = "SelectedItem" OrElse Nullable.GetUnderlyingType(feld.PropertyType) IsNot Nothing) Then b.DataSourceNullValue = Nothing
+            Prepare(b)
         Next
         For Each child As Control In c.Controls
             EnableFormatting(child)
@@ -161,6 +246,8 @@ Module MonoBindings
         For Each c As Control In parent.Controls
             If TypeOf c Is ListControl AndAlso CType(c, ListControl).DataSource IsNot Nothing Then
                 c.BindingContext = context
+                RemoveHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
+                AddHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
                 ' The record's value is shown again, now that the list has its items.
                 For Each b As Binding In c.DataBindings
                     b.ReadValue()
