@@ -210,6 +210,10 @@ Module MonoBindings
         For Each b As Binding In c.DataBindings
             Prepare(b)
         Next
+        If TypeOf c Is ListControl Then
+            RemoveHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
+            AddHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
+        End If
         For Each child As Control In c.Controls
             EnableFormatting(child)
             ' Mono gives a tab page a binding context without handing it on to the page's controls, whose bindings and lists then stay idle; it is handed on anew.
@@ -246,8 +250,6 @@ Module MonoBindings
         For Each c As Control In parent.Controls
             If TypeOf c Is ListControl AndAlso CType(c, ListControl).DataSource IsNot Nothing Then
                 c.BindingContext = context
-                RemoveHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
-                AddHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
                 ' The record's value is shown again, now that the list has its items.
                 For Each b As Binding In c.DataBindings
                     b.ReadValue()
