@@ -74,8 +74,8 @@ Module MonoBindings
 
         Private Shared Sub WriteEdited(ByVal c As Control, ByVal ziel As Control, ByVal werte As Dictionary(Of Binding, Object))
             For Each b As Binding In c.DataBindings
-                If Not b.IsBinding OrElse b.BindingManagerBase.Count = 0 OrElse b.BindingManagerBase.Position < 0 Then Continue For
-                If If(Prepare(b), b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation, c.ContainsFocus AndAlso (ziel Is Nothing OrElse Not (c Is ziel OrElse c.Contains(ziel)))) Then b.WriteValue()
+                Dim gefolgt As Boolean = Prepare(b)
+                If b.IsBinding AndAlso b.BindingManagerBase.Count > 0 AndAlso b.BindingManagerBase.Position >= 0 AndAlso If(gefolgt, b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation, c.ContainsFocus AndAlso (ziel Is Nothing OrElse Not (c Is ziel OrElse c.Contains(ziel)))) Then b.WriteValue()
                 werte(b) = FieldValue(b)
             Next
             For Each child As Control In c.Controls
