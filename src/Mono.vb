@@ -75,6 +75,9 @@ Module MonoBindings
         Private Shared Sub WriteEdited(ByVal c As Control, ByVal ziel As Control, ByVal werte As Dictionary(Of Binding, Object))
             For Each b As Binding In c.DataBindings
                 Dim gefolgt As Boolean = Prepare(b)
+                ' Mono's pick list keeps showing an item's text when its record's 0 or Nothing unselects it; that item is chosen, to be written as shown.
+                Dim liste = TryCast(c, ComboBox)
+                If gefolgt AndAlso liste IsNot Nothing AndAlso liste.SelectedIndex < 0 AndAlso liste.FindStringExact(liste.Text) >= 0 AndAlso IsEmpty(FieldValue(b)) Then liste.SelectedIndex = liste.FindStringExact(liste.Text)
                 If b.IsBinding AndAlso b.BindingManagerBase.Count > 0 AndAlso b.BindingManagerBase.Position >= 0 AndAlso If(gefolgt, b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation, c.ContainsFocus AndAlso (ziel Is Nothing OrElse Not (c Is ziel OrElse c.Contains(ziel)))) Then b.WriteValue()
                 werte(b) = FieldValue(b)
             Next
@@ -89,6 +92,10 @@ Module MonoBindings
         Dim item As Object = b.BindingManagerBase.Current
         Dim feld As PropertyDescriptor = TypeDescriptor.GetProperties(item).Find(b.BindingMemberInfo.BindingField, True)
         Return If(feld Is Nothing, Nothing, feld.GetValue(item))
+    End Function
+
+    Private Function IsEmpty(ByVal wert As Object) As Boolean
+        Return wert Is Nothing OrElse IsDBNull(wert) OrElse (TypeOf wert Is ValueType AndAlso IsNumeric(wert) AndAlso CDec(wert) = 0)
     End Function
 
     ''' <summary>The bindings set up by Prepare, each with whether its changes are followed.</summary>
@@ -113,13 +120,19 @@ Module MonoBindings
         gefolgt = geaendert IsNot Nothing AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
         Vorbereitet.Add(b, gefolgt)
         If Not CBool(gefolgt) Then Return False
-        Dim wert As Object = FieldValue(b)
-        If Not (TypeOf b.Control Is ListControl AndAlso CType(b.Control, ListControl).SelectedIndex >= 0 AndAlso (wert Is Nothing OrElse IsDBNull(wert) OrElse (TypeOf wert Is ValueType AndAlso IsNumeric(wert) AndAlso CDec(wert) = 0))) Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        If Not (TypeOf b.Control Is ListControl AndAlso CType(b.Control, ListControl).SelectedIndex >= 0 AndAlso IsEmpty(FieldValue(b))) Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
         Dim aendern As New EventHandler(Sub() b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation)
         geaendert.AddEventHandler(b.Control, aendern)
         ' An up-down's typed text changes its value only when read.
         AddHandler b.Control.TextChanged, aendern
-        AddHandler b.BindingComplete, Sub(s, e) If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate OrElse e.BindingCompleteState = BindingCompleteState.Success Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        AddHandler b.BindingComplete, Sub(s, e)
+                                          If e.BindingCompleteState = BindingCompleteState.Success Then
+                                              b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                                          ElseIf e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso TypeOf b.Control Is ListControl AndAlso CType(b.Control, ListControl).SelectedIndex >= 0 Then
+                                              ' A pick list cannot show Nothing and stays on its item, which is then written as shown.
+                                              b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
+                                          End If
+                                      End Sub
         Return True
     End Function
 
