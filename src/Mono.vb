@@ -77,7 +77,7 @@ Module MonoBindings
                 Dim gefolgt As Boolean = Prepare(b)
                 ' Mono's pick list keeps showing an item's text when its record's 0 or Nothing unselects it; that item is chosen, to be written as shown.
                 Dim liste = TryCast(c, ComboBox)
-                If gefolgt AndAlso liste IsNot Nothing AndAlso liste.SelectedIndex < 0 AndAlso liste.FindStringExact(liste.Text) >= 0 AndAlso IsEmpty(FieldValue(b)) Then liste.SelectedIndex = liste.FindStringExact(liste.Text)
+                If gefolgt AndAlso liste IsNot Nothing AndAlso liste.SelectedIndex < 0 AndAlso liste.Text <> "" AndAlso liste.FindStringExact(liste.Text) >= 0 AndAlso IsEmpty(FieldValue(b)) Then liste.SelectedIndex = liste.FindStringExact(liste.Text)
                 If b.IsBinding AndAlso b.BindingManagerBase.Count > 0 AndAlso b.BindingManagerBase.Position >= 0 AndAlso If(gefolgt, b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation, c.ContainsFocus AndAlso (ziel Is Nothing OrElse Not (c Is ziel OrElse c.Contains(ziel)))) Then b.WriteValue()
                 werte(b) = FieldValue(b)
             Next
@@ -116,12 +116,14 @@ Module MonoBindings
         ' Mono writes an empty choice back as DBNull, which neither an entity reference nor a Nullable field takes (validation fails and the form stays open); .NET writes Nothing there.
         Dim feld As PropertyDescriptor = If(TypeOf b.DataSource Is ITypedList, CType(b.DataSource, ITypedList).GetItemProperties(Nothing).Find(b.BindingMemberInfo.BindingField, True), Nothing)
         If feld IsNot Nothing AndAlso (b.PropertyName = "SelectedItem" OrElse Nullable.GetUnderlyingType(feld.PropertyType) IsNot Nothing) Then b.DataSourceNullValue = Nothing
-        Dim geaendert As EventDescriptor = If(b.Control Is Nothing, Nothing, TypeDescriptor.GetEvents(b.Control).Find(b.PropertyName & "Changed", False))
+        ' A pick list has no SelectedItemChanged; its SelectedValueChanged tells of a new item as well.
+        Dim geaendert As EventDescriptor = If(b.Control Is Nothing, Nothing, TypeDescriptor.GetEvents(b.Control).Find(If(TypeOf b.Control Is ListControl AndAlso b.PropertyName = "SelectedItem", "SelectedValue", b.PropertyName) & "Changed", False))
         gefolgt = geaendert IsNot Nothing AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
         Vorbereitet.Add(b, gefolgt)
         If Not CBool(gefolgt) Then Return False
         If Not (TypeOf b.Control Is ListControl AndAlso CType(b.Control, ListControl).SelectedIndex >= 0 AndAlso IsEmpty(FieldValue(b))) Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
-        Dim aendern As New EventHandler(Sub() b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation)
+        ' A pick list showing no item leaves its record's value (a non-nullable reference fails on Nothing).
+        Dim aendern As New EventHandler(Sub() b.DataSourceUpdateMode = If(TypeOf b.Control Is ListControl AndAlso CType(b.Control, ListControl).SelectedIndex < 0, DataSourceUpdateMode.Never, DataSourceUpdateMode.OnValidation))
         geaendert.AddEventHandler(b.Control, aendern)
         ' An up-down's typed text changes its value only when read.
         AddHandler b.Control.TextChanged, aendern
