@@ -54,11 +54,13 @@ Module MonoBindings
         Implements IMessageFilter
 
         Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
-            Const WM_KEYDOWN As Integer = &H100, WM_SYSKEYDOWN As Integer = &H104, WM_LBUTTONDOWN As Integer = &H201
+            Const WM_KEYDOWN As Integer = &H100, WM_SYSKEYDOWN As Integer = &H104, WM_LBUTTONDOWN As Integer = &H201, WM_LBUTTONUP As Integer = &H202
             Dim taste As Keys = CType(m.WParam.ToInt32(), Keys)
-            If Not (m.Msg = WM_LBUTTONDOWN OrElse m.Msg = WM_SYSKEYDOWN OrElse (m.Msg = WM_KEYDOWN AndAlso (taste = Keys.Return OrElse taste = Keys.Tab OrElse (Control.ModifierKeys And Keys.Control) <> 0))) Then Return False
+            ' A tool bar button clicks on the button's release.
+            Dim maus As Boolean = m.Msg = WM_LBUTTONDOWN OrElse m.Msg = WM_LBUTTONUP
+            If Not (maus OrElse m.Msg = WM_SYSKEYDOWN OrElse (m.Msg = WM_KEYDOWN AndAlso (taste = Keys.Return OrElse taste = Keys.Tab OrElse (Control.ModifierKeys And Keys.Control) <> 0))) Then Return False
             ' A click into the control being edited leaves it as it is.
-            Dim ziel As Control = If(m.Msg = WM_LBUTTONDOWN, Control.FromChildHandle(m.HWnd), Nothing)
+            Dim ziel As Control = If(maus, Control.FromChildHandle(m.HWnd), Nothing)
             Dim werte As New Dictionary(Of Binding, Object)
             Dim formen = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.IsHandleCreated).ToList
             For Each f In formen
