@@ -48,7 +48,8 @@ Module MonoBindings
     ''' Before a click or a key that may save or leave (Return, Tab, a shortcut), the open forms'
     ''' bindings that .NET's EndEdit would pull are written: those changed since their record's value
     ''' was shown (see Prepare), and the control that has the focus. After the click or key, a
-    ''' control whose record's value the code changed shows it again.
+    ''' control whose record's value the code changed shows it again, and a date picker whose box
+    ''' was ticked tells of its change.
     ''' </summary>
     Private Class EndEditFilter
         Implements IMessageFilter
@@ -61,20 +62,24 @@ Module MonoBindings
             If Not (maus OrElse m.Msg = WM_SYSKEYDOWN OrElse (m.Msg = WM_KEYDOWN AndAlso (taste = Keys.Return OrElse taste = Keys.Tab OrElse (Control.ModifierKeys And Keys.Control) <> 0))) Then Return False
             ' A click into the control being edited leaves it as it is.
             Dim ziel As Control = If(maus, Control.FromChildHandle(m.HWnd), Nothing)
-            Dim werte As New Dictionary(Of Binding, Object)
+            Dim werte As New Dictionary(Of Object, Object)
             Dim formen = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.IsHandleCreated).ToList
             For Each f In formen
                 WriteEdited(f, ziel, werte)
             Next
             If formen.Count > 0 Then formen(0).BeginInvoke(New Action(Sub()
                                                                            For Each w In werte
-                                                                               If w.Key.IsBinding AndAlso Not Object.Equals(FieldValue(w.Key), w.Value) Then w.Key.ReadValue()
+                                                                               Dim b = TryCast(w.Key, Binding), datum = TryCast(w.Key, DateTimePicker)
+                                                                               If b IsNot Nothing AndAlso b.IsBinding AndAlso Not Object.Equals(FieldValue(b), w.Value) Then b.ReadValue()
+                                                                               ' Mono's date picker raises no ValueChanged when its box is ticked, as .NET's does.
+                                                                               If datum IsNot Nothing AndAlso datum.Checked <> CBool(w.Value) Then GetType(DateTimePicker).GetMethod("OnValueChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(datum, {EventArgs.Empty})
                                                                            Next
                                                                        End Sub))
             Return False
         End Function
 
-        Private Shared Sub WriteEdited(ByVal c As Control, ByVal ziel As Control, ByVal werte As Dictionary(Of Binding, Object))
+        Private Shared Sub WriteEdited(ByVal c As Control, ByVal ziel As Control, ByVal werte As Dictionary(Of Object, Object))
+            If TypeOf c Is DateTimePicker AndAlso CType(c, DateTimePicker).ShowCheckBox Then werte(c) = CType(c, DateTimePicker).Checked
             For Each b As Binding In c.DataBindings
                 Dim gefolgt As Boolean = Prepare(b)
                 ' Mono's up-down keeps its old value when its first typed key follows a text it set itself; its text is taken.
