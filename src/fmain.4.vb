@@ -301,7 +301,8 @@ Partial Public Class fmain
 
     Private Sub fpat_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles fpat.FormClosed
         Me.Cursor = Cursors.WaitCursor
-        If ucPatient IsNot Nothing Then
+        ' ucPatient is made with the form and never Nothing; it shows a patient only once one was selected (SetBindings fails without one).
+        If ucPatient IsNot Nothing AndAlso ucPatient.id > 0 Then
             ucPatient.SetBindings()
         End If
         Me.Cursor = Cursors.Default
