@@ -333,13 +333,19 @@ Module MonoBindings
         grid.Dock = DockStyle.Fill
         Dim neu As New Button With {.Text = "Neu", .Dock = DockStyle.Bottom, .Visible = Not grid.ReadOnly}
         AddHandler grid.ReadOnlyChanged, Sub() neu.Visible = Not grid.ReadOnly
-        AddHandler neu.Click, Sub()
-                                  Dim bs = CType(grid.DataSource, BindingSource)
-                                  ' Mono's EndEdit ends no AddNew, and only that puts the record into its set.
-                                  CType(bs.List, ICancelAddNew).EndNew(bs.IndexOf(bs.AddNew()))
-                              End Sub
+        AddHandler neu.Click, Sub() AddRecord(CType(grid.DataSource, BindingSource))
         grid.Parent.Controls.Add(neu)
     End Sub
+
+    ''' <summary>
+    ''' Adds a record to the list and ends its AddNew: Mono's EndEdit ends none, and only that puts
+    ''' the record into its parent's set (the patient's, the case's ...).
+    ''' </summary>
+    Function AddRecord(ByVal bs As BindingSource) As Object
+        Dim neu As Object = bs.AddNew()
+        CType(bs.List, ICancelAddNew).EndNew(bs.IndexOf(neu))
+        Return neu
+    End Function
 
 End Module
 

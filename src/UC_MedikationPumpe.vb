@@ -71,7 +71,7 @@ Namespace ucMedikationPumpe
             For Each g As DataGridView In New DataGridView() {dgvPumpen, dgvHeader, dgvInhalte}
                 Dim bs As BindingSource = CType(g.DataSource, BindingSource)
                 g.AllowUserToAddRows = Not neu.Visible
-                neu.Items.Add({"Neue Pumpe", "Neue Einstellung", "Neuer Inhalt"}(neu.Items.Count), Nothing, Sub() NeueZeile(bs))
+                neu.Items.Add({"Neue Pumpe", "Neue Einstellung", "Neuer Inhalt"}(neu.Items.Count), Nothing, Sub() MonoBindings.AddRecord(bs))
             Next
             Controls.Add(neu)
             Name = "UC_MedikationPumpe"
@@ -150,14 +150,6 @@ Namespace ucMedikationPumpe
         Private Sub bsInhalte_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsInhalte.AddingNew
             Dim i As New tblPumpenInhalte With {.pmiuser = _UserName, .pmiuserChangeDate = Now}
             e.NewObject = i
-        End Sub
-
-        ''' <summary>
-        ''' A new row from the buttons; ending its AddNew (Mono's BindingSource ends none) puts it into its patient's, pump's or setting's list.
-        ''' </summary>
-        Private Sub NeueZeile(ByVal bs As BindingSource)
-            Dim neu As Object = bs.AddNew()
-            CType(bs.List, System.ComponentModel.ICancelAddNew).EndNew(bs.IndexOf(neu))
         End Sub
 
         Private Sub Grid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgvPumpen.KeyDown, dgvHeader.KeyDown, dgvInhalte.KeyDown

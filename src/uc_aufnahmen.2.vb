@@ -486,9 +486,7 @@ Partial Public Class uc_aufnahmen
     End Sub
 
     Private Sub btnFallMitarbeiterNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFallMitarbeiterNeu.Click
-        Dim neu As Object = TblFallMitarbeiterBindingSource.AddNew()
-        ' Mono: its EndEdit ends no AddNew, and only that puts the staff row into the case's set.
-        CType(TblFallMitarbeiterBindingSource.List, System.ComponentModel.ICancelAddNew).EndNew(TblFallMitarbeiterBindingSource.IndexOf(neu))
+        MonoBindings.AddRecord(TblFallMitarbeiterBindingSource) ' Mono: see AddRecord.
     End Sub
 
     Private Sub dgvFallMitarbeiter_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvFallMitarbeiter.KeyDown
