@@ -58,11 +58,11 @@ Public Class DatenbankSammlung
 End Class
 
 ''' <summary>
-''' Answers the program's message boxes as a user would (Enter on the default button) while an
-''' action runs, and gives back their texts.
+''' Answers the program's message boxes as a user would (Enter on the default button, or the button
+''' of the given answer) while an action runs, and gives back their texts.
 ''' </summary>
 Public Module Dialoge
-    Public Function Beantworte(ByVal aktion As Action) As List(Of String)
+    Public Function Beantworte(ByVal aktion As Action, Optional ByVal antwort As Windows.Forms.DialogResult = Windows.Forms.DialogResult.None) As List(Of String)
         Dim texte As New List(Of String)
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -71,7 +71,7 @@ Public Module Dialoge
                                        ' Mono's message box draws its text itself and keeps it in a private field.
                                        Dim feld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                        texte.Add(If(feld Is Nothing, f.Text, CStr(feld.GetValue(f))))
-                                       f.Close()
+                                       If antwort = Windows.Forms.DialogResult.None Then f.Close() Else f.DialogResult = antwort
                                    End If
                                Next
                            End Sub
@@ -83,4 +83,17 @@ Public Module Dialoge
         End Try
         Return texte
     End Function
+End Module
+
+''' <summary>
+''' Types into a field and leaves it: leaving writes the field's bindings into its record (under
+''' Mono a field still being edited when the save is clicked is lost, issue 17).
+''' </summary>
+Public Module Eingaben
+    Public Sub Tippen(ByVal feld As Windows.Forms.Control, ByVal text As String)
+        feld.Text = text
+        For Each b As Windows.Forms.Binding In feld.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
 End Module
