@@ -86,12 +86,11 @@ Public Module Dialoge
 End Module
 
 ''' <summary>
-''' Types into a field and leaves it: leaving writes the field's bindings into its record (under
-''' Mono a field still being edited when the save is clicked is lost, issue 17).
+''' Leaves a field as Tab does: its bindings write its value into the record (under Mono a field
+''' still being edited when the save is clicked is lost, issue 17).
 ''' </summary>
 Public Module Eingaben
-    Public Sub Tippen(ByVal feld As Windows.Forms.Control, ByVal text As String)
-        feld.Text = text
+    Public Sub Verlassen(ByVal feld As Windows.Forms.Control)
         For Each b As Windows.Forms.Binding In feld.DataBindings
             b.WriteValue()
         Next

@@ -24,7 +24,8 @@ Public Class PatientenseitenTests
         Dim f = Stammblatt("P-3001")
         Dim uc = Seite(Of uc_Patient)(f)
         uc.bTabPatient.SelectedTab = uc.tabPatient ' the sheet opens on another page
-        Tippen(uc.VersichertenNummerTextBox, "A123456789")
+        uc.VersichertenNummerTextBox.Text = "A123456789"
+        Verlassen(uc.VersichertenNummerTextBox)
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
         f.Dispose()
         Assert.Empty(meldungen)
@@ -49,5 +50,38 @@ Public Class PatientenseitenTests
         Dialoge.Beantworte(Sub() uc.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
         f.Dispose()
         Assert.False((New PersonenDataContext).tblVerordnungsZyklen.Any(Function(v) v.vozID = vozid))
+    End Sub
+
+    <Fact>
+    Public Sub Verordnung_wird_fuer_den_Fall_gespeichert()
+        Dim f = Stammblatt("P-3003")
+        f.cmdButtonAufnahme.PerformClick()
+        f.cmdButtonVerordnung.PerformClick()
+        Dim uc = Seite(Of uc_verordnung)(f)
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        uc.TabStripVerordnungen.SelectedTabPage = uc.TabPageMassnahme
+        uc.cbMassnahmen.SelectedIndex = 0
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Assert.True((New PersonenDataContext).tblVerordnungen.Single(Function(v) v.voiid = uc.id).voi_vozid = uc.vozid)
+    End Sub
+
+    <Fact>
+    Public Sub Verlaufseintrag_wird_gespeichert()
+        Dim f = Stammblatt("P-3004")
+        f.cmdVerlauf.PerformClick()
+        Dim uc = Seite(Of uc_verlauf)(f)
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        uc.cbMitarbeiter.SelectedIndex = 0
+        Verlassen(uc.cbMitarbeiter)
+        uc.cbLeistung.SelectedIndex = 0
+        uc.vlfKommentarTextBox.Text = "Hausbesuch, Schmerzen besser"
+        Verlassen(uc.vlfKommentarTextBox)
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
+        f.Dispose()
+        Dim eintrag = (New PersonenDataContext).tblVerlauf.Single(Function(v) v.vlf_patid = f.id_filter)
+        Assert.Equal("Hausbesuch, Schmerzen besser", eintrag.vlfKommentar)
+        Assert.NotNull(eintrag.vlf_lstID)
     End Sub
 End Class
