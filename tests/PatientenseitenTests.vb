@@ -84,4 +84,73 @@ Public Class PatientenseitenTests
         Assert.Equal("Hausbesuch, Schmerzen besser", eintrag.vlfKommentar)
         Assert.NotNull(eintrag.vlf_lstID)
     End Sub
+
+    <Fact>
+    Public Sub Krisenplan_wird_gespeichert()
+        Dim dc As New PersonenDataContext
+        dc.tblKrisen.InsertOnSubmit(New tblKrisen With {.kriName = "Atemnot"})
+        dc.SubmitChanges()
+        Dim f = Stammblatt("P-3005")
+        f.cmdMedikation.PerformClick()
+        Dim medikation = Seite(Of uc_medikation)(f)
+        medikation.bTabPatient.SelectedTabPage = medikation.tabKrisenplan
+        Dim uc = medikation.UcKrisenplan
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        uc.krp_kriidComboBox.SelectedIndex = 0
+        Verlassen(uc.krp_kriidComboBox)
+        uc.krpBemerkungTextBox.Text = "Bei Atemnot Morphin s.c."
+        Verlassen(uc.krpBemerkungTextBox)
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Dim plan = (New PersonenDataContext).tblKrisenplan.Single(Function(k) k.krp_patid = f.id_filter)
+        Assert.Equal("Bei Atemnot Morphin s.c.", plan.krpBemerkung)
+        Assert.Equal("Atemnot", plan.tblKrisen.kriName)
+    End Sub
+
+    <Fact>
+    Public Sub Bedarfsmedikation_wird_gespeichert()
+        Dim f = Stammblatt("P-3006")
+        f.cmdMedikation.PerformClick()
+        Dim medikation = Seite(Of uc_medikation)(f)
+        medikation.bTabPatient.SelectedTabPage = medikation.tabBedarfsMedikation
+        Dim uc = medikation.ucBedarfsmedikation
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        For Each liste In {uc.mdb_appidComboBox, uc.mdb_indidComboBox, uc.mdb_mgridComboBox}
+            liste.SelectedIndex = 0
+            Verlassen(liste)
+        Next
+        uc.mdbNameTextBox.Text = "Morphin"
+        uc.mdbDosisTextBox.Text = "5"
+        uc.mdbIntervallTextBox.Text = "4"
+        For Each feld In {uc.mdbNameTextBox, uc.mdbDosisTextBox, uc.mdbIntervallTextBox}
+            Verlassen(feld)
+        Next
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Dim med = (New PersonenDataContext).tblBedarfsMedikationen.Single(Function(m) m.mdb_patid = f.id_filter)
+        Assert.Equal("Morphin", med.mdbName)
+        Assert.Equal("5", med.mdbDosis)
+        Assert.NotEqual(0, med.mdb_indid)
+    End Sub
+
+    <Fact>
+    Public Sub Groesse_und_Gewicht_werden_mit_den_Stammdaten_gespeichert()
+        Dim f = Stammblatt("P-3007")
+        Dim uc = Seite(Of uc_Patient)(f)
+        uc.bTabPatient.SelectedTab = uc.tabMediData
+        Dim medidata = uc.UcMedidata
+        medidata.BindingNavigatorAddNewItem.PerformClick()
+        medidata.VpaGewichtTextBox.Text = "70"
+        medidata.VpaGroesseTextBox.Text = "170"
+        Verlassen(medidata.VpaGewichtTextBox)
+        Verlassen(medidata.VpaGroesseTextBox)
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Dim werte = (New PersonenDataContext).tblVerlaufPatient.Single(Function(v) v.vpa_patid = f.id_filter)
+        Assert.Equal(70.0, werte.vpaGewicht)
+        Assert.Equal(170.0, werte.vpaGroesse)
+    End Sub
 End Class
