@@ -58,4 +58,44 @@ Public Class VerwaltungTests
         Assert.Empty(meldungen)
         Assert.Equal("Musterstadt", (New PersonenDataContext).tblKrankenkassen.Single(Function(k) k.gkvName = "Musterkasse").gkvOrt)
     End Sub
+
+    <Fact>
+    Public Sub Jahreszahlen_der_Statistik_werden_gespeichert_und_gedruckt()
+        Dim f As New fStatistik
+        f.Show()
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Windows.Forms.Application.DoEvents() ' the navigator adds the row after the click
+        Ausfuellen(f.StaJahrTextBox, "2025", f.StaArztStellenTextBox, "3", f.StaPCPStellenTextBox, "4")
+        f.TblStatistikBindingNavigatorSaveItem.PerformClick()
+        Dim summe As String = f.SummeStellen.Text
+        f.Dispose()
+        Assert.Equal(3D, (New PersonenDataContext).tblStatistik.Single(Function(s) s.staJahr = "2025").staArztStellen)
+
+        Dim bericht As New fCrystal
+        Dialoge.Beantworte(Sub() bericht.SetReportStatistik("2025", summe))
+        Dim text As String = CType(bericht.CrystalReportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).ToText()
+        Assert.Contains("insgesamt [VK Stellen]: <u>&#9;&#9;&#9;&#9;&#9;&#9;7</u>", text)
+    End Sub
+
+    <Fact>
+    Public Sub Veranstaltung_mit_zwei_Teilnehmern_wird_gespeichert()
+        Dim f As New fEvents
+        f.Show()
+        Dim uc = f.Uc_Events
+        uc.btnNeu.PerformClick()
+        uc.dgvEvents.Rows(uc.dgvEvents.Rows.Count - 1).Cells(1).Value = "Angehörigentreffen"
+        For i As Integer = 0 To 1
+            uc.cbPerson.SelectedIndex = i
+            uc.btnTeilnehmer.PerformClick()
+        Next
+        Dim meldungen = Dialoge.Beantworte(Sub() uc.btnSpeichern.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+
+        Dim wieder As New fEvents
+        wieder.Show()
+        Assert.Equal("Angehörigentreffen", wieder.Uc_Events.dgvEvents.Rows(0).Cells(1).Value)
+        Assert.Equal(2, wieder.Uc_Events.dgvPersonen.Rows.Count)
+        wieder.Dispose()
+    End Sub
 End Class
