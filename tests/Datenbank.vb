@@ -95,4 +95,12 @@ Public Module Eingaben
             b.WriteValue()
         Next
     End Sub
+
+    ''' <summary>Types each value into the field before it and leaves the field.</summary>
+    Public Sub Ausfuellen(ByVal ParamArray felderUndWerte() As Object)
+        For i As Integer = 0 To felderUndWerte.Length - 1 Step 2
+            CType(felderUndWerte(i), Windows.Forms.Control).Text = CStr(felderUndWerte(i + 1))
+            Verlassen(felderUndWerte(i))
+        Next
+    End Sub
 End Module

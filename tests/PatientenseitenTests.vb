@@ -24,8 +24,7 @@ Public Class PatientenseitenTests
         Dim f = Stammblatt("P-3001")
         Dim uc = Seite(Of uc_Patient)(f)
         uc.bTabPatient.SelectedTab = uc.tabPatient ' the sheet opens on another page
-        uc.VersichertenNummerTextBox.Text = "A123456789"
-        Verlassen(uc.VersichertenNummerTextBox)
+        Ausfuellen(uc.VersichertenNummerTextBox, "A123456789")
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
         f.Dispose()
         Assert.Empty(meldungen)
@@ -76,8 +75,7 @@ Public Class PatientenseitenTests
         uc.cbMitarbeiter.SelectedIndex = 0
         Verlassen(uc.cbMitarbeiter)
         uc.cbLeistung.SelectedIndex = 0
-        uc.vlfKommentarTextBox.Text = "Hausbesuch, Schmerzen besser"
-        Verlassen(uc.vlfKommentarTextBox)
+        Ausfuellen(uc.vlfKommentarTextBox, "Hausbesuch, Schmerzen besser")
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
         f.Dispose()
         Dim eintrag = (New PersonenDataContext).tblVerlauf.Single(Function(v) v.vlf_patid = f.id_filter)
@@ -98,8 +96,7 @@ Public Class PatientenseitenTests
         uc.BindingNavigatorAddNewItem.PerformClick()
         uc.krp_kriidComboBox.SelectedIndex = 0
         Verlassen(uc.krp_kriidComboBox)
-        uc.krpBemerkungTextBox.Text = "Bei Atemnot Morphin s.c."
-        Verlassen(uc.krpBemerkungTextBox)
+        Ausfuellen(uc.krpBemerkungTextBox, "Bei Atemnot Morphin s.c.")
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
         f.Dispose()
         Assert.Empty(meldungen)
@@ -120,12 +117,7 @@ Public Class PatientenseitenTests
             liste.SelectedIndex = 0
             Verlassen(liste)
         Next
-        uc.mdbNameTextBox.Text = "Morphin"
-        uc.mdbDosisTextBox.Text = "5"
-        uc.mdbIntervallTextBox.Text = "4"
-        For Each feld In {uc.mdbNameTextBox, uc.mdbDosisTextBox, uc.mdbIntervallTextBox}
-            Verlassen(feld)
-        Next
+        Ausfuellen(uc.mdbNameTextBox, "Morphin", uc.mdbDosisTextBox, "5", uc.mdbIntervallTextBox, "4")
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
         f.Dispose()
         Assert.Empty(meldungen)
@@ -142,10 +134,7 @@ Public Class PatientenseitenTests
         uc.bTabPatient.SelectedTab = uc.tabMediData
         Dim medidata = uc.UcMedidata
         medidata.BindingNavigatorAddNewItem.PerformClick()
-        medidata.VpaGewichtTextBox.Text = "70"
-        medidata.VpaGroesseTextBox.Text = "170"
-        Verlassen(medidata.VpaGewichtTextBox)
-        Verlassen(medidata.VpaGroesseTextBox)
+        Ausfuellen(medidata.VpaGewichtTextBox, "70", medidata.VpaGroesseTextBox, "170")
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
         f.Dispose()
         Assert.Empty(meldungen)

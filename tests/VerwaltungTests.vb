@@ -8,14 +8,6 @@ Public Class VerwaltungTests
         Me.db = db
     End Sub
 
-    ''' <summary>Types the values into the fields and leaves each, as a user does with Tab.</summary>
-    Private Shared Sub Ausfuellen(ByVal ParamArray felder() As Object)
-        For i As Integer = 0 To felder.Length - 1 Step 2
-            CType(felder(i), Windows.Forms.Control).Text = CStr(felder(i + 1))
-            Verlassen(felder(i))
-        Next
-    End Sub
-
     <Fact>
     Public Sub Adresse_mit_Telefon_wird_gespeichert()
         Dim f As New fadressverwaltung
