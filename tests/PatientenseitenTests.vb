@@ -73,10 +73,11 @@ Public Class PatientenseitenTests
         Dim uc = Seite(Of uc_verlauf)(f)
         uc.BindingNavigatorAddNewItem.PerformClick()
         uc.cbMitarbeiter.SelectedIndex = 0
-        Verlassen(uc.cbMitarbeiter)
+        Verlassen(uc.cbMitarbeiter) ' before the service: the list's staff name throws on an entry without one (issue 14)
         uc.cbLeistung.SelectedIndex = 0
         Ausfuellen(uc.vlfKommentarTextBox, "Hausbesuch, Schmerzen besser")
-        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
+        ' Outside the core working hours the save asks whether the entry is on call.
+        Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
         f.Dispose()
         Dim eintrag = (New PersonenDataContext).tblVerlauf.Single(Function(v) v.vlf_patid = f.id_filter)
         Assert.Equal("Hausbesuch, Schmerzen besser", eintrag.vlfKommentar)
