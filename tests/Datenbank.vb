@@ -59,11 +59,11 @@ Public Class DatenbankSammlung
 End Class
 
 ''' <summary>
-''' Answers the program's message boxes as a user would (Enter on the default button, or Ja) while
-''' an action runs, and gives back their texts.
+''' Answers the program's message boxes as a user would (Enter on the default button, or the button
+''' of the given answer) while an action runs, and gives back their texts.
 ''' </summary>
 Public Module Dialoge
-    Public Function Beantworte(ByVal aktion As Action, Optional ByVal ja As Boolean = False) As List(Of String)
+    Public Function Beantworte(ByVal aktion As Action, Optional ByVal antwort As Windows.Forms.DialogResult = Windows.Forms.DialogResult.None) As List(Of String)
         Dim texte As New List(Of String)
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -72,7 +72,7 @@ Public Module Dialoge
                                        ' Mono's message box draws its text itself and keeps it in a private field.
                                        Dim feld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                        texte.Add(If(feld Is Nothing, f.Text, CStr(feld.GetValue(f))))
-                                       If ja Then f.DialogResult = Windows.Forms.DialogResult.Yes Else f.Close()
+                                       If antwort = Windows.Forms.DialogResult.None Then f.Close() Else f.DialogResult = antwort
                                    End If
                                Next
                            End Sub
@@ -84,4 +84,24 @@ Public Module Dialoge
         End Try
         Return texte
     End Function
+End Module
+
+''' <summary>
+''' Leaves a field as Tab does: its bindings write its value into the record (under Mono a field
+''' still being edited when the save is clicked is lost, issue 17).
+''' </summary>
+Public Module Eingaben
+    Public Sub Verlassen(ByVal feld As Windows.Forms.Control)
+        For Each b As Windows.Forms.Binding In feld.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>Types each value into the field before it and leaves the field.</summary>
+    Public Sub Ausfuellen(ByVal ParamArray felderUndWerte() As Object)
+        For i As Integer = 0 To felderUndWerte.Length - 1 Step 2
+            CType(felderUndWerte(i), Windows.Forms.Control).Text = CStr(felderUndWerte(i + 1))
+            Verlassen(felderUndWerte(i))
+        Next
+    End Sub
 End Module

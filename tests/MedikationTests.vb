@@ -38,7 +38,7 @@ Public Class MedikationTests
         uc.patid = patid
         For Each name As String In {"Morphin", "Metamizol"}
             ' Neu with the standard schedule; the schedule grid stands on its last row.
-            Dialoge.Beantworte(Sub() uc.BindingNavigatorAddNewItem.PerformClick(), True)
+            Dialoge.Beantworte(Sub() uc.BindingNavigatorAddNewItem.PerformClick(), Windows.Forms.DialogResult.Yes)
             uc.dgvZeitDosis.CurrentCell = uc.dgvZeitDosis.Rows(3).Cells(1)
             Dim med As tblDauerMedikationen = uc.TblDauerMedikationenBindingSource.Current
             med.mddName = name : med.mdd_appid = 1 : med.mdd_indid = 1 : med.mdd_mgrid = 1

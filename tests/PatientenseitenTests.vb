@@ -1,0 +1,146 @@
+' The pages of a patient's record sheet (fPatientenstammblatt): each is opened by its button,
+' filled and saved with the sheet's save button, as a user does.
+<Collection("Datenbank")>
+Public Class PatientenseitenTests
+    Private ReadOnly db As Datenbank
+
+    Public Sub New(ByVal db As Datenbank)
+        Me.db = db
+    End Sub
+
+    ''' <summary>Opens the record sheet of a new patient as fmain does on a double click.</summary>
+    Private Shared Function Stammblatt(ByVal nummer As String) As fPatientenstammblatt
+        Dim f As New fPatientenstammblatt With {.id_filter = Patienten.Anlegen(nummer, "Seite", nummer)}
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Function Seite(Of T As Windows.Forms.Control)(ByVal f As fPatientenstammblatt) As T
+        Return f.bInfoPanel.Controls.OfType(Of T).Single
+    End Function
+
+    <Fact>
+    Public Sub Stammdaten_werden_geaendert_und_gespeichert()
+        Dim f = Stammblatt("P-3001")
+        Dim uc = Seite(Of uc_Patient)(f)
+        uc.bTabPatient.SelectedTab = uc.tabPatient ' the sheet opens on another page
+        Ausfuellen(uc.VersichertenNummerTextBox, "A123456789")
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Assert.Equal("A123456789", (New PersonenDataContext).tblPatienten.Single(Function(p) p.patid = f.id_filter).patVersichertennummer)
+    End Sub
+
+    <Fact>
+    Public Sub Fall_mit_Mitarbeiter_wird_angelegt_gespeichert_und_geloescht()
+        Dim f = Stammblatt("P-3002")
+        f.cmdButtonAufnahme.PerformClick()
+        Dim uc = Seite(Of uc_aufnahmen)(f)
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        uc.voz_agsid.SelectedIndex = 0
+        uc.voz_dgaid.SelectedIndex = 0
+        uc.btnFallMitarbeiterNeu.PerformClick()
+        uc.dgvFallMitarbeiter(uc.dgv_fmi_mitID.Index, 0).Value = 1
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        Dim vozid As Integer = uc.id
+        Assert.Empty(meldungen)
+        Assert.Equal(1, (New PersonenDataContext).tblVerordnungsZyklen.Single(Function(v) v.vozID = vozid).tblFallMitarbeiter.Single.fmi_mitID)
+
+        Dialoge.Beantworte(Sub() uc.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
+        f.Dispose()
+        Assert.False((New PersonenDataContext).tblVerordnungsZyklen.Any(Function(v) v.vozID = vozid))
+    End Sub
+
+    <Fact>
+    Public Sub Verordnung_wird_fuer_den_Fall_gespeichert()
+        Dim f = Stammblatt("P-3003")
+        f.cmdButtonAufnahme.PerformClick()
+        f.cmdButtonVerordnung.PerformClick()
+        Dim uc = Seite(Of uc_verordnung)(f)
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        uc.TabStripVerordnungen.SelectedTabPage = uc.TabPageMassnahme
+        uc.cbMassnahmen.SelectedIndex = 0
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Assert.True((New PersonenDataContext).tblVerordnungen.Single(Function(v) v.voiid = uc.id).voi_vozid = uc.vozid)
+    End Sub
+
+    <Fact>
+    Public Sub Verlaufseintrag_wird_gespeichert()
+        Dim f = Stammblatt("P-3004")
+        f.cmdVerlauf.PerformClick()
+        Dim uc = Seite(Of uc_verlauf)(f)
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        uc.cbMitarbeiter.SelectedIndex = 0
+        Verlassen(uc.cbMitarbeiter) ' before the service: the list's staff name throws on an entry without one (issue 14)
+        uc.cbLeistung.SelectedIndex = 0
+        Ausfuellen(uc.vlfKommentarTextBox, "Hausbesuch, Schmerzen besser")
+        ' Outside the core working hours the save asks whether the entry is on call.
+        Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
+        f.Dispose()
+        Dim eintrag = (New PersonenDataContext).tblVerlauf.Single(Function(v) v.vlf_patid = f.id_filter)
+        Assert.Equal("Hausbesuch, Schmerzen besser", eintrag.vlfKommentar)
+        Assert.NotNull(eintrag.vlf_lstID)
+    End Sub
+
+    <Fact>
+    Public Sub Krisenplan_wird_gespeichert()
+        Dim dc As New PersonenDataContext
+        dc.tblKrisen.InsertOnSubmit(New tblKrisen With {.kriName = "Atemnot"})
+        dc.SubmitChanges()
+        Dim f = Stammblatt("P-3005")
+        f.cmdMedikation.PerformClick()
+        Dim medikation = Seite(Of uc_medikation)(f)
+        medikation.bTabPatient.SelectedTabPage = medikation.tabKrisenplan
+        Dim uc = medikation.UcKrisenplan
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        uc.krp_kriidComboBox.SelectedIndex = 0
+        Verlassen(uc.krp_kriidComboBox)
+        Ausfuellen(uc.krpBemerkungTextBox, "Bei Atemnot Morphin s.c.")
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Dim plan = (New PersonenDataContext).tblKrisenplan.Single(Function(k) k.krp_patid = f.id_filter)
+        Assert.Equal("Bei Atemnot Morphin s.c.", plan.krpBemerkung)
+        Assert.Equal("Atemnot", plan.tblKrisen.kriName)
+    End Sub
+
+    <Fact>
+    Public Sub Bedarfsmedikation_wird_gespeichert()
+        Dim f = Stammblatt("P-3006")
+        f.cmdMedikation.PerformClick()
+        Dim medikation = Seite(Of uc_medikation)(f)
+        medikation.bTabPatient.SelectedTabPage = medikation.tabBedarfsMedikation
+        Dim uc = medikation.ucBedarfsmedikation
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        For Each liste In {uc.mdb_appidComboBox, uc.mdb_indidComboBox, uc.mdb_mgridComboBox}
+            liste.SelectedIndex = 0
+            Verlassen(liste)
+        Next
+        Ausfuellen(uc.mdbNameTextBox, "Morphin", uc.mdbDosisTextBox, "5", uc.mdbIntervallTextBox, "4")
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Dim med = (New PersonenDataContext).tblBedarfsMedikationen.Single(Function(m) m.mdb_patid = f.id_filter)
+        Assert.Equal("Morphin", med.mdbName)
+        Assert.Equal("5", med.mdbDosis)
+        Assert.NotEqual(0, med.mdb_indid)
+    End Sub
+
+    <Fact>
+    Public Sub Groesse_und_Gewicht_werden_mit_den_Stammdaten_gespeichert()
+        Dim f = Stammblatt("P-3007")
+        Dim uc = Seite(Of uc_Patient)(f)
+        uc.bTabPatient.SelectedTab = uc.tabMediData
+        Dim medidata = uc.UcMedidata
+        medidata.BindingNavigatorAddNewItem.PerformClick()
+        Ausfuellen(medidata.VpaGewichtTextBox, "70", medidata.VpaGroesseTextBox, "170")
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Dim werte = (New PersonenDataContext).tblVerlaufPatient.Single(Function(v) v.vpa_patid = f.id_filter)
+        Assert.Equal(70.0, werte.vpaGewicht)
+        Assert.Equal(170.0, werte.vpaGroesse)
+    End Sub
+End Class

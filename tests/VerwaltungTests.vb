@@ -1,0 +1,93 @@
+' Verwaltung in fmain's menu: the address book and the lists of specialist services and health
+' insurers (fpflege forms with their detail page), the yearly statistics and the events.
+<Collection("Datenbank")>
+Public Class VerwaltungTests
+    Private ReadOnly db As Datenbank
+
+    Public Sub New(ByVal db As Datenbank)
+        Me.db = db
+    End Sub
+
+    <Fact>
+    Public Sub Adresse_mit_Telefon_wird_gespeichert()
+        Dim f As New fadressverwaltung
+        f.Show()
+        f.ToolStripButton_Add.PerformClick()
+        Dim uc = CType(f.Detailbereich, uc_person)
+        Ausfuellen(uc.PerName1TextBox, "Hausarzt", uc.PerName2TextBox, "Anna", uc.PerstrTextBox, "Hauptstr. 1", uc.PerortTextBox, "Musterstadt")
+        ' Mono's new-row line of the contact grid ends the program (issue 13): the entry goes into the person's list as that line puts it.
+        uc.SelectedPersonObject.tblkommunikation.Add(New tblkommunikation With {.komtyp = "Telefon", .komeintrag = "0123 4567"})
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButton_Save.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Dim person = (New PersonenDataContext).tblpersonen.Single(Function(p) p.perName1 = "Hausarzt")
+        Assert.Equal("0123 4567", person.tblkommunikation.Single.komeintrag)
+    End Sub
+
+    <Fact>
+    Public Sub Fachdienst_mit_gewaehlter_Adresse_wird_gespeichert()
+        Dim f As New ffachdienst
+        f.Show()
+        f.ToolStripButton_Add.PerformClick()
+        Dim uc = CType(f.Detailbereich, uc_fachdienst)
+        uc.UcPersonSmall.perid = 2 ' as the address book hands back its chosen address
+        Ausfuellen(uc.FdiArztNrTextBox, "123456789")
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButton_Save.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Assert.Equal(2, (New PersonenDataContext).tblfachdienste.Single(Function(d) d.fdiArztNr = "123456789").fdi_perid)
+    End Sub
+
+    <Fact>
+    Public Sub Krankenkasse_wird_gespeichert()
+        Dim f As New fKrankenKassen
+        f.Show()
+        f.ToolStripButton_Add.PerformClick()
+        Dim uc = CType(f.Detailbereich, uc_krankenkasse)
+        Ausfuellen(uc.GkvNameTextBox, "Musterkasse", uc.GkvOrtTextBox, "Musterstadt")
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButton_Save.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Assert.Equal("Musterstadt", (New PersonenDataContext).tblKrankenkassen.Single(Function(k) k.gkvName = "Musterkasse").gkvOrt)
+    End Sub
+
+    <Fact>
+    Public Sub Jahreszahlen_der_Statistik_werden_gespeichert_und_gedruckt()
+        Dim f As New fStatistik
+        f.Show()
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Windows.Forms.Application.DoEvents() ' the navigator adds the row after the click
+        Ausfuellen(f.StaJahrTextBox, "2025", f.StaArztStellenTextBox, "3", f.StaPCPStellenTextBox, "4")
+        f.TblStatistikBindingNavigatorSaveItem.PerformClick()
+        Dim summe As String = f.SummeStellen.Text
+        f.Dispose()
+        Assert.Equal(3D, (New PersonenDataContext).tblStatistik.Single(Function(s) s.staJahr = "2025").staArztStellen)
+
+        Dim bericht As New fCrystal
+        Dialoge.Beantworte(Sub() bericht.SetReportStatistik("2025", summe))
+        Dim text As String = CType(bericht.CrystalReportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).ToText()
+        Assert.Contains("insgesamt [VK Stellen]: <u>&#9;&#9;&#9;&#9;&#9;&#9;7</u>", text)
+    End Sub
+
+    <Fact>
+    Public Sub Veranstaltung_mit_zwei_Teilnehmern_wird_gespeichert()
+        Dim f As New fEvents
+        f.Show()
+        Dim uc = f.Uc_Events
+        uc.btnNeu.PerformClick()
+        uc.dgvEvents.Rows(uc.dgvEvents.Rows.Count - 1).Cells(1).Value = "Angehörigentreffen"
+        For i As Integer = 0 To 1
+            uc.cbPerson.SelectedIndex = i
+            uc.btnTeilnehmer.PerformClick()
+        Next
+        Dim meldungen = Dialoge.Beantworte(Sub() uc.btnSpeichern.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+
+        Dim wieder As New fEvents
+        wieder.Show()
+        Assert.Equal("Angehörigentreffen", wieder.Uc_Events.dgvEvents.Rows(0).Cells(1).Value)
+        Assert.Equal(2, wieder.Uc_Events.dgvPersonen.Rows.Count)
+        wieder.Dispose()
+    End Sub
+End Class
