@@ -37,6 +37,8 @@ Public Class Datenbank
                 Threading.Thread.Sleep(200)
             End Try
         Next
+        ' As the program's Startup: Mono's binding mends first.
+        MonoBindings.Register()
         Dim login As New FLogin
         AnmeldeName = login.CheckLogin(Server, "admin", "admin")
         ' As InitDefaults: the shared connection takes the login's string and names the database.
@@ -58,11 +60,11 @@ Public Class DatenbankSammlung
 End Class
 
 ''' <summary>
-''' Answers the program's message boxes as a user would (Enter on the default button) while an
-''' action runs, and gives back their texts.
+''' Answers the program's message boxes as a user would (Enter on the default button, or the
+''' answer given) while an action runs, and gives back their texts; a file dialog gets the file.
 ''' </summary>
 Public Module Dialoge
-    Public Function Beantworte(ByVal aktion As Action) As List(Of String)
+    Public Function Beantworte(ByVal aktion As Action, Optional ByVal antwort As Windows.Forms.DialogResult = Windows.Forms.DialogResult.None, Optional ByVal datei As String = Nothing) As List(Of String)
         Dim texte As New List(Of String)
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -71,7 +73,13 @@ Public Module Dialoge
                                        ' Mono's message box draws its text itself and keeps it in a private field.
                                        Dim feld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                        texte.Add(If(feld Is Nothing, f.Text, CStr(feld.GetValue(f))))
-                                       f.Close()
+                                       If antwort = Windows.Forms.DialogResult.None Then f.Close() Else f.DialogResult = antwort
+                                   ElseIf f.GetType.Name = "DialogForm" AndAlso datei IsNot Nothing Then
+                                       ' Mono's file dialog is a form whose owner keeps the name box and the Speichern button.
+                                       Dim d = f.GetType.GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
+                                       Dim teil = Function(n As String) GetType(Windows.Forms.FileDialog).GetField(n, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(d)
+                                       teil("fileNameComboBox").Text = datei
+                                       teil("openSaveButton").PerformClick()
                                    End If
                                Next
                            End Sub
