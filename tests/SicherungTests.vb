@@ -27,4 +27,25 @@ Public Class SicherungTests
             IO.Directory.Delete(pfad, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Datensicherung_schreibt_die_Sicherung_und_das_Datum_fuer_die_Schlusspruefung()
+        Dim pfad As String = IO.Path.Combine(IO.Path.GetTempPath(), "dradedor-sicherung-" & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(pfad)
+        Dim vorher = Defaults
+        Dim f As New fbackup
+        Try
+            AddEnvironment()
+            f.Show()
+            f.TextBoxSicherungsPfad.Text = pfad
+            Dim meldungen = Dialoge.Beantworte(Sub() f.tbnSicherung.PerformClick())
+            Assert.True(IO.File.Exists(IO.Path.Combine(pfad, DataBaseName & "_backup.bak")), String.Join(" | ", meldungen))
+            AddEnvironment()
+            Assert.Equal(f.Sicherungsdatum, AktuellesSicherungsDatum(False))
+        Finally
+            f.Close()
+            Defaults = vorher
+            IO.Directory.Delete(pfad, True)
+        End Try
+    End Sub
 End Class
