@@ -44,12 +44,69 @@ Public Class DruckTests
         Dim dc As New PersonenDataContext
         Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
         If Not fall.tblVerordnungen.Any Then
-            fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 1})
+            fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 1, .voi_stvid = 1})
             dc.SubmitChanges()
         End If
         Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportEinzelfallEvaluaion(fall.vozID))
         Assert.Contains(meldungen, Function(m) m.Contains("Hauptdiagnosen") AndAlso Not m.Contains("constraints"))
     End Sub
+
+    <Fact>
+    Public Sub Einzelfallevaluation_eines_vollstaendigen_Falles_zeigt_Patient_und_Hauptdiagnose()
+        Dim fall = VollstaendigerFall()
+        Dim f As New fCrystal
+        Dim meldungen = Dialoge.Beantworte(Sub() f.SetReportEinzelfallEvaluaion(fall.vozID))
+        Assert.True(meldungen.Count = 0, String.Join(" | ", meldungen))
+        Dim text As String = Inhalt(f)
+        Assert.Contains("P-1003", text)
+        Assert.Contains("Brustkrebs", text)
+    End Sub
+
+    <Fact>
+    Public Sub Leistungsnachweis_zeigt_Verordnung_und_Hausbesuch_am_Tag()
+        Dim fall = VollstaendigerFall()
+        Dim f As New fLeistungsNachweis With {.vozid = fall.vozID, .patid = fall.voz_patID}
+        f.Show()
+        Assert.Contains("Komplett", f.lblName.Text)
+        Assert.Equal("vollständige Versorgung", f.dgvVerordnungen.Rows(0).Cells(0).Value)
+        Dim tag = f.dgvLeft.Rows(fall.vozDatumBeginn.Day - 1)
+        Assert.Equal({"X", "1"}, {tag.Cells(1).Value, tag.Cells(2).Value})
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Statistik_QUATALIN_schreibt_eine_Zeile_je_Fall_mit_Verordnung()
+        VollstaendigerFall()
+        Dim datei As String = IO.Path.GetTempFileName()
+        MakeQUATALINStatistik(datei)
+        Dim zeilen() As String = IO.File.ReadAllLines(datei, Text.Encoding.Default)
+        IO.File.Delete(datei)
+        Assert.StartsWith("Aktiv;LfdNr;Name;Vorname;", zeilen(0))
+        Assert.Contains(zeilen, Function(z) z.Contains(";Komplett;Karl;"))
+    End Sub
+
+    <Fact>
+    Public Sub Patientenstammblatt_zeigt_den_Patienten()
+        Dim f As New fCrystal
+        f.SetReportDeckblatt(Patienten.Anlegen("P-1001", "Muster", "Erika"))
+        Assert.Contains("P-1001" & vbTab & "Muster" & vbTab & "Erika", Inhalt(f))
+    End Sub
+
+    ''' <summary>A complete case: first prescription of full care, housing, main diagnosis, the wish answered and a home visit.</summary>
+    Private Shared Function VollstaendigerFall() As tblVerordnungsZyklen
+        Dim patid As Integer = Patienten.Anlegen("P-1003", "Komplett", "Karl")
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
+        If fall.tblVerordnungen.Any Then Return fall
+        fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = fall.vozDatumBeginn, .voiDatumEnde = Now.Date, .voi_masid = 4, .voi_stvid = 3, .voiIstErstverordnung = True})
+        fall.tblWohnsituationen = New tblWohnsituationen With {.wosBezeichnung = "allein lebend"}
+        fall.voz_pweid = 1
+        fall.tblDiagnosenInVerordnungen.Add(New tblDiagnosenInVerordnungen With {.vdgNummer = "C50", .vdgText = "Brustkrebs", .vdgIstHauptdiagnose = True})
+        fall.tblPatienten.tblVerlauf.Add(New tblVerlauf With {.vlf_lstID = 1, .vlf_mitid = 1, .vlfDatumVon = fall.vozDatumBeginn.AddHours(10), .vlfDatumBis = fall.vozDatumBeginn.AddHours(11),
+            .vlfHausbesuch = True, .vlfZeitPatient = 1, .vlfZeitAngehoerige = 0, .vlfZeitSystemisch = 0, .vlfFahrtZeit = 0.5D})
+        dc.SubmitChanges()
+        Return fall
+    End Function
 
     <Fact>
     Public Sub Statistik_ohne_Stellen_des_Jahres_wird_nicht_erstellt()
