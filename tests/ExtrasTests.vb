@@ -23,9 +23,11 @@ Public Class ExtrasTests
             Assert.Equal(9, (New PersonenDataContext).tblParameter.Single(Function(p) p.parName = "VERORDNUNG").parint1)
             Assert.Equal(9, Verordnungsregeln.TageKHArzt)
         Finally
-            f.Parint1TextBox.Text = alt
-            f.TblParameterBindingNavigatorSaveItem.PerformClick()
             f.Close()
+            Dim dc As New PersonenDataContext
+            dc.tblParameter.Single(Function(p) p.parName = "VERORDNUNG").parint1 = CInt(alt)
+            dc.SubmitChanges()
+            Verordnungsregeln.TageKHArzt = CInt(alt)
         End Try
     End Sub
 
