@@ -1,6 +1,6 @@
 Imports CrystalDecisions.CrystalReports.Engine
 
-' The prints fmain offers: the list of active patients, the on-call list and the patients in Excel.
+' The prints that fmain, the patient sheet and the case page offer.
 <Collection("Datenbank")>
 Public Class DruckTests
     Private ReadOnly db As Datenbank

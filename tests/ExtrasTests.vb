@@ -46,6 +46,7 @@ Public Class ExtrasTests
             wieder.Close()
         Finally
             Global.dradedor.My.MySettings.Default.SuchOptionen = vorher
+            Global.dradedor.My.MySettings.Default.Save()
             f.Close()
         End Try
     End Sub
