@@ -60,6 +60,7 @@ Public Class PatientenseitenTests
         uc.BindingNavigatorAddNewItem.PerformClick()
         uc.TabStripVerordnungen.SelectedTabPage = uc.TabPageMassnahme
         uc.cbMassnahmen.SelectedIndex = 0
+        uc.cbvoi_stvid.SelectedIndex = 0
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
         f.Dispose()
         Assert.Empty(meldungen)
