@@ -74,7 +74,7 @@ Public Class PatientenseitenTests
         Dim uc = Seite(Of uc_verlauf)(f)
         uc.BindingNavigatorAddNewItem.PerformClick()
         uc.cbMitarbeiter.SelectedIndex = 0
-        Verlassen(uc.cbMitarbeiter) ' before the service: the list's staff name throws on an entry without one (issue 14)
+        Verlassen(uc.cbMitarbeiter)
         uc.cbLeistung.SelectedIndex = 0
         Ausfuellen(uc.vlfKommentarTextBox, "Hausbesuch, Schmerzen besser")
         ' Outside the core working hours the save asks whether the entry is on call.
