@@ -48,7 +48,7 @@ Module MonoBindings
     ''' Before a click or a key that may save or leave (Return, Tab, a shortcut), the open forms'
     ''' bindings that .NET's EndEdit would pull are written: those changed since their record's value
     ''' was shown (see Prepare), and the control that has the focus. After the click or key, a
-    ''' control whose record's value the code changed shows it again, and a date picker whose box
+    ''' control whose record or record's value the code changed shows it again, and a date picker whose box
     ''' was ticked tells of its change.
     ''' </summary>
     Private Class EndEditFilter
@@ -70,7 +70,7 @@ Module MonoBindings
             If formen.Count > 0 Then formen(0).BeginInvoke(New Action(Sub()
                                                                            For Each w In werte
                                                                                Dim b = TryCast(w.Key, Binding), datum = TryCast(w.Key, DateTimePicker)
-                                                                               If b IsNot Nothing AndAlso b.IsBinding AndAlso Not Object.Equals(FieldValue(b), w.Value) Then b.ReadValue()
+                                                                               If b IsNot Nothing AndAlso b.IsBinding AndAlso Not Object.Equals(Shown(b), w.Value) Then b.ReadValue()
                                                                                ' Mono's date picker raises no ValueChanged when its box is ticked, as .NET's does.
                                                                                If datum IsNot Nothing AndAlso datum.Checked <> CBool(w.Value) Then GetType(DateTimePicker).GetMethod("OnValueChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(datum, {EventArgs.Empty})
                                                                            Next
@@ -89,7 +89,7 @@ Module MonoBindings
                 Dim liste = TryCast(c, ComboBox)
                 If gefolgt AndAlso liste IsNot Nothing AndAlso liste.SelectedIndex < 0 AndAlso liste.Text <> "" AndAlso liste.FindStringExact(liste.Text) >= 0 AndAlso IsEmpty(FieldValue(b)) Then liste.SelectedIndex = liste.FindStringExact(liste.Text)
                 If b.IsBinding AndAlso b.BindingManagerBase.Count > 0 AndAlso b.BindingManagerBase.Position >= 0 AndAlso If(gefolgt, b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation, c.ContainsFocus AndAlso (ziel Is Nothing OrElse Not (c Is ziel OrElse c.Contains(ziel)))) Then b.WriteValue()
-                werte(b) = FieldValue(b)
+                werte(b) = Shown(b)
             Next
             For Each child As Control In c.Controls
                 WriteEdited(child, ziel, werte)
@@ -102,6 +102,12 @@ Module MonoBindings
         Dim item As Object = b.BindingManagerBase.Current
         Dim feld As PropertyDescriptor = TypeDescriptor.GetProperties(item).Find(b.BindingMemberInfo.BindingField, True)
         Return If(feld Is Nothing, Nothing, feld.GetValue(item))
+    End Function
+
+    ''' <summary>The binding's record and its field's value: a new record whose defaults the code set may hold the values of the record shown before.</summary>
+    Private Function Shown(ByVal b As Binding) As Object
+        Dim m As BindingManagerBase = b.BindingManagerBase
+        Return Tuple.Create(If(m Is Nothing OrElse m.Count = 0 OrElse m.Position < 0, Nothing, m.Current), FieldValue(b))
     End Function
 
     Private Function IsEmpty(ByVal wert As Object) As Boolean
