@@ -101,7 +101,12 @@ Module MonoBindings
         If b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Count = 0 OrElse b.BindingManagerBase.Position < 0 Then Return Nothing
         Dim item As Object = b.BindingManagerBase.Current
         Dim feld As PropertyDescriptor = TypeDescriptor.GetProperties(item).Find(b.BindingMemberInfo.BindingField, True)
-        Return If(feld Is Nothing, Nothing, feld.GetValue(item))
+        Try
+            Return If(feld Is Nothing, Nothing, feld.GetValue(item))
+        Catch ex As Exception
+            ' A computed field may throw (the Hautoberfläche of a record without a weight); out of the message filter it would end the program.
+            Return Nothing
+        End Try
     End Function
 
     ''' <summary>The binding's record and its field's value: a new record whose defaults the code set may hold the values of the record shown before.</summary>
@@ -238,6 +243,8 @@ Module MonoBindings
     End Sub
 
     Sub EnableFormatting(ByVal c As Control)
+        ' Mono: every grid's text cells, also those in a user control that ConnectLists passes over, see MonoTextBoxCell.
+        If TypeOf c Is DataGridView Then MonoTextBoxCell.Attach(CType(c, DataGridView))
         For Each b As Binding In c.DataBindings
             Prepare(b)
         Next
@@ -289,7 +296,6 @@ Module MonoBindings
             End If
             ' Mono: a grid's combo columns get cells that show and take the DisplayMember, see MonoComboBoxCell.
             If TypeOf c Is DataGridView Then MonoComboBoxCell.Attach(CType(c, DataGridView))
-            If TypeOf c Is DataGridView Then MonoTextBoxCell.Attach(CType(c, DataGridView))
             If Not TypeOf c Is UserControl Then ConnectLists(c, context)
         Next
     End Sub
