@@ -116,6 +116,8 @@ Namespace ucMedikationPumpe
             Using cn As New SqlConnection(ConnectionString)
                 Try
                     cn.Open()
+                    ' One transaction: a row that fails leaves none stored, so the rows stored before it are not stored again on the next save.
+                    Dim tr As SqlTransaction = cn.BeginTransaction()
                     For i As Integer = 0 To 2
                         Grids(i).EndEdit()
                         If Daten(i) Is Nothing Then Continue For
@@ -125,9 +127,10 @@ Namespace ucMedikationPumpe
                             ' Mono: its grid adds an empty row of its own before the one typed in; that row, holding the patient alone, is not stored.
                             If r.RowState = DataRowState.Added AndAlso r.ItemArray.Count(Function(v) Not IsDBNull(v)) = 1 Then Continue For
                             Dim cmd As SqlCommand = MakeCommand(r, Tabellen(i)(1), Tabellen(i)(2), cn)
-                            If cmd IsNot Nothing Then cmd.ExecuteNonQuery()
+                            If cmd IsNot Nothing Then cmd.Transaction = tr : cmd.ExecuteNonQuery()
                         Next
                     Next
+                    tr.Commit()
                 Catch ex As Exception
                     DBError = True
                     msg(DialogArt.Systeminformation_Ausrufezeichen, "Leider konnten Ihre Daten nicht gespeichert werden. Grund: " & vbCrLf & ex.Message)

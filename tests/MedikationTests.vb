@@ -89,4 +89,33 @@ Public Class MedikationTests
         Assert.Equal(wirkstoff.rllid, inhalt.pmi_rllid)
         Assert.NotNull(inhalt.pmiGenehmigtDatum)
     End Sub
+
+    <Fact>
+    Public Sub Beatmung_wird_nach_fehlgeschlagenem_Speichern_einmal_gespeichert()
+        ' The feeding row lacks its NOT NULL erpSondierung: that save stores nothing, so the next stores the ventilation once.
+        Dim patid As Integer = Patienten.Anlegen("P-1009", "Atem", "Anna")
+        Dim verbindung As String = Global.dradedor.My.MySettings.Default.pallicareConnectionString
+        Dim f As New Windows.Forms.Form
+        Dim uc As New ucMedikationPumpe.uc_BeatErnHilf With {.ConnectionString = verbindung}
+        f.Controls.Add(uc)
+        f.Show()
+        uc.patID = patid
+        Dim tabellen = uc.Controls.OfType(Of Windows.Forms.TabControl).Single.TabPages.Cast(Of Windows.Forms.TabPage).Select(Function(p) CType(CType(p.Controls(0), Windows.Forms.DataGridView).DataSource, Data.DataTable)).ToList
+        tabellen(0).Rows.Add(tabellen(0).NewRow())
+        tabellen(0).Rows(0)("bea_begId") = 1 : tabellen(0).Rows(0)("beaSchlauchsystem") = 1
+        Dim ernaehrung = tabellen(1).NewRow()
+        ernaehrung("erp_erzId") = 1
+        tabellen(1).Rows.Add(ernaehrung)
+        Assert.Single(Dialoge.Beantworte(Sub() uc.save()))
+        ernaehrung("erpSondierung") = 1
+        Assert.Empty(Dialoge.Beantworte(Sub() uc.save()))
+        f.Dispose()
+
+        Using cn As New Data.SqlClient.SqlConnection(verbindung)
+            cn.Open()
+            Dim zaehlen As New Data.SqlClient.SqlCommand("select count(*) from tblBeatmung where bea_patId = @patid", cn)
+            zaehlen.Parameters.AddWithValue("@patid", patid)
+            Assert.Equal(1, CInt(zaehlen.ExecuteScalar()))
+        End Using
+    End Sub
 End Class
