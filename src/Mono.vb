@@ -75,6 +75,8 @@ Module MonoBindings
                                                                                If datum IsNot Nothing AndAlso datum.Checked <> CBool(w.Value) Then GetType(DateTimePicker).GetMethod("OnValueChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(datum, {EventArgs.Empty})
                                                                            Next
                                                                        End Sub))
+            ' Mono gives no control the focus back when a message box closes, and a click then focuses none (a container passes the focus on only while it holds it), so keys went nowhere; .NET's window takes the focus back on the click.
+            If m.Msg = WM_LBUTTONDOWN AndAlso ziel IsNot Nothing AndAlso ziel.CanSelect AndAlso Not ziel.FindForm()?.ContainsFocus Then ziel.Focus()
             Return False
         End Function
 
