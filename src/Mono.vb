@@ -70,7 +70,7 @@ Module MonoBindings
             If formen.Count > 0 Then formen(0).BeginInvoke(New Action(Sub()
                                                                            For Each w In werte
                                                                                Dim b = TryCast(w.Key, Binding), datum = TryCast(w.Key, DateTimePicker)
-                                                                               If b IsNot Nothing AndAlso b.IsBinding AndAlso Not Object.Equals(FieldValue(b), w.Value) Then b.ReadValue()
+                                                                               If b IsNot Nothing AndAlso b.IsBinding AndAlso Not Object.Equals(RecordAndValue(b), w.Value) Then b.ReadValue()
                                                                                ' Mono's date picker raises no ValueChanged when its box is ticked, as .NET's does.
                                                                                If datum IsNot Nothing AndAlso datum.Checked <> CBool(w.Value) Then GetType(DateTimePicker).GetMethod("OnValueChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(datum, {EventArgs.Empty})
                                                                            Next
@@ -91,13 +91,22 @@ Module MonoBindings
                 Dim liste = TryCast(c, ComboBox)
                 If gefolgt AndAlso liste IsNot Nothing AndAlso liste.SelectedIndex < 0 AndAlso liste.Text <> "" AndAlso liste.FindStringExact(liste.Text) >= 0 AndAlso IsEmpty(FieldValue(b)) Then liste.SelectedIndex = liste.FindStringExact(liste.Text)
                 If b.IsBinding AndAlso b.BindingManagerBase.Count > 0 AndAlso b.BindingManagerBase.Position >= 0 AndAlso If(gefolgt, b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation, c.ContainsFocus AndAlso (ziel Is Nothing OrElse Not (c Is ziel OrElse c.Contains(ziel)))) Then b.WriteValue()
-                werte(b) = FieldValue(b)
+                werte(b) = RecordAndValue(b)
             Next
             For Each child As Control In c.Controls
                 WriteEdited(child, ziel, werte)
             Next
         End Sub
     End Class
+
+    ''' <summary>
+    ''' The record a binding shows and its field's value: a control is shown its value again also
+    ''' when its record is another one, as after a Neu click whose code gives the new record the
+    ''' values that the previous one held (Mono showed the new record's empty values before them).
+    ''' </summary>
+    Private Function RecordAndValue(ByVal b As Binding) As Tuple(Of Object, Object)
+        Return Tuple.Create(If(b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Count = 0 OrElse b.BindingManagerBase.Position < 0, Nothing, b.BindingManagerBase.Current), FieldValue(b))
+    End Function
 
     Private Function FieldValue(ByVal b As Binding) As Object
         If b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Count = 0 OrElse b.BindingManagerBase.Position < 0 Then Return Nothing
