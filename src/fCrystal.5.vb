@@ -158,7 +158,7 @@ Partial Public Class fCrystal
             ' A home visit counts only if both of its days fall within the start and end days.
             Dim pd As Integer = verlauf.Where(Function(x) x.vlfHausbesuch And x.vlfDatumVon.Value.Date >= datumBeginn.Date And x.vlfDatumBis.Date <= datumEnde.Date).Count
 
-            PatWunschErfuellt = zyklus.tblPatientenWunschErfuellt.pweText
+            PatWunschErfuellt = zyklus.tblPatientenWunschErfuellt?.pweText
 
             ' Several end reasons can be set at once. Their texts are appended in this fixed
             ' order.

@@ -267,7 +267,7 @@ Partial Public Class fCrystal
                              And x.vlfDatumVon.Value.Date >= StartDate.Date And x.vlfDatumBis.Date <= enDate.Date).Count
 
         'Determine cause for end of care
-        Dim enCause As String = vozyklus.tblPatientenWunschErfuellt.pweText
+        Dim enCause As String = vozyklus.tblPatientenWunschErfuellt?.pweText
         Dim strDen As String = "noch nicht beendet"
         ' The shown end date is the cycle's own end, not the capped end date used above for
         ' counting.

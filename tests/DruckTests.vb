@@ -52,8 +52,9 @@ Public Class DruckTests
     End Sub
 
     ''' <summary>
-    ''' A case documented for the evaluations: a first prescription, the living situation, a care
-    ''' note, a nurse in the team, and through the Diagnosen page C25 (the main diagnosis) and I50.
+    ''' A case documented for the evaluations, still open (no wish answered): a first prescription,
+    ''' the living situation, a care note, a nurse in the team, and through the Diagnosen page C25
+    ''' (the main diagnosis) and I50.
     ''' </summary>
     Private Shared Function DokumentierterFall() As Integer
         ' The working areas as InitDefaults reads them (SYSTEM/ARZT_PFLEGEID): 1 Arzt, 2 Pflege.
@@ -65,7 +66,6 @@ Public Class DruckTests
         If fall.tblDiagnosenInVerordnungen.Any Then Return fall.vozID
         fall.tblWohnsituationen = New tblWohnsituationen With {.wosBezeichnung = "allein"}
         fall.tblPatienten.pat_vinid = 1
-        fall.voz_pweid = 4
         fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 1, .voi_stvid = 3, .voiIstErstverordnung = True})
         dc.tblVerlauf.InsertOnSubmit(New tblVerlauf With {.vlf_patid = patid, .vlf_lstID = 1, .vlf_mitid = 1, .vlfDatumVon = Now, .vlfDatumBis = Now, .vlfZeitPatient = 30, .vlfZeitAngehoerige = 0, .vlfZeitSystemisch = 0})
         Dim pflege As New tblMitarbeiter With {.mitgeburtstag = #1/1/1980#, .mitaktivab = #1/1/2000#,
