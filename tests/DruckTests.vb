@@ -137,6 +137,7 @@ Public Class DruckTests
         Dim zeilen() As String = IO.File.ReadAllLines(datei, Text.Encoding.Default)
         IO.File.Delete(datei)
         Assert.StartsWith("Aktiv;LfdNr;Name;Vorname;", zeilen(0))
+        Assert.Contains(";Gesamtzeit Angehörige;", zeilen(0))
         Assert.Contains(zeilen, Function(z) z.Contains(";Komplett;Karl;"))
     End Sub
 
