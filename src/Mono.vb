@@ -135,7 +135,7 @@ Module MonoBindings
     Function Prepare(ByVal b As Binding) As Boolean
         Dim gefolgt As Object = Nothing
         If Vorbereitet.TryGetValue(b, gefolgt) Then Return CBool(gefolgt)
-        b.FormattingEnabled = True
+        Formatted(b)
         ' Mono writes an empty choice back as DBNull, which neither an entity reference nor a Nullable field takes (validation fails and the form stays open); .NET writes Nothing there.
         Dim feld As PropertyDescriptor = If(TypeOf b.DataSource Is ITypedList, CType(b.DataSource, ITypedList).GetItemProperties(Nothing).Find(b.BindingMemberInfo.BindingField, True), Nothing)
         If feld IsNot Nothing AndAlso (b.PropertyName = "SelectedItem" OrElse Nullable.GetUnderlyingType(feld.PropertyType) IsNot Nothing) Then b.DataSourceNullValue = Nothing
@@ -228,8 +228,19 @@ Module MonoBindings
     ''' </summary>
     Function Formatted(ByVal b As Binding) As Binding
         b.FormattingEnabled = True
+        RemoveHandler b.Format, AddressOf FormatNullAsEmpty
+        AddHandler b.Format, AddressOf FormatNullAsEmpty
         Return b
     End Function
+
+    ''' <summary>
+    ''' With formatting on, .NET's binding shows a null value in a String property as String.Empty;
+    ''' Mono hands over Nothing, which a rich text box's rtf setter refuses, so a new record kept
+    ''' showing the previous record's text and stored it with its own.
+    ''' </summary>
+    Private Sub FormatNullAsEmpty(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value Is Nothing AndAlso e.DesiredType Is GetType(String) Then e.Value = String.Empty
+    End Sub
 
     ''' <summary>
     ''' For Mono: a control whose bindings or list DataSource the designer set before it had a

@@ -72,17 +72,24 @@ Public Class PatientenseitenTests
         Dim f = Stammblatt("P-3004")
         f.cmdVerlauf.PerformClick()
         Dim uc = Seite(Of uc_verlauf)(f)
-        uc.BindingNavigatorAddNewItem.PerformClick()
-        uc.cbMitarbeiter.SelectedIndex = 0
-        Verlassen(uc.cbMitarbeiter)
-        uc.cbLeistung.SelectedIndex = 0
-        Ausfuellen(uc.vlfKommentarTextBox, "Hausbesuch, Schmerzen besser")
-        ' Outside the core working hours the save asks whether the entry is on call.
-        Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
+        ' The second entry's description is typed into a box that must start empty, not with the first one's.
+        For Each eingabe In {"Hausbesuch, Schmerzen besser", "Telefonat"}
+            uc.BindingNavigatorAddNewItem.PerformClick()
+            uc.cbMitarbeiter.SelectedIndex = 0
+            Verlassen(uc.cbMitarbeiter)
+            uc.cbLeistung.SelectedIndex = 0
+            Ausfuellen(uc.vlfKommentarTextBox, eingabe)
+            uc.UcRTFTextBoxBeschreibung.TextBox.AppendText(eingabe)
+            Verlassen(uc.UcRTFTextBoxBeschreibung)
+            ' Outside the core working hours the save asks whether the entry is on call.
+            Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
+        Next
         f.Dispose()
-        Dim eintrag = (New PersonenDataContext).tblVerlauf.Single(Function(v) v.vlf_patid = f.id_filter)
-        Assert.Equal("Hausbesuch, Schmerzen besser", eintrag.vlfKommentar)
-        Assert.NotNull(eintrag.vlf_lstID)
+        Dim eintraege = (New PersonenDataContext).tblVerlauf.Where(Function(v) v.vlf_patid = f.id_filter).OrderBy(Function(v) v.vlfid).ToList
+        Assert.Equal("Hausbesuch, Schmerzen besser", eintraege(0).vlfKommentar)
+        Assert.NotNull(eintraege(0).vlf_lstID)
+        Assert.Contains("Telefonat", eintraege(1).vlfBeschreibung)
+        Assert.DoesNotContain("Schmerzen", eintraege(1).vlfBeschreibung)
     End Sub
 
     <Fact>
