@@ -76,6 +76,9 @@ Public Class fRoteListe
     Private Sub fRoteListe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.db = New PersonenDataContext
         DataChanged = False
+        ' Mono: the bindings are set up as the designer asked and the pick lists keep their selection, so an empty field shows no item, see MonoBindings.
+        MonoBindings.EnableFormatting(Me)
+        MonoBindings.ConnectLists(Me, BindingContext)
         SetData()
 
         TblRoteListeLightBindingNavigatorSaveItem.Enabled = Not External
