@@ -244,6 +244,12 @@ Partial Public Class uc_aufnahmen
         InternalCall = False
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' An open case shows today in its end date, ready to be ticked, and keeps its empty end date (Mono hands the binding's NullValue here, .NET Nothing).
+        AddHandler vozDatumEndeField.DataBindings("Value").Format, Sub(s, e) If e.Value Is Nothing OrElse e.Value.Equals(DateTimePicker.MinimumDateTime) Then e.Value = Now.Date
+    End Sub
+
     ''' <summary> Die Pick-Listen des Falles
     ''' </summary>
     Private Sub SetCommonBindings()
@@ -291,7 +297,6 @@ Partial Public Class uc_aufnahmen
             ' An empty value shows no item, not the list's first one.
             If b.PropertyName = "SelectedValue" AndAlso GetType(tblVerordnungsZyklen).GetProperty(b.BindingMemberInfo.BindingField).GetValue(_VerordnungsZyklus) Is Nothing Then CType(b.Control, ComboBox).SelectedIndex = -1
         Next
-        If _VerordnungsZyklus.vozDatumEnde Is Nothing Then vozDatumEndeField.Value = Now.Date
         vozDatumEndeField.Checked = _VerordnungsZyklus.vozDatumEnde IsNot Nothing
         If Not BrbErstKontaktimKH.Checked Then BrbErstKontaktimAmbulant.Checked = True
         vozGrundSonstiges.Enabled = rbSonstiges.Checked
