@@ -410,6 +410,8 @@ Partial Public Class uc_aufnahmen
     ''' <summary> Öffnet einen Bericht des aktuellen Falles in fCrystal
     ''' </summary>
     Private Sub ShowReport(ByVal setReport As Action(Of fCrystal))
+        ' The case shown: IsActive sets _id to 0 once an ended case was saved.
+        _id = If(TryCast(TblVerordnungsZyklenBindingSource.Current, tblVerordnungsZyklen)?.vozID, 0)
         If _id = 0 Then Exit Sub
         Dim fda = New fCrystal
         Me.Cursor = Cursors.WaitCursor
@@ -436,6 +438,7 @@ Partial Public Class uc_aufnahmen
     End Sub
 
     Private Sub LeistungsnachweisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LeistungsnachweisToolStripMenuItem.Click
+        _id = If(TryCast(TblVerordnungsZyklenBindingSource.Current, tblVerordnungsZyklen)?.vozID, 0) ' The case shown, see ShowReport.
         If _id = 0 Then Exit Sub
         Dim fln = New fLeistungsNachweis
         fln.vozid = _id

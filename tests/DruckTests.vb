@@ -130,6 +130,33 @@ Public Class DruckTests
     End Sub
 
     <Fact>
+    Public Sub Leistungsnachweis_eines_gespeicherten_beendeten_Falles_oeffnet_sich()
+        Dim patid As Integer = Patienten.Anlegen("P-1010", "Beendet", "Berta")
+        Dim dc As New PersonenDataContext
+        dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid).tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date.AddDays(-10), .voiDatumEnde = Now.Date.AddDays(-1), .voi_masid = 4, .voi_stvid = 3})
+        dc.SubmitChanges()
+        Dim seite As New Windows.Forms.Form
+        Dim uc As New uc_aufnahmen
+        seite.Controls.Add(uc)
+        seite.Show()
+        uc.TabStripAufnahme.SelectedTab = uc.tabEnde
+        uc.patid = patid
+        ' Ende der Versorgung ticked with yesterday and saved; the patient sheet then asks IsActive, as after every save.
+        uc.vozDatumEndeField.Checked = True
+        uc.vozDatumEndeField.Value = Now.Date.AddDays(-1)
+        uc.save()
+        Assert.False(uc.IsActive(patid))
+        Dim bericht As fCrystal = Nothing
+        Dim t As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub() If bericht Is Nothing Then bericht = Windows.Forms.Application.OpenForms.OfType(Of fCrystal).FirstOrDefault : bericht?.Close()
+        t.Start()
+        uc.LNWNeu.PerformClick()
+        t.Stop()
+        seite.Close()
+        Assert.Contains("Beendet, Berta", Inhalt(bericht))
+    End Sub
+
+    <Fact>
     Public Sub Statistik_QUATALIN_schreibt_eine_Zeile_je_Fall_mit_Verordnung()
         VollstaendigerFall()
         Dim datei As String = IO.Path.GetTempFileName()
