@@ -339,7 +339,7 @@ Module MonoBindings
     ''' current (by a click or Tab), which are then stored, and throws out of the message loop when
     ''' a row typed there is ended with Tab (ArgumentOutOfRangeException in OnUserAddedRow). As in
     ''' the list forms, the line is switched off and a Neu button below the grid, which fills its
-    ''' box above it, adds a record; the button shows while the grid may be edited.
+    ''' box above it, adds a record and puts the grid's cursor on it; the button shows while the grid may be edited.
     ''' </summary>
     Sub AddRowsByButton(ByVal grid As DataGridView)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
@@ -347,7 +347,12 @@ Module MonoBindings
         grid.Dock = DockStyle.Fill
         Dim neu As New Button With {.Text = "Neu", .Dock = DockStyle.Bottom, .Visible = Not grid.ReadOnly}
         AddHandler grid.ReadOnlyChanged, Sub() neu.Visible = Not grid.ReadOnly
-        AddHandler neu.Click, Sub() AddRecord(CType(grid.DataSource, BindingSource))
+        AddHandler neu.Click, Sub()
+                                  Dim record As Object = AddRecord(CType(grid.DataSource, BindingSource))
+                                  ' The grid's cursor goes to the new record, as into the new-row line; Mono's grid does not follow the list's position.
+                                  Dim zeile = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) r.DataBoundItem Is record)
+                                  If zeile IsNot Nothing Then grid.CurrentCell = zeile.Cells.Cast(Of DataGridViewCell).FirstOrDefault(Function(c) c.Visible)
+                              End Sub
         grid.Parent.Controls.Add(neu)
     End Sub
 

@@ -9,6 +9,7 @@ Partial Public Class uc_Dauermedikation
     Private Sub uc_Dauermedikation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Call SetdgvStyles()
+        MonoBindings.AddRowsByButton(dgvZeitDosis) ' Mono: no new-row line, see AddRowsByButton.
         btnApplikation.Visible = module_main.PallicareUser.UserIstArzt
         btnIndikation.Visible = module_main.PallicareUser.UserIstArzt
         btnRoteListe.Visible = module_main.PallicareUser.UserIstArzt

@@ -50,6 +50,8 @@ Partial Public Class uc_Dauermedikation
             If (dgvZeitDosis.CurrentCell.RowIndex + 1) >= _Medikament.tblDauerMedikationenZeitplanDosis.Count Then
                 If CType(TblDauerMedikationenZeitplanDosisBindingSource.Current, tblDauerMedikationenZeitplanDosis).mzd_mzpid = 0 Then
                     dgvZeitDosis.CancelEdit()
+                    ' Mono: the row from the Neu button (see AddRowsByButton) is no pending new row that CancelEdit drops.
+                    If Type.GetType("Mono.Runtime") IsNot Nothing Then TblDauerMedikationenZeitplanDosisBindingSource.RemoveCurrent()
                 End If
             End If
         End If

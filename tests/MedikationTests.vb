@@ -37,22 +37,31 @@ Public Class MedikationTests
         f.Show()
         uc.patid = patid
         For Each name As String In {"Morphin", "Metamizol"}
-            ' Neu with the standard schedule; the schedule grid stands on its last row.
+            ' Neu with the standard schedule, a time the user adds below it (2 am) and a last one left without a time, which the save drops.
             Dialoge.Beantworte(Sub() uc.BindingNavigatorAddNewItem.PerformClick(), Windows.Forms.DialogResult.Yes)
-            uc.dgvZeitDosis.CurrentCell = uc.dgvZeitDosis.Rows(3).Cells(1)
+            Dim zeitNeu = uc.dgvZeitDosis.Parent.Controls.OfType(Of Windows.Forms.Button).Single
+            zeitNeu.PerformClick()
+            CType(uc.TblDauerMedikationenZeitplanDosisBindingSource.Current, tblDauerMedikationenZeitplanDosis).mzd_mzpid = 2
+            zeitNeu.PerformClick()
             Dim med As tblDauerMedikationen = uc.TblDauerMedikationenBindingSource.Current
             med.mddName = name : med.mdd_appid = 1 : med.mdd_indid = 1 : med.mdd_mgrid = 1
             Assert.Empty(Dialoge.Beantworte(Sub() uc.save()))
         Next
         Dim gespeichert = (New PersonenDataContext).tblDauerMedikationen.Where(Function(m) m.mdd_patid = patid).ToList
         Assert.Equal(2, gespeichert.Count)
-        Assert.All(gespeichert, Sub(m) Assert.Equal(4, m.tblDauerMedikationenZeitplanDosis.Count))
+        Assert.All(gespeichert, Sub(m) Assert.DoesNotContain(0, m.tblDauerMedikationenZeitplanDosis.Select(Function(z) z.mzd_mzpid)))
+        Assert.Equal(5, gespeichert(0).tblDauerMedikationenZeitplanDosis.Count)
+        ' A doctor deletes the second one with its schedule (Yes, Yes).
+        PallicareUser.UserIstArzt = True
+        Dialoge.Beantworte(Sub() uc.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
+        PallicareUser.UserIstArzt = False
+        Assert.Single((New PersonenDataContext).tblDauerMedikationen.Where(Function(m) m.mdd_patid = patid))
         f.Dispose()
 
         Dim haupt As New fmain
         Dialoge.Beantworte(Sub() haupt.Show())
         haupt.cmdButtonMedikationen.PerformClick()
-        Assert.Equal(2, haupt.tvLeft.Nodes("_open_mdd").Nodes("pat_" & patid).Nodes.Count)
+        Assert.Single(haupt.tvLeft.Nodes("_open_mdd").Nodes("pat_" & patid).Nodes)
         haupt.Dispose()
     End Sub
 
