@@ -20,6 +20,12 @@ Public Class MonoBindingSource
         MyBase.OnPositionChanged(e)
     End Sub
 
+    ''' <summary>Mono moves the position off a deleted row with CurrentChanged alone; .NET raises PositionChanged too.</summary>
+    Protected Overrides Sub OnListChanged(ByVal e As ListChangedEventArgs)
+        MyBase.OnListChanged(e)
+        If e.ListChangedType = ListChangedType.ItemDeleted AndAlso Position <> _lastPosition Then OnPositionChanged(EventArgs.Empty)
+    End Sub
+
 End Class
 
 ''' <summary>

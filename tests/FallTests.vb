@@ -7,24 +7,52 @@ Public Class FallTests
         Me.db = db
     End Sub
 
-    <Fact>
-    Public Sub Angehoeriger_im_Fall_gehoert_dem_Patienten()
-        Dim patid As Integer = Patienten.Anlegen("P-3001", "Fallmann", "Rita")
-        Dim dc As New PersonenDataContext
-        Dim angehoeriger As New tblpersonen With {.perName1 = "Fallmann", .perName2 = "Jan", .per_lndid = 1, .per_adaid = 1, .per_anrid = 1, .perort = "Musterstadt"}
-        dc.tblpersonen.InsertOnSubmit(angehoeriger)
-        dc.SubmitChanges()
-
+    ''' <summary>The case page of the patient in a form of its own, shown as the record sheet shows it.</summary>
+    Private Shared Function Fallseite(ByVal patid As Integer) As uc_aufnahmen
         Dim f As New Windows.Forms.Form
         Dim uc As New uc_aufnahmen With {.Dock = Windows.Forms.DockStyle.Fill}
         f.Controls.Add(uc)
         Dialoge.Beantworte(Sub() f.Show())
         Dialoge.Beantworte(Sub() uc.patid = patid)
+        Return uc
+    End Function
+
+    ''' <summary>The relatives' addresses, as the address book stores them.</summary>
+    Private Shared Function Adressen(ByVal name As String, ByVal ParamArray vornamen() As String) As List(Of tblpersonen)
+        Dim dc As New PersonenDataContext
+        Dim personen = vornamen.Select(Function(v) New tblpersonen With {.perName1 = name, .perName2 = v, .per_lndid = 1, .per_adaid = 1, .per_anrid = 1, .perort = "Musterstadt"}).ToList
+        dc.tblpersonen.InsertAllOnSubmit(personen)
+        dc.SubmitChanges()
+        Return personen
+    End Function
+
+    <Fact>
+    Public Sub Angehoeriger_im_Fall_gehoert_dem_Patienten()
+        Dim patid As Integer = Patienten.Anlegen("P-3001", "Fallmann", "Rita")
+        Dim angehoeriger = Adressen("Fallmann", "Jan")(0)
+        Dim uc = Fallseite(patid)
         uc.ucangehoerige.Add()
         uc.ucangehoerige.UcPersonSmall.perid = angehoeriger.perid
         Dim meldungen = Dialoge.Beantworte(Sub() uc.ucangehoerige.save())
         Assert.Empty(meldungen)
         Assert.Equal(patid, New PersonenDataContext().tblAngehoerige.Single(Function(a) a.ang_Perid = angehoeriger.perid).ang_patid)
-        f.Dispose()
+        uc.FindForm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Nach_dem_Loeschen_behaelt_der_andere_Angehoerige_seine_Adresse()
+        Dim patid As Integer = Patienten.Anlegen("P-4001", "Loesch", "Lotte")
+        Dim personen = Adressen("Loesch", "Erna", "Emil")
+        Dim ang = Fallseite(patid).ucangehoerige
+        For Each p In personen
+            ang.Add()
+            ang.UcPersonSmall.perid = p.perid
+            Assert.Empty(Dialoge.Beantworte(Sub() ang.save()))
+        Next
+        ' The second is deleted; the first becomes current and is saved again.
+        Dialoge.Beantworte(Sub() ang.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
+        Assert.Empty(Dialoge.Beantworte(Sub() ang.save()))
+        Assert.Equal(personen(0).perid, New PersonenDataContext().tblAngehoerige.Single(Function(a) a.ang_patid = patid).ang_Perid)
+        ang.FindForm.Dispose()
     End Sub
 End Class
