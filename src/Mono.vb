@@ -45,7 +45,28 @@ Module MonoBindings
         TypeDescriptor.AddAttributes(GetType(Decimal), New TypeConverterAttribute(GetType(DecimalToNullableConverter)))
         AddHandler Application.ThreadException, AddressOf OnThreadException
         Application.AddMessageFilter(New EndEditFilter)
+        Application.AddMessageFilter(New RowHeaderFilter)
     End Sub
+
+    ''' <summary>
+    ''' For Mono, whose grid selects the row whose header is clicked but keeps the current row, so the
+    ''' list's position stays and a navigator's Löschen deletes the row that was current before; .NET
+    ''' makes the clicked row current at its first visible cell, as this does before the grid's click.
+    ''' </summary>
+    Private Class RowHeaderFilter
+        Implements IMessageFilter
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Const WM_LBUTTONDOWN As Integer = &H201
+            Dim grid = If(m.Msg = WM_LBUTTONDOWN, TryCast(Control.FromHandle(m.HWnd), DataGridView), Nothing)
+            If grid Is Nothing Then Return False
+            Dim hit = grid.HitTest(m.LParam.ToInt32() And &HFFFF, m.LParam.ToInt32() >> 16)
+            ' Mono's Columns.GetFirstColumn finds no visible column.
+            Dim spalte = grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).FirstOrDefault()
+            If hit.Type = DataGridViewHitTestType.RowHeader AndAlso hit.RowIndex >= 0 AndAlso spalte IsNot Nothing AndAlso hit.RowIndex <> grid.CurrentCellAddress.Y Then grid.CurrentCell = grid(spalte.Index, hit.RowIndex)
+            Return False
+        End Function
+    End Class
 
     ''' <summary>
     ''' For Mono, whose EndEdit (its CurrencyManager's EndCurrentEdit) writes no control's value into

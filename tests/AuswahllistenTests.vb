@@ -35,6 +35,17 @@ Public Class AuswahllistenTests
     End Sub
 
     <Fact>
+    Public Sub Ein_Klick_auf_den_Zeilenkopf_macht_die_Zeile_aktuell()
+        Dim f As New fApplikationen
+        f.Show()
+        ' The click as the program gets it: its message filters first (the navigator's Löschen deletes the current row).
+        Dim kopf = f.dgvApplikationen.GetRowDisplayRectangle(1, False)
+        Windows.Forms.Application.FilterMessage(Windows.Forms.Message.Create(f.dgvApplikationen.Handle, &H201, IntPtr.Zero, New IntPtr((kopf.Y + 2) * &H10000 + 2)))
+        Assert.Equal(1, f.TblApplikationenBindingSource.Position)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Mitarbeiter_mit_zwei_Arbeitsbereichen_wird_gespeichert()
         Dim f As New fmitarbeiter
         Dialoge.Beantworte(Sub() f.Show())
