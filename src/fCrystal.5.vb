@@ -111,9 +111,9 @@ Partial Public Class fCrystal
         ' Covers every entry of the patient, not only this cycle. Only the home visit count below
         ' is limited to the cycle's dates.
         Dim verlauf = dtx.tblVerlauf.Where(Function(v) v.vlf_patid = patID)
-        Dim seconds As Double = verlauf.Sum(Function(x) x.vlfZeitPatient)
-        Dim secondAnge As Double = verlauf.Sum(Function(x) x.vlfZeitAngehoerige)
-        Dim secondSys As Double = verlauf.Sum(Function(x) x.vlfZeitSystemisch)
+        Dim seconds As Double = verlauf.Sum(Function(x) x.vlfZeitPatient).GetValueOrDefault
+        Dim secondAnge As Double = verlauf.Sum(Function(x) x.vlfZeitAngehoerige).GetValueOrDefault
+        Dim secondSys As Double = verlauf.Sum(Function(x) x.vlfZeitSystemisch).GetValueOrDefault
         Dim secondSum As Double = seconds + secondAnge + secondSys
         ' With no recorded time, secondSum is 0 and the shares become NaN rather than throwing.
         ' Example: 3600, 1800 and 600 seconds give 60, 30 and 10 percent.

@@ -199,9 +199,9 @@ Partial Public Class fCrystal
                   Select v
         ' These sums cover every progress entry of the patient, not only this order cycle, because
         ' the filter is on the patient id alone.
-        Dim anzTageVZ_ST As Double = qVL.Sum(Function(x) x.vlfZeitPatient)
-        Dim anzTageVZ_ZA As Double = qVL.Sum(Function(x) x.vlfZeitAngehoerige)
-        Dim anzTageVZ_Sys As Double = qVL.Sum(Function(x) x.vlfZeitSystemisch)
+        Dim anzTageVZ_ST As Double = qVL.Sum(Function(x) x.vlfZeitPatient).GetValueOrDefault
+        Dim anzTageVZ_ZA As Double = qVL.Sum(Function(x) x.vlfZeitAngehoerige).GetValueOrDefault
+        Dim anzTageVZ_Sys As Double = qVL.Sum(Function(x) x.vlfZeitSystemisch).GetValueOrDefault
         Dim vgVZ = anzTageVZ_ST + anzTageVZ_ZA + anzTageVZ_Sys
         ' Each share is its part of the total time. Example: 30, 10 and 10 give 60, 20 and 20
         ' percent. If all three sums are zero, the Double divisions give NaN.

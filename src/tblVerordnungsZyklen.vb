@@ -90,29 +90,31 @@ Public Class tblVerordnungsZyklen
 
     Private _vozPatientenWunschOhneAngabe As System.Nullable(Of Boolean)
 
-    Private _vozPatientenWunschLevel As System.Nullable(Of Integer)
+    ' A new case holds the defaults of the database upgrade (INT NOT NULL Default 0, the answers
+    ' Default 1, "unbekannt"): LINQ to SQL writes every column, an empty one as NULL.
+    Private _vozPatientenWunschLevel As System.Nullable(Of Integer) = 0
 
-    Private _vozPalliativeRehabilitation As System.Nullable(Of Integer)
+    Private _vozPalliativeRehabilitation As System.Nullable(Of Integer) = 0
 
-    Private _vozSymptomlinderung As System.Nullable(Of Integer)
+    Private _vozSymptomlinderung As System.Nullable(Of Integer) = 0
 
-    Private _vozKeinKrankenhaus As System.Nullable(Of Integer)
+    Private _vozKeinKrankenhaus As System.Nullable(Of Integer) = 0
 
-    Private _vozKeineLebensverlaengerndenMassnahmen As System.Nullable(Of Integer)
+    Private _vozKeineLebensverlaengerndenMassnahmen As System.Nullable(Of Integer) = 0
 
-    Private _vozInRuhegelassenwerden As System.Nullable(Of Integer)
+    Private _vozInRuhegelassenwerden As System.Nullable(Of Integer) = 0
 
-    Private _vozSelbstbestimmung As System.Nullable(Of Integer)
+    Private _vozSelbstbestimmung As System.Nullable(Of Integer) = 0
 
-    Private _vozUnterstuetzungBetreuungsnetz As System.Nullable(Of Integer)
+    Private _vozUnterstuetzungBetreuungsnetz As System.Nullable(Of Integer) = 0
 
-    Private _vozSicherungWohnumgebung As System.Nullable(Of Integer)
+    Private _vozSicherungWohnumgebung As System.Nullable(Of Integer) = 0
 
-    Private _vozPalliativmedizinPflege As System.Nullable(Of Integer)
+    Private _vozPalliativmedizinPflege As System.Nullable(Of Integer) = 0
 
-    Private _voz_ansIDErwartungenKongruent As System.Nullable(Of Integer)
+    Private _voz_ansIDErwartungenKongruent As System.Nullable(Of Integer) = 1
 
-    Private _voz_ansIDErwartungenRealisierbar As System.Nullable(Of Integer)
+    Private _voz_ansIDErwartungenRealisierbar As System.Nullable(Of Integer) = 1
 
     Private _voz_masidTatsaechlich As System.Nullable(Of Integer)
 

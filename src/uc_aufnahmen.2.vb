@@ -326,15 +326,18 @@ Partial Public Class uc_aufnahmen
         End Get
     End Property
 
-    ''' <summary> Leert die Wünsche und Erwartungen des Patienten
+    ''' <summary> Leert die Wünsche und Erwartungen des Patienten; ein Fall erhält die Werte eines
+    ''' neuen Falles (Stufen 0, Antworten "unbekannt"), die seine Felder zeigen.
     ''' </summary>
     Private Sub ClearErwartungen()
+        Dim neu As New tblVerordnungsZyklen
         For Each b As Binding In TblVerordnungsZyklenBindingSource.CurrencyManager.Bindings
             If gbAngaben.Contains(b.Control) Then
-                If _VerordnungsZyklus IsNot Nothing Then GetType(tblVerordnungsZyklen).GetProperty(b.BindingMemberInfo.BindingField).SetValue(_VerordnungsZyklus, Nothing)
                 If TypeOf b.Control Is NumericUpDown Then CType(b.Control, NumericUpDown).Value = 0
                 If TypeOf b.Control Is ComboBox Then CType(b.Control, ComboBox).SelectedIndex = -1
                 If TypeOf b.Control Is TextBox Then b.Control.Text = ""
+                Dim feld = GetType(tblVerordnungsZyklen).GetProperty(b.BindingMemberInfo.BindingField)
+                If _VerordnungsZyklus IsNot Nothing Then feld.SetValue(_VerordnungsZyklus, feld.GetValue(neu)) : b.ReadValue()
             End If
         Next
     End Sub

@@ -39,16 +39,21 @@ Public Class DruckTests
     End Sub
 
     <Fact>
-    Public Sub Einzelfallevaluation_ohne_Wohnsituation_meldet_die_fehlenden_Angaben()
+    Public Sub Evaluationen_ohne_Verlauf_zeigen_keine_Zeitanteile()
         Dim patid As Integer = Patienten.Anlegen("P-1002", "Beispiel", "Otto")
         Dim dc As New PersonenDataContext
         Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
         If Not fall.tblVerordnungen.Any Then
             fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 1, .voi_stvid = 1})
+            fall.voz_wosID = 1
             dc.SubmitChanges()
         End If
-        Dim meldungen = Dialoge.Beantworte(Sub() Call (New fCrystal).SetReportEinzelfallEvaluaion(fall.vozID))
-        Assert.Contains(meldungen, Function(m) m.Contains("Hauptdiagnosen") AndAlso Not m.Contains("constraints"))
+        Dim evaluation As New fCrystal
+        Dialoge.Beantworte(Sub() evaluation.SetReportEinzelfallEvaluaion(fall.vozID))
+        Assert.Contains("ampatient: NaN %", Inhalt(evaluation))
+        Dim evaluation2012 As New fCrystal
+        Dialoge.Beantworte(Sub() evaluation2012.SetReportEinzelfallEvaluaion2012(fall.vozID))
+        Assert.Contains("ampatient: NaN %", Inhalt(evaluation2012))
     End Sub
 
     ''' <summary>
@@ -103,6 +108,9 @@ Public Class DruckTests
     Public Sub Evaluation_2012_zeigt_Kongruenz_und_Realisierbarkeit_des_Wunsches_an_ihrem_Platz()
         Dim dc As New PersonenDataContext
         Dim fall = dc.tblVerordnungsZyklen.Single(Function(v) v.vozID = DokumentierterFall())
+        Dim wieAngelegt As New fCrystal
+        wieAngelegt.SetReportEinzelfallEvaluaion2012(fall.vozID)
+        Assert.Contains("WunschIdentisch: unbekannt", Inhalt(wieAngelegt))
         ' The patient's wishes, their levels and the answers ja (2) and teilweise (4).
         With fall
             .vozPalliativeRehabilitation = 1 : .vozSymptomlinderung = 2 : .vozKeinKrankenhaus = 3

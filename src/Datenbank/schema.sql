@@ -278,18 +278,18 @@ CREATE TABLE [dbo].[tblVerordnungsZyklen] (
     [voz_pweid] int NULL,
     [vozKeinSAPVBedarf] bit NULL,
     [vozPatientenWunschOhneAngabe] bit NULL,
-    [vozPatientenWunschLevel] int NULL,
-    [vozPalliativeRehabilitation] int NULL,
-    [vozSymptomlinderung] int NULL,
-    [vozKeinKrankenhaus] int NULL,
-    [vozKeineLebensverlaengerndenMassnahmen] int NULL,
-    [vozInRuhegelassenwerden] int NULL,
-    [vozSelbstbestimmung] int NULL,
-    [vozUnterstuetzungBetreuungsnetz] int NULL,
-    [vozSicherungWohnumgebung] int NULL,
-    [vozPalliativmedizinPflege] int NULL,
-    [voz_ansIDErwartungenKongruent] int NULL,
-    [voz_ansIDErwartungenRealisierbar] int NULL,
+    [vozPatientenWunschLevel] int NOT NULL DEFAULT 0,
+    [vozPalliativeRehabilitation] int NOT NULL DEFAULT 0,
+    [vozSymptomlinderung] int NOT NULL DEFAULT 0,
+    [vozKeinKrankenhaus] int NOT NULL DEFAULT 0,
+    [vozKeineLebensverlaengerndenMassnahmen] int NOT NULL DEFAULT 0,
+    [vozInRuhegelassenwerden] int NOT NULL DEFAULT 0,
+    [vozSelbstbestimmung] int NOT NULL DEFAULT 0,
+    [vozUnterstuetzungBetreuungsnetz] int NOT NULL DEFAULT 0,
+    [vozSicherungWohnumgebung] int NOT NULL DEFAULT 0,
+    [vozPalliativmedizinPflege] int NOT NULL DEFAULT 0,
+    [voz_ansIDErwartungenKongruent] int NOT NULL DEFAULT 1,
+    [voz_ansIDErwartungenRealisierbar] int NOT NULL DEFAULT 1,
     [voz_masidTatsaechlich] int NULL,
     [vozPflegeGradBeginn] int NULL,
     [vozPflegeGradEnde] int NULL,
@@ -1353,6 +1353,8 @@ INSERT INTO [dbo].[tblARGEStatus] ([agsname]) VALUES ('nicht bekannt');
 INSERT INTO [dbo].[tblRechsStati] ([jusName], [jusaktiv]) VALUES ('nicht bekannt', 1);
 INSERT INTO [dbo].[tblPflegeStati] ([spfname], [spfaktiv]) VALUES ('nicht bekannt', 1);
 INSERT INTO [dbo].[tblAngehoerigenBeziehung] ([astText], [astaktiv]) VALUES ('nicht bekannt', 1);
+INSERT INTO [dbo].[tblBetreuungsnetz] ([btnName], [btnAktiv]) VALUES ('Hausarzt', 1), ('Pflegedienst', 1), ('Apotheke', 1), ('Hospizdienst', 1);
+INSERT INTO [dbo].[tblWohnsituationen] ([wosBezeichnung], [wosaktiv]) VALUES ('allein lebend', 1), ('mit Angehörigen', 1), ('Pflegeheim', 1);
 INSERT INTO [dbo].[tblDiagnosearten] ([dganame]) VALUES ('Tumorerkrankung'), ('Nicht-Tumorerkrankung');
 -- No screen keeps this pick list of the case's end (Patientenwunsch erfüllt).
 INSERT INTO [dbo].[tblPatientenWunschErfuellt] ([pweText]) VALUES ('ja'), ('nein'), ('teilweise'), ('nicht bekannt');
