@@ -39,13 +39,12 @@ Public Class DruckTests
     End Sub
 
     <Fact>
-    Public Sub Evaluationen_ohne_Verlauf_zeigen_keine_Zeitanteile()
+    Public Sub Evaluationen_ohne_Wohnsituation_und_Verlauf_zeigen_keine_Zeitanteile()
         Dim patid As Integer = Patienten.Anlegen("P-1002", "Beispiel", "Otto")
         Dim dc As New PersonenDataContext
         Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
         If Not fall.tblVerordnungen.Any Then
             fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 1, .voi_stvid = 1})
-            fall.voz_wosID = 1
             dc.SubmitChanges()
         End If
         Dim evaluation As New fCrystal

@@ -1179,7 +1179,7 @@ FROM dbo.tblVerordnungsZyklen z
     LEFT JOIN dbo.tblKrankenkassen kk ON pat.pat_gkvid = kk.gkvid
     LEFT JOIN dbo.tblDiagnosenInVerordnungen d ON d.vdg_vozid = z.vozID
     INNER JOIN dbo.tblVerordnungen v ON v.voi_vozid = z.vozID
-    INNER JOIN dbo.tblWohnsituationen w ON z.voz_wosID = w.wosID
+    LEFT JOIN dbo.tblWohnsituationen w ON z.voz_wosID = w.wosID
     LEFT JOIN dbo.tblGrundLetzteEinweisung g ON pat.pat_gleid = g.gleid
 GO
 CREATE VIEW [dbo].[viwFachdienste] AS
