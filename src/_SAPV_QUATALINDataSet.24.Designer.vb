@@ -364,6 +364,7 @@ Partial Public Class _SAPV_QUATALINDataSet
             Me.columnvdgText.MaxLength = 1000
             Me.columnvoiDatumBeginn.AllowDBNull = false
             Me.columnvozPatientenWunsch.MaxLength = 1000
+            Me.columnwosBezeichnung.AllowDBNull = false
             Me.columnwosBezeichnung.MaxLength = 255
             Me.columngleText.MaxLength = 255
             Me.columnGeburtsjahr.ReadOnly = true

@@ -1172,7 +1172,7 @@ GO
 CREATE VIEW [dbo].[viwEinzelfallEvaluation_I] AS
 SELECT pat.patNummer, z.vozID, kk.gkvName, kk.gkvBetriebsNummer, d.vdgIstHauptdiagnose, d.vdgNummer, d.vdgText,
     v.voiIstErstverordnung, v.voiDatumBeginn, z.vozPflegestufeBeginn, z.vozPflegestufeBeginnBeantragt, z.vozWunschIstSAPVZiel,
-    z.vozPatientenWunsch, v.voiIstKHArzt, w.wosBezeichnung, z.voz_wosID, z.vozIstKH, z.vozPatWunschErfuellt, z.vozSterbeortNachWunsch,
+    z.vozPatientenWunsch, v.voiIstKHArzt, ISNULL(w.wosBezeichnung, '') AS wosBezeichnung, z.voz_wosID, z.vozIstKH, z.vozPatWunschErfuellt, z.vozSterbeortNachWunsch,
     g.gleText, pat.pat_gleid, z.voz_pweid, v.voi_masid, pat.patSterbedatum, YEAR(pat.patGeburtstag) AS Geburtsjahr, pat.patIstWeiblich
 FROM dbo.tblVerordnungsZyklen z
     INNER JOIN dbo.tblPatienten pat ON z.voz_patID = pat.patid
