@@ -137,6 +137,13 @@ Public Class DruckTests
     End Sub
 
     <Fact>
+    Public Sub Einzelfallevaluation_zaehlt_den_Hausbesuch_am_ersten_Tag_des_Falles()
+        Dim f As New fCrystal
+        f.SetReportEinzelfallEvaluaion(VollstaendigerFall().vozID)
+        Assert.Contains("Anzahl Hausbesuche:</b> <u>1</u>", Inhalt(f))
+    End Sub
+
+    <Fact>
     Public Sub Leistungsnachweis_eines_gespeicherten_beendeten_Falles_oeffnet_sich()
         Dim patid As Integer = Patienten.Anlegen("P-1010", "Beendet", "Berta")
         Dim dc As New PersonenDataContext

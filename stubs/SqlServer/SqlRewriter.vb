@@ -594,7 +594,8 @@ Namespace SqlServerStandIn
         Private Function CastTo(ByVal type As List(Of Token), ByVal value As String, ByVal style As String) As String
             Dim tn As String = type(0).Text.ToLower
             Select Case tn
-                Case "date" : Return "date(" & value & ")"
+                ' A date is midnight in the stored datetime form, so it compares with datetime values as in SQL Server.
+                Case "date" : Return "strftime('%Y-%m-%d 00:00:00.000'," & value & ")"
                 Case "datetime", "smalldatetime", "datetime2" : Return "strftime('%Y-%m-%d %H:%M:%f'," & value & ")"
                 Case "int", "bigint", "smallint", "tinyint" : Return "CAST(" & value & " AS INTEGER)"
                 Case "bit", "decimal", "numeric" : Return "CAST(" & value & " AS " & String.Join("", type.Select(Function(x) x.Text)) & ")"
