@@ -46,7 +46,29 @@ Module MonoBindings
         AddHandler Application.ThreadException, AddressOf OnThreadException
         Application.AddMessageFilter(New EndEditFilter)
         Application.AddMessageFilter(New RowHeaderFilter)
+        Application.AddMessageFilter(New PickListKeyFilter)
     End Sub
+
+    ''' <summary>
+    ''' For Mono, whose pick list drops its item on every key typed into its box (SelectedIndex -1,
+    ''' without an event, its text kept), also on Return or Escape, which edit nothing; .NET keeps
+    ''' the item. Its binding then wrote Nothing, and a record with an empty field, which unselects
+    ''' nothing more, kept showing the text, which WriteEdited then stored. After such a key the item
+    ''' is set back.
+    ''' </summary>
+    Private Class PickListKeyFilter
+        Implements IMessageFilter
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Const WM_CHAR As Integer = &H102
+            Dim feld = If(m.Msg = WM_CHAR, Control.FromChildHandle(m.HWnd), Nothing)
+            Dim liste = If(TryCast(feld, ComboBox), TryCast(feld?.Parent, ComboBox))
+            If liste Is Nothing OrElse liste.SelectedIndex < 0 Then Return False
+            Dim index As Integer = liste.SelectedIndex, text As String = liste.Text
+            liste.BeginInvoke(New Action(Sub() If liste.SelectedIndex < 0 AndAlso liste.Text = text Then GetType(ComboBox).GetField("selected_index", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(liste, index)))
+            Return False
+        End Function
+    End Class
 
     ''' <summary>
     ''' For Mono, whose grid selects the row whose header is clicked but keeps the current row, so the

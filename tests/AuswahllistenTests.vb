@@ -46,6 +46,35 @@ Public Class AuswahllistenTests
     End Sub
 
     <Fact>
+    Public Sub Return_in_einer_Auswahl_laesst_den_naechsten_Eintrag_ohne_Gruppe_leer()
+        Dim dc As New PersonenDataContext
+        dc.tblRoteListeLight.InsertAllOnSubmit({New tblRoteListeLight With {.rllWirkstoffe = "Fentanyl", .rllStandardMedikament = "Durogesic", .rllWirkstoffMenge = "25"},
+                                               New tblRoteListeLight With {.rllWirkstoffe = "Metamizol", .rllStandardMedikament = "Novalgin", .rllWirkstoffMenge = "500", .rll_mgrID = 1}})
+        dc.SubmitChanges()
+        Dim f As New fRoteListe With {.External = False}
+        f.Show()
+        Dim eintraege = f.TblRoteListeLightBindingSource.List.Cast(Of tblRoteListeLight).ToList
+        Dim gruppe = f.Rll_mgrIDComboBox
+        f.TblRoteListeLightBindingSource.Position = eintraege.FindIndex(Function(r) r.rllStandardMedikament = "Novalgin")
+        gruppe.Focus()
+        gruppe.SelectedIndex = gruppe.Items.Count - 1
+        ' The user's Return in the list as the program gets it: the key through its message filters, then its character.
+        Windows.Forms.Application.FilterMessage(Windows.Forms.Message.Create(gruppe.Handle, &H100, New IntPtr(Windows.Forms.Keys.Return), IntPtr.Zero))
+        Dim forms = GetType(Windows.Forms.Control).Assembly, nachricht = forms.GetType("System.Windows.Forms.Msg")
+        forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), nachricht, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {gruppe.Handle, [Enum].ToObject(nachricht, &H102), New IntPtr(13), IntPtr.Zero})
+        Windows.Forms.Application.DoEvents()
+        Windows.Forms.Application.DoEvents()
+        Dim gewaehlt As Integer = CInt(gruppe.SelectedValue)
+        f.TblRoteListeLightBindingSource.Position = eintraege.FindIndex(Function(r) r.rllStandardMedikament = "Durogesic")
+        Assert.Equal("", gruppe.Text)
+        f.TblRoteListeLightBindingNavigatorSaveItem.PerformClick()
+        f.Dispose()
+        Dim gespeichert = (New PersonenDataContext).tblRoteListeLight
+        Assert.Null(gespeichert.Single(Function(r) r.rllStandardMedikament = "Durogesic").rll_mgrID)
+        Assert.Equal(gewaehlt, gespeichert.Single(Function(r) r.rllStandardMedikament = "Novalgin").rll_mgrID)
+    End Sub
+
+    <Fact>
     Public Sub Mitarbeiter_mit_zwei_Arbeitsbereichen_wird_gespeichert()
         Dim f As New fmitarbeiter
         Dialoge.Beantworte(Sub() f.Show())
