@@ -41,6 +41,8 @@ Public Class Datenbank
         MonoBindings.Register()
         Dim login As New FLogin
         AnmeldeName = login.CheckLogin(Server, "admin", "admin")
+        ' As InitDefaults: the user's staff member is the one whose entries the jobs store.
+        PallicareUser.UserMitarbeiterID = login.mitid
         ' As InitDefaults: the shared connection takes the login's string, names the database and loads the defaults.
         module_main.conn.ConnectionString = Global.dradedor.My.MySettings.Default.pallicareConnectionString
         module_main.conn.Open()
@@ -48,6 +50,9 @@ Public Class Datenbank
         ServerName = module_main.conn.DataSource
         Get_DefaultIDs()
         module_main.conn.Close()
+        ' As InitDefaults: the upgrade fills the lists a new person's defaults point at (Religion 1), then the environment.
+        AddNewColumns()
+        AddEnvironment()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
