@@ -83,12 +83,19 @@ Module MonoBindings
             Dim grid = If(m.Msg = WM_LBUTTONDOWN, TryCast(Control.FromHandle(m.HWnd), DataGridView), Nothing)
             If grid Is Nothing Then Return False
             Dim hit = grid.HitTest(m.LParam.ToInt32() And &HFFFF, m.LParam.ToInt32() >> 16)
-            ' Mono's Columns.GetFirstColumn finds no visible column.
-            Dim spalte = grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).FirstOrDefault()
-            If hit.Type = DataGridViewHitTestType.RowHeader AndAlso hit.RowIndex >= 0 AndAlso spalte IsNot Nothing AndAlso hit.RowIndex <> grid.CurrentCellAddress.Y Then grid.CurrentCell = grid(spalte.Index, hit.RowIndex)
+            If hit.Type = DataGridViewHitTestType.RowHeader AndAlso hit.RowIndex >= 0 AndAlso hit.RowIndex <> grid.CurrentCellAddress.Y Then
+                Dim zelle = FirstVisibleCell(grid.Rows(hit.RowIndex))
+                If zelle IsNot Nothing Then grid.CurrentCell = zelle
+            End If
             Return False
         End Function
     End Class
+
+    ''' <summary>A row's first cell on the screen (Mono's Columns.GetFirstColumn finds no visible column).</summary>
+    Function FirstVisibleCell(ByVal zeile As DataGridViewRow) As DataGridViewCell
+        Dim spalte = zeile.DataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).FirstOrDefault()
+        Return If(spalte Is Nothing, Nothing, zeile.Cells(spalte.Index))
+    End Function
 
     ''' <summary>
     ''' For Mono, whose EndEdit (its CurrencyManager's EndCurrentEdit) writes no control's value into
@@ -411,7 +418,7 @@ Module MonoBindings
                                   Dim record As Object = AddRecord(CType(grid.DataSource, BindingSource))
                                   ' The grid's cursor goes to the new record, as into the new-row line; Mono's grid does not follow the list's position.
                                   Dim zeile = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) r.DataBoundItem Is record)
-                                  If zeile IsNot Nothing Then grid.CurrentCell = zeile.Cells.Cast(Of DataGridViewCell).FirstOrDefault(Function(c) c.Visible)
+                                  If zeile IsNot Nothing Then grid.CurrentCell = FirstVisibleCell(zeile)
                               End Sub
         grid.Parent.Controls.Add(neu)
     End Sub

@@ -7,12 +7,13 @@ Public Class FallTests
         Me.db = db
     End Sub
 
-    ''' <summary>The case page of the patient in a form of its own, shown as the record sheet shows it.</summary>
-    Private Shared Function Fallseite(ByVal patid As Integer) As uc_aufnahmen
+    ''' <summary>The case page of the patient in a form of its own, shown as the record sheet shows it, on the tab given.</summary>
+    Private Shared Function Fallseite(ByVal patid As Integer, Optional ByVal seite As Func(Of uc_aufnahmen, Windows.Forms.TabPage) = Nothing) As uc_aufnahmen
         Dim f As New Windows.Forms.Form
         Dim uc As New uc_aufnahmen With {.Dock = Windows.Forms.DockStyle.Fill}
         f.Controls.Add(uc)
         Dialoge.Beantworte(Sub() f.Show())
+        If seite IsNot Nothing Then uc.TabStripAufnahme.SelectedTab = seite(uc)
         Dialoge.Beantworte(Sub() uc.patid = patid)
         Return uc
     End Function
@@ -59,12 +60,8 @@ Public Class FallTests
     <Fact>
     Public Sub Zweiter_Fall_gespeichert_laesst_den_ersten_offen()
         Dim patid As Integer = Patienten.Anlegen("P-3002", "Zweifall", "Greta")
-        Dim f As New Windows.Forms.Form
-        Dim uc As New uc_aufnahmen With {.Dock = Windows.Forms.DockStyle.Fill}
-        f.Controls.Add(uc)
-        Dialoge.Beantworte(Sub() f.Show())
-        uc.TabStripAufnahme.SelectedTab = uc.tabEnde
-        Dialoge.Beantworte(Sub() uc.patid = patid)
+        Dim uc = Fallseite(patid, Function(u) u.tabEnde)
+        Dim f = uc.FindForm
         ' A click while the open first case is shown on the Abschluss page (its end date picker shows today), then Neu and save.
         Windows.Forms.Application.FilterMessage(Windows.Forms.Message.Create(f.Handle, &H201, IntPtr.Zero, IntPtr.Zero))
         uc.BindingNavigatorAddNewItem.PerformClick()
