@@ -89,7 +89,8 @@ Namespace ucEventManagement
             daEvents.DeleteCommand = MakeCommand("Delete from tblEventsPersons where evp_evtid = @evtid; Delete from tblEvents where evtid = @evtid", cn, "evtid")
 
             daPersonen = New SqlDataAdapter("Select evpid, evp_perID, evp_evtid, evpZugesagtAm, evpAbgesagtAm, evpTeilgenommen, evpBemerkung, evpUser, pername1, pername2 from tblEventsPersons inner join tblpersonen on evp_perID = perid", cn)
-            daPersonen.InsertCommand = MakeCommand("Insert into tblEventsPersons (evp_perID, evp_evtid, evpZugesagtAm, evpAbgesagtAm, evpTeilgenommen, evpBemerkung, evpUser) values (@evp_perID, @evp_evtid, @evpZugesagtAm, @evpAbgesagtAm, @evpTeilgenommen, @evpBemerkung, @evpUser)", cn, "evp_perID", "evp_evtid", "evpZugesagtAm", "evpAbgesagtAm", "evpTeilgenommen", "evpBemerkung", "evpUser")
+            daPersonen.InsertCommand = MakeCommand("Insert into tblEventsPersons (evp_perID, evp_evtid, evpZugesagtAm, evpAbgesagtAm, evpTeilgenommen, evpBemerkung, evpUser) values (@evp_perID, @evp_evtid, @evpZugesagtAm, @evpAbgesagtAm, @evpTeilgenommen, @evpBemerkung, @evpUser); Select SCOPE_IDENTITY() as evpid", cn, "evp_perID", "evp_evtid", "evpZugesagtAm", "evpAbgesagtAm", "evpTeilgenommen", "evpBemerkung", "evpUser")
+            daPersonen.InsertCommand.UpdatedRowSource = UpdateRowSource.FirstReturnedRecord
             daPersonen.UpdateCommand = MakeCommand("Update tblEventsPersons set evpZugesagtAm = @evpZugesagtAm, evpAbgesagtAm = @evpAbgesagtAm, evpTeilgenommen = @evpTeilgenommen, evpBemerkung = @evpBemerkung, evpUser = @evpUser where evpid = @evpid", cn, "evpZugesagtAm", "evpAbgesagtAm", "evpTeilgenommen", "evpBemerkung", "evpUser", "evpid")
             daPersonen.DeleteCommand = MakeCommand("Delete from tblEventsPersons where evpid = @evpid", cn, "evpid")
 

@@ -70,7 +70,7 @@ Public Class VerwaltungTests
     End Sub
 
     <Fact>
-    Public Sub Veranstaltung_mit_zwei_Teilnehmern_wird_gespeichert()
+    Public Sub Veranstaltung_mit_zwei_Teilnehmern_wird_gespeichert_und_in_derselben_Sitzung_geaendert()
         Dim f As New fEvents
         f.Show()
         Dim uc = f.Uc_Events
@@ -81,13 +81,18 @@ Public Class VerwaltungTests
             uc.btnTeilnehmer.PerformClick()
         Next
         Dim meldungen = Dialoge.Beantworte(Sub() uc.btnSpeichern.PerformClick())
+        ' The participants just added are ticked and removed in the same session.
+        uc.dgvPersonen.Rows(0).Cells(3).Value = True
+        CType(uc.dgvPersonen.Rows(1).DataBoundItem, DataRowView).Delete() ' as the grid's Del key does
+        meldungen.AddRange(Dialoge.Beantworte(Sub() uc.btnSpeichern.PerformClick()))
         f.Dispose()
         Assert.Empty(meldungen)
 
         Dim wieder As New fEvents
         wieder.Show()
         Assert.Equal("Angehörigentreffen", wieder.Uc_Events.dgvEvents.Rows(0).Cells(1).Value)
-        Assert.Equal(2, wieder.Uc_Events.dgvPersonen.Rows.Count)
+        Assert.Equal(1, wieder.Uc_Events.dgvPersonen.Rows.Count)
+        Assert.Equal(True, wieder.Uc_Events.dgvPersonen.Rows(0).Cells(3).Value)
         wieder.Dispose()
     End Sub
 End Class
