@@ -119,7 +119,7 @@ Partial Public Class fCrystal
                                                 Select (From v In ma.tblMitarbeiter.tblVerlauf Where v.vlf_patid = _ParamPatid And _
                                                                                       v.vlfHausbesuch = True And _
                                                                                       v.vlfDatumVon.Value.Date >= ParamBegin.Date And _
-                                                                                      v.vlfDatumVon.Value.Date <= ParamEnd.Date).Count).Sum
+                                                                                      v.vlfDatumVon.Value.Date <= ParamEnd.Date).Count).Sum(Function(n) CType(n, Integer?)).GetValueOrDefault
 
 
         ' ###########################################################################################
@@ -130,7 +130,7 @@ Partial Public Class fCrystal
                                         Select (From v In ma.tblMitarbeiter.tblVerlauf Where v.vlf_patid = _ParamPatid And _
                                                                               v.vlfHausbesuch = True And _
                                                                               v.vlfDatumVon.Value.Date >= ParamBegin.Date And _
-                                                                              v.vlfDatumVon.Value.Date <= ParamEnd.Date).Count).Sum
+                                                                              v.vlfDatumVon.Value.Date <= ParamEnd.Date).Count).Sum(Function(n) CType(n, Integer?)).GetValueOrDefault
 
         ' ###########################################################################################
         ' ### Anzahl Besuche gesamt
@@ -138,7 +138,7 @@ Partial Public Class fCrystal
                                         Select (From v In m.tblVerlauf Where v.vlf_patid = _ParamPatid And _
                                                                               v.vlfHausbesuch = True And _
                                                                               v.vlfDatumVon.Value.Date >= ParamBegin.Date And _
-                                                                              v.vlfDatumVon.Value.Date <= ParamEnd.Date).Count).Sum
+                                                                              v.vlfDatumVon.Value.Date <= ParamEnd.Date).Count).Sum(Function(n) CType(n, Integer?)).GetValueOrDefault
 
 
         ' ###########################################################################################

@@ -762,7 +762,7 @@ Module module_tools
             ' without advancing counter, so LfdNr numbers written rows only.
             Dim fall As tblVerordnungsZyklen = fallpatient.vz
             'Verordnungszeitraum
-            If fall.tblVerordnungen.Where(Function(x) x.voi_stvid = 3).Count > 0 Then
+            If fall.tblVerordnungen.Where(Function(x) x.voi_stvid.GetValueOrDefault = 3).Count > 0 Then
                 Dim fallBeginn As Date
                 Dim fallEnde As Date
                 Dim pumpenBeginn As Nullable(Of Date)

@@ -104,6 +104,17 @@ Public Class DruckTests
     End Sub
 
     <Fact>
+    Public Sub Fallstatistik_ohne_reine_Pflegekraft_zaehlt_null_Pflegerbesuche()
+        Dim vozid As Integer = DokumentierterFall()
+        ' ARZT_PFLEGEID's Wert 2 names a Pflege area that no staff member holds: no one nurses only.
+        SystemIDs.PflegeKennung = 3
+        Dim statistik As New fCrystal
+        statistik.SetReportFallstatistik(vozid)
+        SystemIDs.PflegeKennung = 2
+        Assert.Contains("pflegerBesuche: 0", Inhalt(statistik))
+    End Sub
+
+    <Fact>
     Public Sub Evaluation_2012_zeigt_Kongruenz_und_Realisierbarkeit_des_Wunsches_an_ihrem_Platz()
         Dim dc As New PersonenDataContext
         Dim fall = dc.tblVerordnungsZyklen.Single(Function(v) v.vozID = DokumentierterFall())
@@ -180,6 +191,22 @@ Public Class DruckTests
         Assert.StartsWith("Aktiv;LfdNr;Name;Vorname;", zeilen(0))
         Assert.Contains(";Gesamtzeit Angehörige;", zeilen(0))
         Assert.Contains(zeilen, Function(z) z.Contains(";Komplett;Karl;"))
+    End Sub
+
+    <Fact>
+    Public Sub Statistik_QUATALIN_uebergeht_einen_Fall_mit_Verordnung_ohne_Status()
+        VollstaendigerFall()
+        Dim patid As Integer = Patienten.Anlegen("P-1011", "Ohnestatus", "Olga")
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
+        If Not fall.tblVerordnungen.Any Then fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 4})
+        dc.SubmitChanges()
+        Dim datei As String = IO.Path.GetTempFileName()
+        MakeQUATALINStatistik(datei)
+        Dim zeilen() As String = IO.File.ReadAllLines(datei, Text.Encoding.Default)
+        IO.File.Delete(datei)
+        Assert.Contains(zeilen, Function(z) z.Contains(";Komplett;Karl;"))
+        Assert.DoesNotContain(zeilen, Function(z) z.Contains(";Ohnestatus;"))
     End Sub
 
     <Fact>
