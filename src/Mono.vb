@@ -44,10 +44,35 @@ Module MonoBindings
         TypeDescriptor.AddAttributes(GetType(CheckState), New TypeConverterAttribute(GetType(CheckStateToBooleanConverter)))
         TypeDescriptor.AddAttributes(GetType(Decimal), New TypeConverterAttribute(GetType(DecimalToNullableConverter)))
         AddHandler Application.ThreadException, AddressOf OnThreadException
-        Application.AddMessageFilter(New EndEditFilter)
-        Application.AddMessageFilter(New RowHeaderFilter)
-        Application.AddMessageFilter(New PickListKeyFilter)
+        For Each filter As IMessageFilter In {New EndEditFilter, New RowHeaderFilter, New PickListKeyFilter}
+            Application.AddMessageFilter(New HandlerExceptionFilter(filter))
+        Next
     End Sub
+
+    ''' <summary>
+    ''' For Mono, whose message loop lets an exception out of a message filter, which ends the program.
+    ''' The filters run the program's handlers (a focus change validates, a written value raises its
+    ''' change events); .NET runs handlers inside a window procedure, which hands their exceptions to
+    ''' the thread-exception handling, as this does for each filter.
+    ''' </summary>
+    Private Class HandlerExceptionFilter
+        Implements IMessageFilter
+
+        Private ReadOnly _filter As IMessageFilter
+
+        Public Sub New(ByVal filter As IMessageFilter)
+            _filter = filter
+        End Sub
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Try
+                Return _filter.PreFilterMessage(m)
+            Catch ex As Exception
+                Application.OnThreadException(ex)
+                Return False
+            End Try
+        End Function
+    End Class
 
     ''' <summary>
     ''' For Mono, whose pick list drops its item on every key typed into its box (SelectedIndex -1,
@@ -517,6 +542,36 @@ Public Class MonoTextBoxCell
         Catch ex As Exception
             Return Nothing
         End Try
+    End Function
+
+End Class
+
+''' <summary>
+''' For Mono, whose form validates on closing every control it holds, also those on pages never
+''' shown: their Validated handlers ran (asked, or threw on a page without a record) and a failing
+''' Validating kept the form open. .NET's close validates the control being edited and its
+''' containers up to the form, a dialog's close none; a form that inherits this closes so.
+''' </summary>
+Public Class MonoForm
+    Inherits Form
+
+    Public Overrides Function ValidateChildren() As Boolean
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return MyBase.ValidateChildren()
+        If Modal Then Return True
+        Dim feld As Control = ActiveControl
+        Do While TypeOf feld Is ContainerControl AndAlso CType(feld, ContainerControl).ActiveControl IsNot Nothing
+            feld = CType(feld, ContainerControl).ActiveControl
+        Loop
+        Do While feld IsNot Nothing AndAlso feld IsNot Me
+            If feld.CausesValidation Then
+                Dim e As New CancelEventArgs
+                CType([Delegate].CreateDelegate(GetType(Action(Of CancelEventArgs)), feld, "OnValidating"), Action(Of CancelEventArgs))(e)
+                If e.Cancel Then Return False
+                CType([Delegate].CreateDelegate(GetType(Action(Of EventArgs)), feld, "OnValidated"), Action(Of EventArgs))(EventArgs.Empty)
+            End If
+            feld = feld.Parent
+        Loop
+        Return True
     End Function
 
 End Class

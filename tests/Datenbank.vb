@@ -80,6 +80,10 @@ Public Module Dialoge
                                        Dim feld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                        texte.Add(If(feld Is Nothing, f.Text, CStr(feld.GetValue(f))))
                                        If antwort = Windows.Forms.DialogResult.None Then f.Close() Else f.DialogResult = antwort
+                                   ElseIf TypeOf f Is Windows.Forms.ThreadExceptionDialog Then
+                                       ' An exception that reached the program's exception dialog: its text is taken, the dialog closed (Weiter).
+                                       texte.Add(String.Join(" ", f.Controls.OfType(Of Windows.Forms.Control).Select(Function(c) c.Text)))
+                                       f.Close()
                                    ElseIf f.GetType.Name = "DialogForm" AndAlso datei IsNot Nothing Then
                                        ' Mono's file dialog is a form whose owner keeps the name box and the Speichern button.
                                        Dim d = f.GetType.GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)

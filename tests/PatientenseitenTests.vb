@@ -137,6 +137,16 @@ Public Class PatientenseitenTests
     End Sub
 
     <Fact>
+    Public Sub Blatt_schliesst_nach_der_Medikationsseite_ohne_weitere_Frage()
+        ' Without Bedarfsmedikation: closing validates only the control being edited, as on .NET.
+        Dim f = Stammblatt("P-3008")
+        f.cmdMedikation.PerformClick()
+        Dim meldungen = Dialoge.Beantworte(Sub() f.Close(), Windows.Forms.DialogResult.Yes)
+        Assert.Equal({"Patientenstammblatt schließen?"}, meldungen)
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub Groesse_und_Gewicht_werden_mit_den_Stammdaten_gespeichert()
         Dim f = Stammblatt("P-3007")
         Dim uc = Seite(Of uc_Patient)(f)
