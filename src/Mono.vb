@@ -9,20 +9,32 @@ Public Class MonoBindingSource
     Inherits System.Windows.Forms.BindingSource
 
     Private _lastPosition As Integer = -1
+    Private _deleting As Boolean
 
     Public Sub New(ByVal container As System.ComponentModel.IContainer)
         MyBase.New(container)
     End Sub
 
     Protected Overrides Sub OnPositionChanged(ByVal e As EventArgs)
-        If Position = -1 AndAlso _lastPosition = -1 Then Return
+        If _deleting OrElse (Position = -1 AndAlso _lastPosition = -1) Then Return
         _lastPosition = Position
         MyBase.OnPositionChanged(e)
     End Sub
 
-    ''' <summary>Mono moves the position off a deleted row with CurrentChanged alone; .NET raises PositionChanged too.</summary>
+    ''' <summary>
+    ''' Mono moves the position off a deleted row with CurrentChanged alone; .NET raises PositionChanged too.
+    ''' When the last row goes, Mono raises it before its grid hears of the deletion, as .NET does, but its
+    ''' grid then removes the row even where a handler has bound the list anew and the grid has no rows
+    ''' left (ArgumentOutOfRangeException); .NET's grid passes over a deletion its rows already show. So
+    ''' PositionChanged waits here until the bound controls have taken the deletion.
+    ''' </summary>
     Protected Overrides Sub OnListChanged(ByVal e As ListChangedEventArgs)
-        MyBase.OnListChanged(e)
+        _deleting = e.ListChangedType = ListChangedType.ItemDeleted
+        Try
+            MyBase.OnListChanged(e)
+        Finally
+            _deleting = False
+        End Try
         If e.ListChangedType = ListChangedType.ItemDeleted AndAlso Position <> _lastPosition Then OnPositionChanged(EventArgs.Empty)
     End Sub
 

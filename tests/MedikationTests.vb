@@ -66,6 +66,33 @@ Public Class MedikationTests
     End Sub
 
     <Fact>
+    Public Sub Einzige_Dauer_und_Bedarfsmedikation_wird_geloescht_und_die_Seite_geleert()
+        Dim patid As Integer = Patienten.Anlegen("P-1011", "Letzte", "Lore")
+        Dim dc As New PersonenDataContext
+        dc.tblDauerMedikationen.InsertOnSubmit(New tblDauerMedikationen With {.mddName = "Morphin", .mdd_appid = 1, .mdd_indid = 1,
+            .mdduser = "admin", .mdduserChangeDate = Now, .mdd_patid = patid, .mdd_mgrid = 1})
+        dc.tblBedarfsMedikationen.InsertOnSubmit(New tblBedarfsMedikationen With {.mdbName = "Metamizol", .mdb_appid = 1, .mdb_indid = 1,
+            .mdbuser = "admin", .mdbuserChangeDate = Now, .mdb_patid = patid, .mdb_mgrid = 1})
+        dc.SubmitChanges()
+        Dim f As New fPatientenstammblatt With {.id_filter = patid}
+        f.Show()
+        f.cmdMedikation.PerformClick()
+        Dim medikation = f.bInfoPanel.Controls.OfType(Of uc_medikation).Single
+        PallicareUser.UserIstArzt = True
+        ' A doctor deletes each page's only entry (Yes, and Yes): the row leaves the database and the page is empty, ready for Neu.
+        Dialoge.Beantworte(Sub() medikation.ucDauermedikation.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
+        medikation.bTabPatient.SelectedTabPage = medikation.tabBedarfsMedikation
+        Dialoge.Beantworte(Sub() medikation.ucBedarfsmedikation.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
+        PallicareUser.UserIstArzt = False
+        Assert.Empty((New PersonenDataContext).tblDauerMedikationen.Where(Function(m) m.mdd_patid = patid))
+        Assert.Empty((New PersonenDataContext).tblBedarfsMedikationen.Where(Function(m) m.mdb_patid = patid))
+        Assert.Equal("", medikation.ucDauermedikation.mddNameTextBox.Text)
+        Assert.Equal("", medikation.ucBedarfsmedikation.mdbNameTextBox.Text)
+        Assert.True(medikation.ucDauermedikation.BindingNavigatorAddNewItem.Enabled AndAlso medikation.ucBedarfsmedikation.BindingNavigatorAddNewItem.Enabled)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Neue_Pumpe_mit_Einstellung_und_Inhalt_wird_gespeichert()
         Dim patid As Integer = Patienten.Anlegen("P-1004", "Pumpe", "Paul")
         Dim dc As New PersonenDataContext
