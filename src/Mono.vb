@@ -209,6 +209,8 @@ Module MonoBindings
         AddHandler b.BindingComplete, Sub(s, e)
                                           If e.BindingCompleteState = BindingCompleteState.Success Then
                                               b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                                              ' Mono's pick list drops its item without an event when its items are reset and keeps the item's text, which a value in no item then left shown (and WriteEdited chose it); .NET shows no item.
+                                              If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso TypeOf b.Control Is ComboBox AndAlso b.PropertyName <> "Text" AndAlso CType(b.Control, ComboBox).SelectedIndex < 0 Then b.Control.Text = Nothing
                                           ElseIf e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso TypeOf b.Control Is ListControl AndAlso CType(b.Control, ListControl).SelectedIndex >= 0 Then
                                               ' A pick list cannot show Nothing and stays on its item, which is then written as shown.
                                               b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation

@@ -403,6 +403,8 @@ Public Class uc_angehoerige
             db.tblAngehoerige.DeleteOnSubmit(TblAngehoerigeBindingSource.Current)
             db.SubmitChanges()
             TblAngehoerigeBindingSource.RemoveCurrent()
+            ' The relative now current is shown: deleting the first keeps the position at 0, which raises no PositionChanged.
+            TblAngehoerigeBindingSource_PositionChanged(sender, e)
             BindingNavigatorAddNewItem.Enabled = True
         End If
     End Sub

@@ -77,9 +77,15 @@ Public Class ExtrasTests
     <Fact>
     Public Sub Telefonat_wird_im_Verlauf_gespeichert()
         Dim patid As Integer = Patienten.Anlegen("P-1001", "Muster", "Erika")
+        Patienten.Anlegen("P-1011", "Beispiel", "Berta")
         AddEnvironment()
+        ' The first call ever (no Verlauf entry yet): the list shows no patient until one is chosen.
+        Dim dc As New PersonenDataContext
+        dc.tblVerlauf.DeleteAllOnSubmit(dc.tblVerlauf)
+        dc.SubmitChanges()
         Dim f As New fTelefonat With {.TelStart = Now}
         f.Show()
+        Assert.Equal("", f.Vlf_patidComboBox.Text)
         ' As a user: the patient picked, the note typed, each left for the next, then the clock stopped.
         f.ActiveControl = f.Vlf_patidComboBox
         f.Vlf_patidComboBox.SelectedValue = patid

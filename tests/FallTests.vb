@@ -40,9 +40,11 @@ Public Class FallTests
         uc.FindForm.Dispose()
     End Sub
 
-    <Fact>
-    Public Sub Nach_dem_Loeschen_behaelt_der_andere_Angehoerige_seine_Adresse()
-        Dim patid As Integer = Patienten.Anlegen("P-4001", "Loesch", "Lotte")
+    <Theory>
+    <InlineData("P-4001", 1)>
+    <InlineData("P-4002", 0)>
+    Public Sub Nach_dem_Loeschen_behaelt_der_andere_Angehoerige_seine_Adresse(ByVal nummer As String, ByVal geloescht As Integer)
+        Dim patid As Integer = Patienten.Anlegen(nummer, "Loesch", "Lotte")
         Dim personen = Adressen("Loesch", "Erna", "Emil")
         Dim ang = Fallseite(patid).ucangehoerige
         For Each p In personen
@@ -50,10 +52,11 @@ Public Class FallTests
             ang.UcPersonSmall.perid = p.perid
             Assert.Empty(Dialoge.Beantworte(Sub() ang.save()))
         Next
-        ' The second is deleted; the first becomes current and is saved again.
+        ' The second or the first is deleted (the position moves or stays); the other becomes current and is saved again.
+        ang.TblAngehoerigeBindingSource.Position = geloescht
         Dialoge.Beantworte(Sub() ang.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
         Assert.Empty(Dialoge.Beantworte(Sub() ang.save()))
-        Assert.Equal(personen(0).perid, New PersonenDataContext().tblAngehoerige.Single(Function(a) a.ang_patid = patid).ang_Perid)
+        Assert.Equal(personen(1 - geloescht).perid, New PersonenDataContext().tblAngehoerige.Single(Function(a) a.ang_patid = patid).ang_Perid)
         ang.FindForm.Dispose()
     End Sub
 
