@@ -180,7 +180,7 @@ Module MonoBindings
                 ' Mono's up-down keeps its old value when its first typed key follows a text it set itself; its text is taken.
                 Dim zahl As Decimal, feld = TryCast(c, NumericUpDown)
                 If feld IsNot Nothing AndAlso Decimal.TryParse(feld.Text, zahl) AndAlso zahl <> feld.Value Then feld.Value = Math.Max(feld.Minimum, Math.Min(feld.Maximum, zahl))
-                ' Mono's pick list keeps showing an item's text when its record's 0 or Nothing unselects it; that item is chosen, to be written as shown.
+                ' Mono's pick list keeps showing an item's text when its record's Nothing unselects it; that item is chosen, to be written as shown.
                 Dim liste = TryCast(c, ComboBox)
                 If gefolgt AndAlso liste IsNot Nothing AndAlso liste.SelectedIndex < 0 AndAlso liste.Text <> "" AndAlso liste.FindStringExact(liste.Text) >= 0 AndAlso IsEmpty(FieldValue(b)) Then liste.SelectedIndex = liste.FindStringExact(liste.Text)
                 If b.IsBinding AndAlso b.BindingManagerBase.Count > 0 AndAlso b.BindingManagerBase.Position >= 0 AndAlso If(gefolgt, b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation, c.ContainsFocus AndAlso (ziel Is Nothing OrElse Not (c Is ziel OrElse c.Contains(ziel)))) Then b.WriteValue()
