@@ -196,7 +196,7 @@ Public Class DruckTests
     <Fact>
     Public Sub Statistik_QUATALIN_uebergeht_einen_Fall_mit_Verordnung_ohne_Status()
         VollstaendigerFall()
-        Dim patid As Integer = Patienten.Anlegen("P-1011", "Ohnestatus", "Olga")
+        Dim patid As Integer = Patienten.Anlegen("P-1013", "Ohnestatus", "Olga")
         Dim dc As New PersonenDataContext
         Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
         If Not fall.tblVerordnungen.Any Then fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date, .voiDatumEnde = Now.Date, .voi_masid = 4})

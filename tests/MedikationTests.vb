@@ -67,7 +67,7 @@ Public Class MedikationTests
 
     <Fact>
     Public Sub Einzige_Dauer_und_Bedarfsmedikation_wird_geloescht_und_die_Seite_geleert()
-        Dim patid As Integer = Patienten.Anlegen("P-1011", "Letzte", "Lore")
+        Dim patid As Integer = Patienten.Anlegen("P-1012", "Letzte", "Lore")
         Dim dc As New PersonenDataContext
         dc.tblDauerMedikationen.InsertOnSubmit(New tblDauerMedikationen With {.mddName = "Morphin", .mdd_appid = 1, .mdd_indid = 1,
             .mdduser = "admin", .mdduserChangeDate = Now, .mdd_patid = patid, .mdd_mgrid = 1})
