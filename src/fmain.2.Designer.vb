@@ -1,5 +1,5 @@
 Partial Class fmain
-    Inherits System.Windows.Forms.Form
+    Inherits MonoForm ' Mono: closes as on .NET, see MonoForm
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

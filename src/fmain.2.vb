@@ -1,5 +1,5 @@
 Partial Public Class fmain
-    Inherits System.Windows.Forms.Form
+    Inherits MonoForm ' Mono: closes as on .NET, see MonoForm
 
     Private WithEvents fpat As fPatientenstammblatt
     Private ucPat As New Uc_patientenInfo

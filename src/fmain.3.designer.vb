@@ -1,5 +1,5 @@
 Partial Class fmain
-    Inherits System.Windows.Forms.Form
+    Inherits MonoForm ' Mono: closes as on .NET, see MonoForm
 
     Friend WithEvents KrisensituationenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents bpabMedikationen As Binarymission.WinFormControls.NavigationControls.BinaryPanelBarButton

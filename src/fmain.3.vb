@@ -1,7 +1,7 @@
 Imports System.Data.Linq
 
 Partial Public Class fmain
-    Inherits System.Windows.Forms.Form
+    Inherits MonoForm ' Mono: closes as on .NET, see MonoForm
 
     Private Sub MakeMedikalmentenTree()
         lblTitel.Text = ""

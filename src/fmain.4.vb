@@ -1,7 +1,7 @@
 Imports System.Data.Linq
 
 Partial Public Class fmain
-    Inherits System.Windows.Forms.Form
+    Inherits MonoForm ' Mono: closes as on .NET, see MonoForm
 
     ''' <summary>
     ''' With a generic name the label becomes "Generic(Name)"; an empty or missing generic leaves

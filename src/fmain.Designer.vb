@@ -1,5 +1,5 @@
 Partial Class fmain
-    Inherits System.Windows.Forms.Form
+    Inherits MonoForm ' Mono: closes as on .NET, see MonoForm
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

@@ -8,7 +8,7 @@ Imports System.Data.SqlClient
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class fmain
-    Inherits System.Windows.Forms.Form
+    Inherits MonoForm ' Mono: closes as on .NET, see MonoForm
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -62,6 +62,9 @@ Public Class MedikationTests
         Dialoge.Beantworte(Sub() haupt.Show())
         haupt.cmdButtonMedikationen.PerformClick()
         Assert.Single(haupt.tvLeft.Nodes("_open_mdd").Nodes("pat_" & patid).Nodes)
+        ' Its page shown, the main window asks on closing (No: it stays) only its own question, as on .NET.
+        Dialoge.Beantworte(Sub() haupt.tvLeft.SelectedNode = haupt.tvLeft.Nodes("_open_mdd").Nodes("pat_" & patid).Nodes(0))
+        Assert.DoesNotContain(Dialoge.Beantworte(Sub() haupt.Close(), Windows.Forms.DialogResult.No), Function(t) t.Contains("Dosis"))
         haupt.Dispose()
     End Sub
 
