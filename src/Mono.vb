@@ -356,6 +356,8 @@ Module MonoBindings
         For Each b As Binding In c.DataBindings
             Prepare(b)
         Next
+        RemoveHandler c.EnabledChanged, AddressOf FocusOffDisabled
+        AddHandler c.EnabledChanged, AddressOf FocusOffDisabled
         If TypeOf c Is ListControl Then
             RemoveHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
             AddHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
@@ -365,6 +367,17 @@ Module MonoBindings
             ' Mono gives a tab page a binding context without handing it on to the page's controls, whose bindings and lists then stay idle; it is handed on anew.
             If TypeOf child Is TabPage AndAlso c.BindingContext IsNot Nothing Then child.BindingContext = Nothing : child.BindingContext = c.BindingContext
         Next
+    End Sub
+
+    ''' <summary>
+    ''' For Mono, which leaves the focus on a control that is disabled, so the next click or close
+    ''' validated it again (a page's Validated handler without a record threw each time and kept the
+    ''' sheet open); .NET's moves the focus on to the next control of its container.
+    ''' </summary>
+    Private Sub FocusOffDisabled(ByVal sender As Object, ByVal e As EventArgs)
+        Dim c = CType(sender, Control), behaelter = TryCast(c.Parent?.GetContainerControl(), ContainerControl)
+        ' Mono gives no control the focus back when a message box closes; the container's active control is the one .NET's focus returns to.
+        If Not c.Enabled AndAlso behaelter?.ActiveControl IsNot Nothing AndAlso (c Is behaelter.ActiveControl OrElse c.Contains(behaelter.ActiveControl)) Then behaelter.SelectNextControl(c, True, True, True, True)
     End Sub
 
     ''' <summary>

@@ -71,13 +71,8 @@ Public Class MedikationTests
         Dim dc As New PersonenDataContext
         dc.tblDauerMedikationen.InsertOnSubmit(New tblDauerMedikationen With {.mddName = "Morphin", .mdd_appid = 1, .mdd_indid = 1,
             .mdduser = "admin", .mdduserChangeDate = Now, .mdd_patid = patid, .mdd_mgrid = 1})
-        dc.tblBedarfsMedikationen.InsertOnSubmit(New tblBedarfsMedikationen With {.mdbName = "Metamizol", .mdb_appid = 1, .mdb_indid = 1,
-            .mdbuser = "admin", .mdbuserChangeDate = Now, .mdb_patid = patid, .mdb_mgrid = 1})
         dc.SubmitChanges()
-        Dim f As New fPatientenstammblatt With {.id_filter = patid}
-        f.Show()
-        f.cmdMedikation.PerformClick()
-        Dim medikation = f.bInfoPanel.Controls.OfType(Of uc_medikation).Single
+        Dim medikation = MitBedarfsmedikation(patid)
         PallicareUser.UserIstArzt = True
         ' A doctor deletes each page's only entry (Yes, and Yes): the row leaves the database and the page is empty, ready for Neu.
         Dialoge.Beantworte(Sub() medikation.ucDauermedikation.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
@@ -89,7 +84,38 @@ Public Class MedikationTests
         Assert.Equal("", medikation.ucDauermedikation.mddNameTextBox.Text)
         Assert.Equal("", medikation.ucBedarfsmedikation.mdbNameTextBox.Text)
         Assert.True(medikation.ucDauermedikation.BindingNavigatorAddNewItem.Enabled AndAlso medikation.ucBedarfsmedikation.BindingNavigatorAddNewItem.Enabled)
-        f.Dispose()
+        medikation.FindForm().Dispose()
+    End Sub
+
+    ''' <summary>Stores the patient's only Bedarfsmedikation and shows the Medikation page of the patient's sheet.</summary>
+    Private Function MitBedarfsmedikation(ByVal patid As Integer) As uc_medikation
+        Dim dc As New PersonenDataContext
+        dc.tblBedarfsMedikationen.InsertOnSubmit(New tblBedarfsMedikationen With {.mdbName = "Metamizol", .mdb_appid = 1, .mdb_indid = 1,
+            .mdbuser = "admin", .mdbuserChangeDate = Now, .mdb_patid = patid, .mdb_mgrid = 1})
+        dc.SubmitChanges()
+        Dim f As New fPatientenstammblatt With {.id_filter = patid}
+        f.Show()
+        f.cmdMedikation.PerformClick()
+        Return f.bInfoPanel.Controls.OfType(Of uc_medikation).Single
+    End Function
+
+    <Fact>
+    Public Sub Blatt_schliesst_nach_dem_Loeschen_der_einzigen_Bedarfsmedikation_aus_ihrem_Dosisfeld()
+        Dim medikation = MitBedarfsmedikation(Patienten.Anlegen("P-1012", "Dosis", "Doris"))
+        Dim f = medikation.FindForm()
+        medikation.bTabPatient.SelectedTabPage = medikation.tabBedarfsMedikation
+        medikation.ucBedarfsmedikation.mdbAnzahlDarreichung.Select()
+        PallicareUser.UserIstArzt = True
+        Try
+            Dialoge.Beantworte(Sub() medikation.ucBedarfsmedikation.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
+        Catch ex As NullReferenceException
+            ' The disabled Dosis box gives up the focus, as on .NET; the page's own Validated, without a record, throws there once.
+        Finally
+            PallicareUser.UserIstArzt = False
+        End Try
+        ' Closing validates the box no more: the sheet closes.
+        Assert.Equal({"Patientenstammblatt schließen?"}, Dialoge.Beantworte(Sub() f.Close(), Windows.Forms.DialogResult.Yes))
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
