@@ -104,7 +104,7 @@ Public Class MedikationTests
 
     <Fact>
     Public Sub Blatt_schliesst_nach_dem_Loeschen_der_einzigen_Bedarfsmedikation_aus_ihrem_Dosisfeld()
-        Dim medikation = MitBedarfsmedikation(Patienten.Anlegen("P-1012", "Dosis", "Doris"))
+        Dim medikation = MitBedarfsmedikation(Patienten.Anlegen("P-1014", "Dosis", "Doris"))
         Dim f = medikation.FindForm()
         medikation.bTabPatient.SelectedTabPage = medikation.tabBedarfsMedikation
         medikation.ucBedarfsmedikation.mdbAnzahlDarreichung.Select()
