@@ -72,7 +72,7 @@ Public Class fTelefonat
         Dim vdiffstd As Double = vdiff / 3600
         Me.TblVerlaufBindingSource.Current.VlfZeitPatient = Math.Round(vdiffstd, 2)
         Me.VlfZeitPatientTextBox.Text = vdiffstd.ToString("##0.00")
-        Me.SummeTextBox.Text = Me.VlfZeitPatientTextBox.Text
+        MakeSumme()
         ' Mono: the end time shows in its field.
         MonoBindings.ReadValues(TblVerlaufBindingSource)
     End Sub
@@ -122,6 +122,9 @@ Public Class fTelefonat
 
     Private Sub vlfZeitSystemischTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles VlfZeitSystemischTextBox.Validating
         e.Cancel = ZahlenFehler(Me.VlfZeitSystemischTextBox.Text)
+    End Sub
+    Private Sub vlfZeitTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VlfZeitPatientTextBox.Validated, VlfZeitAngehoerigeTextBox.Validated, VlfZeitSystemischTextBox.Validated
+        MakeSumme()
     End Sub
     ''' <summary>
     ''' Returns True only for non-empty, non-numeric text. An empty box is passed back as "0".

@@ -91,12 +91,17 @@ Public Class ExtrasTests
         f.Vlf_patidComboBox.SelectedValue = patid
         f.ActiveControl = f.VlfKommentarTextBox
         f.VlfKommentarTextBox.Text = "Rückfrage Schmerzmittel"
+        ' The relatives' hours are added to Zeit Gesamt when their box is left, and stay in it when the clock stops.
+        f.ActiveControl = f.VlfZeitAngehoerigeTextBox
+        f.VlfZeitAngehoerigeTextBox.Text = "1,5"
         f.ActiveControl = f.btnClock
+        Assert.Equal("1,5", f.SummeTextBox.Text)
         f.btnClock.PerformClick()
+        Assert.Equal(CDec(f.VlfZeitPatientTextBox.Text) + 1.5D, CDec(f.SummeTextBox.Text))
         Dim meldungen = Dialoge.Beantworte(Sub() f.TblVerlaufBindingNavigatorSaveItem.PerformClick())
         f.Close()
         Assert.Contains(meldungen, Function(m) m.Contains("Telefonat ist jetzt erfasst"))
-        Assert.True((New PersonenDataContext).tblVerlauf.Any(Function(v) v.vlf_patid = patid AndAlso v.vlfKommentar = "Rückfrage Schmerzmittel" AndAlso v.vlf_lstID = SystemIDs.TelefonatLeistung AndAlso v.vlfZeitPatient > 0))
+        Assert.True((New PersonenDataContext).tblVerlauf.Any(Function(v) v.vlf_patid = patid AndAlso v.vlfKommentar = "Rückfrage Schmerzmittel" AndAlso v.vlf_lstID = SystemIDs.TelefonatLeistung AndAlso v.vlfZeitPatient > 0 AndAlso v.vlfZeitAngehoerige = 1.5D))
     End Sub
 
     <Fact>
