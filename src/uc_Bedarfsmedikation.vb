@@ -59,6 +59,8 @@ Public Class uc_Bedarfsmedikation
             Catch ex As Exception
 
             End Try
+            ' The entry now current is taken: deleting the first keeps the position at 0, which raises no PositionChanged.
+            tblBedarfsMedikationenBindingSource_PositionChanged(Nothing, Nothing)
 
             If TblBedarfsMedikationenBindingSource.Count = 0 Then
                 SetButtonState(ButtonState.Locked_NewPossible)
@@ -75,6 +77,8 @@ Public Class uc_Bedarfsmedikation
         db.SubmitChanges()
         writeChanges(cs, 0, Nothing, Nothing)
         TblBedarfsMedikationenBindingSource.RemoveCurrent()
+        ' The entry now current is taken: deleting the first keeps the position at 0, which raises no PositionChanged.
+        tblBedarfsMedikationenBindingSource_PositionChanged(Nothing, Nothing)
         SetButtonState(ButtonState.Normal)
 
     End Sub

@@ -90,11 +90,27 @@ Public Class MedikationTests
         medikation.FindForm().Dispose()
     End Sub
 
-    ''' <summary>Stores the patient's only Bedarfsmedikation and shows the Medikation page of the patient's sheet.</summary>
-    Private Function MitBedarfsmedikation(ByVal patid As Integer) As uc_medikation
+    <Fact>
+    Public Sub Erste_von_zwei_Bedarfsmedikationen_und_dann_die_andere_werden_geloescht()
+        Dim patid As Integer = Patienten.Anlegen("P-1008", "Zwei", "Zora")
+        Dim medikation = MitBedarfsmedikation(patid, "Metamizol", "Novaminsulfon")
+        medikation.bTabPatient.SelectedTabPage = medikation.tabBedarfsMedikation
+        PallicareUser.UserIstArzt = True
+        ' A doctor deletes the first in the list, then the one left (Yes, and Yes): each delete removes the entry shown.
+        Dialoge.Beantworte(Sub() medikation.ucBedarfsmedikation.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
+        Dialoge.Beantworte(Sub() medikation.ucBedarfsmedikation.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes)
+        PallicareUser.UserIstArzt = False
+        Assert.Empty((New PersonenDataContext).tblBedarfsMedikationen.Where(Function(m) m.mdb_patid = patid))
+        medikation.FindForm().Dispose()
+    End Sub
+
+    ''' <summary>Stores the patient's Bedarfsmedikationen (by default only Metamizol) and shows the Medikation page of the patient's sheet.</summary>
+    Private Function MitBedarfsmedikation(ByVal patid As Integer, ByVal ParamArray namen() As String) As uc_medikation
         Dim dc As New PersonenDataContext
-        dc.tblBedarfsMedikationen.InsertOnSubmit(New tblBedarfsMedikationen With {.mdbName = "Metamizol", .mdb_appid = 1, .mdb_indid = 1,
-            .mdbuser = "admin", .mdbuserChangeDate = Now, .mdb_patid = patid, .mdb_mgrid = 1})
+        For Each name In If(namen.Length = 0, {"Metamizol"}, namen)
+            dc.tblBedarfsMedikationen.InsertOnSubmit(New tblBedarfsMedikationen With {.mdbName = name, .mdb_appid = 1, .mdb_indid = 1,
+                .mdbuser = "admin", .mdbuserChangeDate = Now, .mdb_patid = patid, .mdb_mgrid = 1})
+        Next
         dc.SubmitChanges()
         Dim f As New fPatientenstammblatt With {.id_filter = patid}
         f.Show()
