@@ -502,6 +502,11 @@ Public Class MonoComboBoxCell
             If Not TypeOf col Is DataGridViewComboBoxColumn OrElse TypeOf col.CellTemplate Is MonoComboBoxCell Then Continue For
             Dim alt = CType(col.CellTemplate, DataGridViewComboBoxCell)
             col.CellTemplate = New MonoComboBoxCell With {.DataSource = alt.DataSource, .DisplayMember = alt.DisplayMember, .ValueMember = alt.ValueMember, .DisplayStyle = alt.DisplayStyle, .FlatStyle = alt.FlatStyle}
+            ' The rows made before (a page's grid is filled before the page is shown) get it too; Mono's Cells(i) = ... inserts.
+            For Each row As DataGridViewRow In grid.Rows
+                row.Cells.RemoveAt(col.Index)
+                row.Cells.Insert(col.Index, CType(col.CellTemplate.Clone(), DataGridViewCell))
+            Next
         Next
     End Sub
 

@@ -161,4 +161,23 @@ Public Class PatientenseitenTests
         Assert.Equal(70.0, werte.vpaGewicht)
         Assert.Equal(170.0, werte.vpaGroesse)
     End Sub
+
+    <Fact>
+    Public Sub Verordnungsstatus_zeigt_auch_im_wieder_geoeffneten_Blatt_den_Namen()
+        ' The sheet fills the prescriptions' grid before it shows the page; the Status column shows the name, not the id.
+        Dim patid As Integer = Patienten.Anlegen("P-3020", "Seite", "P-3020")
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
+        fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = fall.vozDatumBeginn, .voiDatumEnde = Now.Date.AddDays(-5), .voi_masid = 4, .voi_stvid = 2})
+        fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = Now.Date.AddDays(-4), .voiDatumEnde = Now.Date, .voi_masid = 4, .voi_stvid = 3})
+        dc.SubmitChanges()
+        For Each geoeffnet In {1, 2}
+            Dim f = Stammblatt("P-3020")
+            f.cmdButtonAufnahme.PerformClick()
+            f.cmdButtonVerordnung.PerformClick()
+            Dim uc = Seite(Of uc_verordnung)(f)
+            Assert.Equal({"in Prüfung", "genehmigt"}, uc.dgvVerordnungen.Rows.Cast(Of Windows.Forms.DataGridViewRow).Select(Function(r) CStr(r.Cells(uc.voistvid.Index).FormattedValue)))
+            Dialoge.Beantworte(Sub() f.Close(), Windows.Forms.DialogResult.Yes)
+        Next
+    End Sub
 End Class
