@@ -56,8 +56,25 @@ Module MonoBindings
         TypeDescriptor.AddAttributes(GetType(CheckState), New TypeConverterAttribute(GetType(CheckStateToBooleanConverter)))
         TypeDescriptor.AddAttributes(GetType(Decimal), New TypeConverterAttribute(GetType(DecimalToNullableConverter)))
         AddHandler Application.ThreadException, AddressOf OnThreadException
+        AddHandler Application.ApplicationExit, AddressOf KeepHostsFromFinalizer
         For Each filter As IMessageFilter In {New EndEditFilter, New RowHeaderFilter, New PickListKeyFilter}
             Application.AddMessageFilter(New HandlerExceptionFilter(filter))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' For Mono, whose tool strip item that hosts a control (a navigator's position box, a pick list)
+    ''' disposes the control from its finalizer too, which lays out the tool strip: at the program's
+    ''' end the hosts of pages made and never shown were finalized after GDI+ had shut down, which
+    ''' threw and ended the program with a crash (exit code 255). .NET's finalizer leaves the control;
+    ''' when the message loop ends, no host of a tool strip (Mono keeps a list of them) is finalized.
+    ''' </summary>
+    Private Sub KeepHostsFromFinalizer(ByVal sender As Object, ByVal e As EventArgs)
+        Dim leisten = CType(GetType(ToolStripManager).GetField("toolstrips", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing), List(Of WeakReference))
+        For Each leiste In leisten.Select(Function(w) TryCast(w.Target, ToolStrip)).Where(Function(t) t IsNot Nothing).ToList
+            For Each host In leiste.Items.OfType(Of ToolStripControlHost)
+                GC.SuppressFinalize(host)
+            Next
         Next
     End Sub
 
