@@ -485,7 +485,7 @@ Partial Class uc_angehoerige
         Me.BinaryCheckBox1.Checked = True
         Me.BinaryCheckBox1.CheckState = System.Windows.Forms.CheckState.Checked
         Me.BinaryCheckBox1.CustomBackColor = System.Drawing.Color.White
-        Me.BinaryCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblAngehoerigeBindingSource, "angaktiv", True))
+        Me.BinaryCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblAngehoerigeBindingSource, "angAktivBeiStart", True))
         Me.BinaryCheckBox1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BinaryCheckBox1.Font = New System.Drawing.Font("Microsoft JhengHei", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BinaryCheckBox1.Location = New System.Drawing.Point(123, 105)

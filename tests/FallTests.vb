@@ -31,12 +31,18 @@ Public Class FallTests
     Public Sub Angehoeriger_im_Fall_gehoert_dem_Patienten()
         Dim patid As Integer = Patienten.Anlegen("P-3001", "Fallmann", "Rita")
         Dim angehoeriger = Adressen("Fallmann", "Jan")(0)
-        Dim uc = Fallseite(patid)
+        Dim uc = Fallseite(patid, Function(u) u.TabAngehoerige)
         uc.ucangehoerige.Add()
         uc.ucangehoerige.UcPersonSmall.perid = angehoeriger.perid
+        ' Not there from the case's start, and still active.
+        uc.ucangehoerige.BinaryCheckBox1.Checked = False
+        Verlassen(uc.ucangehoerige.BinaryCheckBox1)
         Dim meldungen = Dialoge.Beantworte(Sub() uc.ucangehoerige.save())
         Assert.Empty(meldungen)
-        Assert.Equal(patid, New PersonenDataContext().tblAngehoerige.Single(Function(a) a.ang_Perid = angehoeriger.perid).ang_patid)
+        Dim gespeichert = New PersonenDataContext().tblAngehoerige.Single(Function(a) a.ang_Perid = angehoeriger.perid)
+        Assert.Equal(patid, gespeichert.ang_patid)
+        Assert.Equal(Of Boolean?)(False, gespeichert.angAktivBeiStart)
+        Assert.Equal(Of Boolean?)(True, gespeichert.angaktiv)
         uc.FindForm.Dispose()
     End Sub
 
