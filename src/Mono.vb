@@ -253,6 +253,7 @@ Module MonoBindings
         Dim geaendert As EventDescriptor = If(b.Control Is Nothing, Nothing, TypeDescriptor.GetEvents(b.Control).Find(If(TypeOf b.Control Is ListControl AndAlso b.PropertyName = "SelectedItem", "SelectedValue", b.PropertyName) & "Changed", False))
         gefolgt = geaendert IsNot Nothing AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
         Vorbereitet.Add(b, gefolgt)
+        FollowRecord(b)
         If Not CBool(gefolgt) Then Return False
         If Not (TypeOf b.Control Is ListControl AndAlso CType(b.Control, ListControl).SelectedIndex >= 0 AndAlso IsEmpty(FieldValue(b))) Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
         ' A pick list showing no item leaves its record's value (a non-nullable reference fails on Nothing).
@@ -272,6 +273,18 @@ Module MonoBindings
                                       End Sub
         Return True
     End Function
+
+    ''' <summary>
+    ''' For Mono, whose CurrencyManager hands a change of its current record on to the bindings only
+    ''' while the record is being edited as an IEditableObject (a DataRowView), so a field that the code
+    ''' set on a LINQ record, which tells of it by PropertyChanged (the list's ItemChanged), stayed
+    ''' unshown (a town found for a postal code left its box empty, which a save refused); .NET's
+    ''' shows it at once. The binding of the changed field (of every field when none is named) reads it.
+    ''' </summary>
+    Private Sub FollowRecord(ByVal b As Binding)
+        Dim liste = TryCast(b.DataSource, IBindingList)
+        If liste IsNot Nothing Then AddHandler liste.ListChanged, Sub(s, e) If e.ListChangedType = ListChangedType.ItemChanged AndAlso b.IsBinding AndAlso e.NewIndex = b.BindingManagerBase.Position AndAlso (e.PropertyDescriptor Is Nothing OrElse e.PropertyDescriptor.Name = b.BindingMemberInfo.BindingField) Then b.ReadValue()
+    End Sub
 
     ''' <summary>Mono shows a list item whose DisplayMember is empty by its type's name; .NET shows it empty.</summary>
     Private Sub ShowEmptyItemText(ByVal sender As Object, ByVal e As ListControlConvertEventArgs)

@@ -25,6 +25,24 @@ Public Class VerwaltungTests
     End Sub
 
     <Fact>
+    Public Sub Postleitzahl_fuellt_den_Ort_und_wird_gespeichert()
+        Dim f As New fadressverwaltung
+        f.Show()
+        f.ToolStripButton_Add.PerformClick()
+        Dim uc = CType(f.Detailbereich, uc_person)
+        Ausfuellen(uc.PerName1TextBox, "Domwirt", uc.PerName2TextBox, "Dora", uc.PerstrTextBox, "Domplatz 1")
+        ' The fifth digit typed into the PLZ box (its KeyPress) looks the town up.
+        uc.PerPLZTextBox.Text = "5066"
+        CType([Delegate].CreateDelegate(GetType(Action(Of Windows.Forms.KeyPressEventArgs)), uc.PerPLZTextBox, "OnKeyPress"), Action(Of Windows.Forms.KeyPressEventArgs))(New Windows.Forms.KeyPressEventArgs("7"c))
+        Assert.Equal("Köln", uc.PerortTextBox.Text)
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButton_Save.PerformClick())
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Dim person = (New PersonenDataContext).tblpersonen.Single(Function(p) p.perName1 = "Domwirt")
+        Assert.Equal({"50667", "Köln"}, {person.perplz, person.perort})
+    End Sub
+
+    <Fact>
     Public Sub Fachdienst_mit_gewaehlter_Adresse_wird_gespeichert()
         Dim f As New ffachdienst
         f.Show()
