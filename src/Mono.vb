@@ -388,6 +388,10 @@ Module MonoBindings
         Next
         RemoveHandler c.EnabledChanged, AddressOf FocusOffDisabled
         AddHandler c.EnabledChanged, AddressOf FocusOffDisabled
+        If TypeOf c Is TextBox AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+            RemoveHandler c.KeyPress, AddressOf KeepSuggestionSource
+            AddHandler c.KeyPress, AddressOf KeepSuggestionSource
+        End If
         If TypeOf c Is ListControl Then
             RemoveHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
             AddHandler CType(c, ListControl).Format, AddressOf ShowEmptyItemText
@@ -408,6 +412,16 @@ Module MonoBindings
         Dim c = CType(sender, Control), behaelter = TryCast(c.Parent?.GetContainerControl(), ContainerControl)
         ' Mono gives no control the focus back when a message box closes; the container's active control is the one .NET's focus returns to.
         If Not c.Enabled AndAlso behaelter?.ActiveControl IsNot Nothing AndAlso (c Is behaelter.ActiveControl OrElse c.Contains(behaelter.ActiveControl)) Then behaelter.SelectNextControl(c, True, True, True, True)
+    End Sub
+
+    ''' <summary>
+    ''' For Mono, whose text box, when a handler of a typed key sets its AutoCompleteCustomSource to
+    ''' Nothing, then matches the text against the source it no longer has (NullReferenceException in
+    ''' ShowAutoCompleteListBox, and the keys typed meanwhile were lost); .NET shows no suggestions then.
+    ''' Read after the program's handlers, Mono's property gives a source that is Nothing an empty one.
+    ''' </summary>
+    Private Sub KeepSuggestionSource(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        Dim quelle = CType(sender, TextBox).AutoCompleteCustomSource
     End Sub
 
     ''' <summary>

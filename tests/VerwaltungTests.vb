@@ -31,6 +31,11 @@ Public Class VerwaltungTests
         f.ToolStripButton_Add.PerformClick()
         Dim uc = CType(f.Detailbereich, uc_person)
         Ausfuellen(uc.PerName1TextBox, "Domwirt", uc.PerName2TextBox, "Dora", uc.PerstrTextBox, "Domplatz 1")
+        ' Letters typed into Ort as its window gets them: "I" offers Ingolstadt, "Ir" no town.
+        For Each buchstabe In "Ir"
+            GetType(Windows.Forms.Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc.PerortTextBox, {Windows.Forms.Message.Create(uc.PerortTextBox.Handle, &H102, New IntPtr(AscW(buchstabe)), IntPtr.Zero)})
+        Next
+        Assert.Equal("Ir", uc.PerortTextBox.Text)
         ' The fifth digit typed into the PLZ box (its KeyPress) looks the town up.
         uc.PerPLZTextBox.Text = "5066"
         CType([Delegate].CreateDelegate(GetType(Action(Of Windows.Forms.KeyPressEventArgs)), uc.PerPLZTextBox, "OnKeyPress"), Action(Of Windows.Forms.KeyPressEventArgs))(New Windows.Forms.KeyPressEventArgs("7"c))
