@@ -388,7 +388,7 @@ Module MonoBindings
         Next
         RemoveHandler c.EnabledChanged, AddressOf FocusOffDisabled
         AddHandler c.EnabledChanged, AddressOf FocusOffDisabled
-        If TypeOf c Is TextBox AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+        If TypeOf c Is TextBox AndAlso CType(c, TextBox).AutoCompleteSource = AutoCompleteSource.CustomSource Then
             RemoveHandler c.KeyPress, AddressOf KeepSuggestionSource
             AddHandler c.KeyPress, AddressOf KeepSuggestionSource
         End If
