@@ -279,12 +279,20 @@ Module MonoBindings
     ''' while the record is being edited as an IEditableObject (a DataRowView), so a field that the code
     ''' set on a LINQ record, which tells of it by PropertyChanged (the list's ItemChanged), stayed
     ''' unshown (a town found for a postal code left its box empty, which a save refused); .NET's
-    ''' shows it at once. The binding of the changed field (of every field when none is named) reads it.
+    ''' shows it at once. The binding of the changed field (of every field when none is named) reads it,
+    ''' except while it writes the value itself, as .NET's: a rich text box read anew put its caret at the
+    ''' end and gained a paragraph on each write (EndEditFilter writes it on every Return or Ctrl key).
     ''' </summary>
     Private Sub FollowRecord(ByVal b As Binding)
         Dim liste = TryCast(b.DataSource, IBindingList)
-        If liste IsNot Nothing Then AddHandler liste.ListChanged, Sub(s, e) If e.ListChangedType = ListChangedType.ItemChanged AndAlso b.IsBinding AndAlso e.NewIndex = b.BindingManagerBase.Position AndAlso (e.PropertyDescriptor Is Nothing OrElse e.PropertyDescriptor.Name = b.BindingMemberInfo.BindingField) Then b.ReadValue()
+        If liste Is Nothing Then Return
+        AddHandler b.Parse, Sub() Schreibend.Add(b)
+        AddHandler b.BindingComplete, Sub(s, e) If e.BindingCompleteContext = BindingCompleteContext.DataSourceUpdate Then Schreibend.Remove(b)
+        AddHandler liste.ListChanged, Sub(s, e) If e.ListChangedType = ListChangedType.ItemChanged AndAlso b.IsBinding AndAlso Not Schreibend.Contains(b) AndAlso e.NewIndex = b.BindingManagerBase.Position AndAlso (e.PropertyDescriptor Is Nothing OrElse e.PropertyDescriptor.Name = b.BindingMemberInfo.BindingField) Then b.ReadValue()
     End Sub
+
+    ''' <summary>The bindings writing their control's value into the record (from Parse to BindingComplete).</summary>
+    Private ReadOnly Schreibend As New HashSet(Of Binding)
 
     ''' <summary>Mono shows a list item whose DisplayMember is empty by its type's name; .NET shows it empty.</summary>
     Private Sub ShowEmptyItemText(ByVal sender As Object, ByVal e As ListControlConvertEventArgs)

@@ -80,6 +80,13 @@ Public Class PatientenseitenTests
             uc.cbLeistung.SelectedIndex = 0
             Ausfuellen(uc.vlfKommentarTextBox, eingabe)
             uc.UcRTFTextBoxBeschreibung.TextBox.AppendText(eingabe)
+            ' A Return typed into the box writes it (Mono's EndEditFilter); the box keeps its text and caret.
+            With uc.UcRTFTextBoxBeschreibung.TextBox
+                .Focus()
+                .SelectionStart = 2
+                Windows.Forms.Application.FilterMessage(Windows.Forms.Message.Create(.Handle, &H100, New IntPtr(Windows.Forms.Keys.Return), IntPtr.Zero))
+                Assert.Equal(Tuple.Create(eingabe, 2), Tuple.Create(.Text, .SelectionStart))
+            End With
             Verlassen(uc.UcRTFTextBoxBeschreibung)
             ' Outside the core working hours the save asks whether the entry is on call.
             Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
