@@ -176,6 +176,9 @@ Public Class tblfachdienste
 		Set(ByVal value As Nullable(Of Integer))
 			' Nullable Equals treats two Nothing values as equal, but Nothing and 0 as different.
 			If (Me._fdi_btnID.Equals(value) = false) Then
+				If Me._tblBetreuungsnetz.HasLoadedOrAssignedValue Then
+					Throw New ForeignKeyReferenceAlreadyHasValueException()
+				End If
 				Me.SendPropertyChanging
 				Me._fdi_btnID = value
 				Me.SendPropertyChanged("fdi_btnID")
