@@ -538,7 +538,10 @@ Partial Public Class tblBedarfsMedikationen
     Public ReadOnly Property mdbEinheit() As String
         Get
             _mdbEinheit = "mg"
-            If _mdb_rllID > 0 Then _mdbEinheit = _tblRoteListeLight.Entity.tblEinheiten.eihBezeichnung
+            If _mdb_rllID > 0 Then
+                Dim rll As tblRoteListeLight = _tblRoteListeLight.Entity
+                If rll IsNot Nothing AndAlso rll.tblEinheiten IsNot Nothing Then _mdbEinheit = rll.tblEinheiten.eihBezeichnung
+            End If
             Return _mdbEinheit
         End Get
     End Property
