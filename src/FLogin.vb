@@ -193,7 +193,8 @@ Public Class FLogin
         If servers.Rows.Count <> 0 Or cbserver.Items.Count <> -1 Then
 
             For Each row As DataRow In servers.Rows
-                Dim Item As String = row("ServerName") & "\" & row("InstanceName")
+                Dim Item As String = row("ServerName").ToString()
+                If row("InstanceName").ToString().Length > 0 Then Item &= "\" & row("InstanceName").ToString()
                 ' Skips the remembered server, which is already in the list.
                 If seltext.Length = 0 OrElse Item <> seltext Then cbserver.Items.Add(Item)
 
