@@ -325,6 +325,7 @@ Module module_main
                 End If
 
             Catch ex As Exception
+                ahoTools.msg(ahoTools.DialogArt.Systeminformation_Kritisch, "Fehler beim Lesen der Hausadresse!" & vbNewLine & ex.Message)
             End Try
         End If
         Return Heimatadresse
@@ -605,7 +606,7 @@ Module module_main
         tblpar = CheckDefaultParameters(tblpar)
         With Defaults
             .ReportPfad = tblpar.parStringValue1
-            If CStr(.ReportPfad.Last) <> "\" Then .ReportPfad &= "\"
+            If .ReportPfad.Length > 0 AndAlso CStr(.ReportPfad.Last) <> "\" Then .ReportPfad &= "\"
             .ReportPfadVerwenden = tblpar.parint1 = 1
         End With
 
@@ -952,7 +953,7 @@ Module module_main
             UNCPath = UNCPath.Trim()
             ' Trim removes spaces but not a NUL character, so one trailing Chr(0) left by the call
             ' is cut off here. For example, "\\server\share" & Chr(0) becomes "\\server\share".
-            If Asc(UNCPath.Substring(UNCPath.Length - 1, 1)) = 0 Then UNCPath = UNCPath.Substring(0, UNCPath.Length - 1)
+            If UNCPath.Length > 0 AndAlso Asc(UNCPath.Substring(UNCPath.Length - 1, 1)) = 0 Then UNCPath = UNCPath.Substring(0, UNCPath.Length - 1)
 
         Else
             UNCPath = Drive
