@@ -41,10 +41,11 @@ Public Class Uc_DauerMedikationsOptionen
             arrTmp = patientenZeitplanTextBox.Text.Split(";"c)
             For Each item In arrTmp
                 Try
-                    ' CInt also accepts decimal text and rounds it, so "3.4" counts as 3; empty
-                    ' items, such as from an empty box or a trailing semicolon, throw and are
+                    ' Only whole numbers are accepted; decimal text and empty items, such as from
+                    ' an empty box or a trailing semicolon, are
                     ' rejected here. A message appears for each bad item.
-                    If Not (CInt(item) > 0 And CInt(item) < 25) Then 'Zahlenwert muss, >0 und < 25 sein
+                    Dim n As Integer
+                    If Not (Integer.TryParse(item, n) AndAlso n > 0 AndAlso n < 25) Then 'Zahlenwert muss, >0 und < 25 sein
                         bOK = False
                         ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Zeichenfolge ungültig, nur Ganzzahlen zwischen 1 und 24 sind erlaubt)")
                     End If
@@ -77,7 +78,7 @@ Public Class Uc_DauerMedikationsOptionen
         My.Settings.Save()
     End Sub
     Private Sub SetSettings()
-        patientenZeitplanTextBox.Text = If(_patient.patEinnahmeZeiten, "")
+        patientenZeitplanTextBox.Text = If(_patient IsNot Nothing, If(_patient.patEinnahmeZeiten, ""), "")
         ' 0 means patient hours with adapting, 1 means patient hours without, and 2 means
         ' standard. Any other value keeps the current selection.
         Select Case My.Settings.Zeitplan
