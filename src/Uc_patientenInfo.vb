@@ -30,17 +30,20 @@ Public Class Uc_patientenInfo
     End Sub
     Private Sub ViwPatientenDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ViwPatientenDataGridView.CellDoubleClick
         If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
-            ShowStammblatt(e.RowIndex)
+            If fpat IsNot Nothing AndAlso Not fpat.IsDisposed Then fpat.Activate()
         End If
     End Sub
     Private Sub ShowStammblatt(ByVal row As Integer)
         Me.Cursor = Cursors.AppStarting
-
-        fpat = New fPatientenstammblatt
-        ' The bound item is read late-bound, so it must expose a patid value convertible by CInt,
-        ' or this line throws.
-        fpat.id_filter = CInt(ViwPatientenDataGridView.Rows(row).DataBoundItem.patid)
-        fpat.Show(Me)
+        Try
+            fpat = New fPatientenstammblatt
+            ' The bound item is read late-bound, so it must expose a patid value convertible by CInt,
+            ' or this line throws.
+            fpat.id_filter = CInt(ViwPatientenDataGridView.Rows(row).DataBoundItem.patid)
+            fpat.Show(Me)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub tsOpenfpat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsOpenfpat.Click
