@@ -48,6 +48,8 @@ Partial Class assessment_trackbar
         '
         'assessment_trackbar
         '
+        Me.Controls.Add(Me.lblWert)
+        Me.Controls.Add(Me.lblNumber)
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
