@@ -63,6 +63,8 @@ Public Class  assessment_trackbar
         If _ListOfValues Is Nothing Then
             _StringOfValues = AssessmentTrackbar.Wertestring
             _ListOfValues = _StringOfValues.Split(CChar(AssessmentTrackbar.Delimiter))
+            MyBase.Minimum = 0
+            MyBase.Maximum = _ListOfValues.Length - 1
         End If
         Select Case _ShowText
             Case ShowState.SliderOnly
