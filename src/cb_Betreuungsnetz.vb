@@ -28,7 +28,7 @@ Public Class cb_Betreuungsnetz
                 colItems.Add(tmp, b.btnid, Nothing, Nothing)
                 Items.Add(b.btnName)
                 If SelectedID = b.btnid Then
-                    CType(Me, ComboBox).SelectedIndex = Position
+                    CType(Me, ComboBox).SelectedIndex = Position - 1
                 End If
             Next
         End If
