@@ -114,10 +114,11 @@ Public Class clsEinzelPatientItem
     Public ReadOnly Property DeckBlattText() As String
         Get
             _DeckblattText = _patient.patBemDeckblatt
-            Dim _DeckBlattString As New System.Windows.Forms.RichTextBox
-            _DeckBlattString.Rtf = _DeckblattText
+            Using _DeckBlattString As New System.Windows.Forms.RichTextBox
+                _DeckBlattString.Rtf = _DeckblattText
 
-            _DeckblattText = _DeckBlattString.Text
+                _DeckblattText = _DeckBlattString.Text
+            End Using
             Return _DeckblattText
         End Get
     End Property
