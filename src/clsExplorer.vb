@@ -55,6 +55,7 @@ Public Class clsExplorer
 
             fPf.ShowDialog()
             If fPf.Cancel Then
+                fPf.Dispose()
                 Return ""
             End If
             ' Only a changed path is written to Defaults and persisted. The next loop check sees
@@ -69,6 +70,7 @@ Public Class clsExplorer
                 .parStringValue2 = Defaults.Dokumentunterodner,
                 .parVisible = True})
             End If
+            fPf.Dispose()
             fPf = Nothing
         End While
         PatientenPfad = MakePatientenPfad(PNr)
