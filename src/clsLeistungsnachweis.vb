@@ -181,8 +181,8 @@ Public Class clsLeistungsnachweis
         Dim sum As Decimal?
         Dim tmp As Decimal?
         ' Time of one entry is relatives plus patient plus systemic time, e.g. 20 + 10 + 5 = 35.
-        sum = vlf.vlfZeitAngehoerige + vlf.vlfZeitPatient
-        tmp = vlf.vlfZeitSystemisch
+        sum = vlf.vlfZeitAngehoerige.GetValueOrDefault() + vlf.vlfZeitPatient.GetValueOrDefault()
+        tmp = vlf.vlfZeitSystemisch.GetValueOrDefault()
         sum = sum + tmp
         Return CDec(sum.ToString)
     End Function
