@@ -59,6 +59,7 @@ Public Class clsMedikationsverlauf
             .mdvGenehmigtDatum = md.mddGenehmigtDatum
             .mdvuserGenehmigt = If(md.mdduserGenehmigt Is Nothing, "", md.mdduserGenehmigt)
             .mdvDosis = If(md.mddDosis Is Nothing, "", md.mddDosis)
+            .mdvTagesDosis = md.mddTagesDosis
             .mdvAnzahlDarreichung = If(md.mddAnzahlDarreichung Is Nothing, "", md.mddAnzahlDarreichung)
             .mdvAnlassAenderung = If(md.mddAnlassAenderung Is Nothing, "", md.mddAnlassAenderung)
             .mdvZeitplan = SerializeZeitplan(md.tblDauerMedikationenZeitplanDosis)

@@ -69,6 +69,30 @@ Public Class MedikationTests
     End Sub
 
     <Fact>
+    Public Sub Zweimal_geaenderte_Dauermedikation_behaelt_im_Verlauf_die_Tagesdosis()
+        Dim patid As Integer = Patienten.Anlegen("P-1392", "Verlauf", "Vera")
+        Dim dc As New PersonenDataContext
+        dc.tblDauerMedikationen.InsertOnSubmit(New tblDauerMedikationen With {.mddName = "Morphin", .mddDosis = "10 mg", .mddTagesDosis = 30, .mdd_appid = 1, .mdd_indid = 1,
+            .mdduser = "admin", .mdduserChangeDate = Now, .mdd_patid = patid, .mdd_mgrid = 1})
+        dc.SubmitChanges()
+        Dim f As New Windows.Forms.Form
+        Dim uc As New uc_Dauermedikation With {.Dock = Windows.Forms.DockStyle.Fill}
+        f.Controls.Add(uc)
+        f.Show()
+        uc.patid = patid
+        Dim med As tblDauerMedikationen = uc.TblDauerMedikationenBindingSource.Current
+        ' The dose changed twice, each change logged (Yes): each history entry holds the state before it, daily dose included.
+        For Each dosis As String In {"20 mg", "30 mg"}
+            med.mddDosis = dosis
+            Dialoge.Beantworte(Sub() uc.save(), Windows.Forms.DialogResult.Yes)
+        Next
+        Dim verlauf = (New PersonenDataContext).tblDauermedikationVerlauf.Where(Function(v) v.mdv_mddid = med.mddid).ToList
+        Assert.Equal(2, verlauf.Count)
+        Assert.All(verlauf, Sub(v) Assert.Equal(30.0, v.mdvTagesDosis))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Einzige_Dauer_und_Bedarfsmedikation_wird_geloescht_und_die_Seite_geleert()
         Dim patid As Integer = Patienten.Anlegen("P-1012", "Letzte", "Lore")
         Dim dc As New PersonenDataContext
