@@ -48,7 +48,7 @@ Public Class clsRufbereitschaft
                         If voact.voiIstErstverordnung Then
                             verordnung = "EVO"
                         End If
-                        _Spalte1 += "<br><h6>" & verordnung & " ab " & voact.voiDatumEnde.Date & "</h6>"
+                        _Spalte1 += "<br><h6>" & verordnung & " ab " & voact.voiDatumBeginn.Date & "</h6>"
 
                     End If
                 End If

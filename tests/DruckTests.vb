@@ -23,11 +23,13 @@ Public Class DruckTests
 
     <Fact>
     Public Sub Rufbereitschaftsliste_zeigt_Patienten_und_Titel()
+        Dim fall = VollstaendigerFall()
         Dim f As New fCrystal
         f.SetReportRufbereitschaft()
         Dim text As String = Inhalt(f)
         Assert.Contains("Muster", text)
         Assert.Contains(Now.ToShortDateString, text)
+        Assert.Contains("EVO ab " & fall.vozDatumBeginn.ToShortDateString, text)
     End Sub
 
     <Fact>
