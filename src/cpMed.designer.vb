@@ -643,7 +643,7 @@ Public Class tblFallMitarbeiter
     
     Public Property SortName() As String
         Get
-            _SortName = tblMitarbeiter.SortName
+            If Me.tblMitarbeiter IsNot Nothing Then _SortName = tblMitarbeiter.SortName
             Return _SortName
         End Get
         Set(ByVal value As String)
