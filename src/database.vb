@@ -20,6 +20,7 @@ Module database
         ' Must stay first: AddCol, UpdateOnce and the constraint helpers below use conn without
         ' opening it.
         conn.Open()
+        Try
         ' No guard. This repeats on every start, and AddCol's own existence check makes the
         ' repeats do nothing.
         AddCol("tblFachdienste", "fdiLEGS", "VARCHAR(255) NULL")
@@ -924,8 +925,10 @@ Module database
             AddCol("tblVerordnungsZyklen", "vozPflegeGradBeginnBeantragt", "BIT")
             AddCol("tblVerordnungsZyklen", "vozPflegeGradEndeBeantragt", "BIT")
         End If
+        Finally
         ' Closes the connection opened at the top; the helpers leave it open.
         conn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Appends a flag column and two date columns for one aid. Way 1 uses DatumAb/DatumBis; any
