@@ -151,7 +151,6 @@ Partial Public Class fCrystal
         ' ###########################################################################################
         ' ### Anzahl Kontakte gesamt
         Dim anzahlKontakteGesamt0 As Integer = (From v In db.tblVerlauf Where v.vlf_patid = _ParamPatid _
-                                                                    And v.vlfHausbesuch = False _
                                                                     And v.vlfDatumVon.Value.Date >= ParamBegin.Date And v.vlfDatumVon.Value.Date <= ParamEnd.Date).Count
 
 

@@ -117,6 +117,17 @@ Public Class DruckTests
     End Sub
 
     <Fact>
+    Public Sub Fallstatistik_zaehlt_den_Hausbesuch_zu_allen_Kontakten()
+        Dim fall = VollstaendigerFall()
+        Dim dc As New PersonenDataContext
+        dc.tblPatienten.Single(Function(p) p.patid = fall.voz_patID).pat_vinid = 1
+        dc.SubmitChanges()
+        Dim statistik As New fCrystal
+        statistik.SetReportFallstatistik(fall.vozID)
+        Assert.Contains("anzahlGesamtKontakte: 1", Inhalt(statistik))
+    End Sub
+
+    <Fact>
     Public Sub Evaluation_2012_zeigt_Kongruenz_und_Realisierbarkeit_des_Wunsches_an_ihrem_Platz()
         Dim dc As New PersonenDataContext
         Dim fall = dc.tblVerordnungsZyklen.Single(Function(v) v.vozID = DokumentierterFall())
