@@ -267,7 +267,7 @@ Partial Public Class fCrystal
             db.tblPatientenRezepte.InsertOnSubmit(Daten)
             db.SubmitChanges()
         Catch ex As Exception
-
+            ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Das Rezept konnte nicht protokolliert werden." & vbNewLine & ex.Message)
         End Try
 
 
