@@ -294,7 +294,7 @@ Partial Public Class fCrystal
                 PflegeBeend = PflegeBeend & "Stabilisierung "
             End If
             If .vozKeinSAPVBedarf Then
-                PflegeBeend = PflegeBeend & "Kein SAPV-Bedarf"
+                PflegeBeend = PflegeBeend & "Kein SAPV-Bedarf "
             End If
             If .vozVerlegung Then
                 PflegeBeend = PflegeBeend & "Verlegung "
