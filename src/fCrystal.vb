@@ -287,7 +287,7 @@ Partial Public Class fCrystal
 
             If Defaults.IstSAPPV = True Then
                 actTitel1 = "SAPPV-Rufbereitschaft"
-                actTitel1 = "SAPPV"
+                actTitel2 = "SAPPV"
             End If
 
             ' Title 1 gets the current date and time appended, in the current culture's short
