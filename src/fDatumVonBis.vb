@@ -67,7 +67,7 @@ Public Class fDatumVonBis
         If Me.DatePickerVon.Checked = True Then
             _DatumVon = Me.DatePickerVon.Value
             If Not _DatumVon Is Nothing Then
-                _DatumVon = ahoTools.SetToDayEnd(_DatumVon.Value)
+                _DatumVon = _DatumVon.Value.Date
             End If
         Else
             _DatumVon = Nothing
