@@ -28,19 +28,19 @@ Public Class fKrankenKassen
             Select Case My.Settings.SuchOptionen
 
                 Case 0 ' Exactly
-                    sql &= " gkvname Like {0} or Soundex(gkvName) = soundex({1})"
+                    sql &= " (gkvname Like {0} or Soundex(gkvName) = soundex({1}))"
                     parameter.Add(seachstrings(0))
                     ' The sound-alike comparison gets the word without %, so wildcards do not
                     ' change its code.
                     parameter.Add(seachstrings(0).Replace("%", ""))
 
                 Case 1 '           Starting with
-                    sql &= " gkvname Like {0} or Soundex(gkvname) = soundex({1})"
+                    sql &= " (gkvname Like {0} or Soundex(gkvname) = soundex({1}))"
                     parameter.Add(seachstrings(0) & "%")
                     parameter.Add(seachstrings(0).Replace("%", ""))
 
                 Case 2 '          containing
-                    sql &= " gkvName Like {0} or Soundex(gkvname) = soundex({1})"
+                    sql &= " (gkvName Like {0} or Soundex(gkvname) = soundex({1}))"
                     parameter.Add("%" & seachstrings(0) & "%")
                     parameter.Add(seachstrings(0).Replace("%", ""))
             End Select
@@ -58,7 +58,7 @@ Public Class fKrankenKassen
 
         ' Index 0 stands for no saved filter.
         If FilterToolStripComboBox.Visible And FilterToolStripComboBox.SelectedIndex > 0 Then
-            sql += (" And " & Me.FilterCollection.Item(FilterToolStripComboBox.SelectedIndex).filFilter)
+            sql += (" And (" & Me.FilterCollection.Item(FilterToolStripComboBox.SelectedIndex).filFilter & ")")
         End If
         sql &= " order by gkvName"
 
