@@ -177,7 +177,7 @@ Public Class fPatientenstammblatt
         ucVerlauf.patid = id_filter
         ShowAdresse(ucVerlauf)
         Me.Cursor = Cursors.Default
-        StatusStripPatient.Text = ""
+        StatusStripPatient.Text = OldStatusStripPatientText
         '---zu Demonstrationszwecken eingeführt
         ucVerlauf.TbaPageVitalDaten.Visible = Defaults.IstSAPPV
 
@@ -591,6 +591,7 @@ Public Class fPatientenstammblatt
             End If
             Me.Cursor = Cursors.Default
         End With
+        fda.Dispose()
 
     End Sub
 
@@ -608,6 +609,7 @@ Public Class fPatientenstammblatt
             Me.Cursor = Cursors.Default
 
         End With
+        fda.Dispose()
 
     End Sub
 
@@ -634,6 +636,9 @@ Public Class fPatientenstammblatt
 
             End If
         End If
+        Me.Cursor = Cursors.Default
+        xpatdb.Dispose()
+        AssWindow.Dispose()
 
     End Sub
 
@@ -648,6 +653,7 @@ Public Class fPatientenstammblatt
             End If
             Me.Cursor = Cursors.Default
         End With
+        fda.Dispose()
 
     End Sub
 
@@ -663,6 +669,7 @@ Public Class fPatientenstammblatt
             End If
             Me.Cursor = Cursors.Default
         End With
+        fda.Dispose()
 
 
     End Sub
@@ -677,6 +684,7 @@ Public Class fPatientenstammblatt
             End If
             Me.Cursor = Cursors.Default
         End With
+        fda.Dispose()
     End Sub
 
     Private Sub RezeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RezeToolStripMenuItem.Click
@@ -771,6 +779,7 @@ Public Class fPatientenstammblatt
             crystal.SetReportBTN(id_filter)
             crystal.ShowDialog()
         End If
+        crystal.Dispose()
 
 
     End Sub
