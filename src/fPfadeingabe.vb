@@ -47,8 +47,9 @@ Public Class fPfadeingabe
     End Sub
 
     Private Sub pbOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbOpen.Click
-        ' The dialog result is not checked. After a cancel, SelectedPath keeps its previous value.
-        Me.FolderBrowserDialog1.ShowDialog()
-        Me.PathTextBox.Text = Me.FolderBrowserDialog1.SelectedPath
+        ' Only a confirmed selection replaces the text box; after a cancel, SelectedPath keeps its previous value.
+        If Me.FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Me.PathTextBox.Text = Me.FolderBrowserDialog1.SelectedPath
+        End If
     End Sub
 End Class
