@@ -24,6 +24,7 @@ Public Class fPrintRezept
         ' The report window opens only when SetReportRezept left Cancel unset.
         If f.Cancel = False Then f.ShowDialog()       'abbruchoption
 
+        f.Dispose()
         f = Nothing
     End Sub
 
