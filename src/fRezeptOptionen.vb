@@ -6,7 +6,7 @@ Public Class fRezeptOptionen
     Private _BTMTop As Integer
     Private _RLeft As Integer
     Private _RTop As Integer
-    Private _Cancel As Boolean
+    Private _Cancel As Boolean = True
     Private _PageOrientation As PaperOrientation
 
 
@@ -84,6 +84,12 @@ Public Class fRezeptOptionen
     End Property
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+
+        If Not IsNumeric(RandObenNRTextBox.Text) OrElse Not IsNumeric(RandLinksNRTextbox.Text) _
+            OrElse Not IsNumeric(RandObenBTMTextBox.Text) OrElse Not IsNumeric(RandLinksBTMTextBox.Text) Then
+            ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Bitte für alle Ränder eine Zahl eingeben.")
+            Exit Sub
+        End If
 
         Dim oP As New tblParameter
 
