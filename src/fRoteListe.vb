@@ -59,11 +59,12 @@ Public Class fRoteListe
         ' checked.
         If Checkfields() Then
             Try
-                ' Every exception from SubmitChanges lands here. SetData then rebinds all lists
-                ' from the same context.
+                ' Every exception from SubmitChanges lands here. The pending changes are discarded
+                ' with a new context, and SetData then rebinds all lists from it.
                 db.SubmitChanges()
             Catch ex As Exception
-                ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Dieses Medikament ist bereits verordnet und kann nicht mehr gelöscht werden!")
+                ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Die Änderungen konnten nicht gespeichert werden: " & ex.Message)
+                Me.db = New PersonenDataContext
                 SetData()
             End Try
         End If
@@ -215,8 +216,8 @@ Public Class fRoteListe
                 _RoteListeLight = CType(TblRoteListeLightBindingSource.Current, tblRoteListeLight)
                 db.tblRoteListeLight.DeleteOnSubmit(_RoteListeLight)
                 TblRoteListeLightBindingSource.RemoveCurrent()
+                Me.Save()
             End If
-            Me.Save()
         End If
 
     End Sub
