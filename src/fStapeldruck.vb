@@ -21,6 +21,7 @@ Public Class fStapeldruck
         ' ProtokollText stays empty unless this run logs errors. The save and print buttons treat
         ' empty as "no errors".
         ProtokollText = ""
+        blxCancel = False
 
         Dim PersonenDB As New PersonenDataContext
         ' Picks cycles that have an end date and at least one prescription. The query runs again
@@ -46,7 +47,7 @@ Public Class fStapeldruck
             PageIndexTo = patStapel.Count
             pd.PrinterSettings.MaximumPage = PageIndexTo
             pd.PrinterSettings.MinimumPage = PageIndexFrom
-            pd.ShowDialog()
+            If pd.ShowDialog() <> DialogResult.OK Then Exit Sub
 
             pb01.Maximum = PageIndexTo
             pb01.Minimum = 0
@@ -68,7 +69,7 @@ Public Class fStapeldruck
                     ' goes on.
                     If .Cancel = False Then
                         .ReportEFV.PrintOptions.PrinterName = pd.PrinterSettings.PrinterName
-                        .ReportEFV.PrintToPrinter(pd.PrinterSettings.Copies, False, PageIndexFrom, PageIndexTo)
+                        .ReportEFV.PrintToPrinter(pd.PrinterSettings.Copies, False, 0, 0)
                     End If
                 End With
             Next
@@ -152,6 +153,7 @@ Public Class fStapeldruck
         Else
             f.SetReportProtokoll("Protokoll " & Me.Text, ProtokollText)
             f.ShowDialog()
+            f.Dispose()
         End If
     End Sub
 End Class
