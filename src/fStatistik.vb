@@ -44,7 +44,9 @@ Public Class fStatistik
     End Sub
     Private Sub tbRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbRefresh.Click
         If Me.TblStatistikBindingSource.Current IsNot Nothing Then
-            CalculateValues(Me.TblStatistikBindingSource.Current.item("staJahr"))
+            Dim rowView As System.Data.DataRowView = CType(Me.TblStatistikBindingSource.Current, System.Data.DataRowView)
+            JustAdded = rowView.IsNew OrElse rowView.Row.RowState = System.Data.DataRowState.Added
+            CalculateValues(Convert.ToString(Me.TblStatistikBindingSource.Current.item("staJahr")))
         End If
     End Sub
     Private Sub CalculateValues(ByVal Year As String)
@@ -84,10 +86,9 @@ Public Class fStatistik
 
         If qHausbesuchCount IsNot Nothing AndAlso qHausbesuchCount.Count > 0 Then
             HausbesuchCount = qHausbesuchCount.Count
-            ' A null in any of the three time columns makes that visit's term Nothing, and Sum
-            ' skips it.
+            ' An empty time column counts as 0.
             Zeit = qHausbesuchCount.Select(Function(x) _
-                                           If(x.vlfZeitPatient + x.vlfZeitAngehoerige, Nothing) + (x.vlfZeitSystemisch)).Sum
+                                           x.vlfZeitPatient.GetValueOrDefault() + x.vlfZeitAngehoerige.GetValueOrDefault() + x.vlfZeitSystemisch.GetValueOrDefault()).Sum
             Kilometer = qHausbesuchCount.Select(Function(x) x.vlfKilometer).Sum
             Fahrtzeit = qHausbesuchCount.Select(Function(x) x.vlfFahrtZeit).Sum
         End If
@@ -148,6 +149,7 @@ Public Class fStatistik
                 frmC.ShowDialog()
             End Try
         End If
+        frmC.Dispose()
         frmC = Nothing
     End Sub
 

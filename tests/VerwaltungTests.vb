@@ -80,6 +80,7 @@ Public Class VerwaltungTests
         f.Show()
         f.BindingNavigatorAddNewItem.PerformClick()
         Windows.Forms.Application.DoEvents() ' the navigator adds the row after the click
+        f.tbRefresh.PerformClick() ' on the new row, whose year is still empty
         Ausfuellen(f.StaJahrTextBox, "2025", f.StaArztStellenTextBox, "3", f.StaPCPStellenTextBox, "4")
         f.TblStatistikBindingNavigatorSaveItem.PerformClick()
         Dim summe As String = f.SummeStellen.Text
