@@ -224,9 +224,9 @@ Public Class fTeamAssistent1
         MakeSumme()
     End Sub
     ''' <summary>
-    ''' The group row is submitted first so the database generates gvlid, which every participant
-    ''' row then references. Participant rows go in with a second SubmitChanges, one row per checked
-    ''' box.
+    ''' The participant rows are built first. The group row is then submitted so the database
+    ''' generates gvlid, which every participant row then references. Participant rows go in with a
+    ''' second SubmitChanges, one row per checked box.
     ''' </summary>
     Private Sub SaveNewItem()
 
@@ -242,20 +242,13 @@ Public Class fTeamAssistent1
         If DateDiff(DateInterval.Minute, DatumVon.Value, DatumBis.Value) = 0 Then
             If ahoTools.msg(DialogArt.Nachfrage_Ja_Nein, "Von- und Bis-Zeit sind identisch. Haben Sie diese bereits angegeben?") <> MsgBoxResult.Yes Then Exit Sub
         End If
+        If ZahlenFehler(vlfKilometerTextBox.Text) Then Exit Sub
 
         Dim neueGruppe As tblGruppenVerlauf
 
         'erweitern- neuer Eintrag Gruppenverlauf für die Idee dahinter erzeuge ich mir einen neuen Gruppeneintrag
         Dim gvlid As Integer
 
-
-        neueGruppe = New tblGruppenVerlauf()
-        With neueGruppe
-            .gvlText = TextBoxTitel.Text
-        End With
-        db.tblGruppenVerlauf.InsertOnSubmit(neueGruppe)
-        db.SubmitChanges()
-        gvlid = neueGruppe.gvlid
 
         Dim i As Integer = 0
         NewVerlauf = New List(Of tblVerlauf)
@@ -312,12 +305,22 @@ Public Class fTeamAssistent1
                 End If
             End If
         Next
+        neueGruppe = New tblGruppenVerlauf()
+        With neueGruppe
+            .gvlText = TextBoxTitel.Text
+        End With
+        db.tblGruppenVerlauf.InsertOnSubmit(neueGruppe)
+        db.SubmitChanges()
+        gvlid = neueGruppe.gvlid
+        For Each v As tblVerlauf In NewVerlauf
+            v.vlf_gvlid = gvlid
+        Next
         db.tblVerlauf.InsertAllOnSubmit(NewVerlauf)
         db.SubmitChanges()
         ' The form is locked until Add is pressed, and Cancel = False tells the caller that rows
         ' were written.
         BearbeitungsStatus = FormStati.Saved
-        PatientenComboBox.SelectedIndex = -1
+        If _PatientenAuswahl Then PatientenComboBox.SelectedIndex = -1
         Cancel = False
     End Sub
 
@@ -365,7 +368,7 @@ Public Class fTeamAssistent1
                 Case Windows.Forms.DialogResult.No
                     OK = True
                 Case Windows.Forms.DialogResult.Yes
-                    vlfHausbesuchCheckBox.Checked = True
+                    vlfIstRufbereitschaftCheckBox.Checked = True
                     OK = True
             End Select
         End If

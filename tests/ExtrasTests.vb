@@ -141,5 +141,17 @@ Public Class ExtrasTests
         Assert.Equal(2, zeilen.Count)
         Assert.Equal(2, zeilen.Select(Function(v) v.vlf_mitid).Distinct.Count)
         Assert.True(zeilen.All(Function(v) v.vlf_patid = patid AndAlso v.vlf_lstID = 3))
+
+        ' Kilometres that are no number are refused before anything is written.
+        f = New fTeamAssistent1
+        f.Show()
+        f.PatientenComboBox.SelectedValue = patid
+        f.LeistungenComboBox.SelectedValue = 3
+        f.DatumBis.Value = f.DatumVon.Value.AddHours(1)
+        f.TextBoxTitel.Text = "Teambesprechung ohne Zahl"
+        f.vlfKilometerTextBox.Text = "zehn"
+        Assert.Contains("Bitte nur Zahlen eingeben!", Dialoge.Beantworte(Sub() f.ToolStripSave.PerformClick()).Single)
+        f.Close()
+        Assert.False(dc.tblGruppenVerlauf.Any(Function(g) g.gvlText = "Teambesprechung ohne Zahl"))
     End Sub
 End Class
