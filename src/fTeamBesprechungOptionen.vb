@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class fTeamBesprechungOptionen
 
-    Public Cancel As Boolean = False
+    Public Cancel As Boolean = True
     ''' <summary>
     ''' Set IsTemp before the form loads, because Load reads it to switch the title and the text.
     ''' </summary>
