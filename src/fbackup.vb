@@ -168,10 +168,12 @@ Public Class fbackup
                 f = Nothing
             Else
                 ' File not found
+                msg(DialogArt.Systeminformation, "Sicherung scheint nicht funktioniert zu haben, die Sicherungsdatei wurde nicht gefunden: " & DateiName)
             End If
 
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             msg(DialogArt.Systeminformation, ex.Message)
         End Try
 
