@@ -15,11 +15,18 @@ Public Class fchangeKennwort
                         'Setzen des neuen Kennworts
                         Dim cnConnection As New SqlConnection
                         cnConnection.ConnectionString = My.Settings.pallicareConnectionString
-                        cnConnection.Open()
-                        ' Changes the SQL Server login password using the credentials in the
-                        ' current connection string.
-                        SqlConnection.ChangePassword(cnConnection.ConnectionString, KennwortNeu.Text)
-                        cnConnection.Close()
+                        Try
+                            cnConnection.Open()
+                            ' Changes the SQL Server login password using the credentials in the
+                            ' current connection string.
+                            SqlConnection.ChangePassword(cnConnection.ConnectionString, KennwortNeu.Text)
+                        Catch ex As SqlException
+                            ahoTools.msg(ahoTools.DialogArt.Systeminformation, "Sorry, das Kennwort konnte nicht geändert werden: " & ex.Message)
+                            Exit Sub
+                        Finally
+                            cnConnection.Close()
+                            cnConnection.Dispose()
+                        End Try
 
                         'Setzen der Usereigenschaft im entsprechenden User
                         PallicareUser.UserPWD = KennwortNeu.Text
