@@ -269,7 +269,7 @@ Partial Public Class fmain
         Dim actual_index As Integer = 0
         Dim pic_node As String = "verordnung"
 
-        actual_index += 1
+        If Verordnung Is Verordnung.tblVerordnungsZyklen.tblVerordnungen.OrderByDescending(Function(x) x.voiDatumEnde).First() Then actual_index = 1
         If IstAktiv Then
             pic_node = "ampelgrün"
             If actual_index = 1 Then
