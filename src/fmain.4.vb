@@ -504,8 +504,9 @@ Partial Public Class fmain
         Try
             oForm.ShowDialog()
         Catch ex As Exception
-            oForm.ShowDialog()
+            ahoTools.msg(DialogArt.Benutzerinformation, "Fehler beim Anzeigen der Rufbereitschaftsliste" & vbNewLine & ex.Message)
         End Try
+        oForm.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
