@@ -389,8 +389,8 @@ Partial Class fmain
         '
         Me.ExtrasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ScannerToolStripMenuItem, Me.ToolStripMenuItem2, Me.OptionenToolStripMenuItem, Me.VeranstaltungenPlanenToolStripMenuItem, Me.TextbausteineArztbriefeToolStripMenuItem, Me.KassenimportToolStripMenuItem, Me.DatensicherungToolStripMenuItem, Me.MeinKennwortÄndernToolStripMenuItem, Me.InfoToolStripMenuItem, Me.TelefonatSchnellerfassungToolStripMenuItem, Me.DatenexportToolStripMenuItem})
         Me.ExtrasToolStripMenuItem.Name = "ExtrasToolStripMenuItem"
-        Me.ExtrasToolStripMenuItem.ShortcutKeyDisplayString = "Strg + Q"
-        Me.ExtrasToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Q), System.Windows.Forms.Keys)
+        Me.ExtrasToolStripMenuItem.ShortcutKeyDisplayString = ""
+        Me.ExtrasToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.ExtrasToolStripMenuItem.Size = New System.Drawing.Size(49, 20)
         Me.ExtrasToolStripMenuItem.Text = "&Extras"
         '
