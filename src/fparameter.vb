@@ -15,10 +15,11 @@ Public Class fparameter
             GetVerordnungsregeln()
 
             AddEnvironment()
-            conn.Close()
         Catch ex As Exception
             ErrorOpeningDB = True
             MsgBox("Keine Verbindung " & conn.ConnectionString, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
 
         ' Runs even when the connection failed; on success AddEnvironment has already run once
