@@ -187,6 +187,7 @@ Public Class fpflege
             Case MsgBoxResult.Yes
                 If ucdetail.CheckFields = True Then
                     save()
+                    If ucdetail.DBError Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -335,6 +336,8 @@ Public Class fpflege
                     Exit Sub
                 End If
                 ucdetail.save()
+                If ucdetail.DBError Then Exit Sub
+                _SelectedID = ucdetail.id
             End If
             ' The form is hidden, not closed, so the caller can still read SelectedID and
             ' SelectedPesonObject.
