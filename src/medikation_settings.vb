@@ -72,6 +72,7 @@ Module medikation_settings
             .ShowDialog()
         End With
 
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -90,6 +91,7 @@ Module medikation_settings
             .ShowDialog()
         End With
 
+        frm.Dispose()
         frm = Nothing
     End Sub
 
