@@ -275,7 +275,7 @@ Module module_tools
     Public ReadOnly Property AdminConnection As SqlClient.SqlConnection
         Get
             If ExistsUser(AdminUser.user) Then
-                If _AdminConnection Is Nothing Then
+                If _AdminConnection Is Nothing OrElse _AdminConnection.ConnectionString = conn.ConnectionString Then
                     ' The builder sets no Initial Catalog, so the admin login's default database
                     ' applies.
                     Dim cb As Common.DbConnectionStringBuilder = New SqlClient.SqlConnectionStringBuilder()
@@ -341,7 +341,7 @@ Module module_tools
             res = False
         End Try
 
-        If ExistsUser(username) Then
+        If Not res Then
             res = False
             msg(DialogArt.Systeminformation_Ausrufezeichen, "User " & username & " konnte nicht gelöscht werden. Überprüfen Sie, ob Sie über ausreichend Rechte verfügen.")
         End If
@@ -508,6 +508,7 @@ Module module_tools
             mysqlAnhang &= "(Soundex(perstr) = soundex('" & SqlText(pers.perstr) & "') or perstr LIKE '" & SqlText(StrasseOhneHausnummer.TrimEnd) & "%')"
         End If
 
+        If mysqlAnhang.Length = 0 Then Return res
         mysqlAnhang &= ")"
         sql &= mysqlAnhang
         Dim db As New PersonenDataContext
@@ -723,6 +724,7 @@ Module module_tools
             msg(DialogArt.Benutzerinformation, "Die Datei " & myFile & " ist gerade geöffnet." & vbCrLf & "Bitte schließen Sie diese Datei oder speichern Sie die Statistik unter einem anderen Namen ab.")
             Return
         End Try
+        Try
         Dim counter As Integer = 1
         Dim sc As String = ";"
         Dim mystring As String
@@ -851,7 +853,7 @@ Module module_tools
                 Dim sterbeort As String = "n.a."
                 With fallpatient.p
                     If .patSterbeOrtNachWunsch IsNot Nothing Then
-                        If .patSterbeOrtNachWunsch Then
+                        If .patSterbeOrtNachWunsch AndAlso .tblSterbeort IsNot Nothing Then
                             hausarzt = .tblSterbeort.stoname.Trim
                         End If
                         sterbeort = .patSterbeOrtNachWunsch.ToString
@@ -1022,10 +1024,10 @@ Module module_tools
                 If mychk Then
                     mystring &= rbZeitVorPumpe.ToString("0.#") & sc
                     mystring &= rbAnzahlVorPumpe.ToString() & sc
-                    mystring &= rbVorOrtZeitVorPumpe.ToString("0.#") & sc
-                    mystring &= rbVorOrtAnzahlVorPumpe.ToString() & sc
                     mystring &= rbZeitWaehrendPumpe.ToString("0.#") & sc
                     mystring &= rbAnzahlWaehrendPumpe.ToString() & sc
+                    mystring &= rbVorOrtZeitVorPumpe.ToString("0.#") & sc
+                    mystring &= rbVorOrtAnzahlVorPumpe.ToString() & sc
                     mystring &= rbVorOrtZeitWaehrendPumpe.ToString("0.#") & sc
                     mystring &= rbVorOrtAnzahlWaehrendPumpe.ToString() & sc
                 Else
@@ -1035,9 +1037,9 @@ Module module_tools
                 ' The on-call counts include only entries of this service type whose flag is set.
                 ' A null flag counts as not set.
                 Dim sonographien As Integer = (From x In myet Where x.vlf_lstID.Equals(Defaults.IDSono)).Count
-                Dim sonographieninDienst As Integer = (From x In myet Where If(Not x.vlf_lstID.Equals(Defaults.IDSono), False, CType(x.vlfIstRufBereitschaft, Boolean))).Count
+                Dim sonographieninDienst As Integer = (From x In myet Where If(Not x.vlf_lstID.Equals(Defaults.IDSono), False, If(x.vlfIstRufBereitschaft, False))).Count
                 Dim punktionen As Integer = (From x In myet Where x.vlf_lstID.Equals(Defaults.IDPunktion)).Count
-                Dim punktionenindienst As Integer = (From x In myet Where If(Not x.vlf_lstID.Equals(Defaults.IDPunktion), False, CType(x.vlfIstRufBereitschaft, Boolean))).Count
+                Dim punktionenindienst As Integer = (From x In myet Where If(Not x.vlf_lstID.Equals(Defaults.IDPunktion), False, If(x.vlfIstRufBereitschaft, False))).Count
 
                 mystring &= sonographien.ToString() & sc
                 mystring &= sonographieninDienst.ToString() & sc
@@ -1069,6 +1071,10 @@ Module module_tools
                         mystring &= .ksgKrisePatient & sc
 
                     End With
+                Else
+                    For j As Integer = 0 To 9
+                        mystring &= "n.a." & sc
+                    Next
                 End If
 
                 'Applikationsart (JA | NEIN);Pumpe alt vs. neu;Applikationsart (iv, sc);Beginn Pumpe;Dauer bis Pumpe;Pumpe Ende;Pumpe Dauer;
@@ -1167,13 +1173,15 @@ Module module_tools
             End If
         Next
         sw.Flush()
+        Finally
         sw.Close()
+        End Try
 
     End Sub
 
     ''' <summary>
     ''' Returns four fields: count, count during pump, comments, and count of internal ones. The
-    ''' first field is limited to the pump window only when both pump dates are known. The second
+    ''' second field counts the pump window only when both pump dates are known. The second
     ''' field is n.a. when IsPumpe is False.
     ''' </summary>
     Private Function MakeEinweisungen(ByVal Einweisungen As IEnumerable(Of tblExterneLeistungen), ByVal beginnPumpe As Nullable(Of Date),
@@ -1183,10 +1191,10 @@ Module module_tools
         Dim pumpeninstartdatum As Nullable(Of Date) = beginnPumpe
         Dim pumpeninenddatum As Nullable(Of Date) = EndePumpe
         eianzahl = Einweisungen.Count
-        If pumpeninstartdatum IsNot Nothing And pumpeninenddatum IsNot Nothing Then
-            eianzahl = Einweisungen.Where(Function(x) x.freDatum.Date >= pumpeninstartdatum.Value.Date And x.freDatum <= pumpeninenddatum.Value.Date).Count
-        End If
         Dim eianzahlwaehrendpumpe As Integer
+        If pumpeninstartdatum IsNot Nothing And pumpeninenddatum IsNot Nothing Then
+            eianzahlwaehrendpumpe = Einweisungen.Where(Function(x) x.freDatum.Date >= pumpeninstartdatum.Value.Date And x.freDatum <= pumpeninenddatum.Value.Date).Count
+        End If
         Dim eianzahlmindest1tag As Integer = Einweisungen.Where(Function(x) x.freIstIntern).Count
         Dim eikomm() As String = Einweisungen.Where(Function(x) x.freKommentar IsNot Nothing).Select(Function(y) y.freKommentar).ToArray
         Dim eicomm As String = String.Join("\", eikomm)
@@ -1210,12 +1218,12 @@ Module module_tools
     End Function
 
     ''' <summary>
-    ''' Full years at admission. One is subtracted when the birthday's day of year lies after the
+    ''' Full years at admission. One is subtracted when the birthday's month and day lie after the
     ''' admission's. Example: born 15 Jun 1950 and admitted 1 Mar 2020 give 69.
     ''' </summary>
     Function ExaktesAlter(ByVal Datum As Date, ByVal Aufnahmedatum As Date) As Integer
         Dim myYear As Integer = Aufnahmedatum.Year - Datum.Year
-        If Datum.DayOfYear > Aufnahmedatum.DayOfYear Then
+        If Datum.Month > Aufnahmedatum.Month OrElse (Datum.Month = Aufnahmedatum.Month AndAlso Datum.Day > Aufnahmedatum.Day) Then
             myYear -= 1
         End If
         Return myYear

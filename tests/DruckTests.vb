@@ -204,6 +204,39 @@ Public Class DruckTests
         Assert.StartsWith("Aktiv;LfdNr;Name;Vorname;", zeilen(0))
         Assert.Contains(";Gesamtzeit Angehörige;", zeilen(0))
         Assert.Contains(zeilen, Function(z) z.Contains(";Komplett;Karl;"))
+        Assert.Equal(zeilen(0).Split(";"c).Length, zeilen.First(Function(z) z.Contains(";Komplett;Karl;")).Split(";"c).Length)
+    End Sub
+
+    ''' <summary>A pump from day -5 to today: on-call entries and hospital admissions before and during it.</summary>
+    <Fact>
+    Public Sub Statistik_QUATALIN_trennt_Rufbereitschaft_und_Einweisungen_vor_und_waehrend_der_Pumpe()
+        Dim patid As Integer = Patienten.Anlegen("P-1015", "Pumpe", "Paula")
+        Dim dc As New PersonenDataContext
+        Dim fall = dc.tblVerordnungsZyklen.First(Function(v) v.voz_patID = patid)
+        If Not fall.tblVerordnungen.Any Then
+            fall.tblVerordnungen.Add(New tblVerordnungen With {.voiDatumBeginn = fall.vozDatumBeginn, .voiDatumEnde = Now.Date, .voi_masid = 4, .voi_stvid = 3})
+            With fall.tblPatienten
+                .tblPumpen.Add(New tblPumpen With {.pmpName = "Morphin", .pmpuser = "admin", .pmpuserChangeDate = Now.Date.AddDays(-5), .pmp_mgrid = 1,
+                    .pmpBeginnDatum = Now.Date.AddDays(-5), .pmpEndeDatum = Now.Date, .pmpIstHauptmedikament = True})
+                .tblVerlauf.Add(New tblVerlauf With {.vlf_lstID = 1, .vlf_mitid = 1, .vlfDatumVon = Now.Date.AddDays(-8).AddHours(10), .vlfDatumBis = Now.Date.AddDays(-8).AddHours(12),
+                    .vlfIstRufBereitschaft = True, .vlfHausbesuch = True, .vlfZeitPatient = 2, .vlfZeitAngehoerige = 0, .vlfZeitSystemisch = 0})
+                .tblVerlauf.Add(New tblVerlauf With {.vlf_lstID = 1, .vlf_mitid = 1, .vlfDatumVon = Now.Date.AddDays(-3).AddHours(10), .vlfDatumBis = Now.Date.AddDays(-3).AddHours(11),
+                    .vlfIstRufBereitschaft = True, .vlfHausbesuch = False, .vlfZeitPatient = 1, .vlfZeitAngehoerige = 0, .vlfZeitSystemisch = 0})
+                .tblExterneLeistungen.Add(New tblExterneLeistungen With {.freart = 1, .freDatum = Now.Date.AddDays(-8)})
+                .tblExterneLeistungen.Add(New tblExterneLeistungen With {.freart = 1, .freDatum = Now.Date.AddDays(-3)})
+            End With
+            dc.SubmitChanges()
+        End If
+        Dim datei As String = IO.Path.GetTempFileName()
+        MakeQUATALINStatistik(datei)
+        Dim zeilen() As String = IO.File.ReadAllLines(datei, Text.Encoding.Default)
+        IO.File.Delete(datei)
+        Dim kopf() As String = zeilen(0).Split(";"c)
+        Dim zeile() As String = zeilen.First(Function(z) z.Contains(";Pumpe;Paula;")).Split(";"c)
+        Assert.Equal("1", zeile(Array.IndexOf(kopf, "Zeit Rufbereitschaft während Pumpe")))
+        Assert.Equal("2", zeile(Array.IndexOf(kopf, "Zeit Rufbereitschaft vor Ort vor Pumpe")))
+        Assert.Equal("2", zeile(Array.IndexOf(kopf, "KKH Einweisung")))
+        Assert.Equal("1", zeile(Array.IndexOf(kopf, "KKH Einw während Pumpe")))
     End Sub
 
     <Fact>

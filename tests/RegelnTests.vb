@@ -23,6 +23,7 @@ Public Class RegelnTests
     Public Sub ExaktesAlter_zaehlt_volle_Jahre_bei_Aufnahme()
         Assert.Equal(69, ExaktesAlter(#6/15/1950#, #3/1/2020#))
         Assert.Equal(70, ExaktesAlter(#6/15/1950#, #6/15/2020#))
+        Assert.Equal(69, ExaktesAlter(#3/1/1952#, #3/1/2021#))
     End Sub
 
     <Fact>
