@@ -709,7 +709,10 @@ Public Class tblDauerMedikationen
             If Me._mdd_rllID > 0 Then
                 ' This reads the referenced entity through the EntityRef, so with deferred loading
                 ' the first access can run a database query.
-                _mddEinheit = Me._tblRoteListeLight.Entity.tblEinheiten.eihBezeichnung
+                Dim rll As tblRoteListeLight = Me._tblRoteListeLight.Entity
+                If rll IsNot Nothing AndAlso rll.tblEinheiten IsNot Nothing Then
+                    _mddEinheit = rll.tblEinheiten.eihBezeichnung
+                End If
             End If
             Return _mddEinheit
         End Get
