@@ -500,10 +500,10 @@ Public Class tblMitarbeiter
             ' Initials take 1 character of perName2 and 2 of perName1. For example, "Abc" and
             ' "Defg" give "ADe"; a Nothing part is skipped.
             _MitarbeiterKürzel = ""
-            ' Substring throws ArgumentOutOfRangeException if perName2 is "".
-            If Me.tblpersonen.perName2 IsNot Nothing Then _MitarbeiterKürzel += Me.tblpersonen.perName2.Substring(0, 1)
-            ' Substring(0, 2) throws if perName1 has fewer than 2 characters, for example "D".
-            If Me.tblpersonen.perName1 IsNot Nothing Then _MitarbeiterKürzel += Me.tblpersonen.perName1.Substring(0, 2)
+            ' An empty perName2 adds nothing.
+            If Me.tblpersonen.perName2 IsNot Nothing Then _MitarbeiterKürzel += Me.tblpersonen.perName2.Substring(0, Math.Min(1, Me.tblpersonen.perName2.Length))
+            ' A perName1 shorter than 2 characters, for example "D", adds what it has.
+            If Me.tblpersonen.perName1 IsNot Nothing Then _MitarbeiterKürzel += Me.tblpersonen.perName1.Substring(0, Math.Min(2, Me.tblpersonen.perName1.Length))
             Return _MitarbeiterKürzel
         End Get
     End Property
