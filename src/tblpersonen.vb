@@ -951,10 +951,10 @@ Public Class tblpersonen
         Dim ret As String = Nothing
 
         ' Contains("") is true for every komtyp, so Telefon returns the lowest-priority-number
-        ' entry of any type, fax and e-mail included. The match is ordinal and case-sensitive,
-        ' and only komtyp is searched, never komeintrag. komShowOnPrint is ignored here. With
+        ' entry of any type, fax and e-mail included. The komtyp match ignores case, and
+        ' komeintrag is searched only for the at-sign. komShowOnPrint is ignored here. With
         ' no match the result is Nothing, not an empty string.
-        Dim tel As tblkommunikation = tblkommunikation.Where(Function(x) x.komtyp.Contains(Search)).OrderBy(Function(y) y.kompriorität).FirstOrDefault
+        Dim tel As tblkommunikation = tblkommunikation.Where(Function(x) x.komtyp.ToLowerInvariant.Contains(Search) OrElse (Search = "@" AndAlso x.komeintrag IsNot Nothing AndAlso x.komeintrag.Contains(Search))).OrderBy(Function(y) y.kompriorität).FirstOrDefault
         If tel IsNot Nothing Then
             ' Type and entry are joined with one space, e.g. "Fax 2".
             ret = tel.komtyp & " " & tel.komeintrag
