@@ -85,7 +85,7 @@ Public Class ucRTFTextBox
                     .SelectedIndex = 6
                 Case Is < 21.0
                     .SelectedIndex = 7
-                Case Is < 23.0
+                Case Is < 27.0
                     .SelectedIndex = 8
                 Case Is < 33.0
                     .SelectedIndex = 9
@@ -101,11 +101,11 @@ Public Class ucRTFTextBox
 
     Private Sub TextColorSelect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextColorSelect.Click
         With ColorDialog
-            If TextBox.SelectedText Is Nothing Then .Color = TextBox.ForeColor Else .Color = TextBox.SelectionColor
+            If TextBox.SelectionLength = 0 Then .Color = TextBox.ForeColor Else .Color = TextBox.SelectionColor
             ' The dialog result is not checked. On cancel, Color still holds the value loaded
             ' above, so writing it back leaves the colour as it was.
             .ShowDialog()
-            If TextBox.SelectedText Is Nothing Then TextBox.ForeColor = .Color Else TextBox.SelectionColor = .Color
+            If TextBox.SelectionLength = 0 Then TextBox.ForeColor = .Color Else TextBox.SelectionColor = .Color
         End With
     End Sub
 
@@ -220,7 +220,7 @@ Public Class ucRTFTextBox
         If _FontFamilyChanged Then
             _FontFamilyChanged = False
         Else
-            If TextBox.SelectedText IsNot Nothing Then
+            If TextBox.SelectionFont IsNot Nothing Then
                 _FontFamily = TextBox.SelectionFont.FontFamily
             End If
 
@@ -228,7 +228,7 @@ Public Class ucRTFTextBox
         If _FontsizeChanged Then
             _FontsizeChanged = False
         Else
-            If TextBox.SelectedText IsNot Nothing Then
+            If TextBox.SelectionFont IsNot Nothing Then
                 _ptSize = TextBox.SelectionFont.Size
             End If
         End If
@@ -236,8 +236,9 @@ Public Class ucRTFTextBox
 
         FontS = New Font(_FontFamily, _ptSize, NewStyle, GraphicsUnit.Point)
         Dim NewFont As New Font(FontS, NewStyle)
+        FontS.Dispose()
 
-        If TextBox.SelectedText Is Nothing Then
+        If TextBox.SelectionLength = 0 Then
             TextBox.Font = NewFont
         Else
             TextBox.SelectionFont = NewFont
@@ -336,18 +337,20 @@ Public Class ucRTFTextBox
             If Not fEditor.Cancel Then
                 Me.TextBox.Rtf = fEditor.TextBoxRtf
             Else
+                fEditor.Dispose()
                 Exit Sub
             End If
+            fEditor.Dispose()
 
         End With
     End Sub
 
     Private Sub BackGroundSelect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BackGroundSelect.Click
         With ColorDialog
-            If TextBox.SelectedText Is Nothing Then .Color = TextBox.BackColor Else .Color = TextBox.SelectionBackColor
+            If TextBox.SelectionLength = 0 Then .Color = TextBox.BackColor Else .Color = TextBox.SelectionBackColor
             ' As with the text colour, a cancelled dialog writes back the colour it was given.
             .ShowDialog()
-            If TextBox.SelectedText Is Nothing Then TextBox.BackColor = .Color Else TextBox.SelectionBackColor = .Color
+            If TextBox.SelectionLength = 0 Then TextBox.BackColor = .Color Else TextBox.SelectionBackColor = .Color
         End With
     End Sub
 
