@@ -52,7 +52,7 @@ Public Class uc_Bedarfsmedikation
             Try
                 db.SubmitChanges()
             Catch ex As Exception
-
+                msg(DialogArt.Systeminformation_Ausrufezeichen, "Änderungen konnten nicht gespeichert werden. Grund: " & ex.Message)
             End Try
             Try
                 TblBedarfsMedikationenBindingSource.RemoveCurrent()
@@ -74,7 +74,13 @@ Public Class uc_Bedarfsmedikation
         ' The change set is taken before submitting so the history still receives the deletion.
         cs = db.GetChangeSet
         db.Log = Console.Out
-        db.SubmitChanges()
+        Try
+            db.SubmitChanges()
+        Catch ex As Exception
+            db.tblBedarfsMedikationen.InsertOnSubmit(_Medikament)
+            msg(DialogArt.Systeminformation_Ausrufezeichen, "Medikation konnte nicht gelöscht werden. Grund: " & ex.Message)
+            Exit Sub
+        End Try
         writeChanges(cs, 0, Nothing, Nothing)
         TblBedarfsMedikationenBindingSource.RemoveCurrent()
         ' The entry now current is taken: deleting the first keeps the position at 0, which raises no PositionChanged.
@@ -159,14 +165,13 @@ Public Class uc_Bedarfsmedikation
                 .mdbGenehmigtDatum = Now()
                 .mdbuserGenehmigt = PallicareUser.UserName
                 .mdbDosisOrg = .mdbBerechneteAnzahl
+                .mdbIntervallOrg = .mdbIntervall
             Else
                 .mdbGenehmigtDatum = Nothing
                 .mdbuserGenehmigt = Nothing
 
 
             End If
-            .mdbIntervallOrg = .mdbIntervall
-            .mdbDosisOrg = .mdbDosis
         End With
 
     End Sub
@@ -443,6 +448,7 @@ Public Class uc_Bedarfsmedikation
         abm.SetReportBedarfsMedikation(_patid)
         ' The dialog is modal, so the wait cursor stays until the report is closed.
         abm.ShowDialog()
+        abm.Dispose()
         MyBase.Cursor = Cursors.Default
 
 
@@ -530,7 +536,6 @@ Public Class uc_Bedarfsmedikation
         Dim abm As New fRoteListe
         With abm
             .ShowDialog()
-            _isMedOutOfCombobox = False
             Try
                 If abm.DataChanged Then
                     db = New PersonenDataContext
@@ -544,6 +549,7 @@ Public Class uc_Bedarfsmedikation
                 ' This moves the combobox source to the entry chosen in the dialog. Together with
                 ' the flag, the following selection change copies that entry's defaults.
                 Dim pos As Integer = Me.TblRoteListeLightBindingSource.Find("rllid", abm.TblRoteListeLightBindingSource.Current.rllid)
+                If pos <> Me.TblRoteListeLightBindingSource.Position Then _isMedOutOfCombobox = False
                 Me.TblRoteListeLightBindingSource.Position = pos
 
 
@@ -551,6 +557,7 @@ Public Class uc_Bedarfsmedikation
 
             End Try
         End With
+        abm.Dispose()
     End Sub
 
     Private Sub mdbAnzahlDarreichung_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles mdbAnzahlDarreichung.Validated

@@ -143,6 +143,26 @@ Public Class MedikationTests
     End Function
 
     <Fact>
+    Public Sub Von_der_Pflege_geaendertes_Intervall_behaelt_das_genehmigte()
+        Dim medikation = MitBedarfsmedikation(Patienten.Anlegen("P-1391", "Intervall", "Ida"))
+        Dim seite = medikation.ucBedarfsmedikation
+        medikation.bTabPatient.SelectedTabPage = medikation.tabBedarfsMedikation
+        Dim med As tblBedarfsMedikationen = seite.TblBedarfsMedikationenBindingSource.Current
+        ' A doctor saves an interval, which approves it; then a nurse changes it: the approved copy keeps the doctor's.
+        PallicareUser.UserIstArzt = True
+        med.mdbIntervall = "4 h"
+        Assert.Empty(Dialoge.Beantworte(Sub() seite.save()))
+        PallicareUser.UserIstArzt = False
+        med.mdbIntervall = "6 h"
+        Assert.Empty(Dialoge.Beantworte(Sub() seite.save()))
+        Dim gespeichert = (New PersonenDataContext).tblBedarfsMedikationen.Single(Function(m) m.mdbid = med.mdbid)
+        Assert.Equal("6 h", gespeichert.mdbIntervall)
+        Assert.Equal("4 h", gespeichert.mdbIntervallOrg)
+        Assert.Null(gespeichert.mdbGenehmigtDatum)
+        medikation.FindForm().Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Blatt_schliesst_nach_dem_Loeschen_der_einzigen_Bedarfsmedikation_aus_ihrem_Dosisfeld()
         Dim medikation = MitBedarfsmedikation(Patienten.Anlegen("P-1014", "Dosis", "Doris"))
         Dim f = medikation.FindForm()
