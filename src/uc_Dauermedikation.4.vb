@@ -272,6 +272,8 @@ Partial Public Class uc_Dauermedikation
                         _colmdd.Add(str, CStr(dgvZeitDosisActual.mzdid))
                         db.tblDauerMedikationenZeitplanDosis.DeleteOnSubmit(dgvZeitDosisActual)
                     Catch ex As Exception
+                        ' A stored row stays in the grid, as its delete is not queued.
+                        If dgvZeitDosisActual.mzdid > 0 Then e.Cancel = True
                         WriteException(ex, "dgvZeitDosis_UserDeletingRowe")
                     End Try
                 End If
@@ -305,6 +307,7 @@ Partial Public Class uc_Dauermedikation
         Me.Cursor = Cursors.WaitCursor
         c.SetReportDauerMedikation(_patid)
         c.ShowDialog()
+        c.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -378,9 +381,6 @@ Partial Public Class uc_Dauermedikation
             .ShowDialog()
         End With
 
-        ' Cleared before the position change below, so the selection event keeps the entry
-        ' attached here.
-        _isMedOutOfCombobox = False
         Try
             ' If the dialog changed the drug list, a fresh data context and a reloaded dataset are
             ' needed to see the new entries.
@@ -391,10 +391,14 @@ Partial Public Class uc_Dauermedikation
             End If
             _Medikament.tblRoteListeLight = (From r In db.tblRoteListeLight Where r.rllid = RoteListe.RoteListeLight.rllid).FirstOrDefault
             Dim newPosition As Integer = TblRoteListeLightBindingSource.Find("rllid", RoteListe.TblRoteListeLightBindingSource.Current.rllid)
+            ' Cleared only when the position changes, so the selection event it raises keeps the
+            ' entry attached here.
+            If newPosition <> TblRoteListeLightBindingSource.Position Then _isMedOutOfCombobox = False
             TblRoteListeLightBindingSource.Position = newPosition
         Catch ex As Exception
             'no medikament
         End Try
+        RoteListe.Dispose()
         RoteListe = Nothing
     End Sub
 
