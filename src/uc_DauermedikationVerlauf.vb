@@ -170,7 +170,7 @@ Public Class uc_DauermedikationVerlauf
                 C.Name = "mdv_tt_" & t.id
                 C.HeaderText = t.time
                 C.Width = "50"
-                C.DefaultCellStyle = s
+                C.DefaultCellStyle = s.Clone
                 With C.DefaultCellStyle
                     .Alignment = DataGridViewContentAlignment.MiddleCenter
                 End With
@@ -204,19 +204,19 @@ Public Class uc_DauermedikationVerlauf
     Private Sub GetTimeTableColumns()
         TimeTableColumnCollection = New ObjectModel.Collection(Of TimeTableColumn)
         For Each l In _VerlaufListe
-            ' Return, not Continue: an entry with no schedule stops the scan, and later entries
-            ' add no columns.
-            If l.mdvZeitplan Is Nothing Then Return
+            ' An entry with no schedule is skipped; later entries still add their columns.
+            If l.mdvZeitplan Is Nothing Then Continue For
             Dim str = l.mdvZeitplan.Split("\")(0)
             If str.Length > 0 Then
                 Dim arr() As String = str.Split(";")
                 For Each zp In arr
                     Dim x As New TimeTableColumn
                     Try
-                        ' zp is a 1-based position in TimeTableList, e.g. "1;3\..." selects
-                        ' TimeTableList(0) and TimeTableList(2).
-                        x.id = TimeTableList(CInt(zp) - 1).mzpid
-                        x.time = TimeTableList(CInt(zp) - 1).mzpZeit
+                        ' zp is a schedule id, e.g. "1;3\..." selects the TimeTableList entries
+                        ' whose mzpid is 1 and 3.
+                        Dim tt = TimeTableList.Find(Function(t) t.mzpid = CInt(zp))
+                        x.id = tt.mzpid
+                        x.time = tt.mzpZeit
                         ' Structure equality compares both fields, so each time is added once.
                         If TimeTableColumnCollection.Contains(x) = False Then
                             TimeTableColumnCollection.Add(x)
@@ -237,6 +237,8 @@ Public Class uc_DauermedikationVerlauf
     ''' </summary>
     Private Function GetTimeTableValue(Zeitplan As String, id As Integer) As String
         Dim str = "-"
+        ' An entry without a schedule shows "-" in every time column.
+        If Zeitplan Is Nothing Then Return str
         Dim TimeSplit = Zeitplan.Split("\")
         Dim i As Integer = 0
         'find the column index i that equals id
@@ -267,7 +269,7 @@ Public Class uc_DauermedikationVerlauf
                 dgvVerlauf.Enabled = False
                 Exit Property
             Else
-
+                dgvVerlauf.Enabled = True
                 _VerlaufListe = value
                 _VerlaufListeOrderDesc = From v In _VerlaufListe Order By v.mdvuserChangeDate Descending
                 Fillgrid()
