@@ -66,6 +66,7 @@ Public Class uc_Krisenplan
                 Try
                     db.SubmitChanges()
                 Catch ex As Exception
+                    msg(DialogArt.Systeminformation_Ausrufezeichen, "Änderungen konnten nicht gespeichert werden. Grund: " & ex.Message)
 
                 End Try
                 Try
@@ -95,7 +96,13 @@ Public Class uc_Krisenplan
         ' well.
         db.Log = Console.Out
 
-        db.SubmitChanges()
+        Try
+            db.SubmitChanges()
+        Catch ex As Exception
+            db.tblKrisenplan.InsertOnSubmit(_Medikament)
+            msg(DialogArt.Systeminformation_Ausrufezeichen, "Eintrag konnte nicht gelöscht werden. Grund: " & ex.Message)
+            Exit Sub
+        End Try
 
         writeChanges(cs, 0, Nothing, Nothing)
         TblKrisenplanBindingSource.RemoveCurrent()
@@ -290,7 +297,11 @@ Public Class uc_Krisenplan
     Public Overrides Sub InitControl()
         Try
             If _Medikament IsNot Nothing Then
-                rtbMassNahmeOrg.Rtf = _Medikament.krpMassnahmeOrg
+                If _Medikament.krpMassnahmeOrg IsNot Nothing AndAlso _Medikament.krpMassnahmeOrg.Contains("\rtf1\ansi") Then
+                    rtbMassNahmeOrg.Rtf = _Medikament.krpMassnahmeOrg
+                Else
+                    rtbMassNahmeOrg.Text = _Medikament.krpMassnahmeOrg
+                End If
             End If
 
         Catch ex As Exception
@@ -346,7 +357,7 @@ Public Class uc_Krisenplan
             _id = _Medikament.krpid
             Try
                 ' Same split between RTF and plain text as for krpMassnahme in SetBindings.
-                If _Medikament.krpMassnahmeOrg.Contains("\rtf1\ansi") Then
+                If _Medikament.krpMassnahmeOrg IsNot Nothing AndAlso _Medikament.krpMassnahmeOrg.Contains("\rtf1\ansi") Then
                     rtbMassNahmeOrg.Rtf = _Medikament.krpMassnahmeOrg
                 Else
                     rtbMassNahmeOrg.Text = _Medikament.krpMassnahmeOrg
@@ -479,6 +490,7 @@ Public Class uc_Krisenplan
         ' just the selected one.
         fCrystal.SetReportKrisenplan(_patid)
         fCrystal.ShowDialog()
+        fCrystal.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
