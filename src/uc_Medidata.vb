@@ -10,6 +10,7 @@ Partial Public Class Uc_Medidata
             _VerlaufPatientListe = value
             ' Setting Nothing leaves the previous list bound.
             If Not _VerlaufPatientListe Is Nothing Then
+                _Verlaufpatient = Nothing
                 TblVerlaufPatientBindingSource.DataSource = _VerlaufPatientListe
                 ' An empty list disables editing until Add is clicked.
                 Enable(_VerlaufPatientListe.Count > 0)
