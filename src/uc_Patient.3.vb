@@ -112,9 +112,10 @@ Partial Public Class uc_Patient
             ' case.
             If Patient.patid > 0 Then
                 SetBindings()
+                Patient.tblpersonen = db.tblpersonen.SingleOrDefault(Function(p) p.perid = e.id)
+                UcPersonSmall.perid = e.id
                 ucTabPerson.Person = Patient.tblpersonen
                 ucTabPerson.Enable(False)
-                Patient.pat_perid = e.id
             End If
         End If
         BringToFront()

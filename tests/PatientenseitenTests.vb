@@ -24,11 +24,28 @@ Public Class PatientenseitenTests
         Dim f = Stammblatt("P-3001")
         Dim uc = Seite(Of uc_Patient)(f)
         uc.bTabPatient.SelectedTab = uc.tabPatient ' the sheet opens on another page
+        ' The patient's address is exchanged for another from the address book.
+        Dim dc As New PersonenDataContext
+        Dim neu As New tblpersonen With {.perName1 = "Seite", .perName2 = "Neu", .per_lndid = 1, .per_adaid = 1, .per_anrid = 2, .perort = "Musterstadt"}
+        dc.tblpersonen.InsertOnSubmit(neu)
+        dc.SubmitChanges()
+        Dim t As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim buch = Windows.Forms.Application.OpenForms.OfType(Of fadressverwaltung).FirstOrDefault
+                               If buch Is Nothing OrElse Not buch.Visible Then Return
+                               t.Stop()
+                               buch.ChangeNode(New Windows.Forms.TreeNode With {.Tag = neu.perid})
+                               buch.ToolStripButton_TakeIt.PerformClick()
+                           End Sub
+        t.Start()
+        Dim meldungen = Dialoge.Beantworte(Sub() uc.UcPersonSmall.btnAdresse.PerformClick())
         Ausfuellen(uc.VersichertenNummerTextBox, "A123456789")
-        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        meldungen.AddRange(Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick()))
         f.Dispose()
         Assert.Empty(meldungen)
-        Assert.Equal("A123456789", (New PersonenDataContext).tblPatienten.Single(Function(p) p.patid = f.id_filter).patVersichertennummer)
+        Dim gespeichert = (New PersonenDataContext).tblPatienten.Single(Function(p) p.patid = f.id_filter)
+        Assert.Equal("A123456789", gespeichert.patVersichertennummer)
+        Assert.Equal(neu.perid, gespeichert.pat_perid)
     End Sub
 
     <Fact>
