@@ -51,6 +51,7 @@ Public Class uc_Pumpen
             Try
                 db.SubmitChanges()
             Catch ex As Exception
+                ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Änderungen konnten nicht gespeichert werden. Grund: " & ex.Message)
             End Try
             Try
                 TblPumpenBindingSource.RemoveCurrent()
@@ -72,7 +73,13 @@ Public Class uc_Pumpen
         ' SubmitChanges has run.
         cs = db.GetChangeSet
         db.Log = Console.Out
-        db.SubmitChanges()
+        Try
+            db.SubmitChanges()
+        Catch ex As Exception
+            db.tblPumpen.InsertOnSubmit(_Medikament)
+            ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Pumpe konnte nicht gelöscht werden. Grund: " & ex.Message)
+            Exit Sub
+        End Try
 
         ahoTools.writeChanges(cs, 0, Nothing, Nothing)
         TblPumpenBindingSource.RemoveCurrent()
@@ -500,6 +507,7 @@ Public Class uc_Pumpen
         ' ShowDialog blocks until the report window closes, so the wait cursor stays until then.
         frmPrint.SetReportPumpen(_patid)
         frmPrint.ShowDialog()
+        frmPrint.Dispose()
         Cursor = Cursors.Default
     End Sub
     ''' <summary>
