@@ -45,8 +45,8 @@ Public Class uc_assessments
 
     ReadOnly Property IstGKVAssessment() As Boolean
         Get
-            ' The DataSource is replaced only when the query returns rows, so a patient with no
-            ' assessments does not reset it here.
+            ' The DataSource is replaced on every SetBindings, so a patient with no
+            ' assessments yields an empty list here.
             Return TblSymptomeEvaluationBindingSource.Count > 0
         End Get
     End Property
@@ -55,6 +55,7 @@ Public Class uc_assessments
     Public Overrides Sub save()
         TblSymptomeEvaluationBindingSource.EndEdit()
         If CheckFields() = False Then Exit Sub
+        If TblSymptomeEvaluationBindingSource.Current Is Nothing Then Exit Sub
         Dim tblTblSymptomeEvaluation As New tblSymptomeEvaluation
         Dim vrg As tblSymptomeEvaluation = TblSymptomeEvaluationBindingSource.Current
         With TblSymptomeEvaluationBindingSource.Current
@@ -90,8 +91,8 @@ Public Class uc_assessments
             assessmentListe = From b In db.tblSymptomeEvaluation Where b.ksg_patid = _patid AndAlso b.ksg_voiid Is Nothing Order By b.ksgDatum Descending Select b
 
 
+        TblSymptomeEvaluationBindingSource.DataSource = assessmentListe
         If assessmentListe.Count <> 0 Then
-            TblSymptomeEvaluationBindingSource.DataSource = assessmentListe
             UcgkvAssessment.SetObject(TblSymptomeEvaluationBindingSource.Current)
             SetCommonBindings()
         End If
@@ -162,11 +163,16 @@ Public Class uc_assessments
         If ahoTools.msg(ahoTools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes Then
             ' The row is deleted while still Current. SubmitChanges also commits every other
             ' pending change in the context. If it throws, the row stays in the list.
-            db.tblSymptomeEvaluation.DeleteOnSubmit(TblSymptomeEvaluationBindingSource.Current)
-            db.SubmitChanges()
-            TblSymptomeEvaluationBindingSource.RemoveCurrent()
-            BindingNavigatorAddNewItem.Enabled = True
-            CheckAddItemTooltip()
+            Try
+                db.tblSymptomeEvaluation.DeleteOnSubmit(TblSymptomeEvaluationBindingSource.Current)
+                db.SubmitChanges()
+                TblSymptomeEvaluationBindingSource.RemoveCurrent()
+                BindingNavigatorAddNewItem.Enabled = True
+                CheckAddItemTooltip()
+            Catch ex As Exception
+                If TblSymptomeEvaluationBindingSource.Current IsNot Nothing Then db.tblSymptomeEvaluation.InsertOnSubmit(TblSymptomeEvaluationBindingSource.Current)
+                ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Sowas! Hm. Leider konnten Ihre Daten nicht gelöscht werden. Grund: " & vbCrLf & ex.Message())
+            End Try
         End If
     End Sub
 

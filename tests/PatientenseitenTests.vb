@@ -85,6 +85,20 @@ Public Class PatientenseitenTests
     End Sub
 
     <Fact>
+    Public Sub Assessment_wird_gespeichert()
+        ' The page opens without assessments; saving it so changes nothing, then a new one is stored.
+        Dim f = Stammblatt("P-3009")
+        f.cmdButtonAssessment.PerformClick()
+        Dim uc = Seite(Of uc_assessments)(f)
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        meldungen.AddRange(Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick()))
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Assert.Equal(1, (New PersonenDataContext).tblSymptomeEvaluation.Count(Function(a) a.ksg_patid = f.id_filter))
+    End Sub
+
+    <Fact>
     Public Sub Verlaufseintrag_wird_gespeichert()
         Dim f = Stammblatt("P-3004")
         f.cmdVerlauf.PerformClick()
