@@ -76,15 +76,22 @@ Public Class uc_detail
             End If
         Else
             If ahoTools.msg(ahoTools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes Then
+                ' A view whose DeleteExisting refuses or fails the delete sets DBError; nothing is
+                ' submitted then.
+                DBError = False
                 Call DeleteExisting()
+                If DBError Then Exit Function
                 Try
                     db.SubmitChanges()
                     Delete = True
                 Catch ex As Exception
                     ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Es tut uns leid, diese Daten werden bereits an anderer Stelle verwendet und können nicht mehr gelöscht werden.")
-                    ' Replaces the context's current values with the database values, so a failed
-                    ' delete is not retried on the next submit.
+                    ' Replaces the context's current values with the database values and takes back
+                    ' the pending deletes, so a failed delete is not retried on the next submit.
                     db.ChangeConflicts.ResolveAll(RefreshMode.OverwriteCurrentValues)
+                    For Each entity As Object In db.GetChangeSet.Deletes
+                        db.GetTable(entity.GetType).InsertOnSubmit(entity)
+                    Next
                     Delete = False
                 End Try
             End If
@@ -157,6 +164,7 @@ Public Class uc_detail
         ' Declining leaves the context and bindings untouched.
         If ahoTools.msg(ahoTools.DialogArt.Sicherheitsnachfrage_Ja_Nein, "Wollen Sie wirklich alle Änderungen verwerfen?") = MsgBoxResult.Yes Then
             Call Me.db.Dispose()
+            Call ResetDataContext()
             Call SetBindings()
         End If
     End Sub

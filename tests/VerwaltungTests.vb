@@ -69,8 +69,13 @@ Public Class VerwaltungTests
         Dim uc = CType(f.Detailbereich, uc_krankenkasse)
         Ausfuellen(uc.GkvNameTextBox, "Musterkasse", uc.GkvOrtTextBox, "Musterstadt")
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButton_Save.PerformClick())
+        ' A later change that the user discards (Rückgängig, answered Yes) gives way to the stored record.
+        Ausfuellen(uc.GkvOrtTextBox, "Neustadt")
+        Dim frage = Dialoge.Beantworte(Sub() f.ToolStripButton_Undo.PerformClick(), Windows.Forms.DialogResult.Yes)
+        Dim ort As String = uc.GkvOrtTextBox.Text
         f.Dispose()
         Assert.Empty(meldungen)
+        Assert.Equal({"Wollen Sie wirklich alle Änderungen verwerfen?", "Musterstadt"}, {String.Join("|", frage), ort})
         Assert.Equal("Musterstadt", (New PersonenDataContext).tblKrankenkassen.Single(Function(k) k.gkvName = "Musterkasse").gkvOrt)
     End Sub
 
