@@ -21,6 +21,7 @@ Public Class uc_externeLeistungen
         Try
             db.SubmitChanges()
         Catch ex As Exception
+            db.tblExterneLeistungen.InsertOnSubmit(TblExterneLeistungenBindingSource.Current)
             ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Zeile kann nicht gelöscht werden.")
         End Try
 
@@ -137,6 +138,7 @@ Public Class uc_externeLeistungen
 
             If cbfreArt.SelectedIndex = -1 Then
                 ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "uppps - ich bräuchte in den extrenen Leistungen noch eine Leistungsart von Ihnen...")
+                erg = False
             End If
             Return erg
         End If
@@ -246,7 +248,11 @@ Public Class uc_externeLeistungen
                 ' Current is Nothing once the last row is removed; InitControl ignores Nothing.
                 _ExterneLeistung = CType(TblExterneLeistungenBindingSource.Current, tblExterneLeistungen)
             Catch ex As Exception
-
+                ' With an empty list there is no row to delete, and none to put back.
+                If TblExterneLeistungenBindingSource.Current IsNot Nothing Then
+                    db.tblExterneLeistungen.InsertOnSubmit(TblExterneLeistungenBindingSource.Current)
+                    ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, "Zeile kann nicht gelöscht werden.")
+                End If
             End Try
             If TblExterneLeistungenBindingSource.Count = 0 Then
                 Enable(False)
