@@ -18,18 +18,24 @@ Public Class uc_fachdienst
         ahoTools.ResetControlErrors()
     End Sub
     ''' <summary>
-    ''' The delete is queued only if FachdienstCanBeDeleted allows it, but SubmitChanges runs either
-    ''' way. Any failure there is shown as the "already used in Verläufe" message.
+    ''' The delete is queued and submitted only if FachdienstCanBeDeleted allows it, which tells the
+    ''' user why not. DBError reports whether the delete failed; a failed delete is taken back.
     ''' </summary>
     Public Overrides Sub DeleteExisting()
         If FachdienstCanBeDeleted(fachdienst.fdiid) Then
             db.tblfachdienste.DeleteOnSubmit(fachdienst)
+        Else
+            DBError = True
+            Return
         End If
 
         Try
             db.SubmitChanges()
-        Catch
-            msg(DialogArt.Systeminformation_Ausrufezeichen, "Fachdienst wird bereits in Verläufen verwendet und kann nicht mehr gelöscht werden.")
+            DBError = False
+        Catch ex As Exception
+            DBError = True
+            db.tblfachdienste.InsertOnSubmit(fachdienst)
+            msg(DialogArt.Systeminformation_Ausrufezeichen, "Leider konnten Ihre Daten nicht gelöscht werden. Grund: " & vbNewLine & ex.Message)
         End Try
     End Sub
     Public Overrides Sub Enable(ByVal value As Boolean)
@@ -118,7 +124,7 @@ Public Class uc_fachdienst
         If bTabPatient.SelectedTabPage IsNot Nothing Then
             ' The relationship list is only loaded while its tab is open.
             ' bTabPatient_TabIndexChanged loads it when the tab is switched.
-            If bTabPatient.SelectedTabPage.Name = "tabRel" Then
+            If bTabPatient.SelectedTabPage.Name = "tabRel" AndAlso fachdienst IsNot Nothing Then
                 Me.Ucbeziehungen.GetFachdiensteRelationShip(fachdienst.fdi_perid)
 
             End If
