@@ -52,6 +52,7 @@ Public Class uc_info
 
                     End Try
                     result = True
+                    _actUC = ctr
 
                 Else
 
