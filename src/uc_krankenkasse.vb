@@ -158,7 +158,7 @@ Public Class uc_krankenkasse
 
     Private Sub GkvURLLinkLabel_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles GkvURLLinkLabel.LinkClicked
         Dim uri As String = "http://"
-        If Me.GkvURLTextBox.Text.Contains(uri) Then
+        If Me.GkvURLTextBox.Text.Contains(uri) OrElse Me.GkvURLTextBox.Text.Contains("https://") Then
             System.Diagnostics.Process.Start(Me.GkvURLTextBox.Text)
         Else
             System.Diagnostics.Process.Start(uri & Me.GkvURLTextBox.Text)
