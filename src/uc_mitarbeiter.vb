@@ -363,7 +363,7 @@ Public Class uc_mitarbeiter
                     Dim empty_PWD_Best As Boolean = CheckIfEmpty(txtKennwortBest)
                     If empty_PWD_Best = False Then
                         If txtKennwortBest.Text = MitdbpwdTextBox.Text Then
-                            If AddUserToDB(MitdbuserTextBox.Text, MitdbpwdTextBox.Text, 0) = True Then
+                            If CheckFields() AndAlso AddUserToDB(MitdbuserTextBox.Text, MitdbpwdTextBox.Text, 0) = True Then
                                 msg(DialogArt.Benutzerinformation, "Gratulation, der Benutzer " & MitdbuserTextBox.Text & " wurde erfolgreich angelegt und kann jetzt mit pallicare.net arbeiten!")
                                 ' The record is saved only after the login was created. The
                                 ' password box is not bound, so only the user name is stored.
