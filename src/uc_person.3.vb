@@ -83,11 +83,10 @@ Partial Public Class uc_person
         Me.per_relidCombobox.Enabled = Not value
         Me.per_lndidHerkunftComboBox.Enabled = Not value
         With Me.TblkommunikationDataGridView
-            ' The contact grid is locked regardless of value, so SetReadOnly(False) does not make
-            ' it editable again.
-            .ReadOnly = True
-            .AllowUserToDeleteRows = False
-            .AllowUserToAddRows = False
+            ' The contact grid follows value, so SetReadOnly(False) makes it editable again.
+            .ReadOnly = value
+            .AllowUserToDeleteRows = Not value
+            .AllowUserToAddRows = Not value
         End With
     End Sub
 
