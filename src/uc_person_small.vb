@@ -11,6 +11,7 @@ Public Class uc_person_small
     Private _IstFachdienst As Boolean = False
     Private _fdiid As Integer
     Private ChangedPerson As tblpersonen
+    Private _toolTip As ToolTip
     Public Property AllowAddAddress() As Boolean
         Get
             Return btnAdresse.Enabled
@@ -67,7 +68,8 @@ Public Class uc_person_small
     End Property
 
     Private Sub gbNameSmall_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles gbNameSmall.Enter
-        Dim tt As New ToolTip
+        If _toolTip Is Nothing Then _toolTip = New ToolTip
+        Dim tt As ToolTip = _toolTip
         tt.IsBalloon = True
         tt.UseAnimation = True
         tt.UseFading = True
@@ -174,6 +176,7 @@ Public Class uc_person_small
 
             RaiseEvent person_changed(Me, p)
         End If
+        ph.Dispose()
 
     End Sub
 #Region "Formularhandling"
@@ -245,7 +248,7 @@ Public Class uc_person_small
         ' empty. The lowest kompriorität with an "@" wins.
         Dim _EmailKomm = From komm In _person.tblkommunikation
                          Order By komm.kompriorität
-                         Where komm.komeintrag.Contains("@")
+                         Where komm.komeintrag IsNot Nothing AndAlso komm.komeintrag.Contains("@")
                          Select komm
 
         If _EmailKomm IsNot Nothing Then
@@ -379,10 +382,11 @@ Public Class uc_person_small
     Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete.Click
 
 
-        ' Clearing happens only after the user confirms. _person itself is left as it is.
+        ' Clearing happens only after the user confirms.
         If ahoTools.msg(ahoTools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes Then
 
             ClearForm()
+            _person = Nothing
             _perid = 0
 
             Dim p As New selected_person
