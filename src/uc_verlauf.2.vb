@@ -33,6 +33,7 @@ Partial Public Class uc_verlauf
             ' the binding source count, and Enable must run before InitControl.
             _patid = value
             SetBindings()
+            _VerlaufCount = 0
             Enable(IstVerlauf)
             InitControl()
         End Set
