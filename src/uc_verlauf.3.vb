@@ -54,8 +54,11 @@ Partial Public Class uc_verlauf
         If db Is Nothing Then db = New PersonenDataContext
 
         Me._verlaufListe = (From b In db.tblVerlauf Where b.vlf_patid = _patid Order By b.vlfDatumVon Descending).Select(Function(b) b)
-        ' With no entries the binding source and navigator buttons keep their previous state.
-        If _verlaufListe.Count = 0 Then Exit Sub
+        ' With no entries the binding source is emptied; the navigator buttons keep their previous state.
+        If _verlaufListe.Count = 0 Then
+            Me.TblVerlaufBindingSource.DataSource = _verlaufListe
+            Exit Sub
+        End If
         ' Keeps ungrouped entries and only the first member (sort 0) of each group, so a grouped
         ' visit shows as one row.
         _verlaufListe = _verlaufListe.Where(Function(x) x.vlf_gvlid Is Nothing Or (x.vlfGruppenSortierung IsNot Nothing AndAlso x.vlfGruppenSortierung = 0))
@@ -167,7 +170,7 @@ Partial Public Class uc_verlauf
         If Me.TCLeistungen.SelectedTab.Name = "TabPageTeilnehmer" Then
             ' A new participant joins the same grouped visit and copies its service, times, home
             ' visit and time spent; travel time and kilometres start at 0.
-            If Me._verlauf.vlf_gvlid IsNot Nothing Then
+            If Me._verlauf IsNot Nothing AndAlso Me._verlauf.vlf_gvlid IsNot Nothing Then
                 Dim vvv As tblVerlauf = Me._verlauf
                 leistid = vvv.vlf_lstID
 
@@ -176,7 +179,6 @@ Partial Public Class uc_verlauf
                 ' give 3.
                 gvlsort = (From v As tblVerlauf In db.tblVerlauf Where v.vlf_gvlid = gvlid Select v.vlfGruppenSortierung).Max + 1
 
-                vvv.vlfGruppenSortierung = CType(IIf(gvlid = 0, Nothing, gvlsort), Integer?)
                 VonZeit = vvv.vlfDatumVon
                 BisZeit = vvv.vlfDatumBis
                 haus = vvv.vlfHausbesuch

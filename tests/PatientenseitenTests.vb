@@ -122,8 +122,12 @@ Public Class PatientenseitenTests
             ' Outside the core working hours the save asks whether the entry is on call.
             Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
         Next
+        ' The page turned to a patient without entries, as fmain's tree does, saves none of these entries for that patient.
+        uc.patid = Patienten.Anlegen("P-3014", "Seite", "P-3014")
+        Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
         f.Dispose()
         Dim eintraege = (New PersonenDataContext).tblVerlauf.Where(Function(v) v.vlf_patid = f.id_filter).OrderBy(Function(v) v.vlfid).ToList
+        Assert.Equal(2, eintraege.Count)
         Assert.Equal("Hausbesuch, Schmerzen besser", eintraege(0).vlfKommentar)
         Assert.NotNull(eintraege(0).vlf_lstID)
         Assert.Contains("Telefonat", eintraege(1).vlfBeschreibung)
