@@ -377,6 +377,7 @@ Partial Public Class uc_verlauf
 
     End Sub
     Private Sub PrintLeistungen(ByVal NurRufbereitschaft As Boolean)
+        If _verlaufListe.Count = 0 Then Exit Sub
         Dim rpt As New fCrystal
         ' The report starts at the earliest start date in the list; Min on an empty list throws.
         Dim datest As Date = _verlaufListe.AsQueryable.Min(Function(x) x.vlfDatumVon)
@@ -392,6 +393,7 @@ Partial Public Class uc_verlauf
             ' The dialog opens only if setting up the report did not cancel it.
             If Not .Cancel Then .ShowDialog()
         End With
+        rpt.Dispose()
     End Sub
     Private Sub cbHausbesuch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbHausbesuch.Click
         ' Unchecking a home visit clears kilometers and the flag on both the held entry and the
@@ -417,8 +419,8 @@ Partial Public Class uc_verlauf
         Dim difhour As Double = difsec / 3600
         TblVerlaufBindingSource.Current.VlfZeitPatient()
         vlfZeitPatientTextBox.Text = difhour.ToString("##0.00")
-        ' The total here is set to the patient time alone, without the relatives and system times.
-        ZeitGesamt.Text = vlfZeitPatientTextBox.Text
+        ' The total here is recomputed from patient, relatives and system times.
+        MakeSumme()
     End Sub
     Private Sub LeistungsberichtToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LeistungsberichtToolStripMenuItem.Click
         PrintLeistungen(False)
@@ -434,7 +436,7 @@ Partial Public Class uc_verlauf
         Dim f As New fTeamAssistent1
         f.db = db
         ' The patient comes from the entry if linked, otherwise it is looked up by patid.
-        If _verlauf.tblPatienten Is Nothing Then
+        If _verlauf Is Nothing OrElse _verlauf.tblPatienten Is Nothing Then
             f.Patient = (From x In db.tblPatienten Where x.patid = Me.patid).FirstOrDefault
         Else
             f.Patient = _verlauf.tblPatienten
@@ -450,6 +452,7 @@ Partial Public Class uc_verlauf
                 Enable(True)
             End If
         End If
+        f.Dispose()
         f = Nothing
     End Sub
 End Class
