@@ -138,6 +138,7 @@ Partial Public Class uc_verlauf
                             actGruppenMenu.Items.Add(gl.gvlText).Tag = gl.gvlid
                         Next
                         actGruppen.DropDown = actGruppenMenu
+                        actGruppen.Enabled = True
                     Else
                         actGruppen.Enabled = False
                     End If
@@ -219,7 +220,7 @@ Partial Public Class uc_verlauf
             ' to a group.
             If rowIndex = 0 Then actGruppenID = actVerlauf.vlf_gvlid.Value
             actVerlauf.vlf_gvlid = Nothing
-            If actVerlauf.vlfGruppenSortierung = 0 Then
+            If actVerlauf.vlfGruppenSortierung = 0 OrElse delGruppe Then
                 delGruppe = True
             Else
                 delGruppe = False
