@@ -107,6 +107,11 @@ Public Class uc_verordnung
             Exit Sub
         End If
 
+        If _verordnung Is Nothing Then
+            DBError = False
+            Exit Sub
+        End If
+
         ' The cycle id is written on every save, so rows added elsewhere still belong to this
         ' cycle.
         _verordnung.voi_vozid = _vozid
@@ -217,12 +222,12 @@ Public Class uc_verordnung
             vo.voiIstVollversorgung = True
             vo.voiKoordination = True
 
-            With vo
+            With t
                 _lastdate = DateAdd(DateInterval.Day, -1, Now)
 
                 .voi_masid = 4
                 .voiIstOffen = False
-                .voi_stvid = Defaults.stvid
+                .tblVerordnungsstatus = db.tblVerordnungsstatus.SingleOrDefault(Function(s) s.stvid = Defaults.stvid)
             End With
         End If
 
@@ -458,6 +463,10 @@ Public Class uc_verordnung
                 BindingNavigatorAddNewItem.Enabled = True
                 CheckAddItemTooltip()
             Catch ex As Exception
+                If tblverordnungenBindingSource.Current IsNot Nothing Then
+                    db.tblSymptomeEvaluation.InsertAllOnSubmit(_verordnung.tblSymptomeEvaluation)
+                    db.tblVerordnungen.InsertOnSubmit(tblverordnungenBindingSource.Current)
+                End If
                 ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "upss... Beziehungsstress in der Datenbank... Bitte erst die Assessments löschen dieser Verodnung.")
             End Try
 
@@ -492,7 +501,7 @@ Public Class uc_verordnung
             maxTage = maxTage - 1
 
             If DatumEnde > DateAdd(DateInterval.Day, maxTage, DatumBeginn) Then
-                Dim frageText As String = bez & " dürfen Verordnungen nur maximal auf " & maxTage & " Tage ausstellen. Bitte das Endedatum zur Fortsetzung entsprechend ändern und den Sachverhalt klären." & vbCrLf & _
+                Dim frageText As String = bez & " dürfen Verordnungen nur maximal auf " & (maxTage + 1) & " Tage ausstellen. Bitte das Endedatum zur Fortsetzung entsprechend ändern und den Sachverhalt klären." & vbCrLf & _
                     "quatanex.net kann für Sie eine Wiedervorlage erstellen, damit Sie in 2 Tagen daran erinnert werden, dass dieses Datum korrigiert werden muss." & vbCrLf & vbCrLf & _
                     "Soll eine Wiedervorlage erstellt werden?"
                 If ahoTools.msg(ahoTools.DialogArt.Nachfrage_Ja_Nein, frageText) = MsgBoxResult.Yes Then
@@ -547,7 +556,7 @@ Public Class uc_verordnung
     Private Sub VoiDatumBeginnDateTimePicker_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles VoiDatumBeginnDateTimePicker.Validating
         ' This warns when the start lies after the previous prescription's end, for example an end
         ' on the 31st and a start on the 3rd. _lastdate is only set in SetAddBindings.
-        If tblverordnungenBindingSource.Count > 1 And VoiDatumBeginnDateTimePicker.Value > _lastdate Then
+        If tblverordnungenBindingSource.Count > 1 And VoiDatumBeginnDateTimePicker.Value.Date > DateAdd(DateInterval.Day, 1, _lastdate).Date Then
             ahoTools.msg(ahoTools.DialogArt.Benutzerinformation, "Bitte beachten Sie, dass zwischen dem Ende der letzten Verordnung und dem Beginn dieser eine Zeitspanne ist.")
         End If
 

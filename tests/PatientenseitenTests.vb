@@ -75,13 +75,18 @@ Public Class PatientenseitenTests
         f.cmdButtonVerordnung.PerformClick()
         Dim uc = Seite(Of uc_verordnung)(f)
         uc.BindingNavigatorAddNewItem.PerformClick()
+        ' The case's first prescription starts with full care and the default status.
+        Dim neu As tblVerordnungen = uc.tblverordnungenBindingSource.Current
+        Assert.Equal(4, neu.voi_masid.GetValueOrDefault)
+        Assert.Equal(Defaults.stvid, neu.voi_stvid.GetValueOrDefault)
         uc.TabStripVerordnungen.SelectedTabPage = uc.TabPageMassnahme
         uc.cbMassnahmen.SelectedIndex = 0
-        uc.cbvoi_stvid.SelectedIndex = 0
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
         f.Dispose()
         Assert.Empty(meldungen)
-        Assert.True((New PersonenDataContext).tblVerordnungen.Single(Function(v) v.voiid = uc.id).voi_vozid = uc.vozid)
+        Dim gespeichert = (New PersonenDataContext).tblVerordnungen.Single(Function(v) v.voiid = uc.id)
+        Assert.True(gespeichert.voi_vozid = uc.vozid)
+        Assert.Equal(Defaults.stvid, gespeichert.voi_stvid.GetValueOrDefault)
     End Sub
 
     <Fact>
