@@ -14,7 +14,7 @@ Partial Public Class uc_person
 
     Public Overrides Sub DeleteExisting()
         ' Nothing is queued when PersonCanBeDeleted refuses, so the person and their contact
-        ' entries stay and no error is raised here.
+        ' entries stay and DBError tells Delete so.
         If PersonCanBeDeleted(id) Then
             'delete kommunikation first
             Dim kommunikation = db.tblkommunikation.Where(Function(k) k.kom_perid = Me.id).Select(Function(k) k)
@@ -22,6 +22,8 @@ Partial Public Class uc_person
             ' batch as the person, so none are left referring to a removed record.
             db.tblkommunikation.DeleteAllOnSubmit(kommunikation)
             db.tblpersonen.DeleteOnSubmit(_person)
+        Else
+            DBError = True
         End If
     End Sub
 
