@@ -236,6 +236,7 @@ Partial Public Class fmain
         Me.Cursor = Cursors.AppStarting
         form.SetReportAktivePatienten()
         form.ShowDialog()
+        form.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
