@@ -422,6 +422,7 @@ Partial Public Class uc_aufnahmen
         Me.Cursor = Cursors.Default
         ' A report that failed to fill has closed itself.
         If Not fda.Cancel AndAlso Not fda.IsDisposed Then fda.ShowDialog()
+        fda.Dispose()
     End Sub
 
     Private Sub EvaluationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EvaluationToolStripMenuItem.Click
