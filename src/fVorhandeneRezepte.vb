@@ -9,9 +9,9 @@ Public Class fVorhandeneRezepte
     Private _rezeptListe As List(Of tblPatientenRezepte)
     Private db As PersonenDataContext
     ''' <summary>
-    ''' Set True only by the cancel button.
+    ''' True until the OK button takes a prescription, so closing the window counts as cancel.
     ''' </summary>
-    Public Cancel As Boolean
+    Public Cancel As Boolean = True
     Public RezeptText As String
     Public RezeptTyp As Integer
     Public RezeptDate As Date
