@@ -24,11 +24,28 @@ Public Class PatientenseitenTests
         Dim f = Stammblatt("P-3001")
         Dim uc = Seite(Of uc_Patient)(f)
         uc.bTabPatient.SelectedTab = uc.tabPatient ' the sheet opens on another page
+        ' The patient's address is exchanged for another from the address book.
+        Dim dc As New PersonenDataContext
+        Dim neu As New tblpersonen With {.perName1 = "Seite", .perName2 = "Neu", .per_lndid = 1, .per_adaid = 1, .per_anrid = 2, .perort = "Musterstadt"}
+        dc.tblpersonen.InsertOnSubmit(neu)
+        dc.SubmitChanges()
+        Dim t As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim buch = Windows.Forms.Application.OpenForms.OfType(Of fadressverwaltung).FirstOrDefault
+                               If buch Is Nothing OrElse Not buch.Visible Then Return
+                               t.Stop()
+                               buch.ChangeNode(New Windows.Forms.TreeNode With {.Tag = neu.perid})
+                               buch.ToolStripButton_TakeIt.PerformClick()
+                           End Sub
+        t.Start()
+        Dim meldungen = Dialoge.Beantworte(Sub() uc.UcPersonSmall.btnAdresse.PerformClick())
         Ausfuellen(uc.VersichertenNummerTextBox, "A123456789")
-        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        meldungen.AddRange(Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick()))
         f.Dispose()
         Assert.Empty(meldungen)
-        Assert.Equal("A123456789", (New PersonenDataContext).tblPatienten.Single(Function(p) p.patid = f.id_filter).patVersichertennummer)
+        Dim gespeichert = (New PersonenDataContext).tblPatienten.Single(Function(p) p.patid = f.id_filter)
+        Assert.Equal("A123456789", gespeichert.patVersichertennummer)
+        Assert.Equal(neu.perid, gespeichert.pat_perid)
     End Sub
 
     <Fact>
@@ -58,13 +75,32 @@ Public Class PatientenseitenTests
         f.cmdButtonVerordnung.PerformClick()
         Dim uc = Seite(Of uc_verordnung)(f)
         uc.BindingNavigatorAddNewItem.PerformClick()
+        ' The case's first prescription starts with full care and the default status.
+        Dim neu As tblVerordnungen = uc.tblverordnungenBindingSource.Current
+        Assert.Equal(4, neu.voi_masid.GetValueOrDefault)
+        Assert.Equal(Defaults.stvid, neu.voi_stvid.GetValueOrDefault)
         uc.TabStripVerordnungen.SelectedTabPage = uc.TabPageMassnahme
         uc.cbMassnahmen.SelectedIndex = 0
-        uc.cbvoi_stvid.SelectedIndex = 0
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
         f.Dispose()
         Assert.Empty(meldungen)
-        Assert.True((New PersonenDataContext).tblVerordnungen.Single(Function(v) v.voiid = uc.id).voi_vozid = uc.vozid)
+        Dim gespeichert = (New PersonenDataContext).tblVerordnungen.Single(Function(v) v.voiid = uc.id)
+        Assert.True(gespeichert.voi_vozid = uc.vozid)
+        Assert.Equal(Defaults.stvid, gespeichert.voi_stvid.GetValueOrDefault)
+    End Sub
+
+    <Fact>
+    Public Sub Assessment_wird_gespeichert()
+        ' The page opens without assessments; saving it so changes nothing, then a new one is stored.
+        Dim f = Stammblatt("P-3009")
+        f.cmdButtonAssessment.PerformClick()
+        Dim uc = Seite(Of uc_assessments)(f)
+        Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick())
+        uc.BindingNavigatorAddNewItem.PerformClick()
+        meldungen.AddRange(Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick()))
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Assert.Equal(1, (New PersonenDataContext).tblSymptomeEvaluation.Count(Function(a) a.ksg_patid = f.id_filter))
     End Sub
 
     <Fact>
@@ -91,8 +127,12 @@ Public Class PatientenseitenTests
             ' Outside the core working hours the save asks whether the entry is on call.
             Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
         Next
+        ' The page turned to a patient without entries, as fmain's tree does, saves none of these entries for that patient.
+        uc.patid = Patienten.Anlegen("P-3014", "Seite", "P-3014")
+        Dialoge.Beantworte(Sub() f.ToolStripButtonSave.PerformClick(), Windows.Forms.DialogResult.No)
         f.Dispose()
         Dim eintraege = (New PersonenDataContext).tblVerlauf.Where(Function(v) v.vlf_patid = f.id_filter).OrderBy(Function(v) v.vlfid).ToList
+        Assert.Equal(2, eintraege.Count)
         Assert.Equal("Hausbesuch, Schmerzen besser", eintraege(0).vlfKommentar)
         Assert.NotNull(eintraege(0).vlf_lstID)
         Assert.Contains("Telefonat", eintraege(1).vlfBeschreibung)
