@@ -1,4 +1,4 @@
-' Typed DataSet members that no other piece holds, in the generator's style (see issue 8).
+' Typed DataSet members that no other piece holds, in the generator's style.
 Option Strict Off
 Option Explicit On
 

@@ -15,7 +15,7 @@ Public Class VerwaltungTests
         f.ToolStripButton_Add.PerformClick()
         Dim uc = CType(f.Detailbereich, uc_person)
         Ausfuellen(uc.PerName1TextBox, "Hausarzt", uc.PerName2TextBox, "Anna", uc.PerstrTextBox, "Hauptstr. 1", uc.PerortTextBox, "Musterstadt")
-        ' Mono's new-row line of the contact grid ends the program (issue 13): the entry goes into the person's list as that line puts it.
+        ' Mono's new-row line of the contact grid ends the program: the entry goes into the person's list as that line puts it.
         uc.SelectedPersonObject.tblkommunikation.Add(New tblkommunikation With {.komtyp = "Telefon", .komeintrag = "0123 4567"})
         Dim meldungen = Dialoge.Beantworte(Sub() f.ToolStripButton_Save.PerformClick())
         f.Dispose()

@@ -1,4 +1,4 @@
-' Written for issue 8 in the style of the generated TableAdapters beside it: only the members that
+' Added in the style of the generated TableAdapters beside it: only the members that
 ' the forms, reports and TableAdapterManager use.
 Option Strict Off
 Option Explicit On
