@@ -172,7 +172,7 @@ Public Class clsExplorer
             Dim Prc As Process = Process.Start("explorer.exe", Parameters)
             ' Waits until the explorer window accepts input so MainWindowHandle can be maximized.
             Prc.WaitForInputIdle()
-            Win32Api.ShowWindow(Prc.MainWindowHandle, 3)
+            Win32Api.ShowWindow(Prc.MainWindowHandle, Win32Api.SW_MAXIMIZE)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Info")
