@@ -46,7 +46,7 @@ Public Class fStatistik
         If Me.TblStatistikBindingSource.Current IsNot Nothing Then
             Dim rowView As System.Data.DataRowView = CType(Me.TblStatistikBindingSource.Current, System.Data.DataRowView)
             JustAdded = rowView.IsNew OrElse rowView.Row.RowState = System.Data.DataRowState.Added
-            CalculateValues(Convert.ToString(Me.TblStatistikBindingSource.Current.item("staJahr")))
+            CalculateValues(Convert.ToString(rowView("staJahr")))
         End If
     End Sub
     Private Sub CalculateValues(ByVal Year As String)

@@ -342,7 +342,6 @@ Module module_tools
         End Try
 
         If Not res Then
-            res = False
             msg(DialogArt.Systeminformation_Ausrufezeichen, "User " & username & " konnte nicht gelöscht werden. Überprüfen Sie, ob Sie über ausreichend Rechte verfügen.")
         End If
         myconn.Close()
@@ -1181,8 +1180,8 @@ Module module_tools
 
     ''' <summary>
     ''' Returns four fields: count, count during pump, comments, and count of internal ones. The
-    ''' second field counts the pump window only when both pump dates are known. The second
-    ''' field is n.a. when IsPumpe is False.
+    ''' second field counts the pump window only when both pump dates are known, and is n.a. when
+    ''' IsPumpe is False.
     ''' </summary>
     Private Function MakeEinweisungen(ByVal Einweisungen As IEnumerable(Of tblExterneLeistungen), ByVal beginnPumpe As Nullable(Of Date),
                                         ByVal EndePumpe As Nullable(Of Date), Optional ByVal IsPumpe As Boolean = False, Optional ByVal sc As String = ";") As String
