@@ -41,9 +41,12 @@ Public Class uc_angehoerige
         db.tblAngehoerige.DeleteOnSubmit(TblAngehoerigeBindingSource.Current)
         Try
             db.SubmitChanges()
+            DBError = False
         Catch ex As Exception
-            ' Every submit failure is reported with this same message.
-            ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, module_main.Defaults.KommentarUpps & "Dieser Angehörige wird bereits in Verläufen verwendet und kann nicht mehr gelöscht werden.")
+            ' The failed delete is taken back, so the next submit does not try it again.
+            DBError = True
+            db.tblAngehoerige.InsertOnSubmit(TblAngehoerigeBindingSource.Current)
+            ahoTools.msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, module_main.Defaults.KommentarUpps & "Dieser Angehörige wird bereits in Verläufen verwendet und kann nicht mehr gelöscht werden." & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -165,14 +168,14 @@ Public Class uc_angehoerige
         End If
 
         ' A positive admission id, or the flag set earlier, switches to admission mode for good.
-        ' Rows are then picked by that admission id or by having no admission, not by patient.
+        ' Rows are then the patient's of that admission id or of no admission.
         If _vozid > 0 Or _istAufnahme Then
             _istAufnahme = True
             ' The inner join drops any relative whose ang_Perid has no matching person row.
             angehoerigerListe = From a In db.tblAngehoerige _
             Join p In db.tblpersonen _
             On a.ang_Perid Equals p.perid _
-            Where a.ang_vozid = _vozid Or a.ang_vozid Is Nothing _
+            Where a.ang_patid = _patid And (a.ang_vozid = _vozid Or a.ang_vozid Is Nothing) _
             Select a
         Else
             _istAufnahme = False
@@ -399,9 +402,9 @@ Public Class uc_angehoerige
     Private Sub BindingNavigatorDeleteItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         If ahoTools.msg(ahoTools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes Then
             ' The current row is deleted and submitted before RemoveCurrent, which would change
-            ' Current.
-            db.tblAngehoerige.DeleteOnSubmit(TblAngehoerigeBindingSource.Current)
-            db.SubmitChanges()
+            ' Current. A refused delete leaves the row in the list.
+            DeleteExisting()
+            If DBError Then Exit Sub
             TblAngehoerigeBindingSource.RemoveCurrent()
             ' The relative now current is shown: deleting the first keeps the position at 0, which raises no PositionChanged.
             TblAngehoerigeBindingSource_PositionChanged(sender, e)

@@ -46,6 +46,45 @@ Public Class FallTests
         uc.FindForm.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Fall_zeigt_nur_die_Angehoerigen_seines_Patienten()
+        ' Another patient's relative entered outside a case has no case either.
+        Dim patid As Integer = Patienten.Anlegen("P-5001", "Eigen", "Eva")
+        Dim anderer As Integer = Patienten.Anlegen("P-5002", "Fremd", "Fritz")
+        Dim dc As New PersonenDataContext
+        dc.tblAngehoerige.InsertOnSubmit(New tblAngehoerige With {.ang_patid = anderer, .ang_Perid = Adressen("Fremd", "Frieda")(0).perid, .angaktiv = True})
+        dc.SubmitChanges()
+        Dim ang = Fallseite(patid, Function(u) u.TabAngehoerige).ucangehoerige
+        Assert.Equal(0, ang.TblAngehoerigeBindingSource.Count)
+        ang.FindForm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Angehoeriger_der_nicht_geloescht_werden_kann_bleibt_und_der_Fall_speichert_weiter()
+        Dim patid As Integer = Patienten.Anlegen("P-5003", "Bleib", "Berta")
+        Dim angehoeriger = Adressen("Bleib", "Bruno")(0)
+        Dim ang = Fallseite(patid).ucangehoerige
+        ang.Add()
+        ang.UcPersonSmall.perid = angehoeriger.perid
+        Assert.Empty(Dialoge.Beantworte(Sub() ang.save()))
+        Dim angid As Integer = ang.TblAngehoerigeBindingSource.Current.angid
+        ' An event's participant refers to the relative: the stand-in's database refuses its delete as SQL Server's foreign key does.
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(IO.Path.GetTempPath(), "dradedor-test-" & db.Port & ".db"))
+            cn.Open()
+            Dim cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO tblEventsPersons (evp_perid, evp_angid) VALUES (@perid, @angid); " &
+                "CREATE TRIGGER IF NOT EXISTS FK__tblEventsPersons_tblAngehoerige BEFORE DELETE ON tblAngehoerige WHEN EXISTS (SELECT 1 FROM tblEventsPersons WHERE evp_angid = OLD.angid) " &
+                "BEGIN SELECT RAISE(ABORT, 'FK__tblEventsPersons_tblAngehoerige'); END", cn)
+            cmd.Parameters.AddWithValue("@perid", angehoeriger.perid)
+            cmd.Parameters.AddWithValue("@angid", angid)
+            cmd.ExecuteNonQuery()
+        End Using
+        Assert.Single(Dialoge.Beantworte(Sub() ang.BindingNavigatorDeleteItem.PerformClick(), Windows.Forms.DialogResult.Yes), Function(m) m.Contains("FK__tblEventsPersons_tblAngehoerige"))
+        ' The refused delete is not tried again by the next save.
+        Assert.Empty(Dialoge.Beantworte(Sub() ang.save()))
+        Assert.Equal(angid, New PersonenDataContext().tblAngehoerige.Single(Function(a) a.ang_patid = patid).angid)
+        ang.FindForm.Dispose()
+    End Sub
+
     <Theory>
     <InlineData("P-4001", 1)>
     <InlineData("P-4002", 0)>
