@@ -4,8 +4,9 @@ Public Class cb_Betreuungsnetz
         Dim Position As Integer = 0
         Dim db As New PersonenDataContext
         ' Inactive networks are left out, except the currently stored one, so existing records
-        ' still show their choice.
-        Dim query = From b In db.tblBetreuungsnetz Where ((b.btnAktiv = True Or b.btnid = Me.SelectedID)) Select b
+        ' still show their choice. It is read before colItems is filled, while it still holds it.
+        Dim storedID As Integer = Me.SelectedID
+        Dim query = From b In db.tblBetreuungsnetz Where ((b.btnAktiv = True Or b.btnid = storedID)) Select b
         colItems = New Collection
         If Nullable Then
             Position += 1
@@ -27,7 +28,7 @@ Public Class cb_Betreuungsnetz
                 tmp.cbID = b.btnid
                 colItems.Add(tmp, b.btnid, Nothing, Nothing)
                 Items.Add(b.btnName)
-                If SelectedID = b.btnid Then
+                If storedID = b.btnid Then
                     CType(Me, ComboBox).SelectedIndex = Position - 1
                 End If
             Next

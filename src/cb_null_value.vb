@@ -26,12 +26,12 @@ Public Class cb_null_value
 
     Public Property SelectedID() As Integer
         Get
-            ' colItems positions are 1-based, so SelectedIndex 0 reads item 1. No selection or no
-            ' items gives 0.
+            ' colItems positions are 1-based, so SelectedIndex 0 reads item 1. Before InitCB fills
+            ' colItems, the stored ID is kept; after it, no selection gives 0.
             If colItems IsNot Nothing And MyBase.SelectedIndex > -1 Then
                 Dim obj As valueItem = GetItem(MyBase.SelectedIndex + 1)
                 _SelectedID = obj.cbID
-            Else
+            ElseIf colItems IsNot Nothing Then
                 _SelectedID = 0
             End If
             Return _SelectedID

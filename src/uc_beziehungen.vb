@@ -37,8 +37,10 @@ Partial Public Class uc_beziehungen
     End Sub
     Public Sub GetFachdiensteRelationShip(ByVal perid As Object)
 
+        ' Mono: DbLinq cannot translate a comparison with an Object, so the query gets the id typed.
+        Dim fdiPerid As Integer = perid
         With dbnew
-            Dim qRe = .tblfachdienste.Where(Function(f) f.fdi_perid = perid).Select(Function(f) f)
+            Dim qRe = .tblfachdienste.Where(Function(f) f.fdi_perid = fdiPerid).Select(Function(f) f)
             If qRe.Count > 0 Then
                 Dim tnF As TreeNode = TvRel.Nodes.Add("Als Fachdienst bei:")
                 ' Only the first matching Fachdienst row is used, both for the network patients

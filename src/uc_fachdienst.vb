@@ -123,8 +123,9 @@ Public Class uc_fachdienst
 
         If bTabPatient.SelectedTabPage IsNot Nothing Then
             ' The relationship list is only loaded while its tab is open.
-            ' bTabPatient_TabIndexChanged loads it when the tab is switched.
+            ' bTabPatient_SelectedIndexChanged loads it when the tab is switched.
             If bTabPatient.SelectedTabPage.Name = "tabRel" AndAlso fachdienst IsNot Nothing Then
+                Me.Ucbeziehungen.TvRel.Nodes.Clear()
                 Me.Ucbeziehungen.GetFachdiensteRelationShip(fachdienst.fdi_perid)
 
             End If
@@ -300,10 +301,11 @@ Public Class uc_fachdienst
 
     End Sub
 
-    Private Sub bTabPatient_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bTabPatient.TabIndexChanged
+    Private Sub bTabPatient_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bTabPatient.SelectedIndexChanged
         If bTabPatient.SelectedTabPage IsNot Nothing Then
             If bTabPatient.SelectedTabPage.Name = "tabRel" Then
                 If fachdienst IsNot Nothing Then
+                    Me.Ucbeziehungen.TvRel.Nodes.Clear()
                     Me.Ucbeziehungen.GetFachdiensteRelationShip(fachdienst.fdi_perid)
 
                 End If

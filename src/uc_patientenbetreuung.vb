@@ -41,13 +41,15 @@ Partial Public Class uc_patientenbetreuung
 
     ''' <summary>
     ''' Unlike DeleteAdded, this submits at once. A failure is shown to the user instead of being
-    ''' thrown.
+    ''' thrown, sets DBError and takes the delete back, so the next submit does not retry it.
     ''' </summary>
     Public Overrides Sub DeleteExisting()
         db.tblBetreuungsnetzPatient.DeleteOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
         Try
             db.SubmitChanges()
         Catch ex As Exception
+            DBError = True
+            db.tblBetreuungsnetzPatient.InsertOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
             msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, Defaults.KommentarUpps & "Zeile kann nicht gelöscht werden." & vbNewLine & ex.Message)
         End Try
     End Sub
@@ -432,13 +434,18 @@ Partial Public Class uc_patientenbetreuung
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         If msg(ahoTools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes Then
             ' The row is deleted in the database first, while it is still Current, and only then
-            ' removed from the binding source.
+            ' removed from the binding source. A failed delete is taken back and the row stays.
             db.tblBetreuungsnetzPatient.DeleteOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
-            db.SubmitChanges()
-            TblBetreuungsnetzPatientBindingSource.RemoveCurrent()
-            BindingNavigatorAddNewItem.Enabled = True
+            Try
+                db.SubmitChanges()
+                TblBetreuungsnetzPatientBindingSource.RemoveCurrent()
+                BindingNavigatorAddNewItem.Enabled = True
 
-            _betreuung = TblBetreuungsnetzPatientBindingSource.Current
+                _betreuung = TblBetreuungsnetzPatientBindingSource.Current
+            Catch ex As Exception
+                db.tblBetreuungsnetzPatient.InsertOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
+                msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, Defaults.KommentarUpps & "Zeile kann nicht gelöscht werden." & vbNewLine & ex.Message)
+            End Try
         End If
     End Sub
 #End Region

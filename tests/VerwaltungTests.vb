@@ -62,6 +62,37 @@ Public Class VerwaltungTests
     End Sub
 
     <Fact>
+    Public Sub Fachdienst_zeigt_sein_inaktives_Betreuungsnetz_und_wo_er_eingebunden_ist()
+        ' A service of a network no longer active, in patient P-5101's network, opened in the list as a page's address button does.
+        Dim dc As New PersonenDataContext
+        Dim netz As New tblBetreuungsnetz With {.btnName = "Brückenteam", .btnAktiv = False}
+        Dim person As New tblpersonen With {.perName1 = "Pflegedienst Nord", .per_lndid = 1, .per_adaid = 1, .per_anrid = 2, .perort = "Musterstadt"}
+        dc.tblBetreuungsnetz.InsertOnSubmit(netz)
+        dc.tblpersonen.InsertOnSubmit(person)
+        dc.SubmitChanges()
+        Dim dienst As New tblfachdienste With {.fdi_perid = person.perid, .fdi_btnID = netz.btnid, .fdiaktiv = True}
+        dc.tblfachdienste.InsertOnSubmit(dienst)
+        dc.SubmitChanges()
+        dc.tblBetreuungsnetzPatient.InsertOnSubmit(New tblBetreuungsnetzPatient With {.pfd_fdiid = dienst.fdiid, .pfd_patid = Patienten.Anlegen("P-5101", "Netzpatient", "Paula"), .pfd_btnid = netz.btnid, .pfdAktiv = True})
+        dc.SubmitChanges()
+        Dim f As New ffachdienst With {.id_filter = dienst.fdiid}
+        Dim meldungen = Dialoge.Beantworte(Sub() f.Show())
+        Dim uc = CType(f.Detailbereich, uc_fachdienst)
+        ' The user switches to the page "eingebunden bei...", away and back again.
+        For Each seite In {uc.tabRel, uc.tabPatient, uc.tabRel}
+            meldungen.AddRange(Dialoge.Beantworte(Sub() uc.bTabPatient.SelectedTabPage = seite))
+        Next
+        Dim baum = uc.Ucbeziehungen.TvRel.Nodes.Cast(Of Windows.Forms.TreeNode).Select(Function(n) n.Text & ": " & String.Join(", ", n.Nodes.Cast(Of Windows.Forms.TreeNode).Select(Function(p) p.Text))).ToList
+        f.Dispose()
+        Assert.Empty(meldungen)
+        Assert.Contains("Netzpatient", Assert.Single(baum))
+        ' The network list keeps an inactive network that was set before the list was filled.
+        Dim auswahl As New cb_Betreuungsnetz With {.Nullable = True, .SelectedID = netz.btnid}
+        auswahl.InitCB()
+        Assert.Equal(netz.btnid, auswahl.SelectedID)
+    End Sub
+
+    <Fact>
     Public Sub Krankenkasse_wird_gespeichert()
         Dim f As New fKrankenKassen
         f.Show()

@@ -1,7 +1,6 @@
 ' Stand-in for Binarymission's BinaryPowerTabStrip and BinaryPowerTabPage (WinFormControls.TabControls):
-' a TabControl and its TabPages; switching tabs also raises TabIndexChanged, which the program
-' handles as "tab switched", and the new page's TabPageChanged. Rendering, colour, drag-and-drop
-' and close-button properties are kept and have no effect.
+' a TabControl and its TabPages; switching tabs also raises the new page's TabPageChanged.
+' Rendering, colour, drag-and-drop and close-button properties are kept and have no effect.
 Namespace Binarymission.WinFormControls.TabControls
 
     Public Enum TabPagesRenderingLocation
@@ -85,7 +84,6 @@ Namespace Binarymission.WinFormControls.TabControls
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            OnTabIndexChanged(e)
             Dim page = SelectedTabPage
             If page IsNot Nothing Then page.RaiseTabPageChanged()
         End Sub
