@@ -8,6 +8,7 @@ Public Class cb_Betreuungsnetz
         Dim storedID As Integer = Me.SelectedID
         Dim query = From b In db.tblBetreuungsnetz Where ((b.btnAktiv = True Or b.btnid = storedID)) Select b
         colItems = New Collection
+        Items.Clear()
         If Nullable Then
             Position += 1
             val_Name = IIf(NullText Is Nothing, "--keine Auswahl", NullText)

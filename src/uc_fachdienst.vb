@@ -95,12 +95,14 @@ Public Class uc_fachdienst
         If fachdienst IsNot Nothing Then
             UcPersonSmall.btnAdresse.Enabled = True
             ' This is the reverse of the mapping in save: a null network becomes 0, the combo's
-            ' null entry.
+            ' null entry. The list is built again for this stored network, which may be inactive.
+            cbbbtn.colItems = Nothing
             If Not fachdienst.fdi_btnID.HasValue Then
                 cbbbtn.SelectedID = 0
             Else
                 cbbbtn.SelectedID = fachdienst.fdi_btnID.Value
             End If
+            cbbbtn.InitCB()
 
             SetID(fachdienst.fdiid)
 

@@ -90,6 +90,17 @@ Public Class VerwaltungTests
         Dim auswahl As New cb_Betreuungsnetz With {.Nullable = True, .SelectedID = netz.btnid}
         auswahl.InitCB()
         Assert.Equal(netz.btnid, auswahl.SelectedID)
+        ' Opened from the menu, the user searches, picks the service and saves it: its network shows and stays.
+        Dim liste As New ffachdienst
+        liste.Show()
+        meldungen.AddRange(Dialoge.Beantworte(Sub() liste.SucheJetzt.PerformClick()))
+        meldungen.AddRange(Dialoge.Beantworte(Sub() liste.tvmain.SelectedNode = liste.tvmain.Nodes("fdi_" & dienst.fdiid)))
+        Dim gezeigt = CType(liste.Detailbereich, uc_fachdienst).cbbbtn.Text
+        meldungen.AddRange(Dialoge.Beantworte(Sub() liste.ToolStripButton_Save.PerformClick()))
+        liste.Dispose()
+        Assert.Empty(meldungen)
+        Assert.Equal("Brückenteam", gezeigt)
+        Assert.Equal(netz.btnid, (New PersonenDataContext).tblfachdienste.Single(Function(d) d.fdiid = dienst.fdiid).fdi_btnID)
     End Sub
 
     <Fact>
