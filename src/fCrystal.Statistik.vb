@@ -76,7 +76,7 @@ Partial Public Class fCrystal
 
         StellenGesamtneu += "Gesamtanzahl Supervisionen: [n/a] <u>&#9;" & Tab6 & currentStatistik.staSupervisionen.ToString & "</u><br>"
 
-        StellenGesamtneu += "Weitere Leistungen (z.B. Einzelsupervisionen)[n/a]: <u>&#9;&#9;&#9;&#9;" & anzahlDienste.ToString & "</u><br>"
+        StellenGesamtneu += "Weitere Leistungen (z.B. Einzelsupervisionen)[n/a]: <u>&#9;&#9;&#9;&#9;" & currentStatistik.staWeitereLeistungen.ToString & "</u><br>"
 
         Dim AngabenTeam As New DiscreteParameter(rptStatistik, "AngabenTeam", StellenGesamtneu)
         Dim weitereLeistungen As String = "Anz. der Forbildungsstunden durch Teammitglieder* [n/a]: <u>&#9;&#9;" & currentStatistik.staFortbildungsStundenDurchTeammitglieder.ToString & "</u><br>"

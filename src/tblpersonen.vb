@@ -921,7 +921,9 @@ Public Class tblpersonen
     Private _Telefon As String
     Public ReadOnly Property Telefon As String
         Get
-            _Telefon = GetTelEntry("")
+            _Telefon = GetTelEntry("tel")
+            ' A mobile number still stands in when no telephone entry exists.
+            If _Telefon Is Nothing Then _Telefon = Handy
             Return _Telefon
         End Get
     End Property
@@ -950,10 +952,9 @@ Public Class tblpersonen
     Private Function GetTelEntry(ByVal Search As String) As String
         Dim ret As String = Nothing
 
-        ' Contains("") is true for every komtyp, so Telefon returns the lowest-priority-number
-        ' entry of any type, fax and e-mail included. The komtyp match ignores case, and
-        ' komeintrag is searched only for the at-sign. komShowOnPrint is ignored here. With
-        ' no match the result is Nothing, not an empty string.
+        ' The lowest-priority-number entry whose komtyp contains Search wins. The komtyp match
+        ' ignores case, and komeintrag is searched only for the at-sign. komShowOnPrint is ignored
+        ' here. With no match the result is Nothing, not an empty string.
         Dim tel As tblkommunikation = tblkommunikation.Where(Function(x) x.komtyp.ToLowerInvariant.Contains(Search) OrElse (Search = "@" AndAlso x.komeintrag IsNot Nothing AndAlso x.komeintrag.Contains(Search))).OrderBy(Function(y) y.kompriorität).FirstOrDefault
         If tel IsNot Nothing Then
             ' Type and entry are joined with one space, e.g. "Fax 2".

@@ -47,8 +47,10 @@ Public Class PatientenbaumTests
         kontakte.Parent.Controls.OfType(Of Windows.Forms.Button).Single(Function(b) b.Text = "Neu").PerformClick()
         kontakte.CurrentCell = kontakte(1, 0)
         With CType(kontakte.Rows(0).DataBoundItem, tblkommunikation)
-            .komtyp = "Telefon" : .komeintrag = "0123 456"
+            .komtyp = "Telefon" : .komeintrag = "0123 456" : .kompriorität = 2
         End With
+        ' A fax ranked before the phone: the sheet's address still shows the phone.
+        adresse.Person.tblkommunikation.Add(New tblkommunikation With {.komtyp = "Fax", .komeintrag = "0123 457", .kompriorität = 1, .komShowOnScreen = False, .komShowOnPrint = False})
         Assert.Empty(Dialoge.Beantworte(Sub() buch.ToolStripButton_Save.PerformClick()))
 
         Dim blatt As New fPatientenstammblatt With {.id_filter = 0}
@@ -59,6 +61,7 @@ Public Class PatientenbaumTests
         patient.TblPatientenBindingSource.Current.pat_kstid = 1
         Assert.Empty(Dialoge.Beantworte(Sub() blatt.SpeichernToolStripMenuItem.PerformClick()))
         Assert.True((New PersonenDataContext).tblPatienten.Any(Function(p) p.pat_perid = adresse.id))
+        Assert.EndsWith("Tel:Telefon 0123 456", blatt.lblAdresse.Text)
         blatt.Dispose()
         buch.Dispose()
     End Sub

@@ -128,7 +128,7 @@ Public Class VerwaltungTests
         f.BindingNavigatorAddNewItem.PerformClick()
         Windows.Forms.Application.DoEvents() ' the navigator adds the row after the click
         f.tbRefresh.PerformClick() ' on the new row, whose year is still empty
-        Ausfuellen(f.StaJahrTextBox, "2025", f.StaArztStellenTextBox, "3", f.StaPCPStellenTextBox, "4")
+        Ausfuellen(f.StaJahrTextBox, "2025", f.StaArztStellenTextBox, "3", f.StaPCPStellenTextBox, "4", f.StaWeitereLeistungenTextBox, "12")
         f.TblStatistikBindingNavigatorSaveItem.PerformClick()
         Dim summe As String = f.SummeStellen.Text
         f.Dispose()
@@ -138,6 +138,7 @@ Public Class VerwaltungTests
         Dialoge.Beantworte(Sub() bericht.SetReportStatistik("2025", summe))
         Dim text As String = CType(bericht.CrystalReportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).ToText()
         Assert.Contains("insgesamt [VK Stellen]: <u>&#9;&#9;&#9;&#9;&#9;&#9;7</u>", text)
+        Assert.Contains("Einzelsupervisionen)[n/a]: <u>&#9;&#9;&#9;&#9;12</u>", text)
     End Sub
 
     <Fact>
