@@ -952,10 +952,11 @@ Public Class tblpersonen
     Private Function GetTelEntry(ByVal Search As String) As String
         Dim ret As String = Nothing
 
-        ' The lowest-priority-number entry whose komtyp contains Search wins. The komtyp match
-        ' ignores case, and komeintrag is searched only for the at-sign. komShowOnPrint is ignored
-        ' here. With no match the result is Nothing, not an empty string.
-        Dim tel As tblkommunikation = tblkommunikation.Where(Function(x) x.komtyp.ToLowerInvariant.Contains(Search) OrElse (Search = "@" AndAlso x.komeintrag IsNot Nothing AndAlso x.komeintrag.Contains(Search))).OrderBy(Function(y) y.kompriorität).FirstOrDefault
+        ' The lowest-priority-number entry whose komtyp contains Search wins; an entry without a
+        ' type matches no type. The komtyp match ignores case, and komeintrag is searched only for
+        ' the at-sign. komShowOnPrint is ignored here. With no match the result is Nothing, not an
+        ' empty string.
+        Dim tel As tblkommunikation = tblkommunikation.Where(Function(x) (x.komtyp IsNot Nothing AndAlso x.komtyp.ToLowerInvariant.Contains(Search)) OrElse (Search = "@" AndAlso x.komeintrag IsNot Nothing AndAlso x.komeintrag.Contains(Search))).OrderBy(Function(y) y.kompriorität).FirstOrDefault
         If tel IsNot Nothing Then
             ' Type and entry are joined with one space, e.g. "Fax 2".
             ret = tel.komtyp & " " & tel.komeintrag

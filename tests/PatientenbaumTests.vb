@@ -49,8 +49,9 @@ Public Class PatientenbaumTests
         With CType(kontakte.Rows(0).DataBoundItem, tblkommunikation)
             .komtyp = "Telefon" : .komeintrag = "0123 456" : .kompriorität = 2
         End With
-        ' A fax ranked before the phone: the sheet's address still shows the phone.
+        ' A fax ranked before the phone, and an entry whose type was left empty: the sheet's address still shows the phone.
         adresse.Person.tblkommunikation.Add(New tblkommunikation With {.komtyp = "Fax", .komeintrag = "0123 457", .kompriorität = 1, .komShowOnScreen = False, .komShowOnPrint = False})
+        adresse.Person.tblkommunikation.Add(New tblkommunikation With {.komeintrag = "0123 458", .kompriorität = 3, .komShowOnScreen = False, .komShowOnPrint = False})
         Assert.Empty(Dialoge.Beantworte(Sub() buch.ToolStripButton_Save.PerformClick()))
 
         Dim blatt As New fPatientenstammblatt With {.id_filter = 0}
