@@ -47,6 +47,7 @@ Partial Public Class uc_patientenbetreuung
         db.tblBetreuungsnetzPatient.DeleteOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
         Try
             db.SubmitChanges()
+            DBError = False
         Catch ex As Exception
             DBError = True
             db.tblBetreuungsnetzPatient.InsertOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
@@ -434,18 +435,13 @@ Partial Public Class uc_patientenbetreuung
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         If msg(ahoTools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes Then
             ' The row is deleted in the database first, while it is still Current, and only then
-            ' removed from the binding source. A failed delete is taken back and the row stays.
-            db.tblBetreuungsnetzPatient.DeleteOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
-            Try
-                db.SubmitChanges()
-                TblBetreuungsnetzPatientBindingSource.RemoveCurrent()
-                BindingNavigatorAddNewItem.Enabled = True
+            ' removed from the binding source. A refused delete leaves the row in the list.
+            DeleteExisting()
+            If DBError Then Exit Sub
+            TblBetreuungsnetzPatientBindingSource.RemoveCurrent()
+            BindingNavigatorAddNewItem.Enabled = True
 
-                _betreuung = TblBetreuungsnetzPatientBindingSource.Current
-            Catch ex As Exception
-                db.tblBetreuungsnetzPatient.InsertOnSubmit(TblBetreuungsnetzPatientBindingSource.Current)
-                msg(ahoTools.DialogArt.Systeminformation_Ausrufezeichen, Defaults.KommentarUpps & "Zeile kann nicht gelöscht werden." & vbNewLine & ex.Message)
-            End Try
+            _betreuung = TblBetreuungsnetzPatientBindingSource.Current
         End If
     End Sub
 #End Region
